@@ -1,0 +1,44 @@
+Public Class FrmPassword
+    Private Sub btnPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPassword.Click
+        If txPassWrd.Text = "AveTools" Then
+            My.Forms.frmMainMDI.LoggedAlblUser = True
+            My.Forms.frmMainMDI.LoggedAveUser = True
+            My.Forms.frmMainMDI.serial.GroupBox2.Visible = True
+            My.Forms.frmMainMDI.serial.lblReteIOT.Visible = True
+            My.Forms.frmMainMDI.AveToolsToolStripMenuItem.Visible = True
+            My.Forms.frmMainMDI.iotEconomizer.PanelAntizio.Visible = True
+            My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
+            My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True
+            My.Forms.frmMainMDI.fwUpgrade.lblHWRev.Visible = True
+            My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True
+            My.Forms.frmMainMDI.fwUpgrade.cboHWRev.Visible = True
+            ' Each accepted "AveTools" entry toggles the console, so entering it a second time
+            ' hides it again; bConsoleVisible must stay in step with the window.
+            If Not My.Forms.frmMainMDI.bConsoleVisible Then
+                Win32.ShowWindow(My.Forms.frmMainMDI.hWndConsole, Win32.SW_SHOWNORMAL)
+                My.Forms.frmMainMDI.bConsoleVisible = True
+            Else
+                Win32.ShowWindow(My.Forms.frmMainMDI.hWndConsole, Win32.SW_HIDE)
+                My.Forms.frmMainMDI.bConsoleVisible = False
+            End If
+
+        End If
+
+        ' This is a subset of the "AveTools" branch above, which also sets LoggedAlblUser and
+        ' enables card writing.
+        If txPassWrd.Text = "AveAlb" Then
+            My.Forms.frmMainMDI.LoggedAlblUser = True
+            My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
+        End If
+
+        ' Runs for any text, matching or not, with no message for a wrong entry.
+        My.Forms.frmMainMDI.password.Visible = False
+    End Sub
+
+    Private Sub txPassWrd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txPassWrd.KeyPress
+        If e.KeyChar = Chr(13) Then 'Check if the key pressed is the carriage return
+            ' The handler ignores its arguments, so passing Nothing is fine.
+            btnPassword_Click(Nothing, Nothing)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmDetails
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmGestioneCard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkZone13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone09 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkZone15 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant02 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant04 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant01 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant03 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSubPlant07 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblFloorsAllowed As System.Windows.Forms.Label
+    Friend WithEvents lblSubPlantsAllowed As System.Windows.Forms.Label
+    Friend WithEvents btnCloseW As System.Windows.Forms.Button
+    Friend WithEvents btnReadCard As System.Windows.Forms.Button
+    Friend WithEvents btnInitCard As System.Windows.Forms.Button
+    Friend WithEvents btnWriteCard As System.Windows.Forms.Button
+    Friend WithEvents grpDateRestrictions As System.Windows.Forms.GroupBox
+    Friend WithEvents datePkrStartT As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents datePkrStartD As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblValidTo As System.Windows.Forms.Label
+    Friend WithEvents lblValidFrom As System.Windows.Forms.Label
+    Friend WithEvents chkUseDate As System.Windows.Forms.CheckBox
+    Friend WithEvents datePkrEndD As System.Windows.Forms.DateTimePicker
+    Friend WithEvents aaa As System.Windows.Forms.GroupBox
+    Friend WithEvents chkAreaPay8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAreaPay7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAreaPay6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAreaPay5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAreaPay4 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtAreaComCR1 As System.Windows.Forms.TextBox
+    Friend WithEvents chkAreaPay3 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblAreaComPay1 As System.Windows.Forms.Label
+    Friend WithEvents chkAreaPay2 As System.Windows.Forms.CheckBox
+    Friend WithEvents datePkrAreaComS1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkAreaPay1 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtAreaComCR2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay2 As System.Windows.Forms.Label
+    Friend WithEvents datePkrAreaComS2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAreaComCR3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay3 As System.Windows.Forms.Label
+    Friend WithEvents datePkrAreaComS3 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAreaComCR4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay4 As System.Windows.Forms.Label
+    Friend WithEvents datePkrAreaComS4 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAreaComCR5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay5 As System.Windows.Forms.Label
+    Friend WithEvents datePkrAreaComS5 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAreaComCR6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay6 As System.Windows.Forms.Label
+    Friend WithEvents datePkrAreaComS6 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAreaComCR7 As System.Windows.Forms.TextBox
+    Friend WithEvents lblAreaComPay7 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmMessages
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTypeC As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents lblTypeA As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents lblType0 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents lblType8 As System.Windows.Forms.Label
+    Friend WithEvents lblType7 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents lblType6 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lblType5 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents lblType4 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lblType3 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblTypeE As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lblTypeB As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents btnCloseLegDisp As System.Windows.Forms.Button
+    Friend WithEvents grpLegendaMsg As System.Windows.Forms.GroupBox
+    Friend WithEvents lblMsg9 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode11 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg13 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode13 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg12 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg11 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode12 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg8 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode9 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg1 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode8 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg7 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg6 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode7 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode6 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg5 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode5 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg4 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode4 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg3 As System.Windows.Forms.Label
+    Friend WithEvents lblMsgCode3 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmModules
+    Inherits System.Windows.Forms.Form
+
+End Class

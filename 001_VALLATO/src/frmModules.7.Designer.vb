@@ -1,0 +1,4 @@
+Partial Class frmModules
+    Inherits System.Windows.Forms.Form
+
+End Class

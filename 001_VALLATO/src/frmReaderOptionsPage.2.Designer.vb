@@ -1,0 +1,51 @@
+Partial Class frmReaderOptionsPage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblRaederOptionsPageProgResult As System.Windows.Forms.Label
+    Friend WithEvents btnReaderOptionsPagePageExit As System.Windows.Forms.Button
+    Friend WithEvents btnReaderOptionsPageCommand As System.Windows.Forms.Button
+    Friend WithEvents grpReaderOptionsPage As System.Windows.Forms.GroupBox
+    Friend WithEvents btnReaderOptionsPageInfoDataReq As System.Windows.Forms.Button
+    Friend WithEvents btnReaderOptionsPageResetMatrix As System.Windows.Forms.Button
+    Friend WithEvents lblReaderOptionsPageUidValue As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblReaderOptionsPageAveAddressValue As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblReaderOptionsPageUabcValue As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblReadertOptionsPageUidTitle As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblReaderOptionsPageAveAddressTitle As System.Windows.Forms.Label
+    Friend WithEvents cmbInput2RemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblReaderOptionsPageUabcTitle As System.Windows.Forms.Label
+    Friend WithEvents cmbInput2Rel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput2RemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput2Rel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput1RemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput1Rel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput1RemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbInput1Rel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOffRemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOffRel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOffRemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOffRel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOnRemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOnRel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOnRemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMsgOnRel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBellOrCardExtractedRemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBellOrCardExtractedRel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBellOrCardExtractedRemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbBellOrCardExtractedRel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCardPresenceRemCom1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCardPresenceRel2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCardPresenceRemCom2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbCardPresenceRel1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCampanello As System.Windows.Forms.Label
+    Friend WithEvents lblOspitePresAveOn As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lblCartaPresente As System.Windows.Forms.Label
+    Friend WithEvents ckDelayIn2AvebusCom2 As System.Windows.Forms.CheckBox
+End Class

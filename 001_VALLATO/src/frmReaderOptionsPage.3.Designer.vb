@@ -1,0 +1,55 @@
+Partial Class frmReaderOptionsPage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ckbDelayIn1AvebusCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayOffAvebusCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOnAvebusCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCampanelloAvebusCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCartaPresenteAveCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn2Rel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn1Rel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOffRel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOnRel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCampanelloRel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn2Rel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn1Rel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOffRel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOnRel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCampanelloRel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn2AvebusCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayIn1AvebusCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOffAvebusCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayAveOnAvebusCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCampanelloAvebusCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCartaPresenteAveCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbIgnoraOspiteAveCom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbIgnoraOspiteRel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbIgnoraOspiteRel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbIgnoraOspiteAveCom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCartaPresenteRel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDelayCartaPresenteRel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresCartaPresente As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresIn2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresIn1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresAveOff As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresAveOn As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbOspitePresCampanello As System.Windows.Forms.CheckBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lblApplicaRitardoAveCom2 As System.Windows.Forms.Label
+    Friend WithEvents lblApplicaRitardoAveCom1 As System.Windows.Forms.Label
+    Friend WithEvents lblApplicaRitardoRel2 As System.Windows.Forms.Label
+    Friend WithEvents lblApplicaRitardoRel1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblIgnoraOspiteAveCom1 As System.Windows.Forms.Label
+    Friend WithEvents lblIgnoraOspiteRel2 As System.Windows.Forms.Label
+    Friend WithEvents lblIgnoraOspiteRel1 As System.Windows.Forms.Label
+    Friend WithEvents lblOspitePresente As System.Windows.Forms.Label
+    Friend WithEvents lblRitardo As System.Windows.Forms.Label
+    Friend WithEvents cmbOspitePresIn2Delay As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbOspitePresIn1Delay As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbOspitePresAveOffDelay As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbOspitePresAveOnDelay As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmRemote
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pMode28 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode27 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode26 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode25 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode24 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode23 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode22 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode21 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode20 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode19 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode18 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode17 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode16 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode15 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode14 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode13 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode12 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode11 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode10 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode9 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode8 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode7 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode6 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode5 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode3 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode2 As System.Windows.Forms.PictureBox
+    Friend WithEvents pMode1 As System.Windows.Forms.PictureBox
+    Friend WithEvents imgMode As System.Windows.Forms.ImageList
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox27 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox31 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox32 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+End Class
