@@ -521,7 +521,7 @@ Partial Public Class AveBusDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddLogMessaggiRow(ByVal row As LogMessaggiRow)
+        Public Overloads Sub AddLogMessaggiRow(ByVal row As LogMessaggiRow)
             Me.Rows.Add(row)
         End Sub
         

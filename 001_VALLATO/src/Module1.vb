@@ -21,6 +21,8 @@ End Class
 ''' attached.
 ''' </summary>
 Public Class Win32
+    Public Const SW_HIDE As Integer = 0
+    Public Const SW_SHOWNORMAL As Integer = 1
     <DllImport("kernel32.dll")>
     Public Shared Function AllocConsole() As Boolean
     End Function

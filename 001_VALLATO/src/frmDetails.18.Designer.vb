@@ -701,7 +701,6 @@ Partial Class frmDetails
         Me.cmdABAN02bindingH.DataMember = "cmdABAN02"
         Me.cmdABAN02bindingH.DataSource = Me.AveBusDataSet
         Me.cmdABAN02bindingH.Filter = "Device = 4"
-        Me.cmdABAN02bindingH.Sort = "Command"
         '
         'AveBusDataSet
         '
@@ -738,7 +737,6 @@ Partial Class frmDetails
         '
         Me.cmdABAN02bindingL.DataMember = "cmdABAN02"
         Me.cmdABAN02bindingL.DataSource = Me.AveBusDataSet
-        Me.cmdABAN02bindingL.Sort = "Command"
         '
         'cmbM
         '
@@ -759,7 +757,6 @@ Partial Class frmDetails
         '
         Me.cmdABAN02bindingM.DataMember = "cmdABAN02"
         Me.cmdABAN02bindingM.DataSource = Me.AveBusDataSet
-        Me.cmdABAN02bindingM.Sort = "Command"
         '
         'lblCmdM
         '

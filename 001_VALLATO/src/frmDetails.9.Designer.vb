@@ -45,8 +45,11 @@ Partial Class frmDetails
         CType(Me.numCmdAdd, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmdABAN02bindingH, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AveBusDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.cmdABAN02bindingH.Sort = "Command"
         CType(Me.cmdABAN02bindingL, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.cmdABAN02bindingL.Sort = "Command"
         CType(Me.cmdABAN02bindingM, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.cmdABAN02bindingM.Sort = "Command"
         CType(Me.tbHyst, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbtM, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tbtL, System.ComponentModel.ISupportInitialize).EndInit()

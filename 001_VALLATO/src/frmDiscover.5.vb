@@ -845,4 +845,49 @@ Partial Public Class frmDiscover
         ' holding the stopped family's partial count.
         iDiscovered = 0
     End Sub
+
+    ''' <summary>
+    ''' UID scan, family by family in the order and selection of doSearch. For each family it adds a
+    ''' header row, sends the UID info request of UIDSearcher (0x68 function 0x40, command 1, UID FFFF,
+    ''' the family as destination type) and listens 12 s, while readMsg hands each 0x42 answer to
+    ''' UidDiagnosticReportUid, then adds a row showing iDiscoveredUid. A stop ends the scan at once.
+    ''' </summary>
+    Public Sub doSearchUid(ByVal hdr As String)
+        Dim families() As String = {"3", "4", "5", "6", "7", "8", "A", "B", "C", "D", "E"}
+        Dim familyTexts() As Integer = {364, 365, 366, 367, 368, 369, 370, 757, 371, 372, 373}
+        Dim familyChecks() As CheckBox = {chkTipo3, chkTipo4, chkTipo5, chkTipo6, chkTipo7, chkTipo8, chkTipoA, chkTipoB, chkTipoC, chkTipoD, chkTipoE}
+        Dim sendbuffer() As Byte
+        Dim sw As New Stopwatch
+
+        For f As Integer = 0 To families.Length - 1
+            If rbComplete.Checked = True Or (rbPartial.Checked = True And familyChecks(f).Checked = True) Then
+                ' UidDiagnosticReportUid lists only the answers of the family held in dev.
+                dev = families(f)
+                iDiscoveredUid = 0
+                lstPlantDevices.Items.Add(" [ 0" & dev & " ] [ " & UCase(frmMainMDI.getLanguageText(familyTexts(f), 255)) & " ] ")
+                setRowColor(dev, lstPlantDevices.Items.Count - 1, True)
+                Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(familyTexts(f), 255))
+
+                sendbuffer = UIDSearcher.buildDevicesSearchFrame(2, 1, &HFF, 1, Integer.Parse(dev, Globalization.NumberStyles.AllowHexSpecifier), 0, &HFFFF)
+                ' The wire carries the inverted bytes.
+                For i As Integer = 0 To sendbuffer.Length - 1
+                    sendbuffer(i) = Not sendbuffer(i)
+                Next
+                frmMainMDI.BRALANOR232_Write(sendbuffer, 0, sendbuffer.Length, False, True)
+
+                ' The same listening window as UIDSearcher's info scan (120 x 100 ms).
+                sw.Restart()
+                Do
+                    My.Application.DoEvents()
+                    If searchStopFlag = True Then
+                        searchStopFlag = False
+                        Return
+                    End If
+                Loop While sw.ElapsedMilliseconds <= 12000
+
+                lstPlantDevices.Items.Add(" ...... " & frmMainMDI.getLanguageText(420, 255) & " " & iDiscoveredUid.ToString & " " & UCase(frmMainMDI.getLanguageText(familyTexts(f), 255)) & " ...... ")
+                setRowColor(dev, lstPlantDevices.Items.Count - 1, False)
+            End If
+        Next
+    End Sub
 End Class

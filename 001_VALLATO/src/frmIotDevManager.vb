@@ -10,7 +10,7 @@ Imports System.Text
 
 Public Class frmIotDevManager
     Public setBtnNotVisible As Boolean = False
-    Private WithEvents dominaPlus As New AVEDominaPlus 'questa classe deve istanziare 1 volta sola!
+    Private WithEvents dominaPlus As New BRIBELIADominaPlus 'questa classe deve istanziare 1 volta sola!
     ''' <summary>
     ''' 10000 ms is the time allowed between partial list answers.
     ''' </summary>
@@ -262,23 +262,23 @@ Public Class frmIotDevManager
 
     End Sub
 
-    Private Sub myMessageReceived_iot_GetDeviceListPartialAnswer(sender As Object, e As AVEDominaPlus.EventArgs_MessageReceived_iot_GetDeviceListPartialAnswer) Handles dominaPlus.MessageReceived_iot_GetDeviceListPartialAnswer
+    Private Sub myMessageReceived_iot_GetDeviceListPartialAnswer(sender As Object, e As BRIBELIADominaPlus.EventArgs_MessageReceived_iot_GetDeviceListPartialAnswer) Handles dominaPlus.MessageReceived_iot_GetDeviceListPartialAnswer
         If iotListRequest = True Then
             ' Stop and Start restart the one-shot 10 s timer, so the list request times out only
             ' after 10 s with no partial answer, not 10 s in total.
             getIotListTimer.Stop()
             getIotListTimer.Start()
             Select Case e.status
-                Case AVEDominaPlus.DeviceListStatus.Node_Info_Connesso
+                Case BRIBELIADominaPlus.DeviceListStatus.RECEIVING
                     Dim strMesh As String = "Unk"
                     Dim strDev As String = "UNKNOW"
                     devListCounter += 1
                     Select Case e.meshType
-                        Case AVEDominaPlus.MeshDevice.Access_Point
+                        Case BRIBELIADominaPlus.MeshDevice.Access_Point
                             strMesh = "AP"
-                        Case AVEDominaPlus.MeshDevice.Root_Node
+                        Case BRIBELIADominaPlus.MeshDevice.Root_Node
                             strMesh = "RN"
-                        Case AVEDominaPlus.MeshDevice.Node
+                        Case BRIBELIADominaPlus.MeshDevice.Node
                             strMesh = "N"
                     End Select
 
@@ -313,7 +313,7 @@ Public Class frmIotDevManager
                     ' devListCounter starts at 1 after each list request. fillSelectedDeviceList
                     ' sorts on this index to fix the upgrade order.
                     lstData.Add(New Device(devListCounter, strMesh, strDev, e.name, e.address, e.macAddr, e.devType, e.uabc, e.uid, e.alive, e.fwVer))
-                Case AVEDominaPlus.DeviceListStatus.Node_Info_Finished
+                Case BRIBELIADominaPlus.DeviceListStatus.FINISHED
                     iotListRequest = False
                     getIotListTimer.Enabled = False
                     Me.Cursor = Cursors.Default
@@ -329,7 +329,7 @@ Public Class frmIotDevManager
     ''' The message grows with each address and is shown inside the loop. Both network checkboxes on
     ''' the serial form are cleared.
     ''' </summary>
-    Private Sub myMessageReceived_iot_GetDeviceListPartialAnswer(sender As Object, e As AVEDominaPlus.EventArgs_MessageReceived_iot_NotifyConnNotAvailable) Handles dominaPlus.MessageReceived_iot_NotifyConnNotAvailable
+    Private Sub myMessageReceived_iot_GetDeviceListPartialAnswer(sender As Object, e As BRIBELIADominaPlus.EventArgs_MessageReceived_iot_NotifyConnNotAvailable) Handles dominaPlus.MessageReceived_iot_NotifyConnNotAvailable
         If e.result = True Then
             Dim msg As String = frmMainMDI.getLanguageText(604, 255)
             For Each Id As String In e.ip_addresses

@@ -10,11 +10,6 @@ Partial Public Class frmMainMDI
 
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Nr codice di un 53ABC3S TRI
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public Const UABC_53ABM3S_TRI As Integer = &H43
 
     Public Sub caricaValori(ByVal Mode As Byte, Optional iLimit As Integer = -1)
         ' Read before anything else. Only the "0020" type gets the global-parameter checkbox.

@@ -7,7 +7,6 @@ Imports WebSocketSharp
 Partial Public Class frmMainMDI
     Inherits System.Windows.Forms.Form
 
-    Public Property askDummyProg As Integer
 
 #Region "Sub Forms"
 

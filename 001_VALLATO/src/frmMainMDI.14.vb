@@ -159,10 +159,10 @@ Partial Public Class frmMainMDI
             err = Integer.Parse(hexStr, Globalization.NumberStyles.AllowHexSpecifier)
 
             mid_IDP = programChParams(err, AvePrgMsg.NrChan, AvePrgMsg.NrParam, _
-                                      cmbFunzioneCh1.SelectedValue, cmbFunzioneCh2.SelectedValue, _
-                                      cmbFunzioneCh3.SelectedValue, cmbFunzioneCh4.SelectedValue, _
-                                      cmbFunzioneCh5.SelectedValue, cmbFunzioneCh6.SelectedValue, _
-                                      cmbFunzioneCh7.SelectedValue, cmbFunzioneCh8.SelectedValue)
+                                      modules.cmbFunzioneCh1.SelectedValue, modules.cmbFunzioneCh2.SelectedValue, _
+                                      modules.cmbFunzioneCh3.SelectedValue, modules.cmbFunzioneCh4.SelectedValue, _
+                                      modules.cmbFunzioneCh5.SelectedValue, modules.cmbFunzioneCh6.SelectedValue, _
+                                      modules.cmbFunzioneCh7.SelectedValue, modules.cmbFunzioneCh8.SelectedValue)
             ' programChParams may return Nothing. As an empty string, nLen becomes 0, and the
             ' branches that parse hex then throw into the Catch.
             If mid_IDP Is Nothing Then mid_IDP = ""

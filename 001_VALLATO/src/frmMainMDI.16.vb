@@ -871,14 +871,14 @@ Partial Public Class frmMainMDI
 
         readerOptionsPage.lblCartaPresente.Text = getLanguageText(839, 255)
         readerOptionsPage.lblCampanello.Text = getLanguageText(840, 255)
-        readerOptionsPage.Label19.Text = getLanguageText(841, 255)
+        readerOptionsPage.lblOspitePresAveOn.Text = getLanguageText(841, 255)
         readerOptionsPage.Label18.Text = getLanguageText(842, 255)
         readerOptionsPage.Label17.Text = getLanguageText(843, 255)
         readerOptionsPage.Label14.Text = getLanguageText(844, 255)
 
         readerOptionsPage.Label7.Text = getLanguageText(845, 255)
         readerOptionsPage.Label8.Text = getLanguageText(846, 255)
-        readerOptionsPage.Label5.Text = getLanguageText(847, 255)
+        readerOptionsPage.Label7.Text = getLanguageText(847, 255)
         readerOptionsPage.Label6.Text = getLanguageText(848, 255)
 
         gestioneCard.LabelRoomNumber.Text = getLanguageText(862, 255)

@@ -108,6 +108,8 @@ Partial Public Class frmMainMDI
     Public DeviceImageTable As New frmABT4R2
     Public iotNet As New frmIotDevManager
     Public routine As New frmRoutine
+    Public Ab001rplLoads As New frmAB001RPL
+    Public Ab001rplDebug As New frmAB001RPL_meas
 #End Region
     Public myUtils As New SupportFunctionsClass
     Public iotEconomizer As New frm53ECO11W

@@ -71,33 +71,33 @@ Partial Public Class frmMainMDI
 
                 ' Each field is padded with spaces and then cut to a fixed width, so every row
                 ' lines up with the header whatever the value length; longer values are truncated.
-                sTitle = "| " & Left(myView(i - 1)("dataProg").ToString & Space(20), 19) & " | "
+                sTitle = "| " & Strings.Left(myView(i - 1)("dataProg").ToString & Space(20), 19) & " | "
 
                 ' The constants are used here only as column widths (60 and 64 characters); the
                 ' header lines are literal text, so changing a constant misaligns rows and
                 ' headers.
-                sArray = {sTitle, Left(myView(i - 1)("Descrizione").ToString() & Space(80), UABC_DIMMER_IOT), " | ", Left(myView(i - 1)("Messaggio").ToString() & Space(UABC_53ABC3S_MONO), UABC_53ABC3S_MONO), " | "}
+                sArray = {sTitle, Strings.Left(myView(i - 1)("Descrizione").ToString() & Space(80), UABC_DIMMER_IOT), " | ", Strings.Left(myView(i - 1)("Messaggio").ToString() & Space(UABC_53ABC3S_MONO), UABC_53ABC3S_MONO), " | "}
 
                 sTitle = String.Concat(sArray)
 
-                sTitle = sTitle & Left(myView(i - 1)("Send").ToString & Space(2), 2) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("SendAdd").ToString & Space(2), 2) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Dest").ToString & Space(2), 2) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("DestAdd").ToString & Space(2), 2) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("AVECode").ToString & Space(4), 4) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Type").ToString & Space(2), 2) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("IndirizzoCh").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("FunzioneCh").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param1").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param2").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param3").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param4").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param5").ToString & Space(16), 16) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Param6").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Send").ToString & Space(2), 2) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("SendAdd").ToString & Space(2), 2) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Dest").ToString & Space(2), 2) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("DestAdd").ToString & Space(2), 2) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("AVECode").ToString & Space(4), 4) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Type").ToString & Space(2), 2) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("IndirizzoCh").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("FunzioneCh").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param1").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param2").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param3").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param4").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param5").ToString & Space(16), 16) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Param6").ToString & Space(16), 16) & " | "
 
                 ' The ID is zero-padded to two characters: "5" becomes "05", while a longer value
                 ' keeps only its last two characters ("123" gives "23").
-                sTitle = sTitle & Right("00" & Trim(myView(i - 1)("PannID").ToString), 2) & " |"
+                sTitle = sTitle & Strings.Right("00" & Trim(myView(i - 1)("PannID").ToString), 2) & " |"
                 PrintLine(fileouput, sTitle)
 
             Next
@@ -155,26 +155,26 @@ Partial Public Class frmMainMDI
 
             For i = 1 To myView.Count
 
-                sTitle = "| " & Left(myView(i - 1)("IDLog").ToString & Space(5), 5) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("dataProg").ToString & Space(19), 19) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Dispositivo").ToString & Space(11), 11) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Indirizzo").ToString & Space(3), 3) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Canale").ToString & Space(3), 3) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("iFunzione").ToString & Space(3), 3) & " | "
+                sTitle = "| " & Strings.Left(myView(i - 1)("IDLog").ToString & Space(5), 5) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("dataProg").ToString & Space(19), 19) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Dispositivo").ToString & Space(11), 11) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Indirizzo").ToString & Space(3), 3) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Canale").ToString & Space(3), 3) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("iFunzione").ToString & Space(3), 3) & " | "
                 ' UABC_ABR8_LUCI gives a 40-character field, matching the header column of 40
                 ' characters plus its two surrounding spaces.
-                sTitle = sTitle & Left(myView(i - 1)("sFunzione").ToString & Space(UABC_ABR8_LUCI), UABC_ABR8_LUCI) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro1").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro2").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro3").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro4").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro5").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("Parametro6").ToString & Space(80), 80) & " | "
-                sTitle = sTitle & Left(myView(i - 1)("DescrizioneUso").ToString & Space(UABC_ABR8_LUCI), UABC_ABR8_LUCI) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("sFunzione").ToString & Space(UABC_ABR8_LUCI), UABC_ABR8_LUCI) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro1").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro2").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro3").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro4").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro5").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("Parametro6").ToString & Space(80), 80) & " | "
+                sTitle = sTitle & Strings.Left(myView(i - 1)("DescrizioneUso").ToString & Space(UABC_ABR8_LUCI), UABC_ABR8_LUCI) & " | "
 
                 sProg = (myView(i - 1)("sProgMsg").ToString)
                 ' Programming strings longer than 80 characters are cut in the export.
-                sTitle = sTitle & Left(sProg & Space(80), 80) & " |"
+                sTitle = sTitle & Strings.Left(sProg & Space(80), 80) & " |"
                 PrintLine(fileouput, sTitle)
 
             Next

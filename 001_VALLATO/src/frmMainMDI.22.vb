@@ -15,14 +15,6 @@ Imports System.Globalization
 Partial Public Class frmMainMDI
     Inherits Form
 
-    ''' <summary>
-    ''' Subtracted from each count digit to turn its ASCII code into a value.
-    ''' </summary>
-    Public Const UABC_442053STW = &H30
-    ''' <summary>
-    ''' Highest row index of the receive ring before idxPtrIN wraps to 0.
-    ''' </summary>
-    Public Const UABC_44xABTMSO = &H31
 
 
     Private Delegate Sub DelegateDoEvents()

@@ -81,7 +81,7 @@ Partial Public Class frmMainMDI
     ''' first so nothing from the previous message remains. status(True) runs last, so the box
     ''' appears only after its contents are set.
     ''' </summary>
-    Public Sub newMsgBox(ByVal bkCol As Color, ByVal title As String, ByVal msg As String, ByVal img As Image, ByVal btnCancel As Boolean, ByVal btnOption As Boolean)
+    Public Sub newMsgBox(ByVal bkCol As Color, ByVal title As String, ByVal msg As String, ByVal img As Image, Optional ByVal btnCancel As Boolean = False, Optional ByVal btnOption As Boolean = False)
         MsgBox1.clearVal()
         MsgBox1.title(title)
         MsgBox1.message(msg)

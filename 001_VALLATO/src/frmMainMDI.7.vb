@@ -785,7 +785,7 @@ Partial Public Class frmMainMDI
                     allParam = allParam & Microsoft.VisualBasic.Right("00" & Hex(NumUP.Value), 2)
                 Next
                 For i = 1 To 6
-                    NumUP = GarnoBex.Item(i)
+                    NumUP = AB_ECOpwr.Item(i)
                     allParam = allParam & Microsoft.VisualBasic.Right("00" & Hex(NumUP.Value * 10), 2)
                 Next
                 ' Right(..., 1) keeps one hex digit each for cmbParam4Ch1 and cmbParam5Ch1.

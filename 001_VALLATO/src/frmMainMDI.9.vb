@@ -7,6 +7,7 @@ Partial Public Class frmMainMDI
     ''' read. The controls are Object, so every property is bound late and resolved at run time.
     ''' </summary>
     Private Sub defineTabValues(ByVal Mode As Byte, ByVal Lim As Integer, ByRef cmbAddH As Object, ByRef cmbAddL As Object, ByRef cmbFunz As Object, ByRef cmbPar1 As Object, ByRef cmbPar2 As Object, ByRef cmbPar3 As Object, ByVal cmbPar4 As Object, ByRef cmbPar5 As Object, ByRef cmbPar6 As Object)
+        Dim AVECode = AveMsg.AVECode, ChFunction = AveMsg.ChFunction, ChAddress = AveMsg.ChAddress, ChParam = AveMsg.ChParam, IntChParam = AveMsg.IntChParam, NrParam = AveMsg.NrParam, NrChan = AveMsg.NrChan, dataBytes = AveMsg.dataBytes
         ' Any exception ends the fill with no message. Controls set before it keep their new
         ' values, and the rest keep their old ones.
         Try

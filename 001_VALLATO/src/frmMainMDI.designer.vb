@@ -254,7 +254,6 @@ Partial Class frmMainMDI
         '
         Me.LinguaMenuBindingSource.DataMember = "LinguaMenu"
         Me.LinguaMenuBindingSource.DataSource = Me.AveBusDataSet
-        Me.LinguaMenuBindingSource.Sort = "ID ASC"
         '
         'LinguaMenuTableAdapter
         '
@@ -890,6 +889,7 @@ Partial Class frmMainMDI
         CType(Me.RoutineBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InitConfBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LinguaMenuBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LinguaMenuBindingSource.Sort = "ID ASC"
         CType(Me.SnifferBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LogImpiantoBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()

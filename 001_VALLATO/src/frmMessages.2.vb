@@ -329,7 +329,7 @@ Partial Public Class frmMessages
                                 frmMainMDI.getLanguageText(114) + " " + frmMainMDI.getLanguageText(24) + " " + ex.Message.ToString, My.Resources.Info)
         End Try
         If sPort = 1 And flagClosed Then
-            frmMainMDI.BRALANOR232_OpenPort()
+            frmMainMDI.BRALANOR232_OpenPort(Nothing)
         End If
 
     End Sub

@@ -481,7 +481,6 @@ Partial Class frmModules
         Me.QPannelliBindingSource.AllowNew = False
         Me.QPannelliBindingSource.DataMember = "qPannelli"
         Me.QPannelliBindingSource.DataSource = Me.AveBus
-        Me.QPannelliBindingSource.Sort = "PannelloL1"
         '
         'AveBus
         '
@@ -640,6 +639,7 @@ Partial Class frmModules
         CType(Me.dgwPanels, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QPannelliBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AveBus, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QPannelliBindingSource.Sort = "PannelloL1"
         CType(Me.TipoDispositiviBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

@@ -5,14 +5,13 @@ Imports System.Threading
 Partial Public Class frmModules
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnSettingsPageEntry_Click(ByVal sender As Object, ByVal e As EventArgs) Handles settingsPageEntry.Click
+    Private Sub btnSettingsPageEntry_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn53Eco11WLoadSettingsPageEntry.Click
 
 
         ' 0049 and 004A use the Ab001rpl loads page. Every other code goes to the economizer page.
         If frmMainMDI.details.lblUABC.Text = "0049" Or frmMainMDI.details.lblUABC.Text = "004A" Then
 
             frmMainMDI.Ab001rplLoads.fillAB001RPLPageDeviceInfo()
-            frmDetails.cmbPresenceSensorConfiguration.Items.Clear()
 
             If frmMainMDI.details.lblUABC.Text = "0049" Then
                 'ABP001RP
@@ -30,9 +29,6 @@ Partial Public Class frmModules
                 frmMainMDI.Ab001rplLoads.cmbABP001RPOffset3.SelectedIndex = 0
                 frmMainMDI.Ab001rplLoads.cmbABP001RPOffset4.SelectedIndex = 0
                 frmMainMDI.Ab001rplLoads.cmbABP001RPOffset5.SelectedIndex = 0
-
-                'inserito valore di default di 1 per ABP001RP
-                frmMainMDI.details.cmbPresenceLevel.SelectedIndex = 0
 
                 frmMainMDI.Ab001rplLoads.lbABP001RPLDevOffsetTitle.Visible = False
 
@@ -197,7 +193,7 @@ Partial Public Class frmModules
     End Sub
 
 
-    Private Sub cmbParam5Ch1_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbParam5Ch1_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbParam5Ch1.SelectedValueChanged
 
 
         ' The group must be visible and values must not be loading from the field. Filling the
@@ -271,7 +267,7 @@ Partial Public Class frmModules
     End Sub
 
 
-    Private Sub cmbParam3Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbParam3Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbParam3Ch1.SelectedIndexChanged
 
         ' Same guard as the reader warnings, so loading dimmer limits from the device never
         ' triggers the gap check.
@@ -329,8 +325,8 @@ Partial Public Class frmModules
                 If cmbParam6Ch1.SelectedIndex <> -1 Then
                     cmbParam6Ch1.SelectedIndex = 0
                 Else
-                    ' An empty param6 is refilled with the six values 1 to 6 instead of being
-                    ' reset.
+                    ' With no selection in param6 the six parameter combos get their lists 1 to 6
+                    ' bound again, which selects their first entries.
                     Dim val1 As Integer = 1
                     Dim val2 As Integer = 2
                     Dim val3 As Integer = 3
@@ -371,7 +367,7 @@ Partial Public Class frmModules
         End If
     End Sub
 
-    Private Sub cmbParam4Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbParam4Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbParam4Ch1.SelectedIndexChanged
 
 
         If grpProgrammazione.Visible And Not frmMainMDI.readerdataFromField Then
@@ -433,7 +429,7 @@ Partial Public Class frmModules
 
     End Sub
 
-    Private Sub cmbParam5Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbParam5Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbParam5Ch1.SelectedIndexChanged
         If frmMainMDI.getUABC() = "003E" Then
             ABR1SSwitchOffPowerCoefCalc()
         End If
@@ -447,7 +443,7 @@ Partial Public Class frmModules
 
     End Sub
 
-    Private Sub cmbParam1Ch3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub cmbParam1Ch3_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbParam1Ch3.SelectedIndexChanged
 
         If frmMainMDI.getUABC() = "0042" Then
             frmMainMDI.details.refresh53ABM3Srefresh(frmMainMDI.modules.tabCtrl1.SelectedIndex)
@@ -455,34 +451,6 @@ Partial Public Class frmModules
             ABC3SSwitchOffPowerCoefCalc()
         End If
 
-    End Sub
-
-    Private Sub cmbParam2Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If frmMainMDI.getUABC() = "0032" Then
-            ' For 0032, any param2 above the first entry forces the probe combo to its first entry
-            ' and locks it. Every other device always unlocks it.
-            If cmbParam2Ch1.SelectedIndex > 0 Then
-                frmMainMDI.details.cmbAbilSonde44xABTMSO.SelectedIndex = 0
-                frmMainMDI.details.cmbAbilSonde44xABTMSO.Enabled = False
-            Else
-                frmMainMDI.details.cmbAbilSonde44xABTMSO.Enabled = True
-            End If
-        Else
-            frmMainMDI.details.cmbAbilSonde44xABTMSO.Enabled = True
-        End If
-
-    End Sub
-
-
-    Private Sub cmbParam3Ch2_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
-        ' Same delayed UI-thread refresh as for channel 1, using refreshLabels1.
-        Dim th As New Thread(New ThreadStart(AddressOf _threadUpdateGUI1))
-        th.Start()
-    End Sub
-
-    Private Sub _threadUpdateGUI1()
-        Thread.Sleep(300)
-        Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels1), Nothing)
     End Sub
 
 End Class

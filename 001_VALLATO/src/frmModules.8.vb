@@ -26,6 +26,26 @@ Partial Public Class frmModules
         comboboxPtr.DisplayMember = "DescrFunzioneL" & frmMainMDI.iLanguage
         comboboxPtr.ValueMember = "CodFunzione"
     End Sub
+    ''' <summary>
+    ''' Binds the first numParametri parameter combos of channel numCanale to the rows of myDBp for
+    ''' the selected panel, as setCanaleNum does: combo j shows Parametro parametroj, with
+    ''' ValoreParametro as the selected value. Passing 1 to 6 gives each combo its own list back.
+    ''' </summary>
+    Public Sub refillParamBoxes(ByVal numCanale As Integer, ByVal numParametri As Integer, ByVal parametro1 As Integer, ByVal parametro2 As Integer, ByVal parametro3 As Integer, ByVal parametro4 As Integer, ByVal parametro5 As Integer, ByVal parametro6 As Integer)
+
+        Dim parametri() As Integer = {parametro1, parametro2, parametro3, parametro4, parametro5, parametro6}
+        For j As Integer = 1 To numParametri
+            Dim visua As New DataView(frmMainMDI.myDBp)
+            visua.RowFilter = "Pannello = " & dgwPanels.CurrentRow.Cells("ID").FormattedValue.ToString & " AND Parametro = " & parametri(j - 1)
+            visua.Sort = "ID"
+            ' Six combos per channel in the 1-based collection, e.g. channel 2 uses combos 7 to 12.
+            Dim comboboxPtr As ComboBox = frmMainMDI.comboParams((numCanale - 1) * 6 + j)
+            comboboxPtr.DataSource = visua
+            comboboxPtr.DisplayMember = "DescrParametroL" & frmMainMDI.iLanguage
+            comboboxPtr.ValueMember = "ValoreParametro"
+            comboboxPtr.Enabled = True
+        Next
+    End Sub
     Private Sub cmbParam1Ch1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbParam1Ch1.SelectedIndexChanged
         ' The "0028" branch does nothing while cmbParam3Ch1 has no selected item. Index 4 locks
         ' the function to its first entry and unlocks param3. Any index below 4, including -1 for

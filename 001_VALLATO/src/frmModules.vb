@@ -314,12 +314,12 @@ Partial Public Class frmModules
     Friend WithEvents btnDataAccesConfigEntry As Button
 
     ''' <summary>
-    ''' All five names share the trailing As clause, so each one is a
-    ''' Microsoft.VisualBasic.Collection. None of them is created here, so each stays Nothing until
-    ''' something assigns it, and any access before that throws NullReferenceException. This
-    ''' Collection type indexes from 1, not 0, so a loop over its items must run from 1 to Count.
+    ''' All five names share the trailing As New clause, so each one is its own empty
+    ''' Microsoft.VisualBasic.Collection until frmModules_Load fills it with the controls of channels 1
+    ''' to 8. This Collection type indexes from 1, not 0, so a loop over its items must run from 1 to
+    ''' Count.
     ''' </summary>
-    Public addLColl, addHColl, chkBroadColl, chkNoFunColl, lblWarningColl As Collection
+    Public addLColl, addHColl, chkBroadColl, chkNoFunColl, lblWarningColl As New Collection
 
     '
     'numCh:indica quanti moduli sono stati rilevati sul modulo master

@@ -790,7 +790,7 @@ Public Class frmPlantKeyAssignment
             Dim myPrivateKeyParams As ECPrivateKeyParameters = New ECPrivateKeyParameters(appPrivateKeyInt, domainParams)
 
             ' 3. La Chiave Pubblica dell'Altro (Device) W come byte grezzi
-            Dim q As ECPoint = x9.Curve.DecodePoint(devicePublicKey)
+            Dim q As Org.BouncyCastle.Math.EC.ECPoint = x9.Curve.DecodePoint(devicePublicKey)
             Dim otherPublicKeyParams As ECPublicKeyParameters = New ECPublicKeyParameters(q, domainParams)
 
             ' 4. Calcolo dello Shared Secret R = d * W

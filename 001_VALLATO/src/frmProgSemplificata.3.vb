@@ -412,7 +412,7 @@ Partial Public Class frmProgSemplificata
             ''''''''''''''''''''''''''''''''''''''''''''
             ' 1) aggiornamento dell elenco programmi
             ''''''''''''''''''''''''''''''''''''''''''
-            If frmMainMDI.connectType <> connectType.offline Then
+            If frmMainMDI.connectType <> 0 Then
                 btnLeft.Enabled = True
                 btnRight.Enabled = True
 

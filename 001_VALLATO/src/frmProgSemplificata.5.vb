@@ -888,7 +888,6 @@ Partial Public Class frmProgSemplificata
 
     End Sub
 
-    Private Delegate Sub RefreshListView(ByVal LV As ListView, ByVal index As Integer, ByVal str As String, ByVal foreColor As Color)
 
     Private Sub RealRefreshListView(ByVal LV As ListView, ByVal index As Integer, ByVal str As String, ByVal foreColor As Color)
 

@@ -794,6 +794,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property luxmeter() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("luxmeter", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property MagnifierB() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("MagnifierB", resourceCulture)
