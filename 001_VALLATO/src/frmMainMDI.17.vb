@@ -112,10 +112,10 @@ Partial Public Class frmMainMDI
         ' carica la tabella con i testi multilingua 
         Dim e As Integer
 
-        ' The first index is the language (0 to 4) and the second is the text row (0 to 1000), so
-        ' at most 1001 rows fit. A longer table throws inside the Try, which keeps the rows
-        ' already copied and shows the message.
-        ReDim sLingua(4, 1000)
+        ' The first index is the language (0 to 4) and the second is the text row (0 to 1087), so
+        ' at most 1088 rows fit, the highest text index the program reads being 1087. A longer
+        ' table throws inside the Try, which keeps the rows already copied and shows the message.
+        ReDim sLingua(4, 1087)
         Try
             e = LinguaMenuBindingSource.Count
             ' The loop index must match the row position counted from the first row. The binding

@@ -24,23 +24,137 @@ Partial Public Class frmMainMDI
 
         ' The channel controls of the catalogue, 1-based in channel order, six parameter combos a
         ' channel; the views are replaced when a channel is loaded.
-        For ch As Integer = 1 To 8
-            comboFunzioni.Add(CallByName(modules, "cmbFunzioneCh" & ch, CallType.Get))
+        With modules
+            comboFunzioni.Add(.cmbFunzioneCh1)
+            comboAddH.Add(.AddHCh1)
+            comboAddL.Add(.AddLCh1)
+            checkBroad.Add(.chkBroadCh1)
+            checkNoFunz.Add(.chkNoFunzioni1)
+            comboParams.Add(.cmbParam1Ch1)
+            comboParams.Add(.cmbParam2Ch1)
+            comboParams.Add(.cmbParam3Ch1)
+            comboParams.Add(.cmbParam4Ch1)
+            comboParams.Add(.cmbParam5Ch1)
+            comboParams.Add(.cmbParam6Ch1)
+            comboFunzioni.Add(.cmbFunzioneCh2)
+            comboAddH.Add(.AddHCh2)
+            comboAddL.Add(.AddLCh2)
+            checkBroad.Add(.chkBroadCh2)
+            checkNoFunz.Add(.chkNoFunzioni2)
+            comboParams.Add(.cmbParam1Ch2)
+            comboParams.Add(.cmbParam2Ch2)
+            comboParams.Add(.cmbParam3Ch2)
+            comboParams.Add(.cmbParam4Ch2)
+            comboParams.Add(.cmbParam5Ch2)
+            comboParams.Add(.cmbParam6Ch2)
+            comboFunzioni.Add(.cmbFunzioneCh3)
+            comboAddH.Add(.AddHCh3)
+            comboAddL.Add(.AddLCh3)
+            checkBroad.Add(.chkBroadCh3)
+            checkNoFunz.Add(.chkNoFunzioni3)
+            comboParams.Add(.cmbParam1Ch3)
+            comboParams.Add(.cmbParam2Ch3)
+            comboParams.Add(.cmbParam3Ch3)
+            comboParams.Add(.cmbParam4Ch3)
+            comboParams.Add(.cmbParam5Ch3)
+            comboParams.Add(.cmbParam6Ch3)
+            comboFunzioni.Add(.cmbFunzioneCh4)
+            comboAddH.Add(.AddHCh4)
+            comboAddL.Add(.AddLCh4)
+            checkBroad.Add(.chkBroadCh4)
+            checkNoFunz.Add(.chkNoFunzioni4)
+            comboParams.Add(.cmbParam1Ch4)
+            comboParams.Add(.cmbParam2Ch4)
+            comboParams.Add(.cmbParam3Ch4)
+            comboParams.Add(.cmbParam4Ch4)
+            comboParams.Add(.cmbParam5Ch4)
+            comboParams.Add(.cmbParam6Ch4)
+            comboFunzioni.Add(.cmbFunzioneCh5)
+            comboAddH.Add(.AddHCh5)
+            comboAddL.Add(.AddLCh5)
+            checkBroad.Add(.chkBroadCh5)
+            checkNoFunz.Add(.chkNoFunzioni5)
+            comboParams.Add(.cmbParam1Ch5)
+            comboParams.Add(.cmbParam2Ch5)
+            comboParams.Add(.cmbParam3Ch5)
+            comboParams.Add(.cmbParam4Ch5)
+            comboParams.Add(.cmbParam5Ch5)
+            comboParams.Add(.cmbParam6Ch5)
+            comboFunzioni.Add(.cmbFunzioneCh6)
+            comboAddH.Add(.AddHCh6)
+            comboAddL.Add(.AddLCh6)
+            checkBroad.Add(.chkBroadCh6)
+            checkNoFunz.Add(.chkNoFunzioni6)
+            comboParams.Add(.cmbParam1Ch6)
+            comboParams.Add(.cmbParam2Ch6)
+            comboParams.Add(.cmbParam3Ch6)
+            comboParams.Add(.cmbParam4Ch6)
+            comboParams.Add(.cmbParam5Ch6)
+            comboParams.Add(.cmbParam6Ch6)
+            comboFunzioni.Add(.cmbFunzioneCh7)
+            comboAddH.Add(.AddHCh7)
+            comboAddL.Add(.AddLCh7)
+            checkBroad.Add(.chkBroadCh7)
+            checkNoFunz.Add(.chkNoFunzioni7)
+            comboParams.Add(.cmbParam1Ch7)
+            comboParams.Add(.cmbParam2Ch7)
+            comboParams.Add(.cmbParam3Ch7)
+            comboParams.Add(.cmbParam4Ch7)
+            comboParams.Add(.cmbParam5Ch7)
+            comboParams.Add(.cmbParam6Ch7)
+            comboFunzioni.Add(.cmbFunzioneCh8)
+            comboAddH.Add(.AddHCh8)
+            comboAddL.Add(.AddLCh8)
+            checkBroad.Add(.chkBroadCh8)
+            checkNoFunz.Add(.chkNoFunzioni8)
+            comboParams.Add(.cmbParam1Ch8)
+            comboParams.Add(.cmbParam2Ch8)
+            comboParams.Add(.cmbParam3Ch8)
+            comboParams.Add(.cmbParam4Ch8)
+            comboParams.Add(.cmbParam5Ch8)
+            comboParams.Add(.cmbParam6Ch8)
+        End With
+        For i As Integer = 1 To 8
             dViewFunz.Add(New DataView(AveBusDataSet.FunzPannelli))
-            comboAddH.Add(CallByName(modules, "AddHCh" & ch, CallType.Get))
-            comboAddL.Add(CallByName(modules, "AddLCh" & ch, CallType.Get))
-            checkBroad.Add(CallByName(modules, "chkBroadCh" & ch, CallType.Get))
-            checkNoFunz.Add(CallByName(modules, "chkNoFunzioni" & ch, CallType.Get))
             For j As Integer = 1 To 6
-                comboParams.Add(CallByName(modules, "cmbParam" & j & "Ch" & ch, CallType.Get))
                 dViewParams.Add(New DataView(AveBusDataSet.ParamPannelli))
             Next
-            AB_ECOadd.Add(CallByName(details, "numAdd" & ch, CallType.Get))
-            If ch <= 6 Then AB_ECOpwr.Add(CallByName(details, "numPot" & ch, CallType.Get))
         Next
-        For g As Integer = 1 To 16
-            dimGroups.Add(CallByName(ABDIMgroups, "CheckBox" & Microsoft.VisualBasic.Right("0" & g, 2), CallType.Get))
-        Next
+        ' The economizer's actuator addresses and powers on the details panel, the dimmer's 16 groups.
+        With details
+            AB_ECOadd.Add(.numAdd1)
+            AB_ECOadd.Add(.numAdd2)
+            AB_ECOadd.Add(.numAdd3)
+            AB_ECOadd.Add(.numAdd4)
+            AB_ECOadd.Add(.numAdd5)
+            AB_ECOadd.Add(.numAdd6)
+            AB_ECOadd.Add(.numAdd7)
+            AB_ECOadd.Add(.numAdd8)
+            AB_ECOpwr.Add(.numPot1)
+            AB_ECOpwr.Add(.numPot2)
+            AB_ECOpwr.Add(.numPot3)
+            AB_ECOpwr.Add(.numPot4)
+            AB_ECOpwr.Add(.numPot5)
+            AB_ECOpwr.Add(.numPot6)
+        End With
+        With ABDIMgroups
+            dimGroups.Add(.CheckBox01)
+            dimGroups.Add(.CheckBox02)
+            dimGroups.Add(.CheckBox03)
+            dimGroups.Add(.CheckBox04)
+            dimGroups.Add(.CheckBox05)
+            dimGroups.Add(.CheckBox06)
+            dimGroups.Add(.CheckBox07)
+            dimGroups.Add(.CheckBox08)
+            dimGroups.Add(.CheckBox09)
+            dimGroups.Add(.CheckBox10)
+            dimGroups.Add(.CheckBox11)
+            dimGroups.Add(.CheckBox12)
+            dimGroups.Add(.CheckBox13)
+            dimGroups.Add(.CheckBox14)
+            dimGroups.Add(.CheckBox15)
+            dimGroups.Add(.CheckBox16)
+        End With
 
         ' Each page fills its option lists once, from the texts just loaded.
         iotTouchShutter.iotTouchFormInit()
@@ -54,6 +168,14 @@ Partial Public Class frmMainMDI
         routine.routineFormInit()
         thermoIotOptionsPage.thermoIotOptionsPageFormInit()
 
+        ' The catalogue is shown first: its rows and selection feed the texts of the details panel.
+        serial.MdiParent = Me
+        serial.Show()
+        modules.MdiParent = Me
+        modules.Show()
+        details.MdiParent = Me
+        details.Show()
+
         useConfParams()
         setControlText()
 
@@ -66,13 +188,6 @@ Partial Public Class frmMainMDI
         serial.GroupBox2.Visible = False
         serial.lblReteIOT.Visible = False
         iotEconomizer.PanelAntizio.Visible = False
-
-        serial.MdiParent = Me
-        serial.Show()
-        modules.MdiParent = Me
-        modules.Show()
-        details.MdiParent = Me
-        details.Show()
 
         serpos = serial.Location
         modpos = modules.Location

@@ -69,6 +69,10 @@ Public Class Bus
         Return devices.Where(Function(d) d.onBus)
     End Function
 
+    Private Function WithUid() As IEnumerable(Of BusDevice)
+        Return devices.Where(Function(d) d.onBus And d.hasUid)
+    End Function
+
     ''' <summary>
     ''' The device a frame is addressed to: its address in byte 2 and its family in the high nibble
     ''' of byte 4.
@@ -130,13 +134,13 @@ Public Class Bus
             Case &H41
                 ' UID write, no answer.
                 Dim dev As BusDevice = Addressed(frame)
-                If dev Is Nothing Then Return
+                If dev Is Nothing OrElse Not dev.hasUid Then Return
                 dev.uid = Word(frame, 6)
                 Console.WriteLine("    {0} new UID", dev)
             Case &H40
                 ' UID search: byte 8 is the command, bit 0 info, bit 1 blink (0 = blink off).
                 Dim family As Integer = frame(4) >> 4
-                For Each dev As BusDevice In OnBus()
+                For Each dev As BusDevice In WithUid()
                     If (family = &HF Or family = dev.family) And (Word(frame, 6) = &HFFFF Or Word(frame, 6) = dev.uid) And AddressMatches(dev, frame(2)) Then
                         If frame(8) <> 1 AndAlso dev.blinking <> ((frame(8) And 2) <> 0) Then
                             dev.blinking = Not dev.blinking
@@ -147,7 +151,7 @@ Public Class Bus
                 Next
             Case &H43
                 ' Go-program by UID: that device enters programming mode and sends its parameters.
-                Dim dev As BusDevice = OnBus().FirstOrDefault(Function(d) d.uid = Word(frame, 7) And d.subIdx = frame(6))
+                Dim dev As BusDevice = WithUid().FirstOrDefault(Function(d) d.uid = Word(frame, 7) And d.subIdx = frame(6))
                 If dev Is Nothing Then Return
                 For Each other As BusDevice In OnBus()
                     other.inProgMode = other Is dev
@@ -155,7 +159,7 @@ Public Class Bus
                 answers.Add(ParametersOf(dev, frame))
             Case &H44
                 ' UID modify: new UID in 6-7, old in 8-9, UABC in 10-11, reset flag in 12.
-                Dim dev As BusDevice = OnBus().FirstOrDefault(Function(d) d.uid = Word(frame, 8) And d.uabc = Word(frame, 10))
+                Dim dev As BusDevice = WithUid().FirstOrDefault(Function(d) d.uid = Word(frame, 8) And d.uabc = Word(frame, 10))
                 If dev Is Nothing Then Return
                 If frame(12) <> 0 Then
                     Dim firmware As Integer = dev.fw

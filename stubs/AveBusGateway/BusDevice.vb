@@ -6,7 +6,8 @@
 '   addr=HH       bus address (devices without one are IoT devices only)
 '   family=H      type nibble of the bus header
 '   uabc=HHHH     device code (CodAVEBusDec of the catalogue)
-'   uid=HHHH      UID; sub=H sub-index; fw=HH firmware version; hw=H hardware revision
+'   uid=HHHH      UID (a device without one takes no part in the UID operations)
+'   sub=H sub-index; fw=HH firmware version; hw=H hardware revision
 '   prog=1        the device is in programming mode
 '   body=HEX      what follows the UABC in its parameter frame 0x91: NrChan NrFunct NrParamBytes,
 '                 one address and one function per channel, then the parameter bytes
@@ -26,6 +27,7 @@ Public Class BusDevice
     Public family As Integer
     Public uabc As Integer
     Public uid As Integer
+    Public hasUid As Boolean
     Public subIdx As Integer
     Public fw As Integer
     Public hwRev As Integer = 1
@@ -83,7 +85,7 @@ Public Class BusDevice
                 Case "addr" : address = ParseHex(value) : onBus = True
                 Case "family" : family = ParseHex(value)
                 Case "uabc" : uabc = ParseHex(value)
-                Case "uid" : uid = ParseHex(value)
+                Case "uid" : uid = ParseHex(value) : hasUid = True
                 Case "sub" : subIdx = ParseHex(value)
                 Case "fw" : fw = ParseHex(value)
                 Case "hw" : hwRev = ParseHex(value)
@@ -187,7 +189,7 @@ Public Class BusDevice
     End Function
 
     Public Overrides Function ToString() As String
-        If onBus Then Return String.Format("{0} [addr {1:X2} family {2:X} UABC {3:X4} UID {4:X4}]", name, address, family, uabc, uid)
+        If onBus Then Return String.Format("{0} [addr {1:X2} family {2:X} UABC {3:X4}{4}]", name, address, family, uabc, If(hasUid, " UID " & uid.ToString("X4"), ""))
         Return String.Format("{0} [IoT {1} UABC {2:X4}]", name, mac, uabc)
     End Function
 End Class

@@ -115,7 +115,9 @@ Namespace Global.System.Data.OleDb
         Private Shared Sub createDatabase(fileName As String)
             Dim script As String = Path.Combine(Path.GetDirectoryName(fileName), "AVEBus.sql")
             If Not File.Exists(script) Then script = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AVEBus.sql")
-            If Not File.Exists(script) Then Throw New FileNotFoundException("Could not find file '" & fileName & "'.", fileName)
+            If Not File.Exists(script) OrElse Not Directory.Exists(Path.GetDirectoryName(fileName)) Then
+                Throw New FileNotFoundException("Could not find file '" & fileName & "'.", fileName)
+            End If
 
             Dim partFile As String = fileName & ".part"
             If File.Exists(partFile) Then File.Delete(partFile)

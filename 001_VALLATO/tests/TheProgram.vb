@@ -1,0 +1,124 @@
+Imports System.IO
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program under test, started once for the whole run the way it starts itself: My.Application's
+''' Main on a thread of its own, which then runs the main window's message loop. Tests act on the
+''' windows through Run/Eval (on that thread) and wait for results with WaitUntil, as a user would.
+''' Each run starts from a fresh database made from AVEBus.sql.
+''' </summary>
+Public Module TheProgram
+
+    Private ReadOnly startLock As New Object
+    Private uiThread As Thread
+
+    Public ReadOnly Property Folder As String
+        Get
+            Return Path.GetDirectoryName(GetType(VALLATO.frmMainMDI).Assembly.Location)
+        End Get
+    End Property
+
+    ''' <summary>The main window, started on first use.</summary>
+    Public Function Main() As VALLATO.frmMainMDI
+        SyncLock startLock
+            If uiThread Is Nothing Then
+                File.Delete(Path.Combine(Folder, "AVEBus.mdb"))
+                Dim entry As MethodInfo = GetType(VALLATO.frmMainMDI).Assembly.EntryPoint
+                uiThread = New Thread(Sub() entry.Invoke(Nothing, New Object() {New String() {}}))
+                uiThread.SetApartmentState(ApartmentState.STA)
+                uiThread.IsBackground = True
+                uiThread.Start()
+                Dim started As Date = Now
+                Do Until VALLATO.MyGlobalVariables.globalForm IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.IsHandleCreated _
+                        AndAlso CBool(VALLATO.MyGlobalVariables.globalForm.Invoke(Function() VALLATO.MyGlobalVariables.globalForm.details.Visible))
+                    If (Now - started).TotalSeconds > 60 Then Throw New TimeoutException("the program did not start")
+                    Thread.Sleep(100)
+                Loop
+            End If
+        End SyncLock
+        Return VALLATO.MyGlobalVariables.globalForm
+    End Function
+
+    ''' <summary>Runs an action on the program's UI thread.</summary>
+    Public Sub Run(ByVal action As Action)
+        Main().Invoke(action)
+    End Sub
+
+    ''' <summary>Starts an action on the UI thread without waiting (for one that opens a modal dialog).</summary>
+    Public Sub Post(ByVal action As Action)
+        Main().BeginInvoke(action)
+    End Sub
+
+    Public Function Eval(Of T)(ByVal func As Func(Of T)) As T
+        Return CType(Main().Invoke(func), T)
+    End Function
+
+    ''' <summary>Waits while the program works, until the condition (read on the UI thread) holds.</summary>
+    Public Function WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal timeoutMs As Integer = 10000) As Boolean
+        Dim started As Date = Now
+        Do
+            If Eval(condition) Then Return True
+            If (Now - started).TotalMilliseconds > timeoutMs Then Return False
+            Thread.Sleep(100)
+        Loop
+    End Function
+
+    ''' <summary>Clicks a button the way a user does.</summary>
+    Public Sub Click(ByVal button As Button)
+        Run(Sub() button.PerformClick())
+    End Sub
+
+End Module
+
+''' <summary>
+''' The bus stand-in (stubs/AveBusGateway) as a process on 127.0.0.1, with what it prints.
+''' </summary>
+Public Class Gateway
+    Implements IDisposable
+
+    Private ReadOnly proc As Process
+    Private ReadOnly outputLines As New List(Of String)
+
+    Public Sub New(Optional ByVal args As String = "")
+        Dim exe As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "AveBusGateway.exe"))
+        Dim psi As New ProcessStartInfo("mono", """" & exe & """ " & args)
+        psi.UseShellExecute = False
+        psi.RedirectStandardOutput = True
+        psi.RedirectStandardInput = True
+        proc = Process.Start(psi)
+        AddHandler proc.OutputDataReceived, Sub(s, e)
+                                                If e.Data IsNot Nothing Then SyncLock outputLines : outputLines.Add(e.Data) : End SyncLock
+                                            End Sub
+        proc.BeginOutputReadLine()
+        Dim started As Date = Now
+        Do
+            Try
+                Using c As New TcpClient("127.0.0.1", 7001)
+                End Using
+                Exit Do
+            Catch ex As SocketException
+                If (Now - started).TotalSeconds > 20 Then Throw New TimeoutException("the bus stand-in did not start")
+                Thread.Sleep(200)
+            End Try
+        Loop
+    End Sub
+
+    ''' <summary>What the stand-in printed so far: one line for each packet it took or sent.</summary>
+    Public ReadOnly Property Output As String
+        Get
+            SyncLock outputLines
+                Return String.Join(vbLf, outputLines)
+            End SyncLock
+        End Get
+    End Property
+
+    ''' <summary>Closing its standard input stops the stand-in.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        proc.StandardInput.Close()
+        If Not proc.WaitForExit(5000) Then proc.Kill()
+    End Sub
+End Class
