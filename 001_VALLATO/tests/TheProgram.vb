@@ -15,6 +15,7 @@ Public Module TheProgram
 
     Private ReadOnly startLock As New Object
     Private uiThread As Thread
+    Private startError As Exception
 
     Public ReadOnly Property Folder As String
         Get
@@ -27,14 +28,25 @@ Public Module TheProgram
         SyncLock startLock
             If uiThread Is Nothing Then
                 File.Delete(Path.Combine(Folder, "AVEBus.mdb"))
+                ' What the program writes on its console goes to a file beside it, for reading after a run.
+                Dim console As New StreamWriter(Path.Combine(Folder, "program-console.log")) With {.AutoFlush = True}
+                System.Console.SetOut(console)
+                System.Console.SetError(console)
                 Dim entry As MethodInfo = GetType(VALLATO.frmMainMDI).Assembly.EntryPoint
-                uiThread = New Thread(Sub() entry.Invoke(Nothing, New Object() {New String() {}}))
+                uiThread = New Thread(Sub()
+                                          Try
+                                              entry.Invoke(Nothing, New Object() {New String() {}})
+                                          Catch ex As Exception
+                                              startError = ex
+                                          End Try
+                                      End Sub)
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.IsBackground = True
                 uiThread.Start()
                 Dim started As Date = Now
                 Do Until VALLATO.MyGlobalVariables.globalForm IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.IsHandleCreated _
-                        AndAlso CBool(VALLATO.MyGlobalVariables.globalForm.Invoke(Function() VALLATO.MyGlobalVariables.globalForm.details.Visible))
+                        AndAlso CBool(VALLATO.MyGlobalVariables.globalForm.Invoke(Function() VALLATO.MyGlobalVariables.globalForm.details IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.details.Visible))
+                    If startError IsNot Nothing Then Throw New InvalidOperationException("the program did not start", startError)
                     If (Now - started).TotalSeconds > 60 Then Throw New TimeoutException("the program did not start")
                     Thread.Sleep(100)
                 Loop
