@@ -44,8 +44,10 @@ Public Module TheProgram
                 uiThread.IsBackground = True
                 uiThread.Start()
                 Dim started As Date = Now
+                ' Mono records the window's own thread only once its Load has ended: until then InvokeRequired
+                ' is False and Invoke would run on the calling thread.
                 Do Until VALLATO.MyGlobalVariables.globalForm IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.IsHandleCreated _
-                        AndAlso CBool(VALLATO.MyGlobalVariables.globalForm.Invoke(Function() VALLATO.MyGlobalVariables.globalForm.details IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.details.Visible))
+                        AndAlso VALLATO.MyGlobalVariables.globalForm.InvokeRequired AndAlso CBool(VALLATO.MyGlobalVariables.globalForm.Invoke(Function() VALLATO.MyGlobalVariables.globalForm.details IsNot Nothing AndAlso VALLATO.MyGlobalVariables.globalForm.details.Visible))
                     If startError IsNot Nothing Then Throw New InvalidOperationException("the program did not start", startError)
                     If (Now - started).TotalSeconds > 60 Then Throw New TimeoutException("the program did not start")
                     Thread.Sleep(100)
