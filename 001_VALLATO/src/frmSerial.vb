@@ -523,6 +523,8 @@ Public Class frmSerial
                     adr2(0) = Convert.ToByte(AscW("B"))
                     adr2(1) = Convert.ToByte(AscW("S"))
                     adr2(2) = Convert.ToByte(AscW("A"))
+                    chkSeriale.Enabled = False
+                    chkReteIOT.Enabled = False
                     ' Sends ABR with the ASCII letters S, T, M, then retries with B, S, A. The
                     ' link is dropped only if both are refused.
                     If Not frmMainMDI.sendTCPstream("ABR", adr, 0, 3, False, True) Then
@@ -545,8 +547,6 @@ Public Class frmSerial
                         pBoxRete.BackgroundImage = My.Resources.LedVerdeOn.ToBitmap
                     End If
                     frmMainMDI.iTCPmsgCount = 0
-                    chkSeriale.Enabled = False
-                    chkReteIOT.Enabled = False
                 Else
                     ' The Catch below matches this exact text to tell a timeout (yellow LED, "not
                     ' reachable") from any other error (red LED).

@@ -1,0 +1,243 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' J2-J6, J28-J30: the connection panel (LAN, serial port, WebSocket), the service login, the
+''' language, the About box, the online help, the catalogue search and the window positions.
+''' </summary>
+Public Class ConnectionTests
+
+    Private ReadOnly main As VALLATO.frmMainMDI = MainWhenStarted()
+
+    Private Function Text(ByVal index As Integer) As String
+        Return Eval(Function() main.getLanguageText(index, 255))
+    End Function
+
+    Private Sub Login(ByVal password As String)
+        Run(Sub() main.ConsoleToolStripMenuItem.PerformClick())
+        Assert.True(Eval(Function() main.password.Visible OrElse main.LoggedAveUser))
+        Run(Sub()
+                main.password.txPassWrd.Text = password
+                main.password.btnPassword.PerformClick()
+            End Sub)
+        Assert.False(Eval(Function() main.password.Visible))
+    End Sub
+
+    ''' <summary>J2</summary>
+    <Fact>
+    Public Sub ConnectsOverLanChecksTheLinkAndDisconnects()
+        Dim serial As VALLATO.frmSerial = main.serial
+        Using gw As New Gateway()
+            Run(Sub()
+                    serial.txtIPAddress.Text = "127.0.0.1"
+                    serial.txtIPport.Text = "7001"
+                    serial.chkRete.Checked = True
+                End Sub)
+            Assert.Equal(2, CInt(Eval(Function() main.connectType)))
+            Assert.Equal(Text(356) & " 127.0.0.1", Eval(Function() serial.lblRete.Text))
+            Assert.False(Eval(Function() serial.chkSeriale.Enabled OrElse serial.chkReteIOT.Enabled OrElse serial.txtIPAddress.Enabled))
+            Assert.True(WaitUntil(Function() gw.Output.Contains("<- ABR|STM")))
+
+            Click(serial.btnCheckLAN)
+            Assert.True(WaitUntil(Function() serial.lblBSAlink.Text = Text(423)), gw.Output)
+            Assert.Contains("<- PONG", gw.Output)
+
+            Run(Sub() serial.chkRete.Checked = False)
+            Assert.Equal(0, CInt(Eval(Function() main.connectType)))
+            Assert.True(Eval(Function() serial.chkSeriale.Enabled AndAlso serial.chkReteIOT.Enabled AndAlso serial.txtIPAddress.Enabled))
+            Assert.True(WaitUntil(Function() gw.Output.Contains("<- ABR|SPM")))
+        End Using
+    End Sub
+
+    ''' <summary>J2: an address out of range, a port under 1024, and a port where nothing listens.</summary>
+    <Theory>
+    <InlineData("127.0.0.256", "7001")>
+    <InlineData("0.0.0.1", "7001")>
+    <InlineData("127.0.0.1", "1000")>
+    <InlineData("127.0.0.1", "7002")>
+    Public Sub ABadAddressOrPortIsRefused(ByVal address As String, ByVal port As String)
+        Dim serial As VALLATO.frmSerial = main.serial
+        Using gw As New Gateway()
+            Run(Sub()
+                    serial.txtIPAddress.Text = address
+                    serial.txtIPport.Text = port
+                    serial.chkRete.Checked = True
+                End Sub)
+            Assert.False(Eval(Function() serial.chkRete.Checked))
+            Assert.Equal(0, CInt(Eval(Function() main.connectType)))
+            Assert.True(Eval(Function() serial.txtIPAddress.Enabled AndAlso serial.chkSeriale.Enabled AndAlso serial.chkReteIOT.Enabled))
+            Assert.DoesNotContain("<- ABR", gw.Output)
+        End Using
+    End Sub
+
+    ''' <summary>J3: the port list comes from WMI; with nothing on the port the open fails and the panel lets it go.</summary>
+    <Fact>
+    Public Sub TheSerialPortListedButNotAttachedFailsToOpenAndIsReleased()
+        Dim serial As VALLATO.frmSerial = main.serial
+        Dim machinePorts As Integer = IO.Ports.SerialPort.GetPortNames().Length
+        Run(Sub() serial.chkUSBonly.Checked = False)
+        Assert.Equal(2 + machinePorts, CInt(Eval(Function() serial.cmbPort.Items.Count)))
+        Run(Sub() serial.chkUSBonly.Checked = True)
+        Assert.Equal({Text(54), "COM5 (USB)"}, Eval(Function() serial.cmbPort.Items.Cast(Of String)().ToArray()))
+
+        Run(Sub()
+                serial.cmbPort.SelectedIndex = 1
+                serial.chkSeriale.Checked = True
+            End Sub)
+        Assert.True(Eval(Function() main.portErr))
+        Assert.False(Eval(Function() main.BRALANOR232.IsOpen))
+        ' The status timer finds the port closed, so the panel unticks it and lists the ports again.
+        Assert.True(WaitUntil(Function() Not serial.chkSeriale.Checked AndAlso serial.cmbPort.SelectedIndex = 0 AndAlso main.connectType = 0))
+        Assert.True(Eval(Function() serial.cmbPort.Enabled AndAlso serial.btnSearch.Enabled AndAlso serial.chkRete.Enabled))
+    End Sub
+
+    ''' <summary>J4</summary>
+    <Fact>
+    Public Sub ConnectsOverWebSocketFromTheIotTabAfterTheServiceLogin()
+        Dim serial As VALLATO.frmSerial = main.serial
+        If Not Eval(Function() main.LoggedAveUser) Then Login("AveTools")
+        Using gw As New Gateway()
+            Run(Sub()
+                    serial.tbCommunication.SelectedTab = serial.tpbIOT
+                    serial.txtIPAddressIOT.Text = "127.0.0.1"
+                    serial.txtIPportIOT.Text = "14001"
+                    serial.chkReteIOT.Checked = True
+                End Sub)
+            Assert.Equal(3, CInt(Eval(Function() main.connectType)))
+            Assert.Equal("Connesso al server 127.0.0.1", Eval(Function() serial.lblReteIOT.Text))
+            Assert.True(WaitUntil(Function() gw.Output.Contains("<- ABR|STM")), gw.Output)
+
+            Run(Sub() serial.chkReteIOT.Checked = False)
+            Assert.True(Eval(Function() serial.chkRete.Enabled AndAlso serial.chkSeriale.Enabled AndAlso serial.txtIPAddressIOT.Enabled))
+            Run(Sub() main.connectType = 0)
+        End Using
+    End Sub
+
+    ''' <summary>J5: a wrong password unlocks nothing, "AveAlb" card writing, "AveTools" every service feature.</summary>
+    <Fact>
+    Public Sub TheServiceLoginUnlocksWhatEachPasswordAllows()
+        ' Back to the state the start leaves (designers and frmMainMDI_Load): other tests log in too.
+        Run(Sub()
+                main.LoggedAveUser = False
+                main.LoggedAlblUser = False
+                main.serial.GroupBox2.Visible = False
+                main.serial.lblReteIOT.Visible = False
+                main.AveToolsToolStripMenuItem.Visible = False
+                main.cardWizard.btnWriteCard.Enabled = False
+                main.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = False
+                main.fwUpgrade.cboHWRev.Visible = False
+                main.serial.tbCommunication.SelectedTab = main.serial.tpbIOT
+                main.fwUpgrade.Show()
+            End Sub)
+        Dim unlocked = Function() {main.LoggedAveUser, main.LoggedAlblUser, main.serial.GroupBox2.Visible, main.AveToolsToolStripMenuItem.Available,
+                                   main.cardWizard.btnWriteCard.Enabled, main.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible, main.fwUpgrade.cboHWRev.Visible}
+
+        Login("avetools")
+        Assert.Equal({False, False, False, False, False, False, False}, Eval(unlocked))
+        Login("AveAlb")
+        Assert.Equal({False, True, False, False, True, False, False}, Eval(unlocked))
+        Dim consoleShown As Boolean = CBool(Eval(Function() main.bConsoleVisible))
+        Login("AveTools")
+        Assert.Equal({True, True, True, True, True, True, True}, Eval(unlocked))
+        Assert.True(Eval(Function() main.serial.lblReteIOT.Visible))
+        Assert.NotEqual(IntPtr.Zero, Eval(Function() main.hWndConsole))
+        Assert.Equal(Not consoleShown, CBool(Eval(Function() main.bConsoleVisible)))
+        Run(Sub()
+                main.fwUpgrade.Hide()
+                main.serial.tbCommunication.SelectedTab = main.serial.tbpLAN
+            End Sub)
+    End Sub
+
+    ''' <summary>J6: the choice is stored in InitConf row 1, the texts change, and a restart reads it back.</summary>
+    <Fact>
+    Public Sub TheLanguageChoiceChangesTheTextsAndSurvivesARestart()
+        Run(Sub() main.EngMnu.PerformClick())
+        Assert.Equal("2", StoredLanguage())
+        Assert.Equal("Reposition", Eval(Function() main.RiposizionaMnu.Text))
+
+        ' A restart: the start reads InitConf and sets the texts from it.
+        Run(Sub()
+                main.iLanguage = 0
+                main.InitConfTableAdapter.Fill(main.AveBusDataSet.InitConf)
+                For Each startStep As String In {"loadConfParams", "loadDbLanguage", "useConfParams", "setControlText"}
+                    GetType(VALLATO.frmMainMDI).GetMethod(startStep, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(main, Nothing)
+                Next
+            End Sub)
+        Assert.Equal(2, Eval(Function() main.iLanguage))
+        Assert.True(Eval(Function() main.EngMnu.Checked AndAlso Not main.ItaMnu.Checked))
+        Assert.Equal("Reposition", Eval(Function() main.RiposizionaMnu.Text))
+
+        Run(Sub() main.ItaMnu.PerformClick())
+        Assert.Equal("1", StoredLanguage())
+        Assert.Equal("Riposiziona", Eval(Function() main.RiposizionaMnu.Text))
+    End Sub
+
+    Private Function StoredLanguage() As String
+        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
+            db.Open()
+            Return CStr(New SqliteCommand("SELECT Parametro FROM InitConf WHERE ID = 1", db).ExecuteScalar())
+        End Using
+    End Function
+
+    ''' <summary>J28</summary>
+    <Fact>
+    Public Sub TheAboutBoxShowsTheVersionsAndTheNumberOfDevices()
+        Run(Sub() main.InformazioniMnu.PerformClick())
+        Dim about As VALLATO.frmAbout = main.about
+        Assert.True(Eval(Function() about.Visible))
+        Assert.Equal(Text(144) & " " & GetType(VALLATO.frmMainMDI).Assembly.GetName().Version.ToString(), Eval(Function() about.lblVersion.Text))
+        Assert.Equal(Text(331) & " 1.0", Eval(Function() about.lblVersionDB.Text))
+        Dim garnoBex As String = FileVersionInfo.GetVersionInfo(Path.Combine(TheProgram.Folder, "GarnoBex.dll")).FileVersion
+        Assert.False(String.IsNullOrEmpty(garnoBex))
+        Assert.Equal("GarnoBex: " & garnoBex, Eval(Function() about.lblDllGarnoBex.Text))
+        Assert.Equal("LibScralb Version: " & LibScralb.ScralbSerialManager.getVersion(), Eval(Function() about.lblDllScralb.Text))
+        Assert.Equal(Text(204) & " " & Eval(Function() main.modules.dgwPanels.Rows.Count), Eval(Function() about.lblNrOfDevices.Text))
+        Click(about.btnCloseW)
+        Assert.False(Eval(Function() about.Visible))
+    End Sub
+
+    ''' <summary>J29: the help file the menu opens exists for every language.</summary>
+    <Fact>
+    Public Sub TheOnlineHelpFileOfEachLanguageIsShipped()
+        For language As Integer = 1 To 5
+            Dim help As String = Path.Combine(TheProgram.Folder, "resources", "help" & language & ".mht")
+            Assert.True(File.Exists(help), help)
+            Assert.StartsWith("MIME-Version: 1.0", File.ReadAllText(help))
+        Next
+    End Sub
+
+    ''' <summary>J30: the search selects the first device whose code holds the text, in any case.</summary>
+    <Fact>
+    Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
+        Dim modules As VALLATO.frmModules = main.modules
+        Run(Sub()
+                main.tbxSearchDevice.Text = "abtc6"
+                main.tsrCercaDispositivi.PerformClick()
+            End Sub)
+        Assert.Equal("442ABTC6", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
+        Assert.Equal("442ABTC6", Eval(Function() main.details.lblDispositivo.Text))
+
+        Run(Sub()
+                main.tbxSearchDevice.Text = "no such device"
+                main.tsrCercaDispositivi.PerformClick()
+            End Sub)
+        Assert.Equal("442ABTC6", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
+    End Sub
+
+    ''' <summary>J30: Riposiziona puts every window back where the start placed it.</summary>
+    <Fact>
+    Public Sub RepositionPutsTheWindowsBackAtTheirStartPositions()
+        Dim windows As Form() = Eval(Function() New Form() {main.serial, main.modules, main.details, main.messages, main.discover, main.password})
+        Dim starts As Point() = Eval(Function() New Point() {main.serpos, main.modpos, main.detpos, main.msgpos, main.dispos, main.passwordPos})
+        Assert.Equal(starts(0), New Point(CInt(Eval(Function() main.serial.Left)), CInt(Eval(Function() main.serial.Top))))
+        Run(Sub()
+                For Each window As Form In windows
+                    window.Location = New Point(window.Left + 37, window.Top + 23)
+                Next
+                main.RiposizionaMnu.PerformClick()
+            End Sub)
+        Assert.Equal(starts, Eval(Function() windows.Select(Function(w) w.Location).ToArray()))
+    End Sub
+
+End Class
