@@ -736,7 +736,7 @@ Public Class frmSerial
                 ipcnt += 1
             Next
             If ipcnt <> 4 Then
-                chkRete.Checked = False
+                chkReteIOT.Checked = False
                 Exit Sub
             End If
 
@@ -745,7 +745,7 @@ Public Class frmSerial
             '
             ip = Int32.Parse(txtIPportIOT.Text)
             If (ip < 1024 Or ip > 65535) Then
-                chkRete.Checked = False
+                chkReteIOT.Checked = False
                 Exit Sub
             End If
 
@@ -803,7 +803,7 @@ Public Class frmSerial
             pBoxReteIOT.BackgroundImage = My.Resources.LedGialloOff.ToBitmap
             ' Close can wait for the closing handshake, hence the wait cursor and the yellow lamp.
             ' The OnClose it raises finds the box already unticked.
-            ws.Close()
+            If Not ws Is Nothing Then ws.Close()
             Cursor = Cursors.Default
             pBoxReteIOT.BackgroundImage = My.Resources.LedOff.ToBitmap
             txtIPAddressIOT.Enabled = True
@@ -815,6 +815,7 @@ Public Class frmSerial
             End If
             chkSeriale.Enabled = True
             chkRete.Enabled = True
+            frmMainMDI.connectType = 0
         End If
     End Sub
 

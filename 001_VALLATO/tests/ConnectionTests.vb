@@ -87,12 +87,31 @@ Public Class ConnectionTests
             End Sub)
         Assert.True(Eval(Function() main.portErr))
         Assert.False(Eval(Function() main.BRALANOR232.IsOpen))
+        Assert.Equal("COM5", Eval(Function() main.BRALANOR232.PortName))
         ' The status timer finds the port closed, so the panel unticks it and lists the ports again.
         Assert.True(WaitUntil(Function() Not serial.chkSeriale.Checked AndAlso serial.cmbPort.SelectedIndex = 0 AndAlso main.connectType = 0))
         Assert.True(Eval(Function() serial.cmbPort.Enabled AndAlso serial.btnSearch.Enabled AndAlso serial.chkRete.Enabled))
+
+        ' The hidden debug group (a double click on the picture) hands its line settings to the open.
+        Run(Sub()
+                serial.grpDebug.Visible = True
+                serial.cmbSpeed.SelectedItem = "9600"
+                serial.rbE.Checked = True
+                serial.cmbPort.SelectedIndex = 1
+                serial.chkSeriale.Checked = True
+            End Sub)
+        Assert.Equal({9600, CInt(IO.Ports.Parity.Even)}, Eval(Function() {main.BRALANOR232.BaudRate, CInt(main.BRALANOR232.Parity)}))
+        Assert.True(WaitUntil(Function() Not serial.chkSeriale.Checked AndAlso main.connectType = 0))
+        Run(Sub()
+                serial.cmbSpeed.SelectedItem = "4800"
+                serial.rbO.Checked = True
+                serial.grpDebug.Visible = False
+                main.BRALANOR232.BaudRate = 4800
+                main.BRALANOR232.Parity = IO.Ports.Parity.Odd
+            End Sub)
     End Sub
 
-    ''' <summary>J4</summary>
+    ''' <summary>J4: an address out of range is refused as on the LAN tab.</summary>
     <Fact>
     Public Sub ConnectsOverWebSocketFromTheIotTabAfterTheServiceLogin()
         Dim serial As VALLATO.frmSerial = main.serial
@@ -100,17 +119,27 @@ Public Class ConnectionTests
         Using gw As New Gateway()
             Run(Sub()
                     serial.tbCommunication.SelectedTab = serial.tpbIOT
-                    serial.txtIPAddressIOT.Text = "127.0.0.1"
+                    serial.txtIPAddressIOT.Text = "127.0.0.256"
                     serial.txtIPportIOT.Text = "14001"
+                    serial.chkReteIOT.Checked = True
+                End Sub)
+            Assert.False(Eval(Function() serial.chkReteIOT.Checked))
+            Assert.Equal(0, CInt(Eval(Function() main.connectType)))
+
+            Run(Sub()
+                    serial.txtIPAddressIOT.Text = "127.0.0.1"
                     serial.chkReteIOT.Checked = True
                 End Sub)
             Assert.Equal(3, CInt(Eval(Function() main.connectType)))
             Assert.Equal("Connesso al server 127.0.0.1", Eval(Function() serial.lblReteIOT.Text))
+            Assert.False(Eval(Function() serial.chkRete.Enabled OrElse serial.chkSeriale.Enabled OrElse serial.txtIPAddressIOT.Enabled))
             Assert.True(WaitUntil(Function() gw.Output.Contains("<- ABR|STM")), gw.Output)
 
             Run(Sub() serial.chkReteIOT.Checked = False)
+            Assert.Equal(0, CInt(Eval(Function() main.connectType)))
             Assert.True(Eval(Function() serial.chkRete.Enabled AndAlso serial.chkSeriale.Enabled AndAlso serial.txtIPAddressIOT.Enabled))
-            Run(Sub() main.connectType = 0)
+            Assert.True(WaitUntil(Function() main.StripLabel3.Text = Text(191)))
+            Run(Sub() serial.tbCommunication.SelectedTab = serial.tbpLAN)
         End Using
     End Sub
 
