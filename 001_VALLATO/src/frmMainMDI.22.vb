@@ -353,9 +353,8 @@ Partial Public Class frmMainMDI
         Dim sFind = tbxSearchDevice.Text
 
         For Each myRow As DataGridViewRow In modules.dgwPanels.Rows
-            ' The search text is upper-cased but the cell text is not. An empty search matches the
-            ' first row.
-            If myRow.Cells("CodiceAve").FormattedValue.ToString().Contains(sFind.ToUpper()) Then
+            ' An empty search matches the first row.
+            If myRow.Cells("CodiceAve").FormattedValue.ToString().ToUpper().Contains(sFind.ToUpper()) Then
 
                 Console.WriteLine(modules.dgwPanels.CurrentRow)
 

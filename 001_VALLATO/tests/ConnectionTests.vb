@@ -241,17 +241,17 @@ Public Class ConnectionTests
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
         Dim modules As VALLATO.frmModules = main.modules
         Run(Sub()
-                main.tbxSearchDevice.Text = "abtc6"
+                main.tbxSearchDevice.Text = "44xab-le"
                 main.tsrCercaDispositivi.PerformClick()
             End Sub)
-        Assert.Equal("442ABTC6", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
-        Assert.Equal("442ABTC6", Eval(Function() main.details.lblDispositivo.Text))
+        Assert.Equal("44xAB-LE", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
+        Assert.Equal("44xAB-LE", Eval(Function() main.details.lblDispositivo.Text))
 
         Run(Sub()
                 main.tbxSearchDevice.Text = "no such device"
                 main.tsrCercaDispositivi.PerformClick()
             End Sub)
-        Assert.Equal("442ABTC6", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
+        Assert.Equal("44xAB-LE", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
     End Sub
 
     ''' <summary>J30: Riposiziona puts every window back where the start placed it.</summary>
