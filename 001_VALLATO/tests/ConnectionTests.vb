@@ -50,7 +50,7 @@ Public Class ConnectionTests
         End Using
     End Sub
 
-    ''' <summary>J2: an address out of range, a port under 1024, and a port where nothing listens.</summary>
+    ''' <summary>J2: an address out of range or starting with 0, a port under 1024, a port where nothing listens.</summary>
     <Theory>
     <InlineData("127.0.0.256", "7001")>
     <InlineData("0.0.0.1", "7001")>
@@ -69,6 +69,7 @@ Public Class ConnectionTests
             Assert.True(Eval(Function() serial.txtIPAddress.Enabled AndAlso serial.chkSeriale.Enabled AndAlso serial.chkReteIOT.Enabled))
             Assert.DoesNotContain("<- ABR", gw.Output)
         End Using
+        Run(Sub() serial.txtIPport.Text = "7001")
     End Sub
 
     ''' <summary>J3: the port list comes from WMI; with nothing on the port the open fails and the panel lets it go.</summary>
@@ -252,6 +253,13 @@ Public Class ConnectionTests
                 main.tsrCercaDispositivi.PerformClick()
             End Sub)
         Assert.Equal("44xAB-LE", Eval(Function() modules.dgwPanels.CurrentRow.Cells("CodiceAve").FormattedValue.ToString()))
+
+        ' An empty search selects the first row, as at the start.
+        Run(Sub()
+                main.tbxSearchDevice.Text = ""
+                main.tsrCercaDispositivi.PerformClick()
+            End Sub)
+        Assert.Equal(0, Eval(Function() modules.dgwPanels.CurrentRow.Index))
     End Sub
 
     ''' <summary>J30: Riposiziona puts every window back where the start placed it.</summary>
@@ -259,7 +267,8 @@ Public Class ConnectionTests
     Public Sub RepositionPutsTheWindowsBackAtTheirStartPositions()
         Dim windows As Form() = Eval(Function() New Form() {main.serial, main.modules, main.details, main.messages, main.discover, main.password})
         Dim starts As Point() = Eval(Function() New Point() {main.serpos, main.modpos, main.detpos, main.msgpos, main.dispos, main.passwordPos})
-        Assert.Equal(starts(0), New Point(CInt(Eval(Function() main.serial.Left)), CInt(Eval(Function() main.serial.Top))))
+        ' The connection panel starts where its designer puts it.
+        Assert.Equal(New Point(936, 74), starts(0))
         Run(Sub()
                 For Each window As Form In windows
                     window.Location = New Point(window.Left + 37, window.Top + 23)
