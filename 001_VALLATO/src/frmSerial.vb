@@ -523,6 +523,8 @@ Public Class frmSerial
                     adr2(0) = Convert.ToByte(AscW("B"))
                     adr2(1) = Convert.ToByte(AscW("S"))
                     adr2(2) = Convert.ToByte(AscW("A"))
+                    chkSeriale.Enabled = False
+                    chkReteIOT.Enabled = False
                     ' Sends ABR with the ASCII letters S, T, M, then retries with B, S, A. The
                     ' link is dropped only if both are refused.
                     If Not frmMainMDI.sendTCPstream("ABR", adr, 0, 3, False, True) Then
@@ -545,8 +547,6 @@ Public Class frmSerial
                         pBoxRete.BackgroundImage = My.Resources.LedVerdeOn.ToBitmap
                     End If
                     frmMainMDI.iTCPmsgCount = 0
-                    chkSeriale.Enabled = False
-                    chkReteIOT.Enabled = False
                 Else
                     ' The Catch below matches this exact text to tell a timeout (yellow LED, "not
                     ' reachable") from any other error (red LED).
@@ -736,7 +736,7 @@ Public Class frmSerial
                 ipcnt += 1
             Next
             If ipcnt <> 4 Then
-                chkRete.Checked = False
+                chkReteIOT.Checked = False
                 Exit Sub
             End If
 
@@ -745,7 +745,7 @@ Public Class frmSerial
             '
             ip = Int32.Parse(txtIPportIOT.Text)
             If (ip < 1024 Or ip > 65535) Then
-                chkRete.Checked = False
+                chkReteIOT.Checked = False
                 Exit Sub
             End If
 
@@ -803,7 +803,7 @@ Public Class frmSerial
             pBoxReteIOT.BackgroundImage = My.Resources.LedGialloOff.ToBitmap
             ' Close can wait for the closing handshake, hence the wait cursor and the yellow lamp.
             ' The OnClose it raises finds the box already unticked.
-            ws.Close()
+            If Not ws Is Nothing Then ws.Close()
             Cursor = Cursors.Default
             pBoxReteIOT.BackgroundImage = My.Resources.LedOff.ToBitmap
             txtIPAddressIOT.Enabled = True
@@ -815,6 +815,7 @@ Public Class frmSerial
             End If
             chkSeriale.Enabled = True
             chkRete.Enabled = True
+            frmMainMDI.connectType = 0
         End If
     End Sub
 
