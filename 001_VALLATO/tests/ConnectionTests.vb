@@ -8,7 +8,7 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Class ConnectionTests
 
-    Private ReadOnly main As VALLATO.frmMainMDI = MainWhenStarted()
+    Private ReadOnly main As VALLATO.frmMainMDI = TheProgram.Main()
 
     Private Function Text(ByVal index As Integer) As String
         Return Eval(Function() main.getLanguageText(index, 255))
@@ -95,6 +95,7 @@ Public Class ConnectionTests
 
         ' The hidden debug group (a double click on the picture) hands its line settings to the open.
         Run(Sub()
+                serial.tbCommunication.SelectedTab = serial.tbpCOM
                 serial.grpDebug.Visible = True
                 serial.cmbSpeed.SelectedItem = "9600"
                 serial.rbE.Checked = True

@@ -16,7 +16,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheComposerSendsItsFrameOnceAndContinuouslyAndTheAnswerShowsInTheSniffer()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim c As VALLATO.frmCommands = main.commands
         Using gw As New Gateway()
             ConnectLan()
@@ -58,7 +58,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheComposerAddsTheBusChecksumAndRefusesAFrameThatIsNotHexBytes()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim c As VALLATO.frmCommands = main.commands
         Using gw As New Gateway()
             ConnectLan()
@@ -105,7 +105,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheSequencerSendsItsFramesInOrderOnceAndContinuously()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim s As VALLATO.frmSequencer = main.sequencer
         Using gw As New Gateway()
             ConnectLan()
@@ -143,7 +143,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheSequencerListIsEditedExportedAndImportedAndRefusesWhatIsNotAFrame()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim s As VALLATO.frmSequencer = main.sequencer
         Dim file As String = Path.Combine(Path.GetTempPath(), "sequence-" & Guid.NewGuid().ToString("N") & ".txt")
         Run(Sub()
@@ -194,7 +194,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheActuatorTestSwitchesTheAddressOnAndOffOnItsTimer()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim t As VALLATO.frmTestOut = main.testOut
         Using gw As New Gateway()
             ConnectLan()
@@ -222,7 +222,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheEconomizerReadsAndResetsEnergyCountersAndTemperatures()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim eco As VALLATO.frmEconomizer = main.economizer
         Using gw As New Gateway()
             ConnectLan()
@@ -255,7 +255,7 @@ Public Class FrameToolsTests
 
     <Fact>
     Public Sub TheAnalogInterfacePollsBothInputsWithTheirFunctionNamesAndScalesThem()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim an As VALLATO.frmABAN02 = main.analog
         Using gw As New Gateway()
             ConnectLan()
@@ -286,22 +286,8 @@ Public Class FrameToolsTests
     End Sub
 
 #Region "Steps"
-    ''' <summary>
-    ''' The running program, once its main window takes calls on its own thread: until the end of
-    ''' its Load the window reports no owning thread, and Run/Eval would act on the test thread.
-    ''' </summary>
-    Private Shared Function Started() As VALLATO.frmMainMDI
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim since As Date = Now
-        Do Until main.InvokeRequired
-            If (Now - since).TotalSeconds > 60 Then Throw New TimeoutException("the main window did not finish loading")
-            Thread.Sleep(100)
-        Loop
-        Return main
-    End Function
-
     Private Shared Sub ConnectLan()
-        Dim main As VALLATO.frmMainMDI = Started()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub()
                 main.serial.tbCommunication.SelectedIndex = 1
                 main.serial.txtIPAddress.Text = "127.0.0.1"
