@@ -6,6 +6,7 @@ Public Class FrmPassword
             My.Forms.frmMainMDI.serial.GroupBox2.Visible = True
             My.Forms.frmMainMDI.serial.lblReteIOT.Visible = True
             My.Forms.frmMainMDI.AveToolsToolStripMenuItem.Visible = True
+            My.Forms.frmMainMDI.IotMeshConfiguratorToolStripMenuItem.Visible = True
             My.Forms.frmMainMDI.iotEconomizer.PanelAntizio.Visible = True
             My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
             My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True

@@ -51,7 +51,7 @@ Public Class frmFwUpgradeIotlikeVersion
         End While
 
         frmMainMDI.serial.tbCommunication.SelectedIndex = 1
-        frmMainMDI.serial.txtIPAddress.Text = "192.168.1.100"
+        frmMainMDI.serial.txtIPAddress.Text = My.Settings.IotLikeApAddress
         frmMainMDI.serial.chkRete.Checked = True
 
         timeoutCounter = 0

@@ -1155,9 +1155,9 @@ Public Class frmIotDevManager
     Private Sub myRnDiscovery()
         'discovery da interfaccia iot grafica
         If rnDiscoveryMac = "" Then
-            sendUDPMulticastMessageAndWaitResponse("224.0.0.1", 6000, "ALL")
+            sendUDPMulticastMessageAndWaitResponse(My.Settings.UdpSearchAddress, My.Settings.UdpSearchPort, "ALL")
         Else
-            sendUDPMulticastMessageAndWaitResponse("224.0.0.1", 6000, "MAC=" & rnDiscoveryMac)
+            sendUDPMulticastMessageAndWaitResponse(My.Settings.UdpSearchAddress, My.Settings.UdpSearchPort, "MAC=" & rnDiscoveryMac)
         End If
         rnDiscoveryStarted = False
 
@@ -1179,12 +1179,12 @@ Public Class frmIotDevManager
         Next
         Console.WriteLine("------")
 
-        Dim udpLocalPort As Integer = 3000
+        Dim udpLocalPort As Integer = My.Settings.UdpSearchLocalPort
         Dim localEndPoint = New IPEndPoint(IPAddress.Parse(localIp), udpLocalPort)
         Dim udpRemotePort As Integer = remotePort
         Dim groupEP = New IPEndPoint(IPAddress.Parse(multicastaddress), udpRemotePort)
 
-        ' Binds local port 3000. If that port is already in use, the constructor throws.
+        ' Binds the local port of the setting. If that port is already in use, the constructor throws.
         Dim s = New UdpClient(localEndPoint)
         ' Listening continues until 2 s pass with no reply, so each answer extends the search.
         s.Client.ReceiveTimeout = 2000

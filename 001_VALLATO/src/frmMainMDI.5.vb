@@ -274,10 +274,10 @@ Partial Public Class frmMainMDI
                 End If
 
                 If Not (progSemplificata Is Nothing) Then 'added 02-10-2017
-                    ' During UID configuration, progSemplificata is fed here and by the modify
-                    ' answer below. Programming answers with 145 or 169 reach it only while
-                    ' uidConfActive is off.
-                    If progSemplificata.MessageWaiting And progSemplificata.uidConfActive Then
+                    ' During UID configuration and UID discovery, progSemplificata is fed here (and
+                    ' by the modify answer below during UID configuration). Programming answers with
+                    ' 145 or 169 reach it only while uidConfActive is off.
+                    If progSemplificata.MessageWaiting And (progSemplificata.uidConfActive Or progSemplificata.deviceUidDiscoveryActive) Then
                         Call progSemplificata.newProgramMessageFromBus(AveMsg.dataBytes, AveMsg.msgString)
                     End If
                 End If

@@ -33,6 +33,8 @@ Partial Public Class frmProgSemplificata
         cbxTimeOut.SelectedText = timerOverflow / 10
         btnEndDeviceDiscovery.Visible = False
         btnSaveLogDeviceDiscovery.Visible = False
+        ' The UID discovery is a service tool, offered after the service login.
+        btnDeviceDiscoveryStart.Visible = globalForm.LoggedAveUser
         btnLoadFromSupervisor.Enabled = True
         btnLoadPrgFile.Enabled = True
         btnGoFilter.Enabled = True

@@ -507,7 +507,7 @@ Partial Public Class frmProgSemplificata
                             aveBusProgramMessageToSendByteBuf = buildUidProgramFrame(actualMessageStruct.fileProgramFrame, aveBusProgramMessageReceivedByteBuf, actualMessageStruct.uidByteFormat)
                         End If
 
-                        ReDim aveBusProgramMessageToSendAsciiBuf(aveBusProgramMessageToSendByteBuf.Length * 2)
+                        ReDim aveBusProgramMessageToSendAsciiBuf((aveBusProgramMessageToSendByteBuf.Length * 2) - 1)
 
                         convertAveBusByteToAveBusAscii(aveBusProgramMessageToSendByteBuf, aveBusProgramMessageToSendAsciiBuf)
 

@@ -49,10 +49,10 @@ Partial Public Class frmProgSemplificata
             listDeviceDiscoveryIndex += 1
             aveBusProgramMessageReceivedAscii = aveProgramMsgReceivedAscii
 
-            ' This reads reply bytes 7 to 10, so every discovery reply must be at least 11 bytes
-            ' long. Bytes 0x12, 0x34 at 7-8 print as "UID VALUE: 0x1234".
-            Me.IndirectRefreshListView(Me.lvwDeviceDiscovery, listDeviceDiscoveryIndex, Trim(Now.ToString) + " DEVICE N " + (listDeviceDiscoveryIndex + 1).ToString("D04") + " UID VALUE: 0x" + aveBusProgramMessageReceivedByteBuf(7).ToString("X02") + _
-                 aveBusProgramMessageReceivedByteBuf(8).ToString("X02") + " UABC VALUE: " + aveBusProgramMessageReceivedByteBuf(9).ToString("X02") + aveBusProgramMessageReceivedByteBuf(10).ToString("X02") + " MESSAGE: " & AveBusASCIIFrameToPrint(aveBusProgramMessageReceivedAscii), Color.DarkOrange)
+            ' The reply is the device info (0x42): UID in bytes 6-7 and UABC in 8-9, as the other
+            ' readers of that frame take them. Bytes 0x12, 0x34 at 6-7 print as "UID VALUE: 0x1234".
+            Me.IndirectRefreshListView(Me.lvwDeviceDiscovery, listDeviceDiscoveryIndex, Trim(Now.ToString) + " DEVICE N " + (listDeviceDiscoveryIndex + 1).ToString("D04") + " UID VALUE: 0x" + aveBusProgramMessageReceivedByteBuf(6).ToString("X02") + _
+                 aveBusProgramMessageReceivedByteBuf(7).ToString("X02") + " UABC VALUE: " + aveBusProgramMessageReceivedByteBuf(8).ToString("X02") + aveBusProgramMessageReceivedByteBuf(9).ToString("X02") + " MESSAGE: " & AveBusASCIIFrameToPrint(aveBusProgramMessageReceivedAscii), Color.DarkOrange)
 
         End If
 

@@ -138,15 +138,18 @@ Public Class Bus
                 dev.uid = Word(frame, 6)
                 Console.WriteLine("    {0} new UID", dev)
             Case &H40
-                ' UID search: byte 8 is the command, bit 0 info, bit 1 blink (0 = blink off).
+                ' UID search: byte 8 is the command, bit 0 info, bit 1 blink (0 = blink off). The short
+                ' search "40 58" (the UID discovery of EasyConfig) asks every device for its info.
+                Dim discovery As Boolean = frame.Length = 9 AndAlso frame(6) = &H58
+                Dim command As Integer = If(discovery, 1, frame(8))
                 Dim family As Integer = frame(4) >> 4
                 For Each dev As BusDevice In WithUid()
-                    If (family = &HF Or family = dev.family) And (Word(frame, 6) = &HFFFF Or Word(frame, 6) = dev.uid) And AddressMatches(dev, frame(2)) Then
-                        If frame(8) <> 1 AndAlso dev.blinking <> ((frame(8) And 2) <> 0) Then
+                    If (family = &HF Or family = dev.family) And (discovery OrElse Word(frame, 6) = &HFFFF Or Word(frame, 6) = dev.uid) And AddressMatches(dev, frame(2)) Then
+                        If command <> 1 AndAlso dev.blinking <> ((command And 2) <> 0) Then
                             dev.blinking = Not dev.blinking
                             Console.WriteLine("    {0} blinking {1}", dev, If(dev.blinking, "on", "off"))
                         End If
-                        If (frame(8) And 1) <> 0 Then answers.Add(Reply(dev, frame, &H68, {&H42, CByte(dev.uid >> 8), CByte(dev.uid And 255), CByte(dev.uabc >> 8), CByte(dev.uabc And 255), CByte(dev.fw), CByte(dev.subIdx)}))
+                        If (command And 1) <> 0 Then answers.Add(Reply(dev, frame, &H68, {&H42, CByte(dev.uid >> 8), CByte(dev.uid And 255), CByte(dev.uabc >> 8), CByte(dev.uabc And 255), CByte(dev.fw), CByte(dev.subIdx)}))
                     End If
                 Next
             Case &H43
