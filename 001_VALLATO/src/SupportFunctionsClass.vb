@@ -52,12 +52,20 @@ Public Class SupportFunctionsClass
     Private Delegate Sub ChangeCursorDelegate(ByVal ctrl As Control, ByVal newCursor As Cursor)
 
     ''' <summary>
+    ''' True on any thread but the window's. Mono answers InvokeRequired False for a control that
+    ''' has no window yet (a label still hidden), so the form holding it is asked instead.
+    ''' </summary>
+    Private Shared Function OffUiThread(ByVal ctrl As Control) As Boolean
+        Return If(ctrl.TopLevelControl, ctrl).InvokeRequired
+    End Function
+
+    ''' <summary>
     ''' From a worker thread the change is queued with BeginInvoke on the control's UI thread and
     ''' the call returns at once; calls from one thread run in the order they were queued. On the
-    ''' UI thread, or before the control has a window, the change is applied directly.
+    ''' UI thread the change is applied directly.
     ''' </summary>
     Public Shared Sub IndirectRefreshLabel(ByVal lbl As Label, ByVal text As String, ByVal foreColor As Color, ByVal visibleFlag As Boolean)
-        If lbl.InvokeRequired Then
+        If OffUiThread(lbl) Then
             lbl.BeginInvoke(New RefreshLabelDelegate(AddressOf IndirectRefreshLabel), New Object() {lbl, text, foreColor, visibleFlag})
             Exit Sub
         End If
@@ -67,7 +75,7 @@ Public Class SupportFunctionsClass
     End Sub
 
     Public Shared Sub IndirectRefreshButton(ByVal btn As Button, ByVal text As String, ByVal foreColor As Color, ByVal visibleFlag As Boolean)
-        If btn.InvokeRequired Then
+        If OffUiThread(btn) Then
             btn.BeginInvoke(New RefreshButtonDelegate(AddressOf IndirectRefreshButton), New Object() {btn, text, foreColor, visibleFlag})
             Exit Sub
         End If
@@ -77,7 +85,7 @@ Public Class SupportFunctionsClass
     End Sub
 
     Public Shared Sub IndirectRefreshTxBox(ByVal txb As TextBox, ByVal text As String, ByVal foreColor As Color, ByVal visibleFlag As Boolean, ByVal enabledFlag As Boolean)
-        If txb.InvokeRequired Then
+        If OffUiThread(txb) Then
             txb.BeginInvoke(New RefreshTxBoxDelegate(AddressOf IndirectRefreshTxBox), New Object() {txb, text, foreColor, visibleFlag, enabledFlag})
             Exit Sub
         End If
@@ -91,7 +99,7 @@ Public Class SupportFunctionsClass
     ''' checkedState is a CheckState value: 0 unchecked, 1 checked, 2 indeterminate.
     ''' </summary>
     Public Shared Sub IndirectRefreshCheckBox(ByVal chk As CheckBox, ByVal checkedState As Integer, ByVal visibleFlag As Boolean)
-        If chk.InvokeRequired Then
+        If OffUiThread(chk) Then
             chk.BeginInvoke(New RefreshCheckBoxDelegate(AddressOf IndirectRefreshCheckBox), New Object() {chk, checkedState, visibleFlag})
             Exit Sub
         End If
@@ -104,7 +112,7 @@ Public Class SupportFunctionsClass
     ''' index must not exceed the current item count.
     ''' </summary>
     Public Shared Sub IndirectRefreshListView(ByVal LV As ListView, ByVal index As Integer, ByVal str As String, ByVal foreColor As Color)
-        If LV.InvokeRequired Then
+        If OffUiThread(LV) Then
             LV.BeginInvoke(New RefreshListViewDelegate(AddressOf IndirectRefreshListView), New Object() {LV, index, str, foreColor})
             Exit Sub
         End If
@@ -113,7 +121,7 @@ Public Class SupportFunctionsClass
     End Sub
 
     Public Shared Sub IndirectRefreshProgressBar(ByVal PB As ProgressBar, ByVal value As Integer, ByVal visibleFlag As Boolean)
-        If PB.InvokeRequired Then
+        If OffUiThread(PB) Then
             PB.BeginInvoke(New RefreshProgressBarDelegate(AddressOf IndirectRefreshProgressBar), New Object() {PB, value, visibleFlag})
             Exit Sub
         End If
@@ -122,7 +130,7 @@ Public Class SupportFunctionsClass
     End Sub
 
     Public Shared Sub IndirectChangeCursor(ByVal ctrl As Control, ByVal newCursor As Cursor)
-        If ctrl.InvokeRequired Then
+        If OffUiThread(ctrl) Then
             ctrl.BeginInvoke(New ChangeCursorDelegate(AddressOf IndirectChangeCursor), New Object() {ctrl, newCursor})
             Exit Sub
         End If

@@ -369,6 +369,7 @@ Partial Public Class frmProgSemplificata
     ''' </summary>
     Private Sub btnDeviceDiscoveryStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeviceDiscoveryStart.Click
         deviceUidDiscoveryActive = True
+        pnlPrgSemplif.Visible = True
         pnlDeviceDiscovery.Visible = True
         btnEndDeviceDiscovery.Visible = False
         btnSaveLogDeviceDiscovery.Visible = False
@@ -460,9 +461,9 @@ Partial Public Class frmProgSemplificata
             fileContent = objReader.ReadToEnd()
             objReader.Close()
             If globalForm.iLanguage = 1 Then
-                plantName = "Configurazione impianto contenuta in supervisore" + globalForm.serial.txtIPAddress.Text
+                plantName = "Configurazione impianto contenuta in supervisore " + globalForm.serial.txtIPAddress.Text
             Else
-                plantName = "Plant configuration from supervisor" + globalForm.serial.txtIPAddress.Text
+                plantName = "Plant configuration from supervisor " + globalForm.serial.txtIPAddress.Text
             End If
             createFileList(fileContent)
         Catch ex As WebException

@@ -1,0 +1,424 @@
+Imports System.IO
+
+''' <summary>
+''' J20 EasyConfig integration, J21 advanced functions, J22 IoT devices manager and J33 IoT-like
+''' firmware upgrade, run from the program's menus and buttons against the bus stand-in.
+''' </summary>
+Public Class IotAndUidTests
+
+    Public Sub New()
+        ' Mono marks the window as the UI thread's only after its Load, which ends TheProgram.Main's
+        ' wait; until then Invoke would run on the test's own thread.
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Do Until main.InvokeRequired
+            Threading.Thread.Sleep(100)
+        Loop
+        ' Mono reads My.Settings from the config file of the entry assembly, which the test host has
+        ' not: the fixed addresses point at the stand-in here, as VALLATO.exe.config does for a run.
+        VALLATO.My.MySettings.Default("IotLikeApAddress") = "127.0.0.1"
+        VALLATO.My.MySettings.Default("UdpSearchAddress") = "127.0.0.1"
+    End Sub
+
+    Private Shared Function Rows(ByVal list As ListView) As String()
+        Return Eval(Function() list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+    End Function
+
+    ''' <summary>The IoT device list as shown: index, mesh, kind, name, MAC, UABC, UID, firmware.</summary>
+    Private Shared Function IotRows(ByVal iot As VALLATO.frmIotDevManager) As String()
+        Dim columns As String() = {"colIndex", "colMesh", "colDevice", "colName", "colMac", "colUabc", "colUid", "colFwver"}
+        Return Eval(Function() iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", columns.Select(Function(c) CStr(r.Cells(c).FormattedValue)))).ToArray())
+    End Function
+
+    Private Shared Function LanguageText(ByVal id As Integer) As String
+        Return Eval(Function() TheProgram.Main().getLanguageText(id))
+    End Function
+
+    Private Shared Function TempFile(ByVal name As String, ByVal content As Byte()) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "IotAndUidTests")
+        Directory.CreateDirectory(folder)
+        Dim file As String = Path.Combine(folder, name)
+        If content Is Nothing Then
+            IO.File.Delete(file)
+        Else
+            IO.File.WriteAllBytes(file, content)
+        End If
+        Return file
+    End Function
+
+#Region "J21 Advanced functions"
+    Private Shared Function OpenAdvancedFunctions() As VALLATO.frmAdvancedFunctions
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() main.AveToolStripMenuItem.PerformClick())
+        Return Eval(Function() main.advancedFunctions)
+    End Function
+
+    ''' <summary>Presses Play and waits until the function ends (the buttons come back).</summary>
+    Private Shared Sub Play(ByVal adv As VALLATO.frmAdvancedFunctions)
+        Click(adv.btnPlayAdv)
+        Assert.True(WaitUntil(Function() adv.btnPlayAdv.Visible, 20000))
+    End Sub
+
+    Private Shared Sub GoProgram(ByVal adv As VALLATO.frmAdvancedFunctions, ByVal uid As Integer, ByVal subDevice As Integer)
+        Run(Sub()
+                adv.lvwFunctionType.SelectedIndex = 1
+                adv.numCmd1.Value = uid
+                adv.numCmd2.Value = subDevice
+            End Sub)
+        Play(adv)
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedFunctionsSearchGoProgramModifyAndResetDevicesByUid()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Using gw As New Gateway()
+            ConnectLan()
+            Dim adv As VALLATO.frmAdvancedFunctions = OpenAdvancedFunctions()
+            Try
+                ' UID search of every device, information: a row for each device with a UID.
+                Play(adv)
+                Dim found As String = String.Join(vbLf, Rows(adv.lstAdvMsg))
+                Assert.Contains("| 1A01| 0424 |  023  |    2    |442ABT4R2-2R V | 21   |", found)
+                Assert.Contains("| 1A0A| 0035 |  033  |    1    |442TCW 3M     | A1   |", found)
+                Assert.Contains("TOTAL DEVICES FOUND 6", found)
+
+                ' One UID, information and blink on.
+                Run(Sub()
+                        adv.lvwModalityTyp.SelectedIndex = 1
+                        adv.numCmd3.Value = &H1A0A
+                        adv.lvwDeviceSearchCommand.SelectedIndex = 3
+                    End Sub)
+                Play(adv)
+                Assert.Contains("TOTAL DEVICES FOUND 1", Rows(adv.lstAdvMsg))
+                Assert.Contains("UID 1A0A] blinking on", gw.Output)
+
+                ' Program by UID, with the sub-device the search shows: the device's parameters come.
+                GoProgram(adv, &H1A01, 2)
+                Assert.EndsWith(LanguageText(513), Rows(adv.lstAdvMsg).Single())
+                Assert.Equal("1A01", Eval(Function() main.details.txbUid.Text))
+
+                ' Modify the UID 1A01 of the device 0424 into 1B01.
+                Run(Sub()
+                        adv.lvwFunctionType.SelectedIndex = 2
+                        adv.numCmd1.Value = &H1B01
+                        adv.numCmd2.Value = &H1A01
+                        adv.numCmd3.Value = &H424
+                    End Sub)
+                Play(adv)
+                Assert.EndsWith(LanguageText(511), Rows(adv.lstAdvMsg).Single())
+
+                ' Reset that device under its new UID, UID included.
+                Run(Sub()
+                        adv.lvwFunctionType.SelectedIndex = 3
+                        adv.numCmd1.Value = &H1B01
+                        adv.numCmd2.Value = &H424
+                        adv.chkResetUid.Checked = True
+                    End Sub)
+                Play(adv)
+                Assert.EndsWith(LanguageText(514), Rows(adv.lstAdvMsg).Single())
+                Assert.Contains("Attuatore [addr 21 family 3 UABC 0424 UID 1A01] reset", gw.Output)
+            Finally
+                Run(Sub() adv.btnCloseAdv.PerformClick())
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedFunctionsSayWhenNoDeviceAnswers()
+        Using gw As New Gateway()
+            ConnectLan()
+            Dim adv As VALLATO.frmAdvancedFunctions = OpenAdvancedFunctions()
+            Try
+                GoProgram(adv, &H7777, 1)
+                Assert.EndsWith(LanguageText(510), Rows(adv.lstAdvMsg).Single())
+            Finally
+                Run(Sub() adv.btnCloseAdv.PerformClick())
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+#End Region
+
+#Region "J20 EasyConfig integration"
+    Private Shared Function OpenEasyConfig() As VALLATO.frmProgSemplificata
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() main.ProgrammazioneSemplificataToolStripMenuItem.PerformClick())
+        Return Eval(Function() main.progSemplificata)
+    End Function
+
+    <Fact>
+    Public Sub EasyConfigProgramsThePlantOfTheSupervisorByUidAndSavesTheLog()
+        Using gw As New Gateway()
+            ConnectLan()
+            Dim ps As VALLATO.frmProgSemplificata = OpenEasyConfig()
+            Try
+                Assert.True(Eval(Function() ps.btnLoadFromSupervisor.Visible))
+                Click(ps.btnLoadFromSupervisor)
+                Assert.Contains("http <- GET /_easyconfig/getJSON.php?command=getVALLATOItems4", gw.Output)
+                Assert.Contains("UID= 0x1A01", Rows(ps.lvwtMsgCheck))
+                Assert.Contains("UID= 0x1A0A", Rows(ps.lvwtMsgCheck))
+
+                Click(ps.btnGoFilter)
+                Assert.Equal(2, Eval(Function() ps.lvwtDevSelect.Items.Cast(Of ListViewItem)().Count(Function(i) i.Checked)))
+                Click(ps.btnGoProgramPage)
+                Click(ps.btnPrgStart)
+                Dim finished As String = If(Eval(Function() TheProgram.Main().iLanguage = 1), "Programmazione terminata", "Programming finished")
+                Assert.True(WaitUntil(Function() If(Rows(ps.lvwPrgSemplifDetails).LastOrDefault(), "").EndsWith(finished), 30000))
+                Assert.Contains("UID 1A01] programmed: 0202042501260201010001", gw.Output)
+                Assert.Contains("UID 1A0A] programmed: 020111A501A601000000000000000000000000000000", gw.Output)
+
+                ' The report page, then its log saved as a text file.
+                Click(ps.btnRight)
+                Assert.True(WaitUntil(Function() ps.pnlReportProgSemplif.Visible And ps.btnSaveLog.Enabled))
+                Dim logFile As String = TempFile("programming-log.txt", Nothing)
+                Post(Sub() ps.btnSaveLog.PerformClick())
+                AnswerFileDialog(logFile)
+                Assert.True(WaitUntil(Function() File.Exists(logFile)))
+                Assert.Equal(Rows(ps.lvwPrgSemplifReport), File.ReadAllLines(logFile))
+                Assert.Contains("68 14 21 01 30 99 04 24 02 02 04 25 01 26 02 01 01 00 01 EE FA ", File.ReadAllText(logFile))
+                Click(ps.btnEndPrgSemplif)
+            Finally
+                Run(Sub() ps.Close())
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' J20 from a file, offline: the supervisor is not offered, each frame is checked and only the
+    ''' valid ones can be programmed; an empty or a non-JSON file is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub EasyConfigChecksTheFramesOfAPlantFile()
+        Dim ps As VALLATO.frmProgSemplificata = OpenEasyConfig()
+        Try
+            Assert.False(Eval(Function() ps.btnLoadFromSupervisor.Visible))
+            Dim plant As String = TempFile("plant.json", Text.Encoding.UTF8.GetBytes(
+                "[{""aveBusDeviceName"": ""Luci"", ""aveBusProgramMessage"": ""68140001309904240202042501260201010001EED9"", ""aveBusDeviceUid"": ""1A01""}," &
+                " {""aveBusDeviceName"": ""Corto"", ""aveBusProgramMessage"": ""68140001309904240202"", ""aveBusDeviceUid"": ""1A02""}," &
+                " {""aveBusDeviceName"": ""Fuori"", ""aveBusProgramMessage"": ""68140001309904240202042501260201010001EED9"", ""aveBusDeviceUid"": ""FFFF""}]"))
+            Post(Sub() ps.btnLoadPrgFile.PerformClick())
+            AnswerFileDialog(plant)
+            Assert.True(WaitUntil(Function() ps.btnGoFilter.Visible))
+            Assert.Contains("""plant""", Rows(ps.lvwtMsgCheck)(0))
+            Assert.Equal(2, Eval(Function() ps.lvwtMsgCheck.Items.Cast(Of ListViewItem)().Count(Function(i) i.ForeColor = Color.Red)))
+            Click(ps.btnGoFilter)
+            Assert.Equal({"Luci"}, Eval(Function() ps.lvwtDevSelect.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray()))
+
+            Dim italian As Boolean = Eval(Function() TheProgram.Main().iLanguage = 1)
+            Post(Sub() ps.btnLoadPrgFile.PerformClick())
+            AnswerFileDialog(TempFile("empty.json", New Byte() {}))
+            Assert.True(WaitUntil(Function() Rows(ps.lvwtMsgCheck).SequenceEqual({If(italian, "File vuoto", "File empty")})))
+            Post(Sub() ps.btnLoadPrgFile.PerformClick())
+            AnswerFileDialog(TempFile("notjson.json", Text.Encoding.UTF8.GetBytes("68140001309904240202042501260201010001EED9")))
+            Assert.True(WaitUntil(Function() Rows(ps.lvwtMsgCheck).SequenceEqual({If(italian, "Formato file non corretto", "File format is wrong")})))
+        Finally
+            Run(Sub() ps.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EasyConfigDiscoversTheDevicesByUidAndSavesTheList()
+        Using gw As New Gateway()
+            ServiceLogin()
+            ConnectLan()
+            Dim ps As VALLATO.frmProgSemplificata = OpenEasyConfig()
+            Try
+                Click(ps.btnDeviceDiscoveryStart)
+                Assert.True(WaitUntil(Function() ps.btnSaveLogDeviceDiscovery.Visible, 20000))
+                Dim found As String() = Rows(ps.lvwDeviceDiscovery)
+                Assert.Equal(7, found.Length)
+                Assert.Contains(found, Function(r) r.Contains(" DEVICE N 0001 UID VALUE: 0x1A01 UABC VALUE: 0424 MESSAGE: 68 0D 01 21 03 42 1A 01 04 24 "))
+                Assert.Contains(found, Function(r) r.Contains(" UID VALUE: 0x1A0B UABC VALUE: 0033 "))
+
+                Dim listFile As String = TempFile("discovery.txt", Nothing)
+                Post(Sub() ps.btnSaveLogDeviceDiscovery.PerformClick())
+                AnswerFileDialog(listFile)
+                Assert.True(WaitUntil(Function() File.Exists(listFile)))
+                Assert.Equal(found, File.ReadAllLines(listFile))
+            Finally
+                Run(Sub() ps.Close())
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+#End Region
+
+#Region "J22 IoT devices manager"
+    Private Shared Function OpenIotManager() As VALLATO.frmIotDevManager
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        ServiceLogin()
+        Assert.True(Eval(Function() main.IotMeshConfiguratorToolStripMenuItem.Available))
+        Run(Sub() main.IotMeshConfiguratorToolStripMenuItem.PerformClick())
+        Return main.iotNet
+    End Function
+
+    ''' <summary>Start: the list comes, one record at a time, until the gateway says it is finished.</summary>
+    Private Shared Function IotList(ByVal iot As VALLATO.frmIotDevManager) As String()
+        Click(iot.btnGetIotList)
+        Assert.True(WaitUntil(Function() iot.btnFwUpgrade.Visible, 15000))
+        Return IotRows(iot)
+    End Function
+
+    <Fact>
+    Public Sub IotManagerListsTheIotDevicesOverTcpAndWebSocket()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Using gw As New Gateway()
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                Dim expected As String() = {"1 AP Thermo TermostatoIoT A0B1C2D3E401 003D 1A02 5",
+                                            "2 RN Relay RelayRN A0B1C2D3E402 002E 2B01 16",
+                                            "3 N Dimmer DimmerN A0B1C2D3E403 003C 2B02 16"}
+                ConnectLan()
+                Assert.Equal(expected, IotList(iot))
+                DisconnectLan()
+
+                Run(Sub()
+                        main.serial.tbCommunication.SelectedIndex = 3
+                        main.serial.txtIPAddressIOT.Text = "127.0.0.1"
+                        main.serial.chkReteIOT.Checked = True
+                    End Sub)
+                Assert.Equal(3, Eval(Function() main.connectType))
+                Assert.Equal(expected, IotList(iot))
+                Assert.Matches("ws-\w+ <- IOT\|DL", gw.Output)
+            Finally
+                Run(Sub() main.serial.chkReteIOT.Checked = False)
+                DisconnectLan()
+                Click(iot.btnIotPgClose)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Selects the dimmer, opens the upgrade panel and picks an image file for it.</summary>
+    Private Shared Sub ChooseImage(ByVal iot As VALLATO.frmIotDevManager, ByVal file As String)
+        Post(Sub() iot.btnIotChooseFwFile.PerformClick())
+        AnswerFileDialog(file)
+        Assert.True(WaitUntil(Function() iot.txbFwFileName.Text.EndsWith(Path.GetFileName(file))))
+    End Sub
+
+    Private Shared Sub SelectDimmer(ByVal iot As VALLATO.frmIotDevManager)
+        Run(Sub()
+                iot.dgvtIotDevList.ClearSelection()
+                iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colUabc").Value) = "003C").Selected = True
+            End Sub)
+        Click(iot.btnFwUpgrade)
+        Assert.True(Eval(Function() iot.pnlIotDevProg.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub IotManagerUpgradesTheFirmwareOfADevice()
+        Using gw As New Gateway()
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                ConnectLan()
+                IotList(iot)
+                SelectDimmer(iot)
+
+                ' An image for another kind of device is refused.
+                ChooseImage(iot, TempFile("FW_TAP.bin", New Byte(99) {}))
+                Assert.Equal("FW not compatible with some devices selected", Eval(Function() iot.lblFwInfo.Text))
+                Assert.False(Eval(Function() iot.btnIotFwUpgrade.Visible))
+
+                ChooseImage(iot, TempFile("FW_DIM.bin", Enumerable.Range(0, 2000).Select(Function(i) CByte(i And 255)).ToArray()))
+                Click(iot.btnIotFwUpgrade)
+                Assert.True(WaitUntil(Function() iot.lblFwStatus.Text = "Programming done successfully", 30000))
+                Assert.Contains("DimmerN [IoT A0B1C2D3E403 UABC 003C] image of 2000 bytes, firmware 11", gw.Output)
+                Assert.True(WaitUntil(Function() iot.btnIotDevProgExit.Visible))
+                Assert.Contains("IOT|DR|A0B1C2D3E403", gw.Output)
+
+                ' Leaving the panel reads the list again: the new firmware version.
+                Click(iot.btnIotDevProgExit)
+                Assert.True(WaitUntil(Function() iot.btnFwUpgrade.Visible AndAlso iot.dgvtIotDevList.Rows.Count = 3, 15000))
+                Assert.Equal("3 N Dimmer DimmerN A0B1C2D3E403 003C 2B02 17", IotRows(iot)(2))
+            Finally
+                Click(iot.btnIotPgClose)
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IotManagerReportsAnUpgradeTheDeviceRefuses()
+        Using gw As New Gateway()
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                ConnectLan()
+                IotList(iot)
+                SelectDimmer(iot)
+                ChooseImage(iot, TempFile("EMPTY_DIM.bin", New Byte() {}))
+                Click(iot.btnIotFwUpgrade)
+                Assert.True(WaitUntil(Function() iot.lblFwStatus.Text = "Error: OTA Start OK Time Out", 20000))
+                Assert.Contains("ota|A0B1C2D3E403|OTA_START|ERROR", gw.Output)
+                Assert.True(WaitUntil(Function() iot.btnIotDevProgExit.Visible))
+                Click(iot.btnIotDevProgExit)
+            Finally
+                Click(iot.btnIotPgClose)
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IotManagerFindsTheRootNodeOverUdp()
+        Using gw As New Gateway()
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                Click(iot.btnRNSearch)
+                Assert.Equal("IP: 127.0.0.1 - MAC: A0B1C2D3E402 - Name: RelayRN" & vbCrLf, CloseMessageBox())
+                Assert.Contains("udp <- ALL from 127.0.0.1:3000", gw.Output)
+            Finally
+                Click(iot.btnIotPgClose)
+            End Try
+        End Using
+    End Sub
+#End Region
+
+#Region "J33 IoT-like firmware upgrade"
+    ''' <summary>The IoT thermostat (UID 1A02) programmed by UID, so that the catalogue holds it.</summary>
+    Private Shared Sub ReadTheIotThermostat()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim adv As VALLATO.frmAdvancedFunctions = OpenAdvancedFunctions()
+        GoProgram(adv, &H1A02, 1)
+        Run(Sub() adv.btnCloseAdv.PerformClick())
+        Assert.Equal("003D", Eval(Function() main.details.lblUABC.Text))
+        Assert.True(Eval(Function() main.modules.btnFwUpgradePageEntry.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub IotLikeUpgradeJoinsTheAccessPointAndListsItsIotDevices()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Using gw As New Gateway()
+            Try
+                ConnectLan()
+                ReadTheIotThermostat()
+                Click(main.modules.btnFwUpgradePageEntry)
+                Assert.True(Eval(Function() main.fwUpgradeIotLike.Visible))
+                Click(main.fwUpgradeIotLike.btnIotLikeVersionPageContinue)
+
+                Assert.Equal(VALLATO.My.MySettings.Default.IotLikeApAddress, Eval(Function() main.serial.txtIPAddress.Text))
+                Assert.True(Eval(Function() main.serial.chkRete.Checked And main.iotNet.Visible And Not main.fwUpgradeIotLike.Visible))
+                Assert.True(WaitUntil(Function() main.iotNet.btnFwUpgrade.Visible, 15000))
+                Assert.Equal(3, IotRows(main.iotNet).Length)
+                Assert.Matches("(?s)tcp\d+ <- ABR\|SPM.*tcp\d+ connected.*<- IOT\|DL", gw.Output)
+            Finally
+                Click(main.iotNet.btnIotPgClose)
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IotLikeUpgradeSaysWhenTheAccessPointIsNotReached()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Using gw As New Gateway()
+            ConnectLan()
+            ReadTheIotThermostat()
+        End Using
+        Click(main.modules.btnFwUpgradePageEntry)
+        Click(main.fwUpgradeIotLike.btnIotLikeVersionPageContinue)
+        Assert.True(Eval(Function() main.fwUpgradeIotLike.lblIotLikeVersionTxt.Visible And Not main.serial.chkRete.Checked And Not main.iotNet.Visible))
+        Click(main.fwUpgradeIotLike.btnFwUplgradeIotLikeVersionDevProgExit)
+    End Sub
+#End Region
+
+End Class
