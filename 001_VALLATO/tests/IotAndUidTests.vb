@@ -162,8 +162,8 @@ Public Class IotAndUidTests
                 Assert.Equal(2, Eval(Function() ps.lvwtDevSelect.Items.Cast(Of ListViewItem)().Count(Function(i) i.Checked)))
                 Click(ps.btnGoProgramPage)
                 Click(ps.btnPrgStart)
-                Dim finished As String = If(Eval(Function() TheProgram.Main().iLanguage = 1), "Programmazione terminata", "Programming finished")
-                Assert.True(WaitUntil(Function() If(Rows(ps.lvwPrgSemplifDetails).LastOrDefault(), "").EndsWith(finished), 30000))
+                ' Programming ends with its OK button, which leads to the report.
+                Assert.True(WaitUntil(Function() ps.btnRight.Visible AndAlso ps.btnRight.Text = "OK", 30000))
                 Assert.Contains("UID 1A01] programmed: 0202042501260201010001", gw.Output)
                 Assert.Contains("UID 1A0A] programmed: 020111A501A601000000000000000000000000000000", gw.Output)
 
