@@ -486,11 +486,10 @@ Partial Public Class frmDetails
     ''' <summary>
     ''' End of a go-program by UID started from this panel (UidGoProgram, worker thread), as
     ''' frmAdvancedFunctions.returnUidGoProgramStatus: result 1 = the device answered, and the UID
-    ''' of txbUid, the one sent, becomes the device's current UID.
+    ''' sent (uidDetailsAppo, kept by btnProgUID) becomes the device's current UID.
     ''' </summary>
     Public Sub returnUidGoProgramStatus(ByVal result As Integer)
         programReqFlag = False
-        uidDetailsAppo = txbUid.Text
         If result = 1 Then
             globalForm.actualDeviceUid = uidDetailsAppo
             SupportFunctionsClass.IndirectRefreshTxBox(txbUid, uidDetailsAppo, Color.Gold, True, True)

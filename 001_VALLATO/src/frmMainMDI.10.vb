@@ -26,21 +26,21 @@ Partial Public Class frmMainMDI
             '
             Select Case details.lblUABC.Text
                 Case "0028"
-                    modules.grpProgrammazione.Text = getLanguageText(36, True) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString & " " & getLanguageText(568, True)
+                    modules.grpProgrammazione.Text = getLanguageText(36, 255) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString & " " & getLanguageText(568, 255)
                 Case "0029"
-                    modules.grpProgrammazione.Text = getLanguageText(36, True) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString & " " & getLanguageText(569, True)
+                    modules.grpProgrammazione.Text = getLanguageText(36, 255) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString & " " & getLanguageText(569, 255)
                 Case Else
                     If modules.dgwPanels.CurrentRow Is Nothing Then
                         If modules.dgwPanels.RowCount > 0 Then
-                            modules.grpProgrammazione.Text = getLanguageText(36, True) & " " & modules.dgwPanels.Rows(0).Cells("CodiceAVE").FormattedValue.ToString
+                            modules.grpProgrammazione.Text = getLanguageText(36, 255) & " " & modules.dgwPanels.Rows(0).Cells("CodiceAVE").FormattedValue.ToString
                         End If
                     Else
-                        modules.grpProgrammazione.Text = getLanguageText(36, True) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString
+                        modules.grpProgrammazione.Text = getLanguageText(36, 255) & " " & modules.dgwPanels.CurrentRow.Cells("CodiceAVE").FormattedValue.ToString
                     End If
             End Select
 
         Catch ex As Exception
-            newMsgBox(Color.Brown, getLanguageText(25, True), getLanguageText(24, True) & " " & ex.Message, My.Resources.iCancel, False, False)
+            newMsgBox(Color.Brown, getLanguageText(25, 255), getLanguageText(24, 255) & " " & ex.Message, My.Resources.iCancel, False, False)
             Exit Sub
         End Try
 
@@ -205,23 +205,23 @@ Partial Public Class frmMainMDI
         ' All eight warning labels are set whatever the number of visible tabs. Type "8015" gets
         ' text 541 and every other type gets 430.
         If details.lblUABC.Text = "8015" Then
-            modules.lblWarningCh1.Text = getLanguageText(541, True)
-            modules.lblWarningCh2.Text = getLanguageText(541, True)
-            modules.lblWarningCh3.Text = getLanguageText(541, True)
-            modules.lblWarningCh4.Text = getLanguageText(541, True)
-            modules.lblWarningCh5.Text = getLanguageText(541, True)
-            modules.lblWarningCh6.Text = getLanguageText(541, True)
-            modules.lblWarningCh7.Text = getLanguageText(541, True)
-            modules.lblWarningCh8.Text = getLanguageText(541, True)
+            modules.lblWarningCh1.Text = getLanguageText(541, 255)
+            modules.lblWarningCh2.Text = getLanguageText(541, 255)
+            modules.lblWarningCh3.Text = getLanguageText(541, 255)
+            modules.lblWarningCh4.Text = getLanguageText(541, 255)
+            modules.lblWarningCh5.Text = getLanguageText(541, 255)
+            modules.lblWarningCh6.Text = getLanguageText(541, 255)
+            modules.lblWarningCh7.Text = getLanguageText(541, 255)
+            modules.lblWarningCh8.Text = getLanguageText(541, 255)
         Else
-            modules.lblWarningCh1.Text = getLanguageText(430, True)
-            modules.lblWarningCh2.Text = getLanguageText(430, True)
-            modules.lblWarningCh3.Text = getLanguageText(430, True)
-            modules.lblWarningCh4.Text = getLanguageText(430, True)
-            modules.lblWarningCh5.Text = getLanguageText(430, True)
-            modules.lblWarningCh6.Text = getLanguageText(430, True)
-            modules.lblWarningCh7.Text = getLanguageText(430, True)
-            modules.lblWarningCh8.Text = getLanguageText(430, True)
+            modules.lblWarningCh1.Text = getLanguageText(430, 255)
+            modules.lblWarningCh2.Text = getLanguageText(430, 255)
+            modules.lblWarningCh3.Text = getLanguageText(430, 255)
+            modules.lblWarningCh4.Text = getLanguageText(430, 255)
+            modules.lblWarningCh5.Text = getLanguageText(430, 255)
+            modules.lblWarningCh6.Text = getLanguageText(430, 255)
+            modules.lblWarningCh7.Text = getLanguageText(430, 255)
+            modules.lblWarningCh8.Text = getLanguageText(430, 255)
         End If
 
         ' Only "0031" and "0032" change these two pictures. Every other type leaves them as they
@@ -354,7 +354,7 @@ Partial Public Class frmMainMDI
                 modules.cmbFunzioneCh2.SelectedIndex = 1
                 modules.refillFunzBoxesEvenChan(3, CStr(81301))
                 modules.cmbFunzioneCh3.SelectedIndex = 1
-                details.grpSingleLoadParams.Text = getLanguageText(903, True) & "CH2"
+                details.grpSingleLoadParams.Text = getLanguageText(903, 255) & "CH2"
             Case "0041"  'Reset all necessary fields of TRI because it is one of the sames as 54ABC13 
                 details.tbTriPlantPower.Value = 20 '20Kw -> Kw Selection	Up to 99 Kw [value DIV 10 = Kw]
                 modules.cmbParam6Ch1.SelectedIndex = 1 'Time durat. santri mono->1=auto, 0=off, 2=always

@@ -113,8 +113,10 @@ Public Class Bus
         End If
         Select Case frame(5)
             Case &H89
-                ' Read: the device in programming mode sends its parameters.
+                ' Read: the device in programming mode sends its UID information (when it has a
+                ' UID, as to a UID search) and its parameters.
                 For Each dev As BusDevice In OnBus().Where(Function(d) d.inProgMode)
+                    If dev.hasUid Then answers.Add(UidInformationOf(dev, frame))
                     answers.Add(ParametersOf(dev, frame))
                 Next
             Case &H99
@@ -146,7 +148,7 @@ Public Class Bus
                             dev.blinking = Not dev.blinking
                             Console.WriteLine("    {0} blinking {1}", dev, If(dev.blinking, "on", "off"))
                         End If
-                        If (frame(8) And 1) <> 0 Then answers.Add(Reply(dev, frame, &H68, {&H42, CByte(dev.uid >> 8), CByte(dev.uid And 255), CByte(dev.uabc >> 8), CByte(dev.uabc And 255), CByte(dev.fw), CByte(dev.subIdx)}))
+                        If (frame(8) And 1) <> 0 Then answers.Add(UidInformationOf(dev, frame))
                     End If
                 Next
             Case &H43
@@ -171,6 +173,10 @@ Public Class Bus
                 answers.Add(Reply(dev, frame, &H68, {&H20, frame(6), frame(7), frame(10), frame(11), 0, 0, frame(12)}))
         End Select
     End Sub
+
+    Private Function UidInformationOf(ByVal dev As BusDevice, ByVal request As Byte()) As Byte()
+        Return Reply(dev, request, &H68, {&H42, CByte(dev.uid >> 8), CByte(dev.uid And 255), CByte(dev.uabc >> 8), CByte(dev.uabc And 255), CByte(dev.fw), CByte(dev.subIdx)})
+    End Function
 
     Private Function ParametersOf(ByVal dev As BusDevice, ByVal request As Byte()) As Byte()
         Return Reply(dev, request, &H68, New Byte() {&H91, CByte(dev.uabc >> 8), CByte(dev.uabc And 255)}.Concat(dev.body))
