@@ -254,8 +254,9 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Programma l'UID scritto in txbUid. Se il dispositivo letto ha un UID, lo cambia con una
-    ''' modifica UID (vecchio UID, nuovo UID, UABC) come le funzioni avanzate e attende l'esito;
+    ''' Programma l'UID scritto in txbUid. Se il pannello mostra un dispositivo letto dal bus
+    ''' (loadMode 1) con un UID, lo cambia con una modifica UID (vecchio UID, nuovo UID, UABC) come
+    ''' le funzioni avanzate e attende l'esito;
     ''' altrimenti mette in programmazione il dispositivo con quell'UID (e sub indice), e l'esito
     ''' arriva a returnUidGoProgramStatus.
     ''' </summary>
@@ -267,7 +268,7 @@ Partial Public Class frmDetails
         End If
 
         Dim oldUid As Integer
-        If uidTextValid(globalForm.actualDeviceUid, oldUid) Then
+        If globalForm.modules.loadMode = 1 AndAlso uidTextValid(globalForm.actualDeviceUid, oldUid) Then
             ' Le risposte di modifica UID arrivano a uidModifyOp (frmMainMDI.5.vb).
             If globalForm.uidModifyOp Is Nothing Then globalForm.uidModifyOp = New UidModify
             btnProgUID.Enabled = False
