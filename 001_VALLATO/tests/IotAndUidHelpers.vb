@@ -30,24 +30,6 @@ Public Module IotAndUidHelpers
     End Sub
 
     ''' <summary>
-    ''' Answers the open or save dialog the program shows (Mono draws it as a form of its own): types
-    ''' the file name and presses Open or Save.
-    ''' </summary>
-    Public Sub AnswerFileDialog(ByVal fileName As String)
-        Dim dialog As Form = Nothing
-        Assert.True(WaitUntil(Function()
-                                  dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm")
-                                  Return dialog IsNot Nothing
-                              End Function), "no file dialog")
-        Run(Sub()
-                Dim label As Label = dialog.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
-                Dim name As ComboBox = dialog.Controls.OfType(Of ComboBox)().OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First()
-                name.Text = fileName
-                dialog.AcceptButton.PerformClick()
-            End Sub)
-    End Sub
-
-    ''' <summary>
     ''' Waits for a message box (Mono's own window, shown from any thread), presses its first button
     ''' and returns the message it showed.
     ''' </summary>

@@ -8,16 +8,6 @@ Imports System.Reflection
 ''' </summary>
 Public Module ProgrammingHelpers
 
-    ''' <summary>
-    ''' When the test run ends, the runtime aborts the program's UI thread, which Mono's message
-    ''' loop takes for an error of the program and answers with Application.Exit: that closes the
-    ''' program's forms while it is being torn down and can hang the end of the run. The abort is let
-    ''' through instead.
-    ''' </summary>
-    Sub New()
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine(e.Exception.GetType().FullName)
-    End Sub
-
     ''' <summary>Types 127.0.0.1 in the LAN tab, ticks it and waits for the link (the read button enabled).</summary>
     Public Sub ConnectToTheStandIn()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -72,6 +62,13 @@ Public Module ProgrammingHelpers
     ''' <summary>Answers the open or save dialog the program shows (Mono's dialog form) with a file.</summary>
     Public Sub AnswerFileDialog(ByVal file As String)
         Assert.True(WaitUntil(Function() Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.AcceptButton IsNot Nothing)))
+        ' Mono's dialog opens in the folder it last used, else the desktop; when that folder is gone it
+        ' first says so in a message box.
+        Run(Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm").ToList()
+                    box.Controls.OfType(Of Button)().First().PerformClick()
+                Next
+            End Sub)
         Run(Sub()
                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f.AcceptButton IsNot Nothing)
                 Dim nameBox As Control = Controls(dialog).First(Function(c) TypeOf c Is ListControl AndAlso CObj(c).DropDownStyle = ComboBoxStyle.DropDown)

@@ -32,6 +32,10 @@ Public Module TheProgram
                 Dim console As New StreamWriter(Path.Combine(Folder, "program-console.log")) With {.AutoFlush = True}
                 System.Console.SetOut(console)
                 System.Console.SetError(console)
+                ' When the run ends, the runtime aborts the program's UI thread, which Mono's message loop
+                ' takes for an error of the program and answers with Application.Exit: that closes the
+                ' forms while the program is torn down and can hang the end of the run. The abort is let through.
+                AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() AddHandler Application.ThreadException, Sub(sender, e) System.Console.WriteLine(e.Exception.GetType().FullName)
                 Dim entry As MethodInfo = GetType(VALLATO.frmMainMDI).Assembly.EntryPoint
                 uiThread = New Thread(Sub()
                                           Try
