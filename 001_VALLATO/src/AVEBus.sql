@@ -1423,7 +1423,7 @@ INSERT INTO LinguaMenu (ID, TestoL1, TestoL2) VALUES
     (947, 'Valore fuori intervallo', 'Value out of range'),
     (948, 'Programmazione eseguita, errore di indirizzo', 'Programming done, address error'),
     (949, NULL, NULL),
-    (950, 'Selezionare un indirizzo DALI', 'Select a DALI address'),
+    (950, 'Il livello minimo deve essere inferiore al massimo', 'The minimum level must be below the maximum level'),
     (951, 'Indirizzo cambiato', 'Address changed'),
     (952, 'Tempo scaduto', 'Time Out'),
     (953, 'Indirizzo non valido', 'Invalid address'),

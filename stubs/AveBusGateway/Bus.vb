@@ -6,9 +6,15 @@ Imports System.Linq
 
 Public Class Bus
     Private ReadOnly devices As List(Of BusDevice)
+    Private ReadOnly later As Action(Of Integer, Func(Of List(Of Byte())))
 
-    Public Sub New(ByVal devices As List(Of BusDevice))
+    ''' <summary>
+    ''' later(ms, work) puts on the bus, ms milliseconds later, the frames the work returns then (a
+    ''' device that speaks again when it has finished something).
+    ''' </summary>
+    Public Sub New(ByVal devices As List(Of BusDevice), Optional ByVal later As Action(Of Integer, Func(Of List(Of Byte()))) = Nothing)
         Me.devices = devices
+        Me.later = later
     End Sub
 
     ''' <summary>
@@ -27,7 +33,7 @@ Public Class Bus
             Case &H68 : ParameterFrame(frame, answers)
             Case &H78 : PrivateMail(frame, answers)
             Case &H18, &H20 : DiagnosticFrame(frame, answers)
-            Case &H40, &H48 : ChannelCommand(frame)
+            Case &H40, &H48 : ChannelCommand(frame) : DaliLampCommand(frame)
             Case &HC0, &H10 : DimmerGroups(frame, answers)
             Case &HE8, &H98 : DaliLine(frame, answers)
         End Select
@@ -241,19 +247,37 @@ Public Class Bus
 
 #Region "53AB-LIGHT DALI line"
     ''' <summary>
-    ''' The state of the DALI line behind a 53AB-LIGHT (family 3), as its status page reads it:
-    ''' "68 08 AA 01 30 89 11" its parameters (answer "68 13 .. 03 F9" with the parameter frame's
-    ''' bytes), "E8 07 AA 01 30 11" the lamps found (answer "F0 17 .. 03 11", configured and detected
-    ''' masks), "98 08 AA 01 30 10 b" the groups of lamps 8b-8b+7 (answer "98 19 .. 03 11": block,
-    ''' present mask, group mask low and high byte of each lamp).
+    ''' The DALI line behind a 53AB-LIGHT (family 3) and its lamps, as its pages read and set them
+    ''' (requests "hh ll AA 01 30 ...", answers "hh ll 01 AA 03 ..."):
+    '''   68 08 89 11          its parameters: "68 13 F9" with the parameter frame's bytes (13: the
+    '''                        first AVE address of its lamps, 14: how many lamps have one)
+    '''   E8 07 11             the lamps found: "F0 17 11", configured and detected masks
+    '''   98 08 10 b           the groups of lamps 8b-8b+7: "98 19 11", block, present mask, group mask
+    '''                        low and high byte of each lamp
+    '''   98 0A 20 g l 60|70   lamp l joins / leaves group g
+    '''   98 08 40 l           the scenes of lamp l: "98 18 41", l, the 16 levels
+    '''   98 0A 80 l s v       level v of scene s of lamp l (l = FF: every lamp)
+    '''   98 09 C0 l n         lamp l takes address n: "98 0A C1", l, n, result (0 done, 1 n is no
+    '''                        DALI address, 2 n in use, 3 no lamp l)
+    '''   98 08 DA op          operation 0 initialisation (the lamps take the addresses 0, 1, ... in
+    '''                        their order), 1 search, 2 status, 3 lamp check, FF group check:
+    '''                        "98 08 DB" 2op (FE for FF) at once, 2op+1 (FF) when it ends two seconds
+    '''                        later; "DA FE" ends the running one at once
+    '''   98 07 D0, 98 0F D2   the RGBW lamps, bit a of the 8 bytes for DALI address a: "98 0F D1"
+    '''   98 07 D3, 98 17 D5   the fade rates of the 16 groups: "98 17 D4"
+    '''   98 09 D6 t a         the lamp at DALI address a (t = 3) or AVE address a (t = 1): "98 12 D7" t
+    '''                        a, flags (1 present, 2 linear, 4 RGBW), device type, power-on, actual,
+    '''                        minimum, maximum and failure level, fade, 0
+    '''   98 12 D8 t a ...     sets them, same layout: "98 0A D9" t a result (0 done, 8 no lamp)
     ''' </summary>
     Private Sub DaliLine(ByVal frame As Byte(), ByVal answers As List(Of Byte()))
         Dim dev As BusDevice = Addressed(frame)
         If dev Is Nothing OrElse dev.family <> 3 Then Return
         Dim present(7) As Byte
-        For Each lamp As Integer In dev.daliLamps.Keys
-            present(lamp \ 8) = CByte(present(lamp \ 8) Or (1 << (lamp Mod 8)))
+        For Each address As Integer In dev.daliLamps.Keys
+            present(address \ 8) = CByte(present(address \ 8) Or (1 << (address Mod 8)))
         Next
+        Dim lamp As DaliLamp = Nothing
         If frame(0) = &H68 Then
             Dim payload As New List(Of Byte) From {&HF9, CByte(dev.uabc >> 8), CByte(dev.uabc And 255)}
             payload.AddRange(dev.body)
@@ -266,13 +290,116 @@ Public Class Bus
         ElseIf frame(0) = &H98 And frame.Length = 9 And frame(5) = &H10 And frame(6) < 8 Then
             Dim block As Integer = frame(6)
             Dim payload As New List(Of Byte) From {&H11, CByte(block), present(block)}
-            For lamp As Integer = block * 8 To block * 8 + 7
-                Dim groups As Integer = 0
-                dev.daliLamps.TryGetValue(lamp, groups)
+            For address As Integer = block * 8 To block * 8 + 7
+                Dim groups As Integer = If(dev.daliLamps.TryGetValue(address, lamp), lamp.groups, 0)
                 payload.AddRange({CByte(groups And 255), CByte(groups >> 8)})
             Next
             answers.Add(Reply(dev, frame, &H98, payload))
+        ElseIf frame(0) = &H98 And frame.Length = 11 And frame(5) = &H20 Then
+            If Not dev.daliLamps.TryGetValue(frame(7), lamp) Then Return
+            If frame(8) = &H60 Then lamp.groups = lamp.groups Or (1 << frame(6))
+            If frame(8) = &H70 Then lamp.groups = lamp.groups And Not (1 << frame(6))
+            Console.WriteLine("    {0} DALI lamp {1} groups {2:X4}", dev, frame(7), lamp.groups)
+        ElseIf frame(0) = &H98 And frame.Length = 9 And frame(5) = &H40 Then
+            If dev.daliLamps.TryGetValue(frame(6), lamp) Then answers.Add(Reply(dev, frame, &H98, New Byte() {&H41, frame(6)}.Concat(lamp.scenes)))
+        ElseIf frame(0) = &H98 And frame.Length = 11 And frame(5) = &H80 And frame(7) < 16 Then
+            For Each pair As KeyValuePair(Of Integer, DaliLamp) In dev.daliLamps.Where(Function(p) frame(6) = &HFF Or p.Key = frame(6))
+                pair.Value.scenes(frame(7)) = frame(8)
+                Console.WriteLine("    {0} DALI lamp {1} scene {2}: {3}", dev, pair.Key, frame(7), frame(8))
+            Next
+        ElseIf frame(0) = &H98 And frame.Length = 10 And frame(5) = &HC0 Then
+            Dim result As Integer = If(frame(7) > 63, 1, If(dev.daliLamps.ContainsKey(frame(7)), 2, If(dev.daliLamps.ContainsKey(frame(6)), 0, 3)))
+            If result = 0 Then
+                dev.daliLamps(frame(7)) = dev.daliLamps(frame(6))
+                dev.daliLamps.Remove(frame(6))
+                Console.WriteLine("    {0} DALI lamp {1} now {2}", dev, frame(6), frame(7))
+            End If
+            answers.Add(Reply(dev, frame, &H98, {&HC1, frame(6), frame(7), CByte(result)}))
+        ElseIf frame(0) = &H98 And frame.Length = 9 And frame(5) = &HDA Then
+            DaliOperation(dev, frame, answers)
+        ElseIf frame(0) = &H98 And frame.Length = 8 And frame(5) = &HD0 Then
+            answers.Add(Reply(dev, frame, &H98, New Byte() {&HD1}.Concat(BitConverter.GetBytes(dev.daliRgbw))))
+        ElseIf frame(0) = &H98 And frame.Length = 16 And frame(5) = &HD2 Then
+            dev.daliRgbw = BitConverter.ToUInt64(frame, 6)
+            Console.WriteLine("    {0} DALI RGBW lamps {1:X16}", dev, dev.daliRgbw)
+        ElseIf frame(0) = &H98 And frame.Length = 8 And frame(5) = &HD3 Then
+            answers.Add(Reply(dev, frame, &H98, New Byte() {&HD4}.Concat(dev.daliFadeRates)))
+        ElseIf frame(0) = &H98 And frame.Length = 24 And frame(5) = &HD5 Then
+            dev.daliFadeRates = Part(frame, 6, 2)
+            Console.WriteLine("    {0} DALI group fade rates {1}", dev, BusDevice.HexText(dev.daliFadeRates))
+        ElseIf frame(0) = &H98 And frame.Length = 10 And frame(5) = &HD6 Then
+            Dim address As Integer = DaliAddress(dev, frame(6), frame(7))
+            Dim data As Byte() = New Byte(8) {}
+            If dev.daliLamps.TryGetValue(address, lamp) Then
+                Dim flags As Integer = 1 Or If(lamp.linear, 2, 0) Or If(((dev.daliRgbw >> address) And 1UL) <> 0UL, 4, 0)
+                data = {CByte(flags), CByte(lamp.daliType), CByte(lamp.powerOnLevel), CByte(lamp.actualLevel), CByte(lamp.minLevel), CByte(lamp.maxLevel), CByte(lamp.failLevel), CByte(lamp.fade), 0}
+            End If
+            answers.Add(Reply(dev, frame, &H98, New Byte() {&HD7, frame(6), frame(7)}.Concat(data)))
+        ElseIf frame(0) = &H98 And frame.Length = 19 And frame(5) = &HD8 Then
+            Dim address As Integer = DaliAddress(dev, frame(6), frame(7))
+            Dim result As Integer = 8
+            If dev.daliLamps.TryGetValue(address, lamp) Then
+                result = 0
+                lamp.linear = (frame(8) And 2) <> 0
+                dev.daliRgbw = (dev.daliRgbw And Not (1UL << address)) Or (CULng((frame(8) >> 2) And 1) << address)
+                lamp.powerOnLevel = frame(10)
+                lamp.minLevel = frame(12)
+                lamp.maxLevel = frame(13)
+                lamp.failLevel = frame(14)
+                lamp.fade = frame(15)
+                Console.WriteLine("    {0} DALI lamp {1}: {2}", dev, address, BusDevice.HexText(Part(frame, 8, 2)))
+            End If
+            answers.Add(Reply(dev, frame, &H98, {&HD9, frame(6), frame(7), CByte(result)}))
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The DALI address of a lamp given by its DALI address (kind 3) or its AVE address (kind 1: its
+    ''' first AVE address and the number of lamps that have one are the parameter bytes 5 and 6).
+    ''' </summary>
+    Private Shared Function DaliAddress(ByVal dev As BusDevice, ByVal kind As Integer, ByVal address As Integer) As Integer
+        If kind <> 1 Then Return address
+        If dev.body.Length < 7 OrElse address < dev.body(5) OrElse address >= dev.body(5) + dev.body(6) Then Return -1
+        Return address - dev.body(5)
+    End Function
+
+    ''' <summary>
+    ''' "DA op" starts an operation, "DA FE" ends the running one. The request of the running
+    ''' operation is kept, so that the end two seconds later belongs to it alone.
+    ''' </summary>
+    Private Sub DaliOperation(ByVal dev As BusDevice, ByVal frame As Byte(), ByVal answers As List(Of Byte()))
+        If frame(6) = &HFE Then
+            If dev.daliOperation IsNot Nothing Then answers.Add(DaliOperationEnd(dev, False))
+        ElseIf frame(6) <= 3 Or frame(6) = &HFF Then
+            dev.daliOperation = frame
+            Console.WriteLine("    {0} DALI operation {1:X2} started", dev, frame(6))
+            answers.Add(Reply(dev, frame, &H98, {&HDB, CByte(If(frame(6) = &HFF, &HFE, 2 * frame(6)))}))
+            If later IsNot Nothing Then later(2000, Function() If(dev.daliOperation Is frame, New List(Of Byte()) From {DaliOperationEnd(dev, True)}, New List(Of Byte())))
+        End If
+    End Sub
+
+    Private Function DaliOperationEnd(ByVal dev As BusDevice, ByVal done As Boolean) As Byte()
+        Dim request As Byte() = dev.daliOperation
+        dev.daliOperation = Nothing
+        If done And request(6) = 0 Then
+            Dim lamps As New List(Of DaliLamp)(dev.daliLamps.Values)
+            dev.daliLamps.Clear()
+            For address As Integer = 0 To lamps.Count - 1
+                dev.daliLamps(address) = lamps(address)
+            Next
+        End If
+        Console.WriteLine("    {0} DALI operation {1:X2} {2}", dev, request(6), If(done, "done", "stopped"))
+        Return Reply(dev, request, &H98, {&HDB, CByte(If(request(6) = &HFF, &HFF, 2 * request(6) + 1))})
+    End Function
+
+    ''' <summary>
+    ''' A command to the AVE address of a lamp of a 53AB-LIGHT (its lamp check): the lamp shows it.
+    ''' </summary>
+    Private Sub DaliLampCommand(ByVal frame As Byte())
+        For Each dev As BusDevice In OnBus().Where(Function(d) d.family = 3 And d.daliLamps.Count > 0)
+            Dim address As Integer = DaliAddress(dev, 1, frame(2))
+            If dev.daliLamps.ContainsKey(address) Then Console.WriteLine("    {0} DALI lamp {1}: command {2:X2} {3:X2}", dev, address, frame(4), frame(5))
+        Next
     End Sub
 #End Region
 

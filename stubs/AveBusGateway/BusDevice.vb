@@ -15,7 +15,8 @@
 '   page.X=HEX    a private-mail page (X = U R L P A HI HA S): the bytes the page carries
 '   eco=P1,P2,E1,E2,E3,C1,C2,C3,C4,T1,T2  53AB-ECO values (decimal)
 '   an1=HEX an2=HEX  53ABAN02 measures of channel 1 / 2 (bytes 7-27 of its answer)
-'   dali=SS:GGGG,...  53AB-LIGHT: the DALI lamps on its line, short address and group mask
+'   dali=SS:GGGG,...  53AB-LIGHT: the DALI lamps on its line, short address and group mask (their
+'                 scenes, levels and fade start as DaliLamp sets them)
 '   mac=HEX mesh=N devtype=TEXT status=TEXT  IoT gateway record (mesh 0 node, 1 root node, 3 AP)
 Imports System.Collections.Generic
 Imports System.Globalization
@@ -40,7 +41,10 @@ Public Class BusDevice
     Public analog As Byte()() = {New Byte(20) {}, New Byte(20) {}}
     Public irKeys As New Dictionary(Of Integer, Byte())
     Public dimmerGroups As Integer() = New Integer(1) {}
-    Public daliLamps As New SortedDictionary(Of Integer, Integer)
+    Public daliLamps As New SortedDictionary(Of Integer, DaliLamp)
+    Public daliRgbw As ULong
+    Public daliFadeRates As Byte() = New Byte(15) {}
+    Public daliOperation As Byte()
     Public channelState As New Dictionary(Of Integer, Integer)
     Public framesReceived As Integer
     Public framesSent As Integer
@@ -97,8 +101,9 @@ Public Class BusDevice
                 Case "an1" : analog(0) = Bytes(value)
                 Case "an2" : analog(1) = Bytes(value)
                 Case "dali"
+                    daliLamps.Clear()
                     For Each lamp As String In value.Split(","c)
-                        daliLamps(Integer.Parse(lamp.Split(":"c)(0), CultureInfo.InvariantCulture)) = ParseHex(lamp.Split(":"c)(1))
+                        daliLamps(Integer.Parse(lamp.Split(":"c)(0), CultureInfo.InvariantCulture)) = New DaliLamp With {.groups = ParseHex(lamp.Split(":"c)(1))}
                     Next
                 Case "mac" : mac = value.ToUpperInvariant()
                 Case "mesh" : mesh = Integer.Parse(value, CultureInfo.InvariantCulture)
@@ -120,6 +125,8 @@ Public Class BusDevice
         irKeys.Clear()
         channelState.Clear()
         dimmerGroups = New Integer(1) {}
+        daliRgbw = 0UL
+        daliFadeRates = New Byte(15) {}
     End Sub
 
     ''' <summary>
@@ -192,6 +199,24 @@ Public Class BusDevice
         If onBus Then Return String.Format("{0} [addr {1:X2} family {2:X} UABC {3:X4}{4}]", name, address, family, uabc, If(hasUid, " UID " & uid.ToString("X4"), ""))
         Return String.Format("{0} [IoT {1} UABC {2:X4}]", name, mac, uabc)
     End Function
+End Class
+
+''' <summary>
+''' A DALI lamp on the line of a 53AB-LIGHT: its groups (bit g = group g), the levels of its 16 scenes
+''' (255 = not in the scene), its DALI device type (4, 6, 7), curve (linear or exponential) and levels,
+''' its fade time (high nibble) and fade rate (low nibble); a new lamp as it leaves the factory.
+''' </summary>
+Public Class DaliLamp
+    Public groups As Integer
+    Public scenes As Byte() = {255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255, 255}
+    Public daliType As Integer = 6
+    Public linear As Boolean
+    Public powerOnLevel As Integer = 254
+    Public actualLevel As Integer
+    Public minLevel As Integer = 170
+    Public maxLevel As Integer = 254
+    Public failLevel As Integer = 254
+    Public fade As Integer = 7
 End Class
 
 ''' <summary>

@@ -71,7 +71,17 @@ Public Class Gateway
 
     Public Sub New(ByVal devices As List(Of BusDevice))
         Me.devices = devices
-        bus = New Bus(devices)
+        bus = New Bus(devices, AddressOf Later)
+    End Sub
+
+    Private Sub Later(ByVal milliseconds As Integer, ByVal work As Func(Of List(Of Byte())))
+        Tasks.Task.Delay(milliseconds).ContinueWith(Sub(done)
+                                                        SyncLock gate
+                                                            For Each frame As Byte() In work()
+                                                                ToListeners(frame)
+                                                            Next
+                                                        End SyncLock
+                                                    End Sub)
     End Sub
 
     Public Sub Open(ByVal connection As Connection)
