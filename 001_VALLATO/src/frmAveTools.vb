@@ -54,7 +54,7 @@ Public Class frmAveTools
                 lblAveToolsFwCreationResult.Text = "OK"
             Case Is = 1
                 lblAveToolsFwCreationResult.ForeColor = Color.Red
-                lblAveToolsFwCreationResult.Text = "HEADER CREATION ERROR"
+                lblAveToolsFwCreationResult.Text = "FILEFW1 MISSING"
             Case Is = 2
                 lblAveToolsFwCreationResult.ForeColor = Color.Red
                 lblAveToolsFwCreationResult.Text = "FILEFW2 MISSING"

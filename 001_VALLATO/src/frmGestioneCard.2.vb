@@ -241,6 +241,11 @@ Partial Public Class frmGestioneCard
             chkAreaPay6.Checked = False   'bit map for area coms 6th section
             chkAreaPay7.Checked = False   'bit map for area coms 7th section
             chkAreaPay8.Checked = False
+            ' Their credits go too: a credit left from the last card would be written for an
+            ' unticked area.
+            For Each txt In txtAreaComPayS
+                txt.Text = ""
+            Next
 
             chkUseDate.Checked = False
 

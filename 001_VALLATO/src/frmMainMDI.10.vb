@@ -153,6 +153,14 @@ Partial Public Class frmMainMDI
         Else
             modules.btnRoutinePageEntry.Visible = False
         End If
+        ' The upgrade page entry serves the three firmware upgrade paths; its click picks the page.
+        If fwUpgradableDeviceUabcCodesOldMode.Contains(modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString) _
+            Or fwUpgradableDeviceUabcCodesPEL.Contains(modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString) _
+            Or fwUpgradableDeviceUabcCodesIotLike.Contains(modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString) Then
+            modules.btnFwUpgradePageEntry.Visible = True
+        Else
+            modules.btnFwUpgradePageEntry.Visible = False
+        End If
         '
         If modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0033" _
             Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0040" _

@@ -416,10 +416,11 @@ Public Class Bus
 
 #Region "0x78 F firmware upgrade"
     ''' <summary>
-    ''' FPA partition index (answer FPR, 30 bytes), FST start (FSO), FCK chunk (FCO, or FCW without a
-    ''' start), FNA chunk counter (FNR), FOP stop (FOO with the CRC-32 of the image received), FCP
-    ''' change partition (FPR with result 0, or 6 when the partition does not hold that CRC), FKO
-    ''' abort. UABC in 8-9, UID in 10-11 in the longer forms.
+    ''' FPA partition index (answer FPR, 30 bytes, only to the request with UID and hardware
+    ''' revision: the devices speak protocol 3, one answer for one device), FST start (FSO), FCK
+    ''' chunk (FCO, or FCW without a start), FNA chunk counter (FNR), FOP stop (FOO with the CRC-32
+    ''' of the image received), FCP change partition (FPR with result 0, or 6 when the partition
+    ''' does not hold that CRC), FKO abort. UABC in 8-9, UID in 10-11 in the longer forms.
     ''' </summary>
     Private Sub Firmware(ByVal frame As Byte(), ByVal answers As List(Of Byte()))
         Dim kind As String = ChrW(frame(6)) & ChrW(frame(7))
@@ -431,12 +432,15 @@ Public Class Bus
         Dim ids As Byte() = {CByte(dev.uabc >> 8), CByte(dev.uabc And 255), CByte(dev.uid >> 8), CByte(dev.uid And 255)}
         Select Case kind
             Case "PA"
-                answers.Add(PartitionAnswer(dev, frame, 4))
+                If withUid Then answers.Add(PartitionAnswer(dev, frame, 4))
             Case "ST"
                 dev.upgradeRunning = True
                 dev.upgradeCrc = &HFFFFFFFFUI
                 dev.upgradeImage.Clear()
                 dev.upgradeChunks = 0
+                ' The protocol 3 start carries the image's major and minor version (12-13); the
+                ' minor one is the device's firmware version once it runs the image.
+                dev.upgradeVersion = If(frame.Length >= 17, frame(13), dev.fw + 1)
                 answers.Add(Reply(dev, frame, &H78, New Byte() {&H46, &H53, &H4F}.Concat(ids)))
             Case "CK"
                 If Not dev.upgradeRunning Then
@@ -460,7 +464,7 @@ Public Class Bus
                 Dim target As Integer = 3 - dev.activePartition
                 dev.partitionCrc(target - 1) = dev.upgradeCrc
                 dev.image = dev.upgradeImage.ToArray()
-                dev.newImageInPartition = target
+                dev.partitionFw(target - 1) = dev.upgradeVersion
                 Console.WriteLine("    {0} image of {1} bytes in partition {2}, CRC-32 {3:X8}", dev, dev.image.Length, target, dev.upgradeCrc)
                 If withUid Then
                     answers.Add(Reply(dev, frame, &H78, New Byte() {&H46, &H4F, &H4F}.Concat(ids).Concat(Split32(dev.upgradeCrc))))
@@ -474,10 +478,7 @@ Public Class Bus
                 If frame.Length >= 18 Then holds = holds And (CUInt(Word(frame, 12)) << 16 Or CUInt(Word(frame, 14))) = crc
                 If holds Then
                     dev.activePartition = target
-                    If dev.newImageInPartition = target Then
-                        dev.fw += 1
-                        dev.newImageInPartition = 0
-                    End If
+                    dev.fw = dev.partitionFw(target - 1)
                     Console.WriteLine("    {0} runs partition {1}, firmware {2:X2}", dev, target, dev.fw)
                 End If
                 If frame.Length >= 18 Then answers.Add(PartitionAnswer(dev, frame, If(holds, 0, 6)))

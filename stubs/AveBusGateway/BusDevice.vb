@@ -45,15 +45,17 @@ Public Class BusDevice
     Public framesReceived As Integer
     Public framesSent As Integer
 
-    ' Firmware: two partitions, the CRC-32 of each (0 = empty), the active one, and the upgrade in
-    ' progress (the partition written, the running CRC-32 as the program computes it, the chunks).
+    ' Firmware: two partitions, the CRC-32 and the version of the image in each (CRC 0 = empty),
+    ' the active one, and the upgrade in progress (the running CRC-32 as the program computes it,
+    ' the chunks, the version its start announced).
     Public partitionCrc As UInteger() = {0UI, 0UI}
     Public activePartition As Integer = 1
     Public upgradeRunning As Boolean
     Public upgradeCrc As UInteger
     Public upgradeImage As New List(Of Byte)
     Public upgradeChunks As Integer
-    Public newImageInPartition As Integer
+    Public partitionFw As Integer() = {0, 0}
+    Public upgradeVersion As Integer
     Public image As Byte() = New Byte() {}
 
     ' IoT gateway record.
@@ -116,6 +118,7 @@ Public Class BusDevice
             ' The running image of a device read from the file: its CRC-32 is the one of its
             ' identity, so that a partition index request shows a used partition 1.
             partitionCrc(0) = Crc32Chunk(&HFFFFFFFFUI, New Byte() {CByte(uabc >> 8), CByte(uabc And 255), CByte(uid >> 8), CByte(uid And 255), CByte(fw)})
+            partitionFw(0) = fw
         End If
         irKeys.Clear()
         channelState.Clear()
