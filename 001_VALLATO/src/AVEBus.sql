@@ -324,7 +324,9 @@ INSERT INTO Pannelli (ID, PannelloL1, PannelloL2, PannelloL3, CodiceAVE, Immagin
     (57, '442ABT4R2-4TX V1 - Trasmettitore 4 canali', '442ABT4R2-4TX V1 - 4-channel transmitter', '442ABT4R2-4TX V1 - 4-channel transmitter', '442ABT4R2-4TX V1', 'device.png', 1, 3, '442ABT4R2-4TX V1 - 4-channel transmitter', '442ABT4R2-4TX V1 - 4-channel transmitter'),
     (58, '44ABT6S V1 - Attuatore relè', '44ABT6S V1 - Relay actuator', '44ABT6S V1 - Relay actuator', '44ABT6S V1', 'device.png', 1, 4, '44ABT6S V1 - Relay actuator', '44ABT6S V1 - Relay actuator'),
     (59, '444ABT2XX V1 - Dimmer monocanale', '444ABT2XX V1 - Single-channel dimmer', '444ABT2XX V1 - Single-channel dimmer', '444ABT2XX V1', 'device.png', 1, 4, '444ABT2XX V1 - Single-channel dimmer', '444ABT2XX V1 - Single-channel dimmer'),
-    (60, '53ABAN02 - Interfaccia analogica', '53ABAN02 - Analog interface', '53ABAN02 - Analog interface', '53ABAN02', 'device.png', 22, 5, '53ABAN02 - Analog interface', '53ABAN02 - Analog interface');
+    (60, '53ABAN02 - Interfaccia analogica', '53ABAN02 - Analog interface', '53ABAN02 - Analog interface', '53ABAN02', 'device.png', 22, 5, '53ABAN02 - Analog interface', '53ABAN02 - Analog interface'),
+    (61, 'ABP001RP - Sensore di presenza e luminosità', 'ABP001RP - Presence and brightness sensor', 'ABP001RP - Presence and brightness sensor', 'ABP001RP', 'device.png', 1, 1, 'ABP001RP - Presence and brightness sensor', 'ABP001RP - Presence and brightness sensor'),
+    (62, 'ABP001RP2 - Sensore di presenza e luminosità', 'ABP001RP2 - Presence and brightness sensor', 'ABP001RP2 - Presence and brightness sensor', 'ABP001RP2', 'device.png', 1, 1, 'ABP001RP2 - Presence and brightness sensor', 'ABP001RP2 - Presence and brightness sensor');
 
 INSERT INTO ConfPannelli (IDPann, NrFunzioni, NrParametri, NrCanali, TipoPannHex, CodAVEBusHex, CodAVEBusDec, ParVersion, TipoDescL1, TipoDescL2, TipoDescL3, TipoDescL4, TipoDescL5, LimiteIndirizzo) VALUES
     (1, 1, 3, 1, '03', '0006', 6, 0, 'Tipo 3', 'Type 3', 'Type 3', 'Type 3', 'Type 3', 0),
@@ -385,7 +387,9 @@ INSERT INTO ConfPannelli (IDPann, NrFunzioni, NrParametri, NrCanali, TipoPannHex
     (57, 1, 3, 4, '04', '8412', 33810, 0, 'Tipo 4', 'Type 4', 'Type 4', 'Type 4', 'Type 4', 0),
     (58, 1, 4, 6, '03', '8413', 33811, 0, 'Tipo 3', 'Type 3', 'Type 3', 'Type 3', 'Type 3', 0),
     (59, 1, 4, 1, '05', '8414', 33812, 0, 'Tipo 5', 'Type 5', 'Type 5', 'Type 5', 'Type 5', 0),
-    (60, 22, 5, 2, '07', '001C', 28, 0, 'Tipo 7', 'Type 7', 'Type 7', 'Type 7', 'Type 7', 0);
+    (60, 22, 5, 2, '07', '001C', 28, 0, 'Tipo 7', 'Type 7', 'Type 7', 'Type 7', 'Type 7', 0),
+    (61, 1, 1, 1, '0A', '0049', 73, 0, 'Tipo A', 'Type A', 'Type A', 'Type A', 'Type A', 0),
+    (62, 1, 1, 1, '0A', '004A', 74, 0, 'Tipo A', 'Type A', 'Type A', 'Type A', 'Type A', 0);
 
 -- Functions and parameter values of the panels the bus stand-in emulates (frmABAN02 reads Pannello 60).
 INSERT INTO FunzPannelli (Pannello, CodFunzione, DescrFunzioneL1, DescrFunzioneL2, DescrFunzioneL3, Broadcast, [Default], DescrFunzioneL4, DescrFunzioneL5) VALUES

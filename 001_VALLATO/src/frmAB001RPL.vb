@@ -92,6 +92,14 @@ Public Class frmAB001RPL
     Public Sub closeAB001RPLPage()
         Me.Hide()
     End Sub
+    ''' <summary>
+    ''' The luxmeter opens the measures of this sensor, at its address.
+    ''' </summary>
+    Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox2.Click
+        globalForm.Ab001rplDebug.addH1.Value = frmMainMDI.modules.AddHCh1.Value
+        globalForm.Ab001rplDebug.addL1.Value = frmMainMDI.modules.AddLCh1.Value
+        globalForm.Ab001rplDebug.Show()
+    End Sub
 
     Public Sub fillAB001RPLPageDeviceInfo()
         lblABP001RPLUabcTitle.Text = "UABC:"
@@ -728,8 +736,6 @@ Public Class frmAB001RPL
             End If
 
             If ABP001RPLDataAckWaitingFlag = False Then
-                ABP001RPLProgDrawResult(ABP001RPLResult.PRG_OK)
-                ABP001RPLEnabledPageElements()
                 timeoutCounter = 0
                 Exit Sub
             End If
@@ -895,9 +901,11 @@ Public Class frmAB001RPL
         ElseIf ((StructAveMsg.dataBytes(5) = Asc("S")) And (StructAveMsg.dataBytes(6) = Asc("A"))) Then
             'Parse Data Ack and Result Received'
             If (ABP001RPLDataAckWaitingFlag) Then
-                ' _threadABP001RPLAckWaiting sees this on its next poll, then draws PRG OK and
-                ' hides the page.
+                ' As for the data response, the result is drawn here, on the form's thread, and
+                ' _threadABP001RPLAckWaiting ends on its next poll.
                 ABP001RPLDataAckWaitingFlag = False
+                ABP001RPLProgDrawResult(ABP001RPLResult.PRG_OK)
+                ABP001RPLEnabledPageElements()
             End If
 
         ElseIf (StructAveMsg.dataBytes(5) = Asc("C") And StructAveMsg.dataBytes(6) = Asc("S") And StructAveMsg.dataBytes(7) = Asc("A")) Then

@@ -540,16 +540,16 @@ Public Class frmDataAcccesConf
             Dim crc4ByteSent(1) As Byte
             Dim crc4ByteReceived(1) As Byte
 
-            crc4ByteReceived(0) = StructAveMsg.dataBytes(5)
-            crc4ByteReceived(1) = StructAveMsg.dataBytes(6)
+            crc4ByteReceived(0) = StructAveMsg.dataBytes(8)
+            crc4ByteReceived(1) = StructAveMsg.dataBytes(9)
 
-            crc2ByteSent(0) = StructAveMsg.dataBytes(7)
-            crc2ByteSent(1) = StructAveMsg.dataBytes(8)
+            crc2ByteSent(0) = StructAveMsg.dataBytes(10)
+            crc2ByteSent(1) = StructAveMsg.dataBytes(11)
 
-            crc2ByteReceived(0) = accesParamDataFrameReq(5)
-            crc2ByteReceived(1) = accesParamDataFrameReq(6)
-            crc2ByteReceived(0) = accesParamDataFrameReq(7)
-            crc2ByteReceived(1) = accesParamDataFrameReq(8)
+            crc4ByteSent(0) = accesParamDataFrameReq(8)
+            crc4ByteSent(1) = accesParamDataFrameReq(9)
+            crc2ByteReceived(0) = accesParamDataFrameReq(10)
+            crc2ByteReceived(1) = accesParamDataFrameReq(11)
 
             If Not SupportFunctionsClass.byteArrayEqualCheck(crc4ByteReceived, crc4ByteSent) Then
                 Console.WriteLine("frmAveBusStatisticsPage: UID error   ")

@@ -44,8 +44,8 @@ Partial Public Class frmMainMDI
             Exit Sub
         End Try
 
-        ' Hidden on every load, and nothing in this method shows it again.
-        modules.btn442TCShutterParam.Visible = False
+        ' Only the 442TCW shutter controls have the shutter parameter page.
+        modules.btn442TCShutterParam.Visible = (details.lblUABC.Text = "0035" Or details.lblUABC.Text = "0036")
 
         ' Outside type "0020" the checkbox is hidden and its Checked value is left untouched.
         modules.chkGlobalParam.Visible = bFirstBtnClick
@@ -156,11 +156,19 @@ Partial Public Class frmMainMDI
         '
         If modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0033" _
             Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0040" _
-            Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0041" Then
+            Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0041" _
+            Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "0049" _
+            Or modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString = "004A" Then
             modules.btn53Eco11WLoadSettingsPageEntry.Visible = True
         Else
             modules.btn53Eco11WLoadSettingsPageEntry.Visible = False
         End If
+        ' The card readers have their options and access data pages, the IoT thermostats their
+        ' options page, the devices of avebusStatisticsDeviceUabcCodes their AVEbus statistics.
+        Dim reader As Boolean = details.lblUABC.Text = "002A" Or details.lblUABC.Text = "002B" Or details.lblUABC.Text = "002C"
+        modules.btnThermoIotPageOptionsPageEntry.Visible = reader Or details.lblUABC.Text = "003A" Or details.lblUABC.Text = "003D"
+        modules.btnDataAccesConfigEntry.Visible = reader
+        modules.btnAvebusStatisticsPageEntry.Visible = avebusStatisticsDeviceUabcCodes.Contains(details.lblUABC.Text)
         ' An IoT UID read from the device is locked, while a new device (Mode 0) gets an editable
         ' UID. Any other Mode leaves ReadOnly as it was.
         If iotDeviceUabcCodes.Contains(modules.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString) Then

@@ -405,6 +405,13 @@ Partial Public Class frmMainMDI
                 ' and byte 6 values is one alternative.
                 Call iotEconomizer.iotEconomizzerReceivedCheckAndParse(AveMsg)
             End If
+            '---------------------------------VERIFICA SENSORE PRESENZA AB001RPL: CARICHI, CALIBRAZIONE, MISURE---------------------------------
+            If AveMsg.dataBytes(0) = 120 And (AveMsg.dataBytes(5) = 83 And (AveMsg.dataBytes(6) = 68 Or AveMsg.dataBytes(6) = 65) Or AveMsg.dataBytes(5) = 67 And AveMsg.dataBytes(7) = 65) Then
+                Call Ab001rplLoads.ABP001RPLReceivedCheckAndParse(AveMsg)
+            End If
+            If AveMsg.dataBytes(0) = 120 And (AveMsg.dataBytes(5) = 34 Or AveMsg.dataBytes(5) = 16) Then
+                Call Ab001rplDebug.ABP001RPL_DebugReceivedCheckAndParse(AveMsg)
+            End If
 
             '---------------------------------
             If tmpVar = 104 And (AveMsg.dataBytes(5) = 145 Or AveMsg.dataBytes(5) = 169) Then

@@ -316,14 +316,14 @@ Partial Public Class frmThermoIotOptionsPage
                             Exit Sub
                         End If
 
-                        ' Both arrays hold 17 entries, but only 11 bytes are copied, from index 11
-                        ' of each frame, which covers indices 11 to 21. The six unused entries
+                        ' Both arrays hold 17 entries, but only the 10 option bytes are copied,
+                        ' indices 11 to 20 of each frame, before the CRC. The seven unused entries
                         ' stay zero on both sides and always compare equal.
                         ReDim _thermoIotOptionsPageCommandFrameValtotal(16)
                         ReDim StructAveMsgDataBytesValTotal(16)
 
-                        Array.Copy(thermoIotOptionsPageCommandFrame, 11, StructAveMsgDataBytesValTotal, 0, 11)
-                        Array.Copy(StructAveMsg.dataBytes, 11, _thermoIotOptionsPageCommandFrameValtotal, 0, 11)
+                        Array.Copy(thermoIotOptionsPageCommandFrame, 11, StructAveMsgDataBytesValTotal, 0, 10)
+                        Array.Copy(StructAveMsg.dataBytes, 11, _thermoIotOptionsPageCommandFrameValtotal, 0, 10)
 
                         If SupportFunctionsClass.byteArrayEqualCheck(StructAveMsgDataBytesValTotal, _thermoIotOptionsPageCommandFrameValtotal) = False Then
                             Console.WriteLine("frmThermoIotOptionsPage: Payload coerence error")

@@ -342,7 +342,8 @@ Public Class Bus
 
     ''' <summary>
     ''' Presence sensor: "S R" / "S C" with UID in 7-8 and UABC in 9-10 (answers "S D" / "S A"
-    ''' with the page), calibration "C S T", "C M N", "C A X", "C O P" (answers "C x A").
+    ''' with the page), calibration "C S T", "C M N", "C A X", "C O P" (answers "C x A"; until the
+    ''' stop, also its measures: 22 and the bytes of page M, brightness values and states).
     ''' </summary>
     Private Sub PresenceSensor(ByVal frame As Byte(), ByVal answers As List(Of Byte()))
         Dim dev As BusDevice = Addressed(frame)
@@ -355,6 +356,7 @@ Public Class Bus
             End If
         ElseIf dev.uid = Word(frame, 8) And dev.uabc = Word(frame, 10) And {"ST", "MN", "AX", "OP"}.Contains(ChrW(frame(6)) & ChrW(frame(7))) Then
             answers.Add(Reply(dev, frame, &H78, {&H43, frame(6), &H41, frame(8), frame(9), frame(10), frame(11)}))
+            If frame(6) <> AscW("O"c) AndAlso dev.pages.ContainsKey("M") Then answers.Add(Reply(dev, frame, &H78, New Byte() {&H22}.Concat(dev.pages("M"))))
         End If
     End Sub
 

@@ -12,7 +12,7 @@
 '   body=HEX      what follows the UABC in its parameter frame 0x91: NrChan NrFunct NrParamBytes,
 '                 one address and one function per channel, then the parameter bytes
 '   d18=HEX d20=HEX  the bytes 5.. it answers to a probe 0x18 / 0x20 of its family
-'   page.X=HEX    a private-mail page (X = U R L P A HI HA S): the bytes the page carries
+'   page.X=HEX    a private-mail page (X = U R L P A HI HA S M): the bytes the page carries
 '   eco=P1,P2,E1,E2,E3,C1,C2,C3,C4,T1,T2  53AB-ECO values (decimal)
 '   an1=HEX an2=HEX  53ABAN02 measures of channel 1 / 2 (bytes 7-27 of its answer)
 '   dali=SS:GGGG,...  53AB-LIGHT: the DALI lamps on its line, short address and group mask
