@@ -267,21 +267,38 @@ Public Class DevicePagesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub APageOfADeviceNotOnTheBusReportsTheTimeout()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim page As VALLATO.frmThermoIotOptionsPage = main.thermoIotOptionsPage
+        Using gw As New Gateway()
+            Try
+                ' The catalogue row of the IoT-like thermostat, opened without reading a device.
+                Connect()
+                Run(Sub()
+                        Dim row As DataGridViewRow = main.modules.dgwPanels.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = "003D")
+                        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.modules.dgwPanels,
+                            New Object() {New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+                    End Sub)
+                Assert.Equal(0, Eval(Function() main.modules.loadMode))
+                Click(main.modules.btnThermoIotPageOptionsPageEntry)
+                Assert.True(WaitUntil(Function() page.lblThermoIotOptionsPageProgResult.Text = "< REQ TIMEOUT >"))
+                Assert.True(Eval(Function() page.btnThermoIotOptionsPageCommand.Enabled))
+            Finally
+                CloseAndDisconnect()
+            End Try
+        End Using
+    End Sub
+
 #Region "What a user does around the pages"
     ''' <summary>
-    ''' Connects to the stand-in from the LAN tab if needed, closes the programming panel, then puts
+    ''' Connects to the stand-in from the LAN tab, closes the programming panel, then puts
     ''' the device in programming mode by its UID (advanced functions, "Programmazione da UID") and
     ''' waits until the programming panel and the details panel show it.
     ''' </summary>
     Private Shared Sub ReadDevice(ByVal uid As Integer, ByVal uabc As String)
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        If Not Eval(Function() main.connectType = 2) Then
-            Run(Sub()
-                    main.serial.txtIPAddress.Text = "127.0.0.1"
-                    main.serial.chkRete.Checked = True
-                End Sub)
-            Assert.True(WaitUntil(Function() main.connectType = 2), "no LAN link")
-        End If
+        Connect()
         Run(Sub()
                 If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
                 main.AveToolStripMenuItem.PerformClick()
@@ -291,6 +308,17 @@ Public Class DevicePagesTests
             End Sub)
         Click(main.advancedFunctions.btnPlayAdv)
         Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.grpProgrammazione.Visible And main.advancedFunctions.btnPlayAdv.Visible), "device " & uabc & " not read")
+    End Sub
+
+    ''' <summary>Types 127.0.0.1 on the LAN tab and ticks it, unless linked already.</summary>
+    Private Shared Sub Connect()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        If Eval(Function() main.connectType = 2) Then Return
+        Run(Sub()
+                main.serial.txtIPAddress.Text = "127.0.0.1"
+                main.serial.chkRete.Checked = True
+            End Sub)
+        Assert.True(WaitUntil(Function() main.connectType = 2), "no LAN link")
     End Sub
 
     ''' <summary>Hides the pages, closes the advanced functions and the programming panel, disconnects.</summary>
