@@ -277,6 +277,7 @@ Public Class DevicePagesTests
                 Connect()
                 Run(Sub()
                         Dim row As DataGridViewRow = main.modules.dgwPanels.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = "003D")
+                        main.modules.dgwPanels.CurrentCell = row.Cells(0)
                         GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.modules.dgwPanels,
                             New Object() {New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
                     End Sub)
@@ -321,7 +322,10 @@ Public Class DevicePagesTests
         Assert.True(WaitUntil(Function() main.connectType = 2), "no LAN link")
     End Sub
 
-    ''' <summary>Hides the pages, closes the advanced functions and the programming panel, disconnects.</summary>
+    ''' <summary>
+    ''' Hides the pages, closes the advanced functions and the programming panel, disconnects and
+    ''' selects the first row of the catalogue, as at the start.
+    ''' </summary>
     Private Shared Sub CloseAndDisconnect()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub()
@@ -332,6 +336,7 @@ Public Class DevicePagesTests
                 If main.advancedFunctions IsNot Nothing Then main.advancedFunctions.btnCloseAdv.PerformClick()
                 If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
                 main.serial.chkRete.Checked = False
+                main.modules.dgwPanels.CurrentCell = main.modules.dgwPanels.Rows(0).Cells(0)
             End Sub)
     End Sub
 
