@@ -1,8 +1,10 @@
+Imports System.IO
+
 ''' <summary>
 ''' J34: the device pages that frmModules opens for the device just read. Each test reads a device
-''' of the bus stand-in the way a user does (go-program by its UID from the advanced functions,
-''' which puts it in programming mode and shows it in the catalogue and the details panel), opens
-''' its page with the catalogue's button and reads, changes and programs it.
+''' of the bus stand-in the way a user does (go-program by its UID from the advanced functions, or
+''' "Cerca Modulo" for the device in programming mode, which shows it in the programming panel and
+''' the details panel), opens its page with the catalogue's button and reads, changes and programs it.
 ''' </summary>
 Public Class DevicePagesTests
 
@@ -150,9 +152,9 @@ Public Class DevicePagesTests
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim page As VALLATO.frmAB001RPL = main.Ab001rplLoads
         Dim measures As VALLATO.frmAB001RPL_meas = main.Ab001rplDebug
-        Using gw As New Gateway()
+        Using gw As New Gateway(InProgrammingMode("SensorePresenza"))
             Try
-                ReadDevice(&H1A0D, "0049")
+                ReadDeviceInProgrammingMode("0049")
                 Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
                 Assert.True(WaitUntil(Function() page.cmbABP001RPAdr2.Text = "22" And page.btnABP001RPCommand.Enabled))
 
@@ -232,8 +234,22 @@ Public Class DevicePagesTests
     <Fact>
     Public Sub DuplicateLoadAddressesAndAZeroCalibrationValueAreRefused()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Using gw As New Gateway()
+        Using gw As New Gateway(InProgrammingMode("SensorePresenza"))
             Try
+                Dim sensor As VALLATO.frmAB001RPL = main.Ab001rplLoads
+                ReadDeviceInProgrammingMode("0049")
+                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
+                Assert.True(WaitUntil(Function() sensor.btnABP001RPCommand.Enabled))
+                Click(sensor.btnAB001RPLSecondPage)
+                Click(sensor.btnSensorCalibrationCommand)
+                Assert.True(WaitUntil(Function() sensor.btnSensorCalibrationCommand.Enabled And sensor.calibValue.Visible))
+                Run(Sub() sensor.calibValue.Text = "0")
+                Click(sensor.btnSensorCalibrationCommand)
+                Assert.Equal(Eval(Function() main.getLanguageText(1043, 255)), Eval(Function() sensor.lblErrorValue.Text))
+                Assert.DoesNotContain("<- ABM|780FD101A0434D4E", gw.Output)
+                Click(sensor.btnAB001RPLFirstPage)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("-> abm|1|780D01D10A434F41")), "the calibration was not stopped")
+
                 Dim loads As VALLATO.frm53ECO11W = main.iotEconomizer
                 ReadDevice(&H1A0B, "0033")
                 Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
@@ -247,20 +263,6 @@ Public Class DevicePagesTests
                 Click(loads.btn53ECO11WCommand)
                 Assert.Equal(Eval(Function() main.getLanguageText(626, 255)), Eval(Function() loads.lblErrorIndirizziDoppi.Text))
                 Assert.DoesNotContain("<- ABM|781AB101804C43", gw.Output)
-
-                Dim sensor As VALLATO.frmAB001RPL = main.Ab001rplLoads
-                ReadDevice(&H1A0D, "0049")
-                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
-                Assert.True(WaitUntil(Function() sensor.btnABP001RPCommand.Enabled))
-                Click(sensor.btnAB001RPLSecondPage)
-                Click(sensor.btnSensorCalibrationCommand)
-                Assert.True(WaitUntil(Function() sensor.btnSensorCalibrationCommand.Enabled And sensor.calibValue.Visible))
-                Run(Sub() sensor.calibValue.Text = "0")
-                Click(sensor.btnSensorCalibrationCommand)
-                Assert.Equal(Eval(Function() main.getLanguageText(1043, 255)), Eval(Function() sensor.lblErrorValue.Text))
-                Assert.DoesNotContain("<- ABM|780FD101A0434D4E", gw.Output)
-                Click(sensor.btnAB001RPLFirstPage)
-                Assert.True(WaitUntil(Function() gw.Output.Contains("-> abm|1|780D01D10A434F41")), "the calibration was not stopped")
             Finally
                 CloseAndDisconnect()
             End Try
@@ -275,12 +277,7 @@ Public Class DevicePagesTests
             Try
                 ' The catalogue row of the IoT-like thermostat, opened without reading a device.
                 Connect()
-                Run(Sub()
-                        Dim row As DataGridViewRow = main.modules.dgwPanels.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = "003D")
-                        main.modules.dgwPanels.CurrentCell = row.Cells(0)
-                        GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.modules.dgwPanels,
-                            New Object() {New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
-                    End Sub)
+                OpenCatalogueRow("003D")
                 Assert.Equal(0, Eval(Function() main.modules.loadMode))
                 Click(main.modules.btnThermoIotPageOptionsPageEntry)
                 Assert.True(WaitUntil(Function() page.lblThermoIotOptionsPageProgResult.Text = "< REQ TIMEOUT >"))
@@ -310,6 +307,38 @@ Public Class DevicePagesTests
         Click(main.advancedFunctions.btnPlayAdv)
         Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.grpProgrammazione.Visible And main.advancedFunctions.btnPlayAdv.Visible), "device " & uabc & " not read")
     End Sub
+
+    ''' <summary>
+    ''' A device without UID is read as its programming button makes it: its catalogue row, then
+    ''' "Cerca Modulo" with the device in programming mode.
+    ''' </summary>
+    Private Shared Sub ReadDeviceInProgrammingMode(ByVal uabc As String)
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Connect()
+        OpenCatalogueRow(uabc)
+        Assert.True(WaitUntil(Function() main.modules.btnRead.Enabled))
+        Click(main.modules.btnRead)
+        Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.loadMode = 1), "device " & uabc & " not read")
+    End Sub
+
+    ''' <summary>Double-clicks the catalogue row of a device code, which opens the programming panel.</summary>
+    Private Shared Sub OpenCatalogueRow(ByVal code As String)
+        Dim grid As DataGridView = TheProgram.Main().modules.dgwPanels
+        Run(Sub()
+                Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = code)
+                grid.CurrentCell = row.Cells(0)
+                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
+                    New Object() {New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
+            End Sub)
+    End Sub
+
+    ''' <summary>Arguments for the bus stand-in: its device file with that device alone in programming mode.</summary>
+    Private Shared Function InProgrammingMode(ByVal deviceName As String) As String
+        Dim devices As String = Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "devices.txt")
+        Dim file As String = Path.Combine(Path.GetTempPath(), "devices-" & deviceName & ".txt")
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(devices).Select(Function(line) If(line.StartsWith("name=" & deviceName & " "), line & " prog=1", line.Replace(" prog=1", ""))))
+        Return "--devices """ & file & """"
+    End Function
 
     ''' <summary>Types 127.0.0.1 on the LAN tab and ticks it, unless linked already.</summary>
     Private Shared Sub Connect()
