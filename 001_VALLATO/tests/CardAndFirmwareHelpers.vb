@@ -8,19 +8,6 @@ Imports System.Threading
 ''' </summary>
 Public Module CardAndFirmwareHelpers
 
-    ''' <summary>
-    ''' The program, once its main window takes calls on its own thread: just after the start Mono
-    ''' makes the window's handle again, and for that moment Invoke runs on the caller's thread.
-    ''' </summary>
-    Public Function StartedProgram() As VALLATO.frmMainMDI
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim started As Date = Now
-        Do Until main.InvokeRequired OrElse (Now - started).TotalSeconds > 10
-            Thread.Sleep(50)
-        Loop
-        Return main
-    End Function
-
     ''' <summary>The card on the LibScralb stand-in's reader (it reads LIBSCRALB_CARD_FILE at every access).</summary>
     Public ReadOnly CardFile As String = Path.Combine(Path.GetTempPath(), "VALLATO.Tests.card.txt")
 
@@ -100,18 +87,6 @@ Public Module CardAndFirmwareHelpers
         Dim modules As VALLATO.frmModules = TheProgram.Main().modules
         Dim handler As MethodInfo = GetType(VALLATO.frmModules).GetMethod("dgwPanels_CellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic)
         Run(Sub() handler.Invoke(modules, {modules.dgwPanels, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))}))
-    End Sub
-
-    ''' <summary>Waits for the open file dialog the program shows, types the file name and presses Open.</summary>
-    Public Sub ChooseFile(ByVal fileName As String)
-        Dim dialog As Func(Of Form) = Function() Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.AcceptButton IsNot Nothing AndAlso f.Controls.OfType(Of ComboBox)().Any())
-        Assert.True(WaitUntil(Function() dialog() IsNot Nothing), "no file dialog")
-        Run(Sub()
-                Dim form As Form = dialog()
-                form.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                form.AcceptButton.PerformClick()
-            End Sub)
-        WaitUntil(Function() dialog() Is Nothing)
     End Sub
 
 End Module

@@ -27,7 +27,7 @@ Public Class CardAndFirmwareTests
 
     <Fact>
     Public Sub AGuestCardIsReadEditedWrittenAndReadBackChanged()
-        Dim main As VALLATO.frmMainMDI = StartedProgram()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim page As VALLATO.frmGestioneCard = main.gestioneCard
         PutCard(GuestCard)
         ConnectCardReader()
@@ -68,7 +68,7 @@ Public Class CardAndFirmwareTests
     ''' </summary>
     <Fact>
     Public Sub EachCardTypeShowsItsLayoutAndWritesItsOwnFields()
-        Dim main As VALLATO.frmMainMDI = StartedProgram()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim page As VALLATO.frmGestioneCard = main.gestioneCard
         ConnectCardReader()
         Try
@@ -138,7 +138,7 @@ Public Class CardAndFirmwareTests
 
     <Fact>
     Public Sub TheWizardReadsTheCardAndWritesItBackOnlyAfterTheServiceLogin()
-        Dim main As VALLATO.frmMainMDI = StartedProgram()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim wizard As VALLATO.frmCardWizard = main.cardWizard
         Dim loggedBefore As Boolean() = Eval(Function() {main.LoggedAveUser, main.LoggedAlblUser, wizard.btnWriteCard.Enabled})
         Run(Sub()
@@ -196,7 +196,7 @@ Public Class CardAndFirmwareTests
 
     <Fact>
     Public Sub TwoPartitionFilesMakeAnAvefwFileAndAMissingOneIsNamed()
-        Dim main As VALLATO.frmMainMDI = StartedProgram()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim tools As VALLATO.frmAveTools = main.aveTools
         Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "VALLATO.Tests.avefw")).FullName
         Dim part1 As String = Path.Combine(folder, "p1.bin"), part2 As String = Path.Combine(folder, "p2.bin"), result As String = Path.Combine(folder, "reader.avefw")
@@ -215,7 +215,7 @@ Public Class CardAndFirmwareTests
                                                                   New KeyValuePair(Of Button, String)(tools.bttAveToolsFwUpgradePartition2, part2),
                                                                   New KeyValuePair(Of Button, String)(tools.bttAveToolsFwUpgradeDestinationPath, result)}
                 Post(Sub() pick.Key.PerformClick())
-                ChooseFile(pick.Value)
+                AnswerFileDialog(pick.Value)
             Next
             Click(tools.bttAveToolsCreateUpgradeFile)
             Assert.Equal("OK", Eval(Function() tools.lblAveToolsFwCreationResult.Text))
@@ -256,7 +256,7 @@ Public Class CardAndFirmwareTests
 
     ''' <summary>Reads the device in programming mode and opens its upgrade page.</summary>
     Private Function OpenUpgradePage() As VALLATO.frmFwUpgrade
-        Dim main As VALLATO.frmMainMDI = StartedProgram()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         ConnectToBus()
         OpenProgrammingPanel()
         Assert.True(WaitUntil(Function() main.modules.btnRead.Enabled))
@@ -279,7 +279,7 @@ Public Class CardAndFirmwareTests
 
     <Fact>
     Public Sub TheDeviceIsUpgradedToTheOtherPartitionAndChangedBack()
-        StartedProgram()
+        TheProgram.Main()
         Dim devices As String = Path.GetTempFileName()
         File.WriteAllText(devices, UpgradeDevices)
         Using gw As New Gateway("--devices """ & devices & """")
@@ -287,7 +287,7 @@ Public Class CardAndFirmwareTests
             Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
             Try
                 Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
-                ChooseFile(FirmwareFile("002A", 1, 50))
+                AnswerFileDialog(FirmwareFile("002A", 1, 50))
                 Assert.True(WaitUntil(Function() page.txbFwUpgradeResult.Text = "File check Ok" And page.btnFwUpgrade.Visible))
                 Click(page.btnFwUpgrade)
                 Assert.True(WaitUntil(Function() page.btnFwUploadUpgradeAbort.Text = "Close", 40000))
@@ -315,19 +315,19 @@ Public Class CardAndFirmwareTests
     ''' </summary>
     <Fact>
     Public Sub AnUpgradeIsRefusedForAnotherDeviceOrHardwareAndStopsOnAbort()
-        StartedProgram()
+        TheProgram.Main()
         Dim devices As String = Path.GetTempFileName()
         File.WriteAllText(devices, UpgradeDevices)
         Using gw As New Gateway("--devices """ & devices & """")
             Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
             Try
                 Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
-                ChooseFile(FirmwareFile("0044", 1, 50))
+                AnswerFileDialog(FirmwareFile("0044", 1, 50))
                 Assert.True(WaitUntil(Function() page.txbFwUpgradeResult.Text = "File Error: UABC incoerence between file selected (0044) and device opened (002A)"))
                 Assert.False(Eval(Function() page.btnFwUpgrade.Visible))
 
                 Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
-                ChooseFile(FirmwareFile("002A", 2, 50))
+                AnswerFileDialog(FirmwareFile("002A", 2, 50))
                 Assert.True(WaitUntil(Function() page.btnFwUpgrade.Visible))
                 Click(page.btnFwUpgrade)
                 Assert.True(WaitUntil(Function() page.lblFwUpgradeStatus.Text = "HW revision Mismatch (Device rev 1, File rev 2 )", 20000))
@@ -335,7 +335,7 @@ Public Class CardAndFirmwareTests
                 Assert.True(WaitUntil(Function() Not page.bFwUpgradeRunning))
 
                 Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
-                ChooseFile(FirmwareFile("002A", 1, 2000))
+                AnswerFileDialog(FirmwareFile("002A", 1, 2000))
                 Assert.True(WaitUntil(Function() page.btnFwUpgrade.Visible))
                 Click(page.btnFwUpgrade)
                 ' The chunks the device took (the page's counters are not read: on Mono a label first shown
