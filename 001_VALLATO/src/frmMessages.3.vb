@@ -137,8 +137,7 @@ Partial Public Class frmMessages
     End Sub
 
     Public Sub addMessage(ByVal add As Integer)
-        ' MsgCount has no size here; it must hold at least 256 elements before this is called. An
-        ' address outside the array throws IndexOutOfRangeException, and there is no bounds check.
+        ' An address outside the array throws IndexOutOfRangeException, and there is no bounds check.
         MsgCount(add) = MsgCount(add) + 1
     End Sub
 

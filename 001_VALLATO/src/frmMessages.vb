@@ -38,10 +38,9 @@ Partial Public Class frmMessages
     Dim minDimW, maxDimW As Size
 
     ''' <summary>
-    ''' The array has no bounds here and stays Nothing until a ReDim, so indexing it before then
-    ''' throws. Each element is a 64-bit Long.
+    ''' One counter for each sender address 0-255. Each element is a 64-bit Long.
     ''' </summary>
-    Public MsgCount() As Long                               'Dichiaro un array (di dimensione variabile) che conterra' il conteggio dei messaggi
+    Public MsgCount(255) As Long                          'Dichiaro un array (di dimensione variabile) che conterra' il conteggio dei messaggi
     ''' <summary>
     ''' As a form-level field it is shared by every method that loops with it and keeps its last
     ''' value between calls. Two loops using it at once, such as one nested in another or one run

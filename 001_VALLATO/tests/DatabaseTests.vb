@@ -1,0 +1,141 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' J25 device and plant logs, J26 stored bus frames, J27 reports: the Database and Rapporti menus
+''' and the windows they open, through the program's TableAdapters and its inline SQL. The log
+''' items and Rapporti are hidden by the designer and nothing shows them, so their menu items are
+''' clicked as they are.
+''' </summary>
+Public Class DatabaseTests
+
+    Private Const LogHeader As String = "| Data Programmazione | Mittente e Destinatario del messaggio                        | Messaggio completo (Senza CRC)                                   |Send|SAdd|Dest|DAdd| UABC |MTyp| Indirizzi canali | Funzioni canali  | Parametro 1      | Parametro 2      | Parametro 3      | Parametro 4      | Parametro 5      | Parametro 6      | ID |"
+    Private ReadOnly logWidths As Integer() = {19, 60, 64, 2, 2, 2, 2, 4, 2, 16, 16, 16, 16, 16, 16, 16, 16, 2}
+    Private ReadOnly plantWidths As Integer() = {5, 19, 11, 3, 3, 3, 40, 80, 80, 80, 80, 80, 80, 40, 80}
+
+    ''' <summary>A table of the log files: "| a | b |" with each value padded to its column.</summary>
+    Private Shared Function Row(ByVal widths As Integer(), ByVal ParamArray values As String()) As String
+        Return "| " & String.Join(" | ", values.Select(Function(v, i) v.PadRight(widths(i)))) & " |"
+    End Function
+
+    Private Shared Function Border(ByVal widths As Integer()) As String
+        Return "+" & String.Join("+", widths.Select(Function(w) New String("-"c, w + 2))) & "+"
+    End Function
+
+    Private Function LogFile() As String()
+        Return {Border(logWidths), LogHeader, Border(logWidths),
+                Row(logWidths, "14/12/2026 10:00:00", "Da Tipo 0 a Tipo 3", "68 1A 21 01 03 99 04 24 02 02 04 21 01 22 02 00 01 01 00", "0", "01", "3", "21", "0424", "0D", "21 22", "01 02", "00 01", "01 00", "", "", "", "", "41"),
+                Row(logWidths, "14/12/2026 10:05:00", "Da Tipo 0 a Tipo 6", "68 0D 31 01 06 99 00 21 01 02 01 31 01 00", "0", "01", "6", "31", "0021", "0D", "31", "01", "00", "", "", "", "", "", "05"),
+                Border(logWidths)}
+    End Function
+
+    Private Function PlantFile(ByVal idLogs As Integer()) As String()
+        Return {Border(plantWidths),
+                Row(plantWidths, {"IDLog", "Data Programmazione", "Dispositivo", "Ind", "Can", "Fun", "Descrizione Funzione", "Parametro 1", "Parametro 2", "Parametro 3", "Parametro 4", "Parametro 5", "Parametro 6", "Descrizione Modalità Uso", "Stringa di programmazione completa"}),
+                Border(plantWidths),
+                Row(plantWidths, {idLogs(0).ToString(), "14/12/2026 10:00:00", "442ABT4R2", "21", "1", "1", "Luce", "Tempo 0", "Modo 1", "", "", "", "", "Luci soggiorno", "68 1A 21 01 03 99 04 24 02 02 04 21 01 22 02 00 01 01 00"}),
+                Row(plantWidths, {idLogs(0).ToString(), "14/12/2026 10:00:00", "442ABT4R2", "22", "2", "2", "Luce", "Tempo 1", "Modo 0", "", "", "", "", "Luci cucina", "68 1A 21 01 03 99 04 24 02 02 04 21 01 22 02 00 01 01 00"}),
+                Row(plantWidths, {idLogs(1).ToString(), "14/12/2026 10:05:00", "44xABTM03B", "31", "1", "1", "Termostato", "Inverno", "", "", "", "", "", "Camera", "68 0D 31 01 06 99 00 21 01 02 01 31 01 00"}),
+                Border(plantWidths)}
+    End Function
+
+    Private Shared Function Scalar(ByVal sql As String) As Object
+        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
+            db.Open()
+            Return New SqliteCommand(sql, db).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function TempFile(ByVal extension As String) As String
+        Return Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    ''' <summary>
+    ''' Database > Importa LOG: the device log, then the plant log whose IDLog are the IDs the device
+    ''' log rows got. Returns those IDs.
+    ''' </summary>
+    Private Function ImportLogs(ByVal logPath As String, ByVal plantPath As String) As Integer()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        File.WriteAllLines(logPath, LogFile())
+        Post(Sub() main.ImportaLOGMnu.PerformClick())
+        AnswerFileDialog(logPath)
+        Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) = 2))
+        Dim ids As Integer() = {CInt(Scalar("SELECT MIN(ID) FROM LogMessaggi")), CInt(Scalar("SELECT MAX(ID) FROM LogMessaggi"))}
+        File.WriteAllLines(plantPath, PlantFile(ids))
+        AnswerFileDialog(plantPath)
+        Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")) = 3))
+        Return ids
+    End Function
+
+    <Fact>
+    Public Sub TheLogsImportedFromFilesAreExportedAsTheyWereAndDeletedAll()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim logIn As String = TempFile(".log"), plantIn As String = TempFile(".pln")
+        Dim logOut As String = TempFile(".log"), plantOut As String = TempFile(".pln")
+
+        Dim ids As Integer() = ImportLogs(logIn, plantIn)
+        Assert.Equal("Righe importate: 3 nel log dell'impianto", ShownMessage())
+        ' Each device log row names its device from the catalogue (Pannelli, PannID).
+        Assert.Equal("442ABT4R2-2R V1 - Comando luci 2 relè", CStr(Scalar("SELECT DescrDispositivo FROM LogMessaggi WHERE ID = " & ids(0))))
+
+        Post(Sub() main.EsportaLOGMnu.PerformClick())
+        AnswerFileDialog(logOut)
+        AnswerFileDialog(plantOut)
+        Assert.Equal(File.ReadAllLines(logIn), File.ReadAllLines(logOut))
+        Assert.Equal(File.ReadAllLines(plantIn), File.ReadAllLines(plantOut))
+
+        Run(Sub() main.CancellaLOGMnu.PerformClick())
+        Assert.Equal("Righe cancellate: 3 nel log dell'impianto (log impianto)", ShownMessage())
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) + CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")))
+
+        ' Nothing left to export: no file dialog, the program says so in its message box.
+        Run(Sub() main.EsportaLOGMnu.PerformClick())
+        Assert.Equal("Nessun dato di impianto da esportare.", ShownMessage())
+        PressOk()
+        Assert.Null(ShownMessage())
+    End Sub
+
+    <Fact>
+    Public Sub AFileWithoutTheLogHeaderIsRefusedAndTheLogIsLeftEmpty()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim wrong As String = TempFile(".log")
+        File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
+
+        Post(Sub() main.ImportaLOGMnu.PerformClick())
+        AnswerFileDialog(wrong)
+        Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dei dispositivi."))
+        AnswerFileDialog(wrong)
+        Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dell'impianto."))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) + CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")))
+        PressOk()
+    End Sub
+
+    <Fact>
+    Public Sub TheLogManagerListsTheProgrammedDevicesAndDeletesTheOneSelectedWhenConfirmed()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim ids As Integer() = ImportLogs(TempFile(".log"), TempFile(".pln"))
+
+        Run(Sub() main.GestisciLOGmnu.PerformClick())
+        Dim grid As DataGridView = main.logmanage.dgwLog
+        Assert.True(Eval(Function() main.logmanage.Visible))
+        Assert.Equal(2, Eval(Function() grid.Rows.Count))
+        Run(Sub() grid.Rows(0).Selected = True)
+        Dim selected As Integer = Eval(Function() CInt(grid.Rows(0).Cells("ID").Value))
+
+        Post(Sub() main.logmanage.btnDelete.PerformClick())
+        Assert.True(WaitUntil(Function() ShownMessage() = "Cancellare il log selezionato? (ID " & selected & ")"), ShownMessage())
+        PressOk()
+        Assert.True(WaitUntil(Function() grid.Rows.Count = 1))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi WHERE ID = " & selected)))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogImpianto WHERE IDLog = " & selected)))
+        Assert.Equal(If(selected = ids(0), 1L, 2L), CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")))
+
+        ' Cancel keeps the record.
+        Post(Sub() main.logmanage.btnDelete.PerformClick())
+        Assert.True(WaitUntil(Function() ShownMessage() IsNot Nothing))
+        Click(main.MsgBox1.btnCancel)
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")))
+        Click(main.logmanage.btnClose)
+    End Sub
+
+End Class
