@@ -173,6 +173,8 @@ Partial Public Class frmMainMDI
         serial.Show()
         modules.MdiParent = Me
         modules.Show()
+        ' The device types the sniffer names the destination of a frame by, as it names the sender.
+        mydbTipo = modules.AveBus.TipoDispositivi
         details.MdiParent = Me
         details.Show()
 

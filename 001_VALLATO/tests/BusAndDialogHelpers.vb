@@ -1,15 +1,28 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Steps the discovery, sniffer and database tests share: the LAN link to the bus stand-in as a
-''' user makes it on the connection panel, the program's file dialogs answered as a user answers
-''' them, and the program's message box.
+''' Steps the discovery, sniffer and database tests share: the LAN link to the bus stand-in and a
+''' read that puts frames on the bus, as a user makes them; the program's file dialogs answered as
+''' a user answers them; the program's message box.
 ''' </summary>
 Public Module BusAndDialogHelpers
 
+    ''' <summary>
+    ''' The main window, once calls from a test reach its thread: for a moment after TheProgram.Main
+    ''' first returns, Mono's InvokeRequired is still False and Run would act on the test's thread.
+    ''' </summary>
+    Public Function Program() As VALLATO.frmMainMDI
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        For wait As Integer = 1 To 100
+            If main.InvokeRequired Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return main
+    End Function
+
     ''' <summary>Types 127.0.0.1 on the LAN tab, ticks the box and waits for the link.</summary>
     Public Sub ConnectLan()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         Run(Sub()
                 main.serial.tbCommunication.SelectedIndex = 1
                 main.serial.txtIPAddress.Text = "127.0.0.1"
@@ -18,8 +31,30 @@ Public Module BusAndDialogHelpers
         Assert.True(WaitUntil(Function() main.connectType = 2 AndAlso main.serial.client IsNot Nothing AndAlso main.serial.client.Connected), "no LAN link")
     End Sub
 
+    ''' <summary>Closes the catalogue's programming panel if open and unticks the LAN box.</summary>
     Public Sub DisconnectLan()
-        Run(Sub() TheProgram.Main().serial.chkRete.Checked = False)
+        Dim main As VALLATO.frmMainMDI = Program()
+        Run(Sub()
+                If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
+                main.serial.chkRete.Checked = False
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Bus traffic a user makes: double-clicks the catalogue row of the stand-in's device in
+    ''' programming mode (442ABT4R2-2R, 0424) and presses "Cerca Modulo"; the read request and the
+    ''' device's answer cross the bus. Returns once the answer has been read.
+    ''' </summary>
+    Public Sub ReadTheDeviceInProgrammingMode()
+        Dim main As VALLATO.frmMainMDI = Program()
+        Dim grid As DataGridView = main.modules.dgwPanels
+        Run(Sub()
+                Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = "0424")
+                grid.CurrentCell = row.Cells(0)
+                Raise(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+            End Sub)
+        Click(main.modules.btnRead)
+        Assert.True(Eval(Function() main.modules.btnProgram.Enabled), "the device in programming mode did not answer")
     End Sub
 
     ''' <summary>
@@ -53,19 +88,27 @@ Public Module BusAndDialogHelpers
 
     ''' <summary>The text of the program's message box (frmMainMDI.MsgBox1) while it is shown, else Nothing.</summary>
     Public Function ShownMessage() As String
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         Return Eval(Function() If(main.MsgBox1.Visible, main.MsgBox1.lblMessage.Text, Nothing))
     End Function
 
     ''' <summary>Presses OK on the program's message box.</summary>
     Public Sub PressOk()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Click(main.MsgBox1.btnOk)
+        Click(Program().MsgBox1.btnOk)
     End Sub
 
-    ''' <summary>Raises a double click on a control, as the mouse does.</summary>
-    Public Sub DoubleClick(ByVal target As Control)
-        Run(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty}))
+    ''' <summary>Calls a control's protected On... method, as the mouse does (a click on a label, a double click).</summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        Dim declaring As Type = target.GetType()
+        Do Until declaring.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) IsNot Nothing
+            declaring = declaring.BaseType
+        Loop
+        declaring.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(target, {args})
     End Sub
+
+    ''' <summary>How many times the stand-in took a packet (its "&lt;- " lines).</summary>
+    Public Function TimesTaken(ByVal gw As Gateway, ByVal packet As String) As Integer
+        Return gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("<- " & packet))
+    End Function
 
 End Module

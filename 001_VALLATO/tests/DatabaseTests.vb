@@ -55,7 +55,7 @@ Public Class DatabaseTests
     ''' log rows got. Returns those IDs.
     ''' </summary>
     Private Function ImportLogs(ByVal logPath As String, ByVal plantPath As String) As Integer()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         File.WriteAllLines(logPath, LogFile())
         Post(Sub() main.ImportaLOGMnu.PerformClick())
         AnswerFileDialog(logPath)
@@ -69,7 +69,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub TheLogsImportedFromFilesAreExportedAsTheyWereAndDeletedAll()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         Dim logIn As String = TempFile(".log"), plantIn As String = TempFile(".pln")
         Dim logOut As String = TempFile(".log"), plantOut As String = TempFile(".pln")
 
@@ -97,7 +97,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub AFileWithoutTheLogHeaderIsRefusedAndTheLogIsLeftEmpty()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         Dim wrong As String = TempFile(".log")
         File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
 
@@ -112,7 +112,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub TheLogManagerListsTheProgrammedDevicesAndDeletesTheOneSelectedWhenConfirmed()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim main As VALLATO.frmMainMDI = Program()
         Dim ids As Integer() = ImportLogs(TempFile(".log"), TempFile(".pln"))
 
         Run(Sub() main.GestisciLOGmnu.PerformClick())

@@ -1,0 +1,124 @@
+Imports System.IO
+
+''' <summary>
+''' J11 the bus sniffer (Funzioni Avanzate > Frame circolanti su bus, frmMessages): the frames of a
+''' read from the bus stand-in, decoded; its filters and legend; the list saved as text; one frame
+''' sent again, and sent continuously until stopped.
+''' </summary>
+Public Class SnifferTests
+
+    Private Const Request As String = "68 07 FF 00 F0 89 FC EC"
+    Private Const Answer As String = "68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB"
+
+    Private Shared Function Rows(ByVal sniffer As VALLATO.frmMessages) As String()
+        Return Eval(Function() sniffer.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+    End Function
+
+    ''' <summary>Opens the sniffer, shows its commands (a double click on the list) and empties the list.</summary>
+    Private Shared Function OpenSniffer() As VALLATO.frmMessages
+        Dim main As VALLATO.frmMainMDI = Program()
+        Dim sniffer As VALLATO.frmMessages = main.messages
+        Run(Sub() main.FrameCircolantiMnu.PerformClick())
+        Raise(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
+        Click(sniffer.btnPulisci)
+        Return sniffer
+    End Function
+
+    <Fact>
+    Public Sub TheFramesOfAReadAreListedDecodedAndTheListIsSavedAsText()
+        Program()
+        Using gw As New Gateway()
+            ConnectLan()
+            Try
+                Dim sniffer As VALLATO.frmMessages = OpenSniffer()
+                ReadTheDeviceInProgrammingMode()
+
+                ' Newest first, each frame under its decoded sender, destination and meaning.
+                Dim listed As String() = Rows(sniffer)
+                Assert.Equal({Answer, Request}, {listed(1), listed(3)})
+                Assert.Matches("^Da Tipo 3 a Tipo 0 \(.*\) - PROGRAMMING INFO \(PARAMETERS STORED DATA\)$", listed(0))
+                Assert.Matches("^Da Tipo 0 a Tipo F \(.*\) - PROGRAMMING DISCOVERY", listed(2))
+
+                Dim saved As String = Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & ".txt")
+                Post(Sub() sniffer.btnSaveList.PerformClick())
+                AnswerFileDialog(saved)
+                Assert.True(WaitUntil(Function() ShownMessage() IsNot Nothing AndAlso ShownMessage().StartsWith("Il file " & saved)))
+                PressOk()
+                Dim lines As String() = File.ReadAllLines(saved)
+                Assert.Equal(listed, lines.Skip(3).Take(4))
+                ' The count of frames by sender address: one from the PC (00), one from the device (21).
+                Assert.Contains(lines, Function(l) l.Contains("$00 |") AndAlso l.EndsWith(" 1 |"))
+                Assert.Contains(lines, Function(l) l.Contains("$21 |") AndAlso l.EndsWith(" 1 |"))
+            Finally
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheFiltersAndTheLegendListOnlyTheChosenFrames()
+        Program()
+        Using gw As New Gateway()
+            ConnectLan()
+            Dim sniffer As VALLATO.frmMessages = OpenSniffer()
+            Try
+                ' Filter on, every box emptied but the sender address.
+                Click(sniffer.btnFiltro)
+                Run(Sub()
+                        For Each box As TextBox In {sniffer.fltLen, sniffer.fltTyp, sniffer.fltDest, sniffer.fltSend, sniffer.fltDestAdd}
+                            box.Text = ""
+                        Next
+                        sniffer.fltSendAdd.Text = "21"
+                    End Sub)
+                ReadTheDeviceInProgrammingMode()
+                Assert.Equal(Answer, Rows(sniffer).Single(Function(r) Not r.StartsWith("Da ")))
+
+                ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
+                Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
+                Assert.True(Eval(Function() sniffer.grpLegendaMsg.Visible))
+                Raise(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
+                Assert.Equal("F", Eval(Function() sniffer.fltTyp.Text))
+                Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
+                Click(sniffer.btnPulisci)
+                ReadTheDeviceInProgrammingMode()
+                Assert.Empty(Rows(sniffer))
+            Finally
+                Click(sniffer.btnCloseW)
+                DisconnectLan()
+            End Try
+            ' Closing the window clears the filters.
+            Assert.Equal("", Eval(Function() sniffer.fltSendAdd.Text & sniffer.fltTyp.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChosenFrameIsSentOnceOrContinuouslyUntilStopped()
+        Program()
+        Using gw As New Gateway()
+            ConnectLan()
+            Try
+                Dim sniffer As VALLATO.frmMessages = OpenSniffer()
+                ReadTheDeviceInProgrammingMode()
+                Dim listed As String() = Rows(sniffer)
+                Run(Sub() sniffer.lstMsgV.Items(Array.IndexOf(listed, Request)).Selected = True)
+                ' A decoded line cannot be sent: picking one keeps the frame chosen before.
+                Run(Sub() sniffer.lstMsgV.Items(0).Selected = True)
+                Assert.Equal(Request, Eval(Function() sniffer.selectedMsg))
+
+                Click(sniffer.btnPlayMsg)
+                Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|6807FF00F089FCEC") = 2))
+
+                Click(sniffer.btnPlayCont)
+                Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|6807FF00F089FCEC") >= 5))
+                Click(sniffer.btnPlayCont)
+                Threading.Thread.Sleep(1000)
+                Dim sent As Integer = TimesTaken(gw, "ABM|6807FF00F089FCEC")
+                Threading.Thread.Sleep(1500)
+                Assert.Equal(sent, TimesTaken(gw, "ABM|6807FF00F089FCEC"))
+            Finally
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+End Class
