@@ -138,4 +138,72 @@ Public Class DatabaseTests
         Click(main.logmanage.btnClose)
     End Sub
 
+    ' J26: the frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
+    <Fact>
+    Public Sub StoredFramesAreShownPutBackInTheSnifferAndDeleted()
+        Dim main As VALLATO.frmMainMDI = Program()
+        Using gw As New Gateway()
+            ConnectLan()
+            Try
+                Run(Sub() main.CancellaMessaggiMnu.PerformClick())
+                Run(Sub() main.StripLabel2.PerformClick())
+                Assert.Equal("Messaggi intercettati memorizzati", Eval(Function() main.StripLabel2.Text))
+                ReadTheDeviceInProgrammingMode()
+                Run(Sub() main.StripLabel2.PerformClick())
+                Assert.Equal("Memorizza i messaggi intercettati", Eval(Function() main.StripLabel2.Text))
+                ReadTheDeviceInProgrammingMode()
+                Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM Sniffer")))
+                Assert.Equal("68 07 FF 00 F0 89 FC EC|68 07 FF 00 F0|89|FC EC|00|FF|0D|8", CStr(Scalar("SELECT Stringa || '|' || Header || '|' || Dati || '|' || CRC || '|' || EmitterA || '|' || DestinationA || '|' || TipoMsg || '|' || Lunghezza FROM Sniffer ORDER BY IDMsg LIMIT 1")))
+
+                ' Database > Salva Messaggi shows them.
+                Run(Sub() main.MessaggiIntercettati.PerformClick())
+                Assert.True(Eval(Function() main.myReport.Visible))
+                Assert.Equal("2 AVEBus Frames in DB", Eval(Function() main.myReport.lblMessagesInDB.Text))
+                Assert.Contains("68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", Eval(Function() main.myReport.txtMessages.Text))
+                Click(main.myReport.btnClose)
+
+                Run(Sub() main.ImportaMessaggiMnu.PerformClick())
+                Assert.Equal({"68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", "68 07 FF 00 F0 89 FC EC"},
+                             Eval(Function() main.messages.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(t) t.StartsWith("68")).ToArray()))
+
+                Run(Sub() main.CancellaMessaggiMnu.PerformClick())
+                Assert.Equal("Righe cancellate: 2 messaggi memorizzati", ShownMessage())
+                Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM Sniffer")))
+                ' Nothing stored: the sniffer list is left as it is.
+                Run(Sub() main.ImportaMessaggiMnu.PerformClick())
+                Assert.Equal("Non vi sono messaggi memorizzati.", ShownMessage())
+                Assert.Equal(4, Eval(Function() main.messages.lstMsgV.Items.Count))
+                PressOk()
+            Finally
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    ' J27: Rapporti, each report in the report window with its data.
+    <Fact>
+    Public Sub TheReportsShowTheProgrammedDevicesTheStoredFramesAndThePlantSummary()
+        Dim main As VALLATO.frmMainMDI = Program()
+        Dim report As VALLATO.frmReport = main.myReport
+        ImportLogs(TempFile(".log"), TempFile(".pln"))
+
+        Run(Sub() main.DispositiviProgrammatiMnu.PerformClick())
+        Assert.Equal("DISPOSITIVI PROGRAMMATI", Eval(Function() report.Text))
+        Assert.Equal(2, Eval(Function() report.qReportLogBindingSource.Count))
+        ' One report at a time: the menu is back when the window is closed.
+        Assert.False(Eval(Function() main.RiassuntivoImpiantoMnu.Enabled))
+        Click(report.btnClose)
+        Assert.True(Eval(Function() main.RiassuntivoImpiantoMnu.Enabled AndAlso Not report.Visible))
+
+        Run(Sub() main.RiassuntivoImpiantoMnu.PerformClick())
+        Assert.Equal("RIASSUNTIVO IMPIANTO", Eval(Function() report.Text))
+        Assert.Equal(3, Eval(Function() report.LogImpiantoBindingSource.Count))
+        Click(report.btnClose)
+
+        Run(Sub() main.MessaggiIntercettatiMnu.PerformClick())
+        Assert.Equal("MESSAGGI INTERCETTATI", Eval(Function() report.Text))
+        Assert.Equal(Scalar("SELECT COUNT(*) FROM Sniffer") & " AVEBus Frames in DB", Eval(Function() report.lblMessagesInDB.Text))
+        Click(report.btnClose)
+    End Sub
+
 End Class
