@@ -21,7 +21,7 @@ Public Module BusAndDialogHelpers
     End Function
 
     ''' <summary>Types 127.0.0.1 on the LAN tab, ticks the box and waits for the link.</summary>
-    Public Sub ConnectLan()
+    Public Sub ConnectOverLan()
         Dim main As VALLATO.frmMainMDI = Program()
         Run(Sub()
                 main.serial.tbCommunication.SelectedIndex = 1
@@ -32,7 +32,7 @@ Public Module BusAndDialogHelpers
     End Sub
 
     ''' <summary>Closes the catalogue's programming panel if open and unticks the LAN box.</summary>
-    Public Sub DisconnectLan()
+    Public Sub DisconnectFromLan()
         Dim main As VALLATO.frmMainMDI = Program()
         Run(Sub()
                 If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
@@ -51,7 +51,7 @@ Public Module BusAndDialogHelpers
         Run(Sub()
                 Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = "0424")
                 grid.CurrentCell = row.Cells(0)
-                Raise(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+                RaiseOn(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
             End Sub)
         Click(main.modules.btnRead)
         Assert.True(Eval(Function() main.modules.btnProgram.Enabled), "the device in programming mode did not answer")
@@ -61,7 +61,7 @@ Public Module BusAndDialogHelpers
     ''' Waits for the file dialog the program opened, types the file name into it and presses its
     ''' Save/Open button.
     ''' </summary>
-    Public Sub AnswerFileDialog(ByVal fileName As String)
+    Public Sub AnswerTheFileDialog(ByVal fileName As String)
         Assert.True(WaitUntil(Function() OpenDialog() IsNot Nothing), "no file dialog")
         Dim dialog As Form = Eval(Function() OpenDialog())
         Dim nameBox As ComboBox = Eval(Function() AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("*.")))
@@ -98,7 +98,7 @@ Public Module BusAndDialogHelpers
     End Sub
 
     ''' <summary>Calls a control's protected On... method, as the mouse does (a click on a label, a double click).</summary>
-    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+    Public Sub RaiseOn(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
         Dim declaring As Type = target.GetType()
         Do Until declaring.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) IsNot Nothing
             declaring = declaring.BaseType

@@ -58,11 +58,11 @@ Public Class DatabaseTests
         Dim main As VALLATO.frmMainMDI = Program()
         File.WriteAllLines(logPath, LogFile())
         Post(Sub() main.ImportaLOGMnu.PerformClick())
-        AnswerFileDialog(logPath)
+        AnswerTheFileDialog(logPath)
         Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) = 2))
         Dim ids As Integer() = {CInt(Scalar("SELECT MIN(ID) FROM LogMessaggi")), CInt(Scalar("SELECT MAX(ID) FROM LogMessaggi"))}
         File.WriteAllLines(plantPath, PlantFile(ids))
-        AnswerFileDialog(plantPath)
+        AnswerTheFileDialog(plantPath)
         Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")) = 3))
         Return ids
     End Function
@@ -79,8 +79,8 @@ Public Class DatabaseTests
         Assert.Equal("442ABT4R2-2R V1 - Comando luci 2 relè", CStr(Scalar("SELECT DescrDispositivo FROM LogMessaggi WHERE ID = " & ids(0))))
 
         Post(Sub() main.EsportaLOGMnu.PerformClick())
-        AnswerFileDialog(logOut)
-        AnswerFileDialog(plantOut)
+        AnswerTheFileDialog(logOut)
+        AnswerTheFileDialog(plantOut)
         Assert.Equal(File.ReadAllLines(logIn), File.ReadAllLines(logOut))
         Assert.Equal(File.ReadAllLines(plantIn), File.ReadAllLines(plantOut))
 
@@ -102,9 +102,9 @@ Public Class DatabaseTests
         File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
 
         Post(Sub() main.ImportaLOGMnu.PerformClick())
-        AnswerFileDialog(wrong)
+        AnswerTheFileDialog(wrong)
         Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dei dispositivi."))
-        AnswerFileDialog(wrong)
+        AnswerTheFileDialog(wrong)
         Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dell'impianto."))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) + CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")))
         PressOk()
@@ -143,7 +143,7 @@ Public Class DatabaseTests
     Public Sub StoredFramesAreShownPutBackInTheSnifferAndDeleted()
         Dim main As VALLATO.frmMainMDI = Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Run(Sub() main.CancellaMessaggiMnu.PerformClick())
                 Run(Sub() main.StripLabel2.PerformClick())
@@ -175,7 +175,7 @@ Public Class DatabaseTests
                 Assert.Equal(4, Eval(Function() main.messages.lstMsgV.Items.Count))
                 PressOk()
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub

@@ -31,7 +31,7 @@ Public Class DiscoveryTests
     Public Sub APartialScanListsTheDevicesOfTheTickedFamilyAndTheListIsSavedAsAcp()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearch.PerformClick())
@@ -50,13 +50,13 @@ Public Class DiscoveryTests
 
                 Dim saved As String = Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & ".acp")
                 Post(Sub() discover.tsmSave.PerformClick())
-                AnswerFileDialog(saved)
+                AnswerTheFileDialog(saved)
                 Dim border As String = "+-------------------------------------------------------------------------------------+"
                 Assert.Equal({border, "|                          A V E B U S   D E V I C E   I T E M S                      |", border,
                               border, found(0), border, found(1), found(2), border, found(3), border, border},
                              File.ReadAllLines(saved))
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub
@@ -65,7 +65,7 @@ Public Class DiscoveryTests
     Public Sub StopEndsAScanWithinTheFamilyBeingScanned()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(True)
                 Post(Sub() discover.tsmStartSearch.PerformClick())
@@ -76,7 +76,7 @@ Public Class DiscoveryTests
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub
@@ -85,7 +85,7 @@ Public Class DiscoveryTests
     Public Sub AUidScanListsTheDevicesOfTheTickedFamilyThatHaveAUid()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearchUid.PerformClick())
@@ -100,7 +100,7 @@ Public Class DiscoveryTests
                               " ...... Dispositivi trovati: 2 TIPO 3 ...... ",
                               " [ Ricerca interrotta ] "}, Rows(discover))
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub

@@ -19,7 +19,7 @@ Public Class SnifferTests
         Dim main As VALLATO.frmMainMDI = Program()
         Dim sniffer As VALLATO.frmMessages = main.messages
         Run(Sub() main.FrameCircolantiMnu.PerformClick())
-        Raise(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
+        RaiseOn(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
         Click(sniffer.btnPulisci)
         Return sniffer
     End Function
@@ -28,7 +28,7 @@ Public Class SnifferTests
     Public Sub TheFramesOfAReadAreListedDecodedAndTheListIsSavedAsText()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Dim sniffer As VALLATO.frmMessages = OpenSniffer()
                 ReadTheDeviceInProgrammingMode()
@@ -41,7 +41,7 @@ Public Class SnifferTests
 
                 Dim saved As String = Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & ".txt")
                 Post(Sub() sniffer.btnSaveList.PerformClick())
-                AnswerFileDialog(saved)
+                AnswerTheFileDialog(saved)
                 Assert.True(WaitUntil(Function() ShownMessage() IsNot Nothing AndAlso ShownMessage().StartsWith("Il file " & saved)))
                 PressOk()
                 Dim lines As String() = File.ReadAllLines(saved)
@@ -50,7 +50,7 @@ Public Class SnifferTests
                 Assert.Contains(lines, Function(l) l.Contains("$00 |") AndAlso l.EndsWith(" 1 |"))
                 Assert.Contains(lines, Function(l) l.Contains("$21 |") AndAlso l.EndsWith(" 1 |"))
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub
@@ -59,7 +59,7 @@ Public Class SnifferTests
     Public Sub TheFiltersAndTheLegendListOnlyTheChosenFrames()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Dim sniffer As VALLATO.frmMessages = OpenSniffer()
             Try
                 ' Filter on, every box emptied but the sender address.
@@ -74,9 +74,9 @@ Public Class SnifferTests
                 Assert.Equal(Answer, Rows(sniffer).Single(Function(r) Not r.StartsWith("Da ")))
 
                 ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
-                Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
+                RaiseOn(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
                 Assert.True(Eval(Function() sniffer.grpLegendaMsg.Visible))
-                Raise(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
+                RaiseOn(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
                 Assert.Equal("F", Eval(Function() sniffer.fltTyp.Text))
                 Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
                 Click(sniffer.btnPulisci)
@@ -84,7 +84,7 @@ Public Class SnifferTests
                 Assert.Empty(Rows(sniffer))
             Finally
                 Click(sniffer.btnCloseW)
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
             ' Closing the window clears the filters.
             Assert.Equal("", Eval(Function() sniffer.fltSendAdd.Text & sniffer.fltTyp.Text))
@@ -95,7 +95,7 @@ Public Class SnifferTests
     Public Sub TheChosenFrameIsSentOnceOrContinuouslyUntilStopped()
         Program()
         Using gw As New Gateway()
-            ConnectLan()
+            ConnectOverLan()
             Try
                 Dim sniffer As VALLATO.frmMessages = OpenSniffer()
                 ReadTheDeviceInProgrammingMode()
@@ -116,7 +116,7 @@ Public Class SnifferTests
                 Threading.Thread.Sleep(1500)
                 Assert.Equal(sent, TimesTaken(gw, "ABM|6807FF00F089FCEC"))
             Finally
-                DisconnectLan()
+                DisconnectFromLan()
             End Try
         End Using
     End Sub
