@@ -7,6 +7,12 @@ Public Class FrmPassword
             My.Forms.frmMainMDI.serial.lblReteIOT.Visible = True
             My.Forms.frmMainMDI.AveToolsToolStripMenuItem.Visible = True
             My.Forms.frmMainMDI.IotMeshConfiguratorToolStripMenuItem.Visible = True
+            My.Forms.frmMainMDI.GestisciLOGmnu.Visible = True
+            My.Forms.frmMainMDI.EsportaLOGMnu.Visible = True
+            My.Forms.frmMainMDI.ImportaLOGMnu.Visible = True
+            My.Forms.frmMainMDI.CancellaLOGMnu.Visible = True
+            My.Forms.frmMainMDI.ImportaMessaggiMnu.Visible = True
+            My.Forms.frmMainMDI.RapportiMnu.Visible = True
             My.Forms.frmMainMDI.iotEconomizer.PanelAntizio.Visible = True
             My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
             My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True
