@@ -245,7 +245,7 @@ Partial Public Class frmMainMDI
         up = comboAddH(channel)
         down = comboAddL(channel)
 
-        If details.lblUABC.Text <> "8015" Or details.lblUABC.Text <> "8409" Or details.lblUABC.Text <> "0413" Then
+        If details.lblUABC.Text <> "8015" And details.lblUABC.Text <> "8409" And details.lblUABC.Text <> "0413" Then
             up.Enabled = True
             down.Enabled = True
         End If
