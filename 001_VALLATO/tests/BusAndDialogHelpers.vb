@@ -64,7 +64,7 @@ Public Module BusAndDialogHelpers
     Public Sub AnswerTheFileDialog(ByVal fileName As String)
         Assert.True(WaitUntil(Function() OpenDialog() IsNot Nothing), "no file dialog")
         Dim dialog As Form = Eval(Function() OpenDialog())
-        Dim nameBox As ComboBox = Eval(Function() AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("*.")))
+        Dim nameBox As Control = Eval(Function() AllControls(dialog).OfType(Of ListControl)().First(Function(c) c.Text.StartsWith("*.")))
         Run(Sub()
                 nameBox.Text = fileName
                 CType(dialog.AcceptButton, Button).PerformClick()

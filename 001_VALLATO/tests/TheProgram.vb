@@ -28,6 +28,8 @@ Public Module TheProgram
         SyncLock startLock
             If uiThread Is Nothing Then
                 File.Delete(Path.Combine(Folder, "AVEBus.mdb"))
+                ' Mono's file dialogs open in the desktop folder and stop on a message box where it is missing.
+                Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
                 ' What the program writes on its console goes to a file beside it, for reading after a run.
                 Dim console As New StreamWriter(Path.Combine(Folder, "program-console.log")) With {.AutoFlush = True}
                 System.Console.SetOut(console)
@@ -100,6 +102,8 @@ Public Class Gateway
 
     Private ReadOnly proc As Process
     Private ReadOnly outputLines As New List(Of String)
+    ''' <summary>What the stand-ins of a run print, also in a file beside the program's console log.</summary>
+    Private Shared ReadOnly log As New StreamWriter(Path.Combine(TheProgram.Folder, "gateway.log")) With {.AutoFlush = True}
 
     Public Sub New(Optional ByVal args As String = "")
         Dim exe As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "AveBusGateway.exe"))
@@ -109,7 +113,9 @@ Public Class Gateway
         psi.RedirectStandardInput = True
         proc = Process.Start(psi)
         AddHandler proc.OutputDataReceived, Sub(s, e)
-                                                If e.Data IsNot Nothing Then SyncLock outputLines : outputLines.Add(e.Data) : End SyncLock
+                                                If e.Data Is Nothing Then Return
+                                                SyncLock outputLines : outputLines.Add(e.Data) : End SyncLock
+                                                SyncLock log : log.WriteLine(DateTime.UtcNow.ToString("HH:mm:ss.fff ") & e.Data) : End SyncLock
                                             End Sub
         proc.BeginOutputReadLine()
         Dim started As Date = Now
