@@ -1,15 +1,13 @@
 Imports System.IO
-Imports System.Reflection
-Imports System.Threading
 
 ''' <summary>
-''' What the card and firmware tests do the way a user does: the card on the reader stand-in, the
-''' reader's port, the LAN link to the bus stand-in, the service login, a file dialog.
+''' What the card tests do the way a user does: the card on the reader stand-in and the
+''' reader's port.
 ''' </summary>
 Public Module CardAndFirmwareHelpers
 
     ''' <summary>The card on the LibScralb stand-in's reader (it reads LIBSCRALB_CARD_FILE at every access).</summary>
-    Public ReadOnly CardFile As String = Path.Combine(Path.GetTempPath(), "VALLATO.Tests.card.txt")
+    Public ReadOnly CardFile As String = Path.Combine(TestFiles, "VALLATO.Tests.card.txt")
 
     ''' <summary>A card of 32 words, given as index/value pairs; the other words are 0.</summary>
     Public Function Card(ParamArray indexAndValue() As UInteger) As UInteger()
@@ -45,48 +43,6 @@ Public Module CardAndFirmwareHelpers
         Dim serial As VALLATO.frmSerial = TheProgram.Main().serial
         Run(Sub() serial.chkSerialeALB.Checked = False)
         WaitUntil(Function() serial.cmbPortALB.Enabled)
-    End Sub
-
-    ''' <summary>Types 127.0.0.1 on the LAN tab and ticks it; waits for the link.</summary>
-    Public Sub ConnectToBus()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Run(Sub()
-                main.serial.txtIPAddress.Text = "127.0.0.1"
-                main.serial.chkRete.Checked = True
-            End Sub)
-        Assert.True(WaitUntil(Function() main.connectType = 2), "no link to the bus stand-in")
-    End Sub
-
-    Public Sub DisconnectFromBus()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Run(Sub() main.serial.chkRete.Checked = False)
-        WaitUntil(Function() main.connectType = 0)
-    End Sub
-
-    ''' <summary>The service login ("AveTools") through the password window, once.</summary>
-    Public Sub LogInAsService()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        If Eval(Function() main.LoggedAveUser) Then Return
-        LogIn("AveTools")
-    End Sub
-
-    Public Sub LogIn(ByVal password As String)
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Run(Sub()
-                main.ConsoleToolStripMenuItem.PerformClick()
-                main.password.txPassWrd.Text = password
-            End Sub)
-        Click(main.password.btnPassword)
-    End Sub
-
-    ''' <summary>
-    ''' Double-clicks the first row of the catalogue, which opens the programming panel with its
-    ''' "Cerca Modulo" button.
-    ''' </summary>
-    Public Sub OpenProgrammingPanel()
-        Dim modules As VALLATO.frmModules = TheProgram.Main().modules
-        Dim handler As MethodInfo = GetType(VALLATO.frmModules).GetMethod("dgwPanels_CellMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Run(Sub() handler.Invoke(modules, {modules.dgwPanels, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))}))
     End Sub
 
 End Module

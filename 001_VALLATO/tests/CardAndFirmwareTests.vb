@@ -198,11 +198,11 @@ Public Class CardAndFirmwareTests
     Public Sub TwoPartitionFilesMakeAnAvefwFileAndAMissingOneIsNamed()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim tools As VALLATO.frmAveTools = main.aveTools
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "VALLATO.Tests.avefw")).FullName
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(TestFiles, "VALLATO.Tests.avefw")).FullName
         Dim part1 As String = Path.Combine(folder, "p1.bin"), part2 As String = Path.Combine(folder, "p2.bin"), result As String = Path.Combine(folder, "reader.avefw")
         File.WriteAllBytes(part1, {1, 2, 3, 4, 5})
         File.WriteAllBytes(part2, {9, 8, 7})
-        LogInAsService()
+        ServiceLogin()
         Run(Sub() main.AveToolsToolStripMenuItem.PerformClick())
         Try
             Run(Sub()
@@ -245,7 +245,7 @@ Public Class CardAndFirmwareTests
 
     ''' <summary>An AVEFW file as the firmware container makes it.</summary>
     Private Function FirmwareFile(ByVal uabc As String, ByVal hardwareRevision As Integer, ByVal partitionLength As Integer) As String
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "VALLATO.Tests.avefw")).FullName
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(TestFiles, "VALLATO.Tests.avefw")).FullName
         Dim part1 As String = Path.Combine(folder, "p1.bin"), part2 As String = Path.Combine(folder, "p2.bin")
         Dim name As String = Path.Combine(folder, uabc & "-" & hardwareRevision & "-" & partitionLength & ".avefw")
         File.WriteAllBytes(part1, Enumerable.Range(0, partitionLength).Select(Function(i) CByte(i * 7 And 255)).ToArray())
@@ -257,10 +257,8 @@ Public Class CardAndFirmwareTests
     ''' <summary>Reads the device in programming mode and opens its upgrade page.</summary>
     Private Function OpenUpgradePage() As VALLATO.frmFwUpgrade
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        ConnectToBus()
-        OpenProgrammingPanel()
-        Assert.True(WaitUntil(Function() main.modules.btnRead.Enabled))
-        Click(main.modules.btnRead)
+        ConnectLan()
+        ReadTheDeviceInProgrammingMode()
         Assert.True(WaitUntil(Function() main.details.lblUABC.Text = "002A" And main.modules.btnFwUpgradePageEntry.Visible))
         Click(main.modules.btnFwUpgradePageEntry)
         Assert.True(Eval(Function() main.fwUpgrade.Visible))
@@ -274,7 +272,7 @@ Public Class CardAndFirmwareTests
             WaitUntil(Function() Not page.bFwUpgradeRunning, 20000)
         End If
         Run(Sub() page.btnFwUplgradeDevProgExit.PerformClick())
-        DisconnectFromBus()
+        DisconnectLan()
     End Sub
 
     <Fact>
@@ -283,7 +281,7 @@ Public Class CardAndFirmwareTests
         Dim devices As String = Path.GetTempFileName()
         File.WriteAllText(devices, UpgradeDevices)
         Using gw As New Gateway("--devices """ & devices & """")
-            LogInAsService()
+            ServiceLogin()
             Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
             Try
                 Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())

@@ -10,20 +10,6 @@ Public Class ConnectionTests
 
     Private ReadOnly main As VALLATO.frmMainMDI = TheProgram.Main()
 
-    Private Function Text(ByVal index As Integer) As String
-        Return Eval(Function() main.getLanguageText(index, 255))
-    End Function
-
-    Private Sub Login(ByVal password As String)
-        Run(Sub() main.ConsoleToolStripMenuItem.PerformClick())
-        Assert.True(Eval(Function() main.password.Visible OrElse main.LoggedAveUser))
-        Run(Sub()
-                main.password.txPassWrd.Text = password
-                main.password.btnPassword.PerformClick()
-            End Sub)
-        Assert.False(Eval(Function() main.password.Visible))
-    End Sub
-
     ''' <summary>J2</summary>
     <Fact>
     Public Sub ConnectsOverLanChecksTheLinkAndDisconnects()
@@ -35,12 +21,12 @@ Public Class ConnectionTests
                     serial.chkRete.Checked = True
                 End Sub)
             Assert.Equal(2, CInt(Eval(Function() main.connectType)))
-            Assert.Equal(Text(356) & " 127.0.0.1", Eval(Function() serial.lblRete.Text))
+            Assert.Equal(LanguageText(356) & " 127.0.0.1", Eval(Function() serial.lblRete.Text))
             Assert.False(Eval(Function() serial.chkSeriale.Enabled OrElse serial.chkReteIOT.Enabled OrElse serial.txtIPAddress.Enabled))
             Assert.True(WaitUntil(Function() gw.Output.Contains("<- ABR|STM")))
 
             Click(serial.btnCheckLAN)
-            Assert.True(WaitUntil(Function() serial.lblBSAlink.Text = Text(423)), gw.Output)
+            Assert.True(WaitUntil(Function() serial.lblBSAlink.Text = LanguageText(423)), gw.Output)
             Assert.Contains("<- PONG", gw.Output)
 
             Run(Sub() serial.chkRete.Checked = False)
@@ -80,7 +66,7 @@ Public Class ConnectionTests
         Run(Sub() serial.chkUSBonly.Checked = False)
         Assert.Equal(2 + machinePorts, CInt(Eval(Function() serial.cmbPort.Items.Count)))
         Run(Sub() serial.chkUSBonly.Checked = True)
-        Assert.Equal({Text(54), "COM5 (USB)"}, Eval(Function() serial.cmbPort.Items.Cast(Of String)().ToArray()))
+        Assert.Equal({LanguageText(54), "COM5 (USB)"}, Eval(Function() serial.cmbPort.Items.Cast(Of String)().ToArray()))
 
         Run(Sub()
                 serial.cmbPort.SelectedIndex = 1
@@ -117,7 +103,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub ConnectsOverWebSocketFromTheIotTabAfterTheServiceLogin()
         Dim serial As VALLATO.frmSerial = main.serial
-        If Not Eval(Function() main.LoggedAveUser) Then Login("AveTools")
+        ServiceLogin()
         Using gw As New Gateway()
             Run(Sub()
                     serial.tbCommunication.SelectedTab = serial.tpbIOT
@@ -140,7 +126,7 @@ Public Class ConnectionTests
             Run(Sub() serial.chkReteIOT.Checked = False)
             Assert.Equal(0, CInt(Eval(Function() main.connectType)))
             Assert.True(Eval(Function() serial.chkRete.Enabled AndAlso serial.chkSeriale.Enabled AndAlso serial.txtIPAddressIOT.Enabled))
-            Assert.True(WaitUntil(Function() main.StripLabel3.Text = Text(191)))
+            Assert.True(WaitUntil(Function() main.StripLabel3.Text = LanguageText(191)))
             Run(Sub() serial.tbCommunication.SelectedTab = serial.tbpLAN)
         End Using
     End Sub
@@ -164,12 +150,12 @@ Public Class ConnectionTests
         Dim unlocked = Function() {main.LoggedAveUser, main.LoggedAlblUser, main.serial.GroupBox2.Visible, main.AveToolsToolStripMenuItem.Available,
                                    main.cardWizard.btnWriteCard.Enabled, main.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible, main.fwUpgrade.cboHWRev.Visible}
 
-        Login("avetools")
+        LogIn("avetools")
         Assert.Equal({False, False, False, False, False, False, False}, Eval(unlocked))
-        Login("AveAlb")
+        LogIn("AveAlb")
         Assert.Equal({False, True, False, False, True, False, False}, Eval(unlocked))
         Dim consoleShown As Boolean = CBool(Eval(Function() main.bConsoleVisible))
-        Login("AveTools")
+        LogIn("AveTools")
         Assert.Equal({True, True, True, True, True, True, True}, Eval(unlocked))
         Assert.True(Eval(Function() main.serial.lblReteIOT.Visible))
         Assert.NotEqual(IntPtr.Zero, Eval(Function() main.hWndConsole))
@@ -217,13 +203,13 @@ Public Class ConnectionTests
         Run(Sub() main.InformazioniMnu.PerformClick())
         Dim about As VALLATO.frmAbout = main.about
         Assert.True(Eval(Function() about.Visible))
-        Assert.Equal(Text(144) & " " & GetType(VALLATO.frmMainMDI).Assembly.GetName().Version.ToString(), Eval(Function() about.lblVersion.Text))
-        Assert.Equal(Text(331) & " 1.0", Eval(Function() about.lblVersionDB.Text))
+        Assert.Equal(LanguageText(144) & " " & GetType(VALLATO.frmMainMDI).Assembly.GetName().Version.ToString(), Eval(Function() about.lblVersion.Text))
+        Assert.Equal(LanguageText(331) & " 1.0", Eval(Function() about.lblVersionDB.Text))
         Dim garnoBex As String = FileVersionInfo.GetVersionInfo(Path.Combine(TheProgram.Folder, "GarnoBex.dll")).FileVersion
         Assert.False(String.IsNullOrEmpty(garnoBex))
         Assert.Equal("GarnoBex: " & garnoBex, Eval(Function() about.lblDllGarnoBex.Text))
         Assert.Equal("LibScralb Version: " & LibScralb.ScralbSerialManager.getVersion(), Eval(Function() about.lblDllScralb.Text))
-        Assert.Equal(Text(204) & " " & Eval(Function() main.modules.dgwPanels.Rows.Count), Eval(Function() about.lblNrOfDevices.Text))
+        Assert.Equal(LanguageText(204) & " " & Eval(Function() main.modules.dgwPanels.Rows.Count), Eval(Function() about.lblNrOfDevices.Text))
         Click(about.btnCloseW)
         Assert.False(Eval(Function() about.Visible))
     End Sub

@@ -47,7 +47,7 @@ Public Class DatabaseTests
     End Function
 
     Private Shared Function TempFile(ByVal extension As String) As String
-        Return Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & extension)
+        Return Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & extension)
     End Function
 
     ''' <summary>
@@ -55,21 +55,21 @@ Public Class DatabaseTests
     ''' log rows got. Returns those IDs.
     ''' </summary>
     Private Function ImportLogs(ByVal logPath As String, ByVal plantPath As String) As Integer()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         File.WriteAllLines(logPath, LogFile())
         Post(Sub() main.ImportaLOGMnu.PerformClick())
-        AnswerTheFileDialog(logPath)
+        AnswerFileDialog(logPath)
         Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) = 2))
         Dim ids As Integer() = {CInt(Scalar("SELECT MIN(ID) FROM LogMessaggi")), CInt(Scalar("SELECT MAX(ID) FROM LogMessaggi"))}
         File.WriteAllLines(plantPath, PlantFile(ids))
-        AnswerTheFileDialog(plantPath)
+        AnswerFileDialog(plantPath)
         Assert.True(WaitUntil(Function() CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")) = 3))
         Return ids
     End Function
 
     <Fact>
     Public Sub TheLogsImportedFromFilesAreExportedAsTheyWereAndDeletedAll()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim logIn As String = TempFile(".log"), plantIn As String = TempFile(".pln")
         Dim logOut As String = TempFile(".log"), plantOut As String = TempFile(".pln")
 
@@ -79,8 +79,8 @@ Public Class DatabaseTests
         Assert.Equal("442ABT4R2-2R V1 - Comando luci 2 relè", CStr(Scalar("SELECT DescrDispositivo FROM LogMessaggi WHERE ID = " & ids(0))))
 
         Post(Sub() main.EsportaLOGMnu.PerformClick())
-        AnswerTheFileDialog(logOut)
-        AnswerTheFileDialog(plantOut)
+        AnswerFileDialog(logOut)
+        AnswerFileDialog(plantOut)
         Assert.Equal(File.ReadAllLines(logIn), File.ReadAllLines(logOut))
         Assert.Equal(File.ReadAllLines(plantIn), File.ReadAllLines(plantOut))
 
@@ -97,14 +97,14 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub AFileWithoutTheLogHeaderIsRefusedAndTheLogIsLeftEmpty()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim wrong As String = TempFile(".log")
         File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
 
         Post(Sub() main.ImportaLOGMnu.PerformClick())
-        AnswerTheFileDialog(wrong)
+        AnswerFileDialog(wrong)
         Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dei dispositivi."))
-        AnswerTheFileDialog(wrong)
+        AnswerFileDialog(wrong)
         Assert.True(WaitUntil(Function() ShownMessage() = "Il file non contiene righe di log dell'impianto."))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM LogMessaggi")) + CLng(Scalar("SELECT COUNT(*) FROM LogImpianto")))
         PressOk()
@@ -112,7 +112,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub TheLogManagerListsTheProgrammedDevicesAndDeletesTheOneSelectedWhenConfirmed()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim ids As Integer() = ImportLogs(TempFile(".log"), TempFile(".pln"))
 
         Run(Sub() main.GestisciLOGmnu.PerformClick())
@@ -141,9 +141,9 @@ Public Class DatabaseTests
     ' J26: the frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
     <Fact>
     Public Sub StoredFramesAreShownPutBackInTheSnifferAndDeleted()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Run(Sub() main.CancellaMessaggiMnu.PerformClick())
                 Run(Sub() main.StripLabel2.PerformClick())
@@ -175,7 +175,7 @@ Public Class DatabaseTests
                 Assert.Equal(4, Eval(Function() main.messages.lstMsgV.Items.Count))
                 PressOk()
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -183,7 +183,7 @@ Public Class DatabaseTests
     ' J27: Rapporti, each report in the report window with its data.
     <Fact>
     Public Sub TheReportsShowTheProgrammedDevicesTheStoredFramesAndThePlantSummary()
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim report As VALLATO.frmReport = main.myReport
         ImportLogs(TempFile(".log"), TempFile(".pln"))
 

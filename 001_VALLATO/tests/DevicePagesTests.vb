@@ -167,7 +167,7 @@ Public Class DevicePagesTests
 
                 ' The luxmeter opens the measures at the sensor's address; the calibration makes it
                 ' report them.
-                Run(Sub() ClickOn(page.PictureBox2))
+                UserClick(page.PictureBox2)
                 Assert.True(Eval(Function() measures.Visible And measures.addH1.Value = 13 And measures.addL1.Value = 1))
                 Click(page.btnAB001RPLSecondPage)
                 Click(page.btnSensorCalibrationCommand)
@@ -276,7 +276,7 @@ Public Class DevicePagesTests
         Using gw As New Gateway()
             Try
                 ' The catalogue row of the IoT-like thermostat, opened without reading a device.
-                Connect()
+                ConnectLan()
                 OpenCatalogueRow("003D")
                 Assert.Equal(0, Eval(Function() main.modules.loadMode))
                 Click(main.modules.btnThermoIotPageOptionsPageEntry)
@@ -296,7 +296,7 @@ Public Class DevicePagesTests
     ''' </summary>
     Private Shared Sub ReadDevice(ByVal uid As Integer, ByVal uabc As String)
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Connect()
+        ConnectLan()
         Run(Sub()
                 If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
                 main.AveToolStripMenuItem.PerformClick()
@@ -314,41 +314,9 @@ Public Class DevicePagesTests
     ''' </summary>
     Private Shared Sub ReadDeviceInProgrammingMode(ByVal uabc As String)
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Connect()
-        OpenCatalogueRow(uabc)
-        Assert.True(WaitUntil(Function() main.modules.btnRead.Enabled))
-        Click(main.modules.btnRead)
+        ConnectLan()
+        ReadTheDeviceInProgrammingMode(uabc)
         Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.loadMode = 1), "device " & uabc & " not read")
-    End Sub
-
-    ''' <summary>Double-clicks the catalogue row of a device code, which opens the programming panel.</summary>
-    Private Shared Sub OpenCatalogueRow(ByVal code As String)
-        Dim grid As DataGridView = TheProgram.Main().modules.dgwPanels
-        Run(Sub()
-                Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = code)
-                grid.CurrentCell = row.Cells(0)
-                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
-                    New Object() {New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
-            End Sub)
-    End Sub
-
-    ''' <summary>Arguments for the bus stand-in: its device file with that device alone in programming mode.</summary>
-    Private Shared Function InProgrammingMode(ByVal deviceName As String) As String
-        Dim devices As String = Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "devices.txt")
-        Dim file As String = Path.Combine(Path.GetTempPath(), "devices-" & deviceName & ".txt")
-        IO.File.WriteAllLines(file, IO.File.ReadAllLines(devices).Select(Function(line) If(line.StartsWith("name=" & deviceName & " "), line & " prog=1", line.Replace(" prog=1", ""))))
-        Return "--devices """ & file & """"
-    End Function
-
-    ''' <summary>Types 127.0.0.1 on the LAN tab and ticks it, unless linked already.</summary>
-    Private Shared Sub Connect()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        If Eval(Function() main.connectType = 2) Then Return
-        Run(Sub()
-                main.serial.txtIPAddress.Text = "127.0.0.1"
-                main.serial.chkRete.Checked = True
-            End Sub)
-        Assert.True(WaitUntil(Function() main.connectType = 2), "no LAN link")
     End Sub
 
     ''' <summary>
@@ -363,16 +331,11 @@ Public Class DevicePagesTests
                     page.Hide()
                 Next
                 If main.advancedFunctions IsNot Nothing Then main.advancedFunctions.btnCloseAdv.PerformClick()
-                If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
-                main.serial.chkRete.Checked = False
-                main.modules.dgwPanels.CurrentCell = main.modules.dgwPanels.Rows(0).Cells(0)
             End Sub)
+        DisconnectLan()
+        Run(Sub() main.modules.dgwPanels.CurrentCell = main.modules.dgwPanels.Rows(0).Cells(0))
     End Sub
 
-    ''' <summary>A click on a control that is not a button (a picture).</summary>
-    Private Shared Sub ClickOn(ByVal control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
-    End Sub
 #End Region
 
 End Class

@@ -32,7 +32,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheIrReceiverIsFoundAndItsKeyTableWrittenAndReadBack()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim remote As VALLATO.frmRemote = OpenRemote()
             Try
                 Click(remote.btnSearch)
@@ -52,7 +52,7 @@ Public Class DeviceToolsTests
                 Assert.Equal("0 - " & LanguageText(285), Key(remote, 4))
             Finally
                 Run(Sub() remote.btnExit.PerformClick())
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -60,7 +60,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheDownloadStopsAtAKeyCodeThatIsNotTwoHexDigits()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim remote As VALLATO.frmRemote = OpenRemote()
             Try
                 Click(remote.btnSearch)
@@ -71,7 +71,7 @@ Public Class DeviceToolsTests
                 Assert.DoesNotContain("<- ABM|78", gw.Output)
             Finally
                 Run(Sub() remote.btnExit.PerformClick())
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -79,14 +79,14 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub WithoutAReceiverTheSearchLeavesUploadAndDownloadOff()
         Using gw As New Gateway(DevicesChanged("noIR", Function(line) If(line.StartsWith("name=RicevitoreIR "), "", line)))
-            ConnectTheStandIn()
+            ConnectLan()
             Dim remote As VALLATO.frmRemote = OpenRemote()
             Try
                 Click(remote.btnSearch)
                 Assert.Equal("? " & LanguageText(281) & " False False", Eval(Function() remote.lblAdd.Text & " " & remote.lblStatus.Text & " " & remote.btnUpload.Enabled & " " & remote.btnDownload.Enabled))
             Finally
                 Run(Sub() remote.btnExit.PerformClick())
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -112,12 +112,15 @@ Public Class DeviceToolsTests
                 TheProgram.Main().DALIfadeRate.Hide()
                 TheProgram.Main().DALIDimmerConf.Hide()
             End Sub)
-        DisconnectTheStandIn()
+        DisconnectLan()
     End Sub
 
     ''' <summary>Waits until the status read-out has filled the group list (16 groups, two lines each).</summary>
     Private Shared Sub WaitForStatus(ByVal lights As VALLATO.frmABLIGHT)
         Assert.True(WaitUntil(Function() lights.lstGroups.Items.Count = 32 And lights.lstConf.Items.Count = 64 And lights.btnStatus.Enabled, 20000), "no DALI status")
+        ' The buttons come back inside the program's timer tick, which goes on a moment: a user's next
+        ' click comes after it, when the tick can read the next answer.
+        Threading.Thread.Sleep(500)
     End Sub
 
     Private Shared Function Lines(ByVal list As ListBox) As String()
@@ -127,7 +130,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheDaliGatewayShowsItsLampsAndGroupsAndMovesALampToAnotherAddress()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim lights As VALLATO.frmABLIGHT = OpenLights()
             Try
                 Click(lights.btnStatus)
@@ -178,7 +181,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheInitialisationReadsTheNewAddressesAndTheLampCheckCommandsTheLamp()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim lights As VALLATO.frmABLIGHT = OpenLights()
             Try
                 Run(Sub() lights.cmbList.SelectedIndex = 0)
@@ -203,7 +206,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheSelectedScenesOfALampAreWrittenAndReadBack()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim lights As VALLATO.frmABLIGHT = OpenLights()
             Dim scenes As VALLATO.frmDALIscenes = TheProgram.Main().scenesDALI
             Try
@@ -241,7 +244,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheRgbwFadeRateAndDimmerDialogsWriteAndReadTheGateway()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim lights As VALLATO.frmABLIGHT = OpenLights()
             Dim main As VALLATO.frmMainMDI = TheProgram.Main()
             Try
@@ -316,7 +319,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub TheDimmerGroupsAreWrittenAndReadBack()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim dimmer As VALLATO.frmNewDimmer = OpenDimmerGroups(8, 1)
             Try
                 Run(Sub()
@@ -338,7 +341,7 @@ Public Class DeviceToolsTests
                 Assert.Equal("", CheckedGroups(dimmer))
             Finally
                 Run(Sub() dimmer.btnCloseW.PerformClick())
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -346,7 +349,7 @@ Public Class DeviceToolsTests
     <Fact>
     Public Sub WithoutADimmerAtTheAddressTheReadSaysNoAnswer()
         Using gw As New Gateway()
-            ConnectTheStandIn()
+            ConnectLan()
             Dim dimmer As VALLATO.frmNewDimmer = OpenDimmerGroups(8, 9)
             Try
                 Post(Sub() dimmer.btnRead.PerformClick())
@@ -355,42 +358,30 @@ Public Class DeviceToolsTests
                 Assert.Equal("", CheckedGroups(dimmer))
             Finally
                 Run(Sub() dimmer.btnCloseW.PerformClick())
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Try
         End Using
     End Sub
 #End Region
 
 #Region "J35 ABT4R2 instruction pictures"
-    ''' <summary>Opens a catalogue row (the programming panel) and presses Cerca Modulo.</summary>
-    Private Shared Sub ReadTheDeviceInProgrammingMode()
-        Dim modules As VALLATO.frmModules = TheProgram.Main().modules
-        Run(Sub()
-                Dim grid As DataGridView = modules.dgwPanels
-                grid.CurrentCell = grid.Rows(0).Cells(0)
-                GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))})
-            End Sub)
-        Assert.True(WaitUntil(Function() modules.btnRead.CanSelect))
-        Click(modules.btnRead)
-    End Sub
-
     <Fact>
     Public Sub TheAbt4r2InstructionPicturesShowWhenSuchADeviceAnswersARead()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim table As VALLATO.frmABT4R2 = main.DeviceImageTable
         Try
             Using gw As New Gateway()
-                ConnectTheStandIn()
+                ConnectLan()
                 ReadTheDeviceInProgrammingMode()
                 Assert.Equal("0424", Eval(Function() main.details.lblUABC.Text))
                 Assert.True(Eval(Function() table.Visible And table.pnlImageABT4R2.Visible And table.pboxImageABT4R2.Image IsNot Nothing))
                 Assert.Equal(LanguageText(557) & " " & LanguageText(556), Eval(Function() table.lblABT4R2ActualConfig.Text & " " & table.lblABT4R2InfoLine3.Text))
-                DisconnectTheStandIn()
+                DisconnectLan()
             End Using
 
             ' Another device in programming mode hides them.
-            Using gw As New Gateway(DevicesChanged("dali", Function(line) If(line.StartsWith("name=53AB-LIGHT2 "), line & " prog=1", line.Replace(" prog=1", ""))))
-                ConnectTheStandIn()
+            Using gw As New Gateway(InProgrammingMode("53AB-LIGHT2"))
+                ConnectLan()
                 ReadTheDeviceInProgrammingMode()
                 Assert.Equal("0044", Eval(Function() main.details.lblUABC.Text))
                 Assert.False(Eval(Function() table.Visible))
@@ -400,7 +391,7 @@ Public Class DeviceToolsTests
                     If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
                     table.Hide()
                 End Sub)
-            DisconnectTheStandIn()
+            DisconnectLan()
         End Try
     End Sub
 #End Region

@@ -13,7 +13,7 @@ Public Class DiscoveryTests
 
     ''' <summary>Opens the discovery window with an empty list and, unless complete, only the given family ticked.</summary>
     Private Shared Function OpenDiscovery(ByVal complete As Boolean, Optional ByVal family As String = "") As VALLATO.frmDiscover
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim discover As VALLATO.frmDiscover = main.discover
         Run(Sub()
                 main.ListaImpiantoMnu.PerformClick()
@@ -29,9 +29,9 @@ Public Class DiscoveryTests
 
     <Fact>
     Public Sub APartialScanListsTheDevicesOfTheTickedFamilyAndTheListIsSavedAsAcp()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearch.PerformClick())
@@ -48,24 +48,24 @@ Public Class DiscoveryTests
                 Assert.Equal(1, TimesTaken(gw, "ABR|HLT"))
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
 
-                Dim saved As String = Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & ".acp")
+                Dim saved As String = Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & ".acp")
                 Post(Sub() discover.tsmSave.PerformClick())
-                AnswerTheFileDialog(saved)
+                AnswerFileDialog(saved)
                 Dim border As String = "+-------------------------------------------------------------------------------------+"
                 Assert.Equal({border, "|                          A V E B U S   D E V I C E   I T E M S                      |", border,
                               border, found(0), border, found(1), found(2), border, found(3), border, border},
                              File.ReadAllLines(saved))
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub
 
     <Fact>
     Public Sub StopEndsAScanWithinTheFamilyBeingScanned()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(True)
                 Post(Sub() discover.tsmStartSearch.PerformClick())
@@ -76,16 +76,16 @@ Public Class DiscoveryTests
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub
 
     <Fact>
     Public Sub AUidScanListsTheDevicesOfTheTickedFamilyThatHaveAUid()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearchUid.PerformClick())
@@ -100,7 +100,7 @@ Public Class DiscoveryTests
                               " ...... Dispositivi trovati: 2 TIPO 3 ...... ",
                               " [ Ricerca interrotta ] "}, Rows(discover))
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub

@@ -39,14 +39,14 @@ Public Class FrameToolsTests
             Click(c.btnPlay)
             Assert.True(WaitUntil(Function() answers() = before + 1), "no answer in the sniffer")
             Assert.Null(ShownMessage())
-            Assert.Equal(1, Sent(gw, EcoTemperatures))
+            Assert.Equal(1, TimesTaken(gw, "ABM|" & EcoTemperatures))
 
             Click(c.btnPlayCont)
-            Assert.True(WaitUntil(Function() Sent(gw, EcoTemperatures) >= 4), "not sent continuously")
+            Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & EcoTemperatures) >= 4), "not sent continuously")
             Click(c.btnPlayCont)
-            Dim count As Integer = Sent(gw, EcoTemperatures)
+            Dim count As Integer = TimesTaken(gw, "ABM|" & EcoTemperatures)
             Thread.Sleep(1500)
-            Assert.Equal(count, Sent(gw, EcoTemperatures))
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & EcoTemperatures))
 
             Run(Sub()
                     c.Close()
@@ -122,19 +122,19 @@ Public Class FrameToolsTests
                 End Sub)
 
             Click(s.btnPlay)
-            Assert.True(WaitUntil(Function() Sent(gw, LightOff) = 1), "the sequence was not sent")
+            Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) = 1), "the sequence was not sent")
             Dim output As String = gw.Output
             Assert.True(output.IndexOf(LightOn) < output.IndexOf(EcoTemperatures) And output.IndexOf(EcoTemperatures) < output.IndexOf(LightOff))
             Assert.Contains("channel 1: OFF", output)
             Thread.Sleep(700)
-            Assert.Equal(1, Sent(gw, LightOn))
+            Assert.Equal(1, TimesTaken(gw, "ABM|" & LightOn))
 
             Click(s.btnPlayCont)
-            Assert.True(WaitUntil(Function() Sent(gw, LightOff) >= 3), "the sequence did not start again")
+            Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) >= 3), "the sequence did not start again")
             Click(s.btnPlayCont)
-            Dim count As Integer = Sent(gw, LightOn)
+            Dim count As Integer = TimesTaken(gw, "ABM|" & LightOn)
             Thread.Sleep(1000)
-            Assert.Equal(count, Sent(gw, LightOn))
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn))
 
             Run(Sub() s.btnExit.PerformClick())
             DisconnectLan()
@@ -145,7 +145,7 @@ Public Class FrameToolsTests
     Public Sub TheSequencerListIsEditedExportedAndImportedAndRefusesWhatIsNotAFrame()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim s As VALLATO.frmSequencer = main.sequencer
-        Dim file As String = Path.Combine(Path.GetTempPath(), "sequence-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim file As String = Path.Combine(TestFiles, "sequence-" & Guid.NewGuid().ToString("N") & ".txt")
         Run(Sub()
                 main.SequenziatoreFrameMnu.PerformClick()
                 s.btnClear.PerformClick()
@@ -169,7 +169,7 @@ Public Class FrameToolsTests
         Try
             Run(Sub() s.dlgSaveSequence.FileName = file)
             Post(Sub() s.btnExport.PerformClick())
-            AcceptFileDialog()
+            AnswerFileDialog()
             Assert.Equal(Items(s), IO.File.ReadAllLines(file))
 
             Run(Sub()
@@ -182,7 +182,7 @@ Public Class FrameToolsTests
             IO.File.AppendAllText(file, vbCrLf & "not a frame" & vbCrLf & "40 07 21 01 4E 03 FA BF" & vbCrLf)
             Run(Sub() s.dlgOpenSequence.FileName = file)
             Post(Sub() s.btnImport.PerformClick())
-            AcceptFileDialog()
+            AnswerFileDialog()
             Assert.True(WaitUntil(Function() ShownMessage() = main.getLanguageText(113)))
             Run(Sub() main.newMessageBoxClose())
             Assert.Equal({"48 07 21 01 7E C1 FB B5", "68 0B FF 01 F0 40 FF FF 01 00 FA AB", "40 07 21 01 4E 03 FA BF"}, Items(s))
@@ -204,15 +204,15 @@ Public Class FrameToolsTests
                     t.numL.Value = 1
                     t.btnTest.PerformClick()
                 End Sub)
-            Assert.True(WaitUntil(Function() Sent(gw, LightOff) = 1), "no OFF command")
+            Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) = 1), "no OFF command")
             Assert.True(gw.Output.IndexOf(LightOn) < gw.Output.IndexOf(LightOff))
             Assert.Contains("[addr 21 family 3 UABC 0424 UID 1A01] channel 1: ON", gw.Output)
             Assert.Contains("[addr 21 family 3 UABC 0424 UID 1A01] channel 1: OFF", gw.Output)
 
             Click(t.btnTest)
-            Dim count As Integer = Sent(gw, LightOn) + Sent(gw, LightOff)
+            Dim count As Integer = TimesTaken(gw, "ABM|" & LightOn) + TimesTaken(gw, "ABM|" & LightOff)
             Thread.Sleep(2000)
-            Assert.Equal(count, Sent(gw, LightOn) + Sent(gw, LightOff))
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn) + TimesTaken(gw, "ABM|" & LightOff))
             Assert.True(Eval(Function() t.cmbDevice.Enabled))
 
             Run(Sub() t.Close())
@@ -286,41 +286,9 @@ Public Class FrameToolsTests
     End Sub
 
 #Region "Steps"
-    Private Shared Sub ConnectLan()
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Run(Sub()
-                main.serial.tbCommunication.SelectedIndex = 1
-                main.serial.txtIPAddress.Text = "127.0.0.1"
-                main.serial.chkRete.Checked = True
-            End Sub)
-        Assert.True(WaitUntil(Function() main.connectType = 2 AndAlso main.serial.client IsNot Nothing AndAlso main.serial.client.Connected), "no LAN link")
-    End Sub
-
-    Private Shared Sub DisconnectLan()
-        Run(Sub() TheProgram.Main().serial.chkRete.Checked = False)
-    End Sub
-
-    ''' <summary>How many times the stand-in took this frame (hex, checksum included).</summary>
-    Private Shared Function Sent(ByVal gw As Gateway, ByVal frame As String) As Integer
-        Return gw.Output.Split(ChrW(10)).Count(Function(line) line.EndsWith("<- ABM|" & frame))
-    End Function
-
-    Private Shared Function ShownMessage() As String
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Return Eval(Function() If(main.MsgBox1.Visible, main.MsgBox1.lblMessage.Text, Nothing))
-    End Function
-
     Private Shared Function Items(ByVal s As VALLATO.frmSequencer) As String()
         Return Eval(Function() s.lstSequence.Items.Cast(Of String)().ToArray())
     End Function
-
-    ''' <summary>Presses Save/Open on the file dialog the program opened, on the name it was given.</summary>
-    Private Shared Sub AcceptFileDialog()
-        Dim dialog As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        Assert.True(WaitUntil(Function() dialog() IsNot Nothing), "no file dialog")
-        Run(Sub() CType(dialog().AcceptButton, Button).PerformClick())
-        Assert.True(WaitUntil(Function() dialog() Is Nothing), "the file dialog stayed open")
-    End Sub
 
     ''' <summary>The name of a 53ABAN02 function in the program's language (FunzPannelli, Pannello 60).</summary>
     Private Shared Function FunctionName(ByVal main As VALLATO.frmMainMDI, ByVal code As Integer) As String

@@ -29,12 +29,8 @@ Public Class IotAndUidTests
         Return Eval(Function() iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", columns.Select(Function(c) CStr(r.Cells(c).FormattedValue)))).ToArray())
     End Function
 
-    Private Shared Function LanguageText(ByVal id As Integer) As String
-        Return Eval(Function() TheProgram.Main().getLanguageText(id))
-    End Function
-
     Private Shared Function TempFile(ByVal name As String, ByVal content As Byte()) As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "IotAndUidTests")
+        Dim folder As String = Path.Combine(TestFiles, "IotAndUidTests")
         Directory.CreateDirectory(folder)
         Dim file As String = Path.Combine(folder, name)
         If content Is Nothing Then

@@ -13,7 +13,7 @@ Public Class ProgrammingTests
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim m As VALLATO.frmModules = main.modules, d As VALLATO.frmDetails = main.details
         Using gw As New Gateway()
-            ConnectToTheStandIn()
+            ConnectLan()
             Try
                 OpenCatalogueRow("0021")
                 Click(m.btnRead)
@@ -33,7 +33,7 @@ Public Class ProgrammingTests
                 Click(m.btnRead)
                 Assert.Equal("25 1 1 1 | 22 2 1 0", Eval(Function() Channels(m)))
             Finally
-                CloseAndDisconnect()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -55,7 +55,7 @@ Public Class ProgrammingTests
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim m As VALLATO.frmModules = main.modules, d As VALLATO.frmDetails = main.details
         Using gw As New Gateway(If(device = "442TCW", "", InProgrammingMode(device)))
-            ConnectToTheStandIn()
+            ConnectLan()
             Try
                 OpenCatalogueRow(code)
                 If device = "442TCW" Then
@@ -106,7 +106,7 @@ Public Class ProgrammingTests
                     Case "442TCW" : Assert.Equal("OFF relè", Eval(Function() d.lblBoxL5_442TCW.Text))
                 End Select
             Finally
-                CloseAndDisconnect()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -118,7 +118,7 @@ Public Class ProgrammingTests
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim d As VALLATO.frmDetails = main.details
         Using gw As New Gateway()
-            ConnectToTheStandIn()
+            ConnectLan()
             Try
                 OpenCatalogueRow("0035")
                 Dim key As New KeyPressEventArgs("G"c)
@@ -134,7 +134,7 @@ Public Class ProgrammingTests
                 Assert.Contains("<- ABM|680BFF01F04300222200", gw.Output)
                 Assert.DoesNotMatch("-> abm\|1\|68.{8}91", gw.Output)
             Finally
-                CloseAndDisconnect()
+                DisconnectLan()
             End Try
         End Using
     End Sub
@@ -146,10 +146,10 @@ Public Class ProgrammingTests
     Public Sub AnOfflineListIsSavedImportedAndOneStringIsSentAndAnswered()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim m As VALLATO.frmModules = main.modules, offline As VALLATO.frmProgOffline = main.progOffline
-        Dim file As String = Path.Combine(Path.GetTempPath(), "ProgrammingTests.prg")
+        Dim file As String = Path.Combine(TestFiles, "ProgrammingTests.prg")
         System.IO.File.Delete(file)
         Using gw As New Gateway()
-            ConnectToTheStandIn()
+            ConnectLan()
             Try
                 For Each item As String() In {New String() {"0424", "Luce sala", "Luce cucina"}, New String() {"0021", "Termostato bagno", ""}}
                     OpenCatalogueRow(item(0))
@@ -191,7 +191,7 @@ Public Class ProgrammingTests
                 Assert.Contains("<- ABM|68142101309904240202042101220200010100EEF1", gw.Output)
             Finally
                 Run(Sub() offline.Close())
-                CloseAndDisconnect()
+                DisconnectLan()
             End Try
         End Using
     End Sub

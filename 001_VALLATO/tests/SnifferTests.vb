@@ -16,19 +16,19 @@ Public Class SnifferTests
 
     ''' <summary>Opens the sniffer, shows its commands (a double click on the list) and empties the list.</summary>
     Private Shared Function OpenSniffer() As VALLATO.frmMessages
-        Dim main As VALLATO.frmMainMDI = Program()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim sniffer As VALLATO.frmMessages = main.messages
         Run(Sub() main.FrameCircolantiMnu.PerformClick())
-        RaiseOn(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
+        Raise(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
         Click(sniffer.btnPulisci)
         Return sniffer
     End Function
 
     <Fact>
     Public Sub TheFramesOfAReadAreListedDecodedAndTheListIsSavedAsText()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Dim sniffer As VALLATO.frmMessages = OpenSniffer()
                 ReadTheDeviceInProgrammingMode()
@@ -39,9 +39,9 @@ Public Class SnifferTests
                 Assert.Matches("^Da Tipo 3 a Tipo 0 \(.*\) - PROGRAMMING INFO \(PARAMETERS STORED DATA\)$", listed(0))
                 Assert.Matches("^Da Tipo 0 a Tipo F \(.*\) - PROGRAMMING DISCOVERY", listed(2))
 
-                Dim saved As String = Path.Combine(Path.GetTempPath(), "vallato-" & Guid.NewGuid().ToString("N") & ".txt")
+                Dim saved As String = Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & ".txt")
                 Post(Sub() sniffer.btnSaveList.PerformClick())
-                AnswerTheFileDialog(saved)
+                AnswerFileDialog(saved)
                 Assert.True(WaitUntil(Function() ShownMessage() IsNot Nothing AndAlso ShownMessage().StartsWith("Il file " & saved)))
                 PressOk()
                 Dim lines As String() = File.ReadAllLines(saved)
@@ -50,16 +50,16 @@ Public Class SnifferTests
                 Assert.Contains(lines, Function(l) l.Contains("$00 |") AndAlso l.EndsWith(" 1 |"))
                 Assert.Contains(lines, Function(l) l.Contains("$21 |") AndAlso l.EndsWith(" 1 |"))
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub
 
     <Fact>
     Public Sub TheFiltersAndTheLegendListOnlyTheChosenFrames()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Dim sniffer As VALLATO.frmMessages = OpenSniffer()
             Try
                 ' Filter on, every box emptied but the sender address.
@@ -74,9 +74,9 @@ Public Class SnifferTests
                 Assert.Equal(Answer, Rows(sniffer).Single(Function(r) Not r.StartsWith("Da ")))
 
                 ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
-                RaiseOn(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
+                Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
                 Assert.True(Eval(Function() sniffer.grpLegendaMsg.Visible))
-                RaiseOn(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
+                Raise(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
                 Assert.Equal("F", Eval(Function() sniffer.fltTyp.Text))
                 Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
                 Click(sniffer.btnPulisci)
@@ -84,7 +84,7 @@ Public Class SnifferTests
                 Assert.Empty(Rows(sniffer))
             Finally
                 Click(sniffer.btnCloseW)
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
             ' Closing the window clears the filters.
             Assert.Equal("", Eval(Function() sniffer.fltSendAdd.Text & sniffer.fltTyp.Text))
@@ -93,9 +93,9 @@ Public Class SnifferTests
 
     <Fact>
     Public Sub TheChosenFrameIsSentOnceOrContinuouslyUntilStopped()
-        Program()
+        TheProgram.Main()
         Using gw As New Gateway()
-            ConnectOverLan()
+            ConnectLan()
             Try
                 Dim sniffer As VALLATO.frmMessages = OpenSniffer()
                 ReadTheDeviceInProgrammingMode()
@@ -116,7 +116,7 @@ Public Class SnifferTests
                 Threading.Thread.Sleep(1500)
                 Assert.Equal(sent, TimesTaken(gw, "ABM|6807FF00F089FCEC"))
             Finally
-                DisconnectFromLan()
+                DisconnectLan()
             End Try
         End Using
     End Sub

@@ -23,6 +23,18 @@ Public Module TheProgram
         End Get
     End Property
 
+    ''' <summary>
+    ''' The folder of the files a run writes and opens through the program's dialogs, emptied at the
+    ''' start of a run: Mono's file dialogs open in the folder they last used and list it whole, which
+    ''' takes minutes in a crowded temp folder.
+    ''' </summary>
+    Public ReadOnly TestFiles As String = EmptyFolder(Path.Combine(Folder, "test-files"))
+
+    Private Function EmptyFolder(ByVal name As String) As String
+        If Directory.Exists(name) Then Directory.Delete(name, True)
+        Return Directory.CreateDirectory(name).FullName
+    End Function
+
     ''' <summary>The main window, started on first use.</summary>
     Public Function Main() As VALLATO.frmMainMDI
         SyncLock startLock
@@ -63,10 +75,15 @@ Public Module TheProgram
         Return VALLATO.MyGlobalVariables.globalForm
     End Function
 
-    ''' <summary>Runs an action on the program's UI thread.</summary>
+    ''' <summary>Runs an action on the program's UI thread; fails when it has not ended in two minutes (a dialog nobody answers).</summary>
     Public Sub Run(ByVal action As Action)
-        Main().Invoke(action)
+        Ended(Main().BeginInvoke(action))
     End Sub
+
+    Private Function Ended(ByVal pending As IAsyncResult) As Object
+        If Not pending.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("the program's window did not answer")
+        Return Main().EndInvoke(pending)
+    End Function
 
     ''' <summary>Starts an action on the UI thread without waiting (for one that opens a modal dialog).</summary>
     Public Sub Post(ByVal action As Action)
@@ -74,7 +91,7 @@ Public Module TheProgram
     End Sub
 
     Public Function Eval(Of T)(ByVal func As Func(Of T)) As T
-        Return CType(Main().Invoke(func), T)
+        Return CType(Ended(Main().BeginInvoke(func)), T)
     End Function
 
     ''' <summary>Waits while the program works, until the condition (read on the UI thread) holds.</summary>

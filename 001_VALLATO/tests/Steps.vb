@@ -1,0 +1,170 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' What a user does around the jobs, shared by the tests: the LAN link to the bus stand-in, the
+''' service login, a catalogue row opened and the device in programming mode read, the program's
+''' file dialogs and message boxes answered, a click on a control that has no PerformClick.
+''' </summary>
+Public Module Steps
+
+    ''' <summary>Types 127.0.0.1 on the LAN tab, ticks it and waits for the link and the read button.</summary>
+    Public Sub ConnectLan()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub()
+                main.serial.tbCommunication.SelectedIndex = 1
+                main.serial.txtIPAddress.Text = "127.0.0.1"
+                main.serial.chkRete.Checked = True
+            End Sub)
+        Assert.True(WaitUntil(Function() main.connectType = 2 AndAlso main.serial.client IsNot Nothing AndAlso main.serial.client.Connected AndAlso main.modules.btnRead.Enabled), "no LAN link")
+    End Sub
+
+    ''' <summary>Closes the programming panel, unticks the LAN tab and waits for the link to close.</summary>
+    Public Sub DisconnectLan()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub()
+                If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
+                main.serial.chkRete.Checked = False
+            End Sub)
+        WaitUntil(Function() main.connectType = 0)
+    End Sub
+
+    ''' <summary>The service login ("AveTools"), once.</summary>
+    Public Sub ServiceLogin()
+        If Not Eval(Function() TheProgram.Main().LoggedAveUser) Then LogIn("AveTools")
+        Assert.True(Eval(Function() TheProgram.Main().LoggedAveUser))
+    End Sub
+
+    ''' <summary>Opens the password window from the menu, types the password and confirms it.</summary>
+    Public Sub LogIn(ByVal password As String)
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() main.ConsoleToolStripMenuItem.PerformClick())
+        Assert.True(Eval(Function() main.password.Visible OrElse main.LoggedAveUser))
+        Run(Sub()
+                main.password.txPassWrd.Text = password
+                main.password.btnPassword.PerformClick()
+            End Sub)
+        Assert.False(Eval(Function() main.password.Visible))
+    End Sub
+
+    Public Function LanguageText(ByVal id As Integer) As String
+        Return Eval(Function() TheProgram.Main().getLanguageText(id, 255))
+    End Function
+
+    ''' <summary>Double-clicks the catalogue row of a device code, which opens the programming panel.</summary>
+    Public Sub OpenCatalogueRow(ByVal code As String)
+        Dim grid As DataGridView = TheProgram.Main().modules.dgwPanels
+        Run(Sub()
+                Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("CodAVEBusHex").FormattedValue.ToString() = code)
+                grid.CurrentCell = row.Cells(0)
+                Raise(grid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, row.Index, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the device the stand-in has in programming mode, as its programming button makes it: a
+    ''' catalogue row (by default the stand-in's 442ABT4R2-2R, 0424), then "Cerca Modulo".
+    ''' </summary>
+    Public Sub ReadTheDeviceInProgrammingMode(Optional ByVal code As String = "0424")
+        Dim modules As VALLATO.frmModules = TheProgram.Main().modules
+        OpenCatalogueRow(code)
+        Assert.True(WaitUntil(Function() modules.btnRead.Enabled))
+        Click(modules.btnRead)
+    End Sub
+
+    ''' <summary>
+    ''' Arguments for the bus stand-in: its device file with each line changed by the function.
+    ''' </summary>
+    Public Function DevicesChanged(ByVal name As String, ByVal change As Func(Of String, String)) As String
+        Dim standIn As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "devices.txt"))
+        Dim file As String = Path.Combine(TestFiles, "devices-" & name & ".txt")
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(standIn).Select(change))
+        Return "--devices """ & file & """"
+    End Function
+
+    ''' <summary>Arguments for the bus stand-in: its device file with the named device alone in programming mode.</summary>
+    Public Function InProgrammingMode(ByVal deviceName As String) As String
+        Return DevicesChanged(deviceName, Function(line) If(line.StartsWith("name=" & deviceName & " "), line & " prog=1", line.Replace(" prog=1", "")))
+    End Function
+
+    ''' <summary>How many times the stand-in took a packet (its "&lt;- " lines).</summary>
+    Public Function TimesTaken(ByVal gw As Gateway, ByVal packet As String) As Integer
+        Return gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("<- " & packet))
+    End Function
+
+    ''' <summary>
+    ''' Answers the open or save dialog the program shows (Mono's dialog form): types the file name,
+    ''' or keeps the one the program gave when it is Nothing, and presses Save/Open.
+    ''' </summary>
+    Public Sub AnswerFileDialog(Optional ByVal file As String = Nothing)
+        Dim dialog As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.AcceptButton IsNot Nothing AndAlso f.Visible AndAlso f.GetType().FullName <> MessageBoxForm)
+        ' Mono's dialog opens in the folder it last used, else the desktop; when that folder is gone it
+        ' first says so in a message box.
+        Assert.True(WaitUntil(Function()
+                                  For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().FullName = MessageBoxForm).ToList()
+                                      box.Controls.OfType(Of Button)().First().PerformClick()
+                                  Next
+                                  Return dialog() IsNot Nothing
+                              End Function), "no file dialog")
+        Dim shown As Form = Eval(dialog)
+        Dim nameBox As Control = Eval(Function() AllControls(shown).First(Function(c) TypeOf c Is ListControl AndAlso CObj(c).DropDownStyle = ComboBoxStyle.DropDown))
+        Run(Sub()
+                If file IsNot Nothing Then nameBox.Text = file
+                shown.AcceptButton.PerformClick()
+            End Sub)
+        ' The same dialog may open again at once for the next file, with its own name.
+        Assert.True(WaitUntil(Function() Not shown.Visible OrElse (file IsNot Nothing AndAlso nameBox.Text <> file)), "the file dialog stayed open")
+    End Sub
+
+    Private Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each grandChild As Control In AllControls(child)
+                Yield grandChild
+            Next
+        Next
+    End Function
+
+    Private Const MessageBoxForm As String = "System.Windows.Forms.MessageBox+MessageBoxForm"
+
+    ''' <summary>
+    ''' Waits for a message box (Mono's own window, shown from any thread), presses its first button
+    ''' and returns the message it showed.
+    ''' </summary>
+    Public Function CloseMessageBox() As String
+        Dim box As Form = Nothing
+        Assert.True(WaitUntil(Function()
+                                  box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().FullName = MessageBoxForm)
+                                  Return box IsNot Nothing
+                              End Function), "no message box")
+        Dim message As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+        box.Invoke(Sub() box.Controls.OfType(Of Button)().First().PerformClick())
+        Return message
+    End Function
+
+    ''' <summary>The text of the program's message box (frmMainMDI.MsgBox1) while it is shown, else Nothing.</summary>
+    Public Function ShownMessage() As String
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Return Eval(Function() If(main.MsgBox1.Visible, main.MsgBox1.lblMessage.Text, Nothing))
+    End Function
+
+    ''' <summary>Presses OK on the program's message box.</summary>
+    Public Sub PressOk()
+        Click(TheProgram.Main().MsgBox1.btnOk)
+    End Sub
+
+    ''' <summary>Calls a control's protected On... method, as the user's click, key or choice does.</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal args As EventArgs)
+        Dim target As Type = control.GetType()
+        Do Until target.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) IsNot Nothing
+            target = target.BaseType
+        Loop
+        target.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(control, {args})
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick (a picture, a label) the way the mouse does.</summary>
+    Public Sub UserClick(ByVal control As Control)
+        Run(Sub() Raise(control, "OnClick", EventArgs.Empty))
+    End Sub
+
+End Module
