@@ -152,27 +152,27 @@ Public Class DatabaseTests
                 Run(Sub() main.StripLabel2.PerformClick())
                 Assert.Equal("Memorizza i messaggi intercettati", Eval(Function() main.StripLabel2.Text))
                 ReadTheDeviceInProgrammingMode()
-                Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM Sniffer")))
+                Assert.Equal(3L, CLng(Scalar("SELECT COUNT(*) FROM Sniffer")))
                 Assert.Equal("68 07 FF 00 F0 89 FC EC|68 07 FF 00 F0|89|FC EC|00|FF|0D|8", CStr(Scalar("SELECT Stringa || '|' || Header || '|' || Dati || '|' || CRC || '|' || EmitterA || '|' || DestinationA || '|' || TipoMsg || '|' || Lunghezza FROM Sniffer ORDER BY IDMsg LIMIT 1")))
 
                 ' Database > Salva Messaggi shows them.
                 Run(Sub() main.MessaggiIntercettati.PerformClick())
                 Assert.True(Eval(Function() main.myReport.Visible))
-                Assert.Equal("2 AVEBus Frames in DB", Eval(Function() main.myReport.lblMessagesInDB.Text))
+                Assert.Equal("3 AVEBus Frames in DB", Eval(Function() main.myReport.lblMessagesInDB.Text))
                 Assert.Contains("68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", Eval(Function() main.myReport.txtMessages.Text))
                 Click(main.myReport.btnClose)
 
                 Run(Sub() main.ImportaMessaggiMnu.PerformClick())
-                Assert.Equal({"68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", "68 07 FF 00 F0 89 FC EC"},
+                Assert.Equal({"68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", "68 0D 00 21 03 42 1A 01 04 24 17 01 F5 41", "68 07 FF 00 F0 89 FC EC"},
                              Eval(Function() main.messages.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(t) t.StartsWith("68")).ToArray()))
 
                 Run(Sub() main.CancellaMessaggiMnu.PerformClick())
-                Assert.Equal("Righe cancellate: 2 messaggi memorizzati", ShownMessage())
+                Assert.Equal("Righe cancellate: 3 messaggi memorizzati", ShownMessage())
                 Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM Sniffer")))
                 ' Nothing stored: the sniffer list is left as it is.
                 Run(Sub() main.ImportaMessaggiMnu.PerformClick())
                 Assert.Equal("Non vi sono messaggi memorizzati.", ShownMessage())
-                Assert.Equal(4, Eval(Function() main.messages.lstMsgV.Items.Count))
+                Assert.Equal(6, Eval(Function() main.messages.lstMsgV.Items.Count))
                 PressOk()
             Finally
                 DisconnectLan()

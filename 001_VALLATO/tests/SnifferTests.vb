@@ -9,6 +9,8 @@ Public Class SnifferTests
 
     Private Const Request As String = "68 07 FF 00 F0 89 FC EC"
     Private Const Answer As String = "68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB"
+    ''' <summary>The device has a UID: it sends its UID information before its parameters.</summary>
+    Private Const UidAnswer As String = "68 0D 00 21 03 42 1A 01 04 24 17 01 F5 41"
 
     Private Shared Function Rows(ByVal sniffer As VALLATO.frmMessages) As String()
         Return Eval(Function() sniffer.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
@@ -35,9 +37,9 @@ Public Class SnifferTests
 
                 ' Newest first, each frame under its decoded sender, destination and meaning.
                 Dim listed As String() = Rows(sniffer)
-                Assert.Equal({Answer, Request}, {listed(1), listed(3)})
+                Assert.Equal({Answer, UidAnswer, Request}, {listed(1), listed(3), listed(5)})
                 Assert.Matches("^Da Tipo 3 a Tipo 0 \(.*\) - PROGRAMMING INFO \(PARAMETERS STORED DATA\)$", listed(0))
-                Assert.Matches("^Da Tipo 0 a Tipo F \(.*\) - PROGRAMMING DISCOVERY", listed(2))
+                Assert.Matches("^Da Tipo 0 a Tipo F \(.*\) - PROGRAMMING DISCOVERY", listed(4))
 
                 Dim saved As String = Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & ".txt")
                 Post(Sub() sniffer.btnSaveList.PerformClick())
@@ -45,10 +47,10 @@ Public Class SnifferTests
                 Assert.True(WaitUntil(Function() ShownMessage() IsNot Nothing AndAlso ShownMessage().StartsWith("Il file " & saved)))
                 PressOk()
                 Dim lines As String() = File.ReadAllLines(saved)
-                Assert.Equal(listed, lines.Skip(3).Take(4))
-                ' The count of frames by sender address: one from the PC (00), one from the device (21).
+                Assert.Equal(listed, lines.Skip(3).Take(6))
+                ' The count of frames by sender address: one from the PC (00), two from the device (21).
                 Assert.Contains(lines, Function(l) l.Contains("$00 |") AndAlso l.EndsWith(" 1 |"))
-                Assert.Contains(lines, Function(l) l.Contains("$21 |") AndAlso l.EndsWith(" 1 |"))
+                Assert.Contains(lines, Function(l) l.Contains("$21 |") AndAlso l.EndsWith(" 2 |"))
             Finally
                 DisconnectLan()
             End Try
@@ -71,7 +73,7 @@ Public Class SnifferTests
                         sniffer.fltSendAdd.Text = "21"
                     End Sub)
                 ReadTheDeviceInProgrammingMode()
-                Assert.Equal(Answer, Rows(sniffer).Single(Function(r) Not r.StartsWith("Da ")))
+                Assert.Equal({Answer, UidAnswer}, Rows(sniffer).Where(Function(r) Not r.StartsWith("Da ")))
 
                 ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
                 Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)

@@ -77,9 +77,10 @@ Public Module TheProgram
 
     ''' <summary>Runs an action on the program's UI thread; fails when it has not ended in two minutes (a dialog nobody answers).</summary>
     Public Sub Run(ByVal action As Action)
-        Ended(Main().BeginInvoke(action))
+        If Main().InvokeRequired Then Ended(Main().BeginInvoke(action)) Else action()
     End Sub
 
+    ''' <summary>Waits for a call handed to the UI thread (on that thread itself a call runs at once).</summary>
     Private Function Ended(ByVal pending As IAsyncResult) As Object
         If Not pending.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("the program's window did not answer")
         Return Main().EndInvoke(pending)
@@ -91,6 +92,7 @@ Public Module TheProgram
     End Sub
 
     Public Function Eval(Of T)(ByVal func As Func(Of T)) As T
+        If Not Main().InvokeRequired Then Return func()
         Return CType(Ended(Main().BeginInvoke(func)), T)
     End Function
 
