@@ -361,7 +361,8 @@ Public Class IotAndUidTests
             Try
                 Click(iot.btnRNSearch)
                 Assert.Equal("IP: 127.0.0.1 - MAC: A0B1C2D3E402 - Name: RelayRN" & vbCrLf, CloseMessageBox())
-                Assert.Contains("udp <- ALL from 127.0.0.1:3000", gw.Output)
+                ' The stand-in's output comes through a pipe, a moment after its answer.
+                Assert.True(WaitUntil(Function() gw.Output.Contains("udp <- ALL from 127.0.0.1:3000")), gw.Output)
             Finally
                 Click(iot.btnIotPgClose)
             End Try
