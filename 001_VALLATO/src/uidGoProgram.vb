@@ -55,9 +55,10 @@ Public Class UidGoProgram
     End Sub
 
     Private Sub _threadGoProgram()
-        startGoProgram(myUid)
+        ' Waiting before the frame leaves, as uidModify does: an answer read at once is not missed.
         MessageWaitingFlag = True
         uidGoProgramOperationResult = uidGoProgramResult.ATTESA_RISPOSTA
+        startGoProgram(myUid)
         While 1 = 1
             'infinite loop until respons or time out
             Thread.Sleep(100)

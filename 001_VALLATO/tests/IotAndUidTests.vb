@@ -361,8 +361,9 @@ Public Class IotAndUidTests
             Try
                 Click(iot.btnRNSearch)
                 Assert.Equal("IP: 127.0.0.1 - MAC: A0B1C2D3E402 - Name: RelayRN" & vbCrLf, CloseMessageBox())
+                ' From the setting's local port, on the address the program takes for the machine's own.
                 ' The stand-in's output comes through a pipe, a moment after its answer.
-                Assert.True(WaitUntil(Function() gw.Output.Contains("udp <- ALL from 127.0.0.1:3000")), gw.Output)
+                Assert.True(WaitUntil(Function() Text.RegularExpressions.Regex.IsMatch(gw.Output, "udp <- ALL from [0-9.]+:3000")), gw.Output)
             Finally
                 Click(iot.btnIotPgClose)
             End Try
