@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' J2-J6, J28-J30: the connection panel (LAN, serial port, WebSocket), the service login, the
@@ -191,10 +190,7 @@ Public Class ConnectionTests
     End Sub
 
     Private Function StoredLanguage() As String
-        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
-            db.Open()
-            Return CStr(New SqliteCommand("SELECT Parametro FROM InitConf WHERE ID = 1", db).ExecuteScalar())
-        End Using
+        Return CStr(Scalar("SELECT Parametro FROM InitConf WHERE ID = 1"))
     End Function
 
     ''' <summary>J28</summary>

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' J25 device and plant logs, J26 stored bus frames, J27 reports: the Database and Rapporti menus
@@ -37,13 +36,6 @@ Public Class DatabaseTests
                 Row(plantWidths, {idLogs(0).ToString(), "14/12/2026 10:00:00", "442ABT4R2", "22", "2", "2", "Luce", "Tempo 1", "Modo 0", "", "", "", "", "Luci cucina", "68 1A 21 01 03 99 04 24 02 02 04 21 01 22 02 00 01 01 00"}),
                 Row(plantWidths, {idLogs(1).ToString(), "14/12/2026 10:05:00", "44xABTM03B", "31", "1", "1", "Termostato", "Inverno", "", "", "", "", "", "Camera", "68 0D 31 01 06 99 00 21 01 02 01 31 01 00"}),
                 Border(plantWidths)}
-    End Function
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
-            db.Open()
-            Return New SqliteCommand(sql, db).ExecuteScalar()
-        End Using
     End Function
 
     Private Shared Function TempFile(ByVal extension As String) As String
@@ -164,7 +156,7 @@ Public Class DatabaseTests
 
                 Run(Sub() main.ImportaMessaggiMnu.PerformClick())
                 Assert.Equal({"68 14 00 21 03 91 04 24 02 02 04 21 01 22 02 00 01 01 00 EE BB", "68 0D 00 21 03 42 1A 01 04 24 17 01 F5 41", "68 07 FF 00 F0 89 FC EC"},
-                             Eval(Function() main.messages.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(t) t.StartsWith("68")).ToArray()))
+                             Rows(main.messages.lstMsgV).Where(Function(t) t.StartsWith("68")))
 
                 Run(Sub() main.CancellaMessaggiMnu.PerformClick())
                 Assert.Equal("Righe cancellate: 3 messaggi memorizzati", ShownMessage())

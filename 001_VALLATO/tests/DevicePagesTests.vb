@@ -297,15 +297,9 @@ Public Class DevicePagesTests
     Private Shared Sub ReadDevice(ByVal uid As Integer, ByVal uabc As String)
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         ConnectLan()
-        Run(Sub()
-                If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick()
-                main.AveToolStripMenuItem.PerformClick()
-                main.advancedFunctions.lvwFunctionType.SelectedIndex = 1
-                main.advancedFunctions.numCmd1.Value = uid
-                main.advancedFunctions.numCmd2.Value = 1
-            End Sub)
-        Click(main.advancedFunctions.btnPlayAdv)
-        Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.grpProgrammazione.Visible And main.advancedFunctions.btnPlayAdv.Visible), "device " & uabc & " not read")
+        Run(Sub() If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick())
+        GoProgram(OpenAdvancedFunctions(), uid, 1)
+        Assert.True(WaitUntil(Function() main.details.lblUABC.Text = uabc And main.modules.grpProgrammazione.Visible), "device " & uabc & " not read")
     End Sub
 
     ''' <summary>

@@ -123,10 +123,6 @@ Public Class DeviceToolsTests
         Threading.Thread.Sleep(500)
     End Sub
 
-    Private Shared Function Lines(ByVal list As ListBox) As String()
-        Return Eval(Function() list.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
-    End Function
-
     <Fact>
     Public Sub TheDaliGatewayShowsItsLampsAndGroupsAndMovesALampToAnotherAddress()
         Using gw As New Gateway()

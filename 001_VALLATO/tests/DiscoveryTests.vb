@@ -7,10 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class DiscoveryTests
 
-    Private Shared Function Rows(ByVal discover As VALLATO.frmDiscover) As String()
-        Return Eval(Function() discover.lstPlantDevices.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-    End Function
-
     ''' <summary>Opens the discovery window with an empty list and, unless complete, only the given family ticked.</summary>
     Private Shared Function OpenDiscovery(ByVal complete As Boolean, Optional ByVal family As String = "") As VALLATO.frmDiscover
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -38,7 +34,7 @@ Public Class DiscoveryTests
                 Assert.True(WaitUntil(Function() Not discover.tsmStartSearch.Enabled))
                 Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 60000))
 
-                Dim found As String() = Rows(discover)
+                Dim found As String() = Rows(discover.lstPlantDevices)
                 Assert.Equal({" [ 03 ] [ TIPO 3 ] ",
                               " +-- [ ADD: C1 ] [ 53AB-LIGHT2 ] [ FW AVE 2.32 - FW DALI 1 ] [ RAW: 180A01C10302010220F814 ]",
                               " ...... Dispositivi trovati: 1 TIPO 3 ...... ",
@@ -72,7 +68,7 @@ Public Class DiscoveryTests
                 Assert.True(WaitUntil(Function() discover.lstPlantDevices.Items.Count = 1))
                 Run(Sub() discover.tsmStopSearch.PerformClick())
                 Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 10000))
-                Assert.Equal({" [ 03 ] [ TIPO 3 ] ", " [ Ricerca interrotta ] "}, Rows(discover))
+                Assert.Equal({" [ 03 ] [ TIPO 3 ] ", " [ Ricerca interrotta ] "}, Rows(discover.lstPlantDevices))
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
             Finally
@@ -98,7 +94,7 @@ Public Class DiscoveryTests
                               "+-- [ ADD: 21 ] [ UABC: 0424 ] [ TYPE: 442ABT4R2-2R V1    ][ UID: 1A01 ] [ REV. 23 ] ",
                               "+-- [ ADD: C1 ] [ UABC: 0044 ] [ TYPE: 53AB-LIGHT2        ][ UID: 1A09 ] [ REV. 2 ] ",
                               " ...... Dispositivi trovati: 2 TIPO 3 ...... ",
-                              " [ Ricerca interrotta ] "}, Rows(discover))
+                              " [ Ricerca interrotta ] "}, Rows(discover.lstPlantDevices))
             Finally
                 DisconnectLan()
             End Try

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Threading
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' J12-J16, the device tools of Funzioni Avanzate: frame composer, frame sequencer, actuator test,
@@ -164,19 +163,19 @@ Public Class FrameToolsTests
             End Sub)
         Assert.Equal(main.getLanguageText(113), ShownMessage())
         Run(Sub() main.newMessageBoxClose())
-        Assert.Equal({"48 07 21 01 7E C1 FB B5", "68 0B FF 01 F0 40 FF FF 01 00 FA AB"}, Items(s))
+        Assert.Equal({"48 07 21 01 7E C1 FB B5", "68 0B FF 01 F0 40 FF FF 01 00 FA AB"}, Lines(s.lstSequence))
 
         Try
             Run(Sub() s.dlgSaveSequence.FileName = file)
             Post(Sub() s.btnExport.PerformClick())
             AnswerFileDialog()
-            Assert.Equal(Items(s), IO.File.ReadAllLines(file))
+            Assert.Equal(Lines(s.lstSequence), IO.File.ReadAllLines(file))
 
             Run(Sub()
                     s.lstSequence.SelectedIndex = 0
                     s.btnDeleteMsg.PerformClick()
                 End Sub)
-            Assert.Equal({"68 0B FF 01 F0 40 FF FF 01 00 FA AB"}, Items(s))
+            Assert.Equal({"68 0B FF 01 F0 40 FF FF 01 00 FA AB"}, Lines(s.lstSequence))
 
             ' A line that is not a frame is left out with a warning; blank lines are skipped.
             IO.File.AppendAllText(file, vbCrLf & "not a frame" & vbCrLf & "40 07 21 01 4E 03 FA BF" & vbCrLf)
@@ -185,7 +184,7 @@ Public Class FrameToolsTests
             AnswerFileDialog()
             Assert.True(WaitUntil(Function() ShownMessage() = main.getLanguageText(113)))
             Run(Sub() main.newMessageBoxClose())
-            Assert.Equal({"48 07 21 01 7E C1 FB B5", "68 0B FF 01 F0 40 FF FF 01 00 FA AB", "40 07 21 01 4E 03 FA BF"}, Items(s))
+            Assert.Equal({"48 07 21 01 7E C1 FB B5", "68 0B FF 01 F0 40 FF FF 01 00 FA AB", "40 07 21 01 4E 03 FA BF"}, Lines(s.lstSequence))
         Finally
             IO.File.Delete(file)
             Run(Sub() s.btnExit.PerformClick())
@@ -286,19 +285,10 @@ Public Class FrameToolsTests
     End Sub
 
 #Region "Steps"
-    Private Shared Function Items(ByVal s As VALLATO.frmSequencer) As String()
-        Return Eval(Function() s.lstSequence.Items.Cast(Of String)().ToArray())
-    End Function
-
     ''' <summary>The name of a 53ABAN02 function in the program's language (FunzPannelli, Pannello 60).</summary>
     Private Shared Function FunctionName(ByVal main As VALLATO.frmMainMDI, ByVal code As Integer) As String
-        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
-            db.Open()
-            Dim language As String = Eval(Function() CStr(main.getLanguage()))
-            Dim cmd As New SqliteCommand("SELECT DescrFunzioneL" & language & " FROM FunzPannelli WHERE Pannello = 60 AND CodFunzione = @code", db)
-            cmd.Parameters.AddWithValue("@code", code.ToString())
-            Return Mid(CStr(cmd.ExecuteScalar()), 6)
-        End Using
+        Dim language As String = Eval(Function() CStr(main.getLanguage()))
+        Return Mid(CStr(Scalar("SELECT DescrFunzioneL" & language & " FROM FunzPannelli WHERE Pannello = 60 AND CodFunzione = @p0", code.ToString())), 6)
     End Function
 #End Region
 

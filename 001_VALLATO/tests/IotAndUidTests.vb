@@ -7,21 +7,12 @@ Imports System.IO
 Public Class IotAndUidTests
 
     Public Sub New()
-        ' Mono marks the window as the UI thread's only after its Load, which ends TheProgram.Main's
-        ' wait; until then Invoke would run on the test's own thread.
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Do Until main.InvokeRequired
-            Threading.Thread.Sleep(100)
-        Loop
+        TheProgram.Main()
         ' Mono reads My.Settings from the config file of the entry assembly, which the test host has
         ' not: the fixed addresses point at the stand-in here, as VALLATO.exe.config does for a run.
         VALLATO.My.MySettings.Default("IotLikeApAddress") = "127.0.0.1"
         VALLATO.My.MySettings.Default("UdpSearchAddress") = "127.0.0.1"
     End Sub
-
-    Private Shared Function Rows(ByVal list As ListView) As String()
-        Return Eval(Function() list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-    End Function
 
     ''' <summary>The IoT device list as shown: index, mesh, kind, name, MAC, UABC, UID, firmware.</summary>
     Private Shared Function IotRows(ByVal iot As VALLATO.frmIotDevManager) As String()
@@ -42,27 +33,6 @@ Public Class IotAndUidTests
     End Function
 
 #Region "J21 Advanced functions"
-    Private Shared Function OpenAdvancedFunctions() As VALLATO.frmAdvancedFunctions
-        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Run(Sub() main.AveToolStripMenuItem.PerformClick())
-        Return Eval(Function() main.advancedFunctions)
-    End Function
-
-    ''' <summary>Presses Play and waits until the function ends (the buttons come back).</summary>
-    Private Shared Sub Play(ByVal adv As VALLATO.frmAdvancedFunctions)
-        Click(adv.btnPlayAdv)
-        Assert.True(WaitUntil(Function() adv.btnPlayAdv.Visible, 20000))
-    End Sub
-
-    Private Shared Sub GoProgram(ByVal adv As VALLATO.frmAdvancedFunctions, ByVal uid As Integer, ByVal subDevice As Integer)
-        Run(Sub()
-                adv.lvwFunctionType.SelectedIndex = 1
-                adv.numCmd1.Value = uid
-                adv.numCmd2.Value = subDevice
-            End Sub)
-        Play(adv)
-    End Sub
-
     <Fact>
     Public Sub AdvancedFunctionsSearchGoProgramModifyAndResetDevicesByUid()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()

@@ -12,10 +12,6 @@ Public Class SnifferTests
     ''' <summary>The device has a UID: it sends its UID information before its parameters.</summary>
     Private Const UidAnswer As String = "68 0D 00 21 03 42 1A 01 04 24 17 01 F5 41"
 
-    Private Shared Function Rows(ByVal sniffer As VALLATO.frmMessages) As String()
-        Return Eval(Function() sniffer.lstMsgV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-    End Function
-
     ''' <summary>Opens the sniffer, shows its commands (a double click on the list) and empties the list.</summary>
     Private Shared Function OpenSniffer() As VALLATO.frmMessages
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -36,7 +32,7 @@ Public Class SnifferTests
                 ReadTheDeviceInProgrammingMode()
 
                 ' Newest first, each frame under its decoded sender, destination and meaning.
-                Dim listed As String() = Rows(sniffer)
+                Dim listed As String() = Rows(sniffer.lstMsgV)
                 Assert.Equal({Answer, UidAnswer, Request}, {listed(1), listed(3), listed(5)})
                 Assert.Matches("^Da Tipo 3 a Tipo 0 \(.*\) - PROGRAMMING INFO \(PARAMETERS STORED DATA\)$", listed(0))
                 Assert.Matches("^Da Tipo 0 a Tipo F \(.*\) - PROGRAMMING DISCOVERY", listed(4))
@@ -73,7 +69,7 @@ Public Class SnifferTests
                         sniffer.fltSendAdd.Text = "21"
                     End Sub)
                 ReadTheDeviceInProgrammingMode()
-                Assert.Equal({Answer, UidAnswer}, Rows(sniffer).Where(Function(r) Not r.StartsWith("Da ")))
+                Assert.Equal({Answer, UidAnswer}, Rows(sniffer.lstMsgV).Where(Function(r) Not r.StartsWith("Da ")))
 
                 ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
                 Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
@@ -83,7 +79,7 @@ Public Class SnifferTests
                 Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
                 Click(sniffer.btnPulisci)
                 ReadTheDeviceInProgrammingMode()
-                Assert.Empty(Rows(sniffer))
+                Assert.Empty(Rows(sniffer.lstMsgV))
             Finally
                 Click(sniffer.btnCloseW)
                 DisconnectLan()
@@ -101,7 +97,7 @@ Public Class SnifferTests
             Try
                 Dim sniffer As VALLATO.frmMessages = OpenSniffer()
                 ReadTheDeviceInProgrammingMode()
-                Dim listed As String() = Rows(sniffer)
+                Dim listed As String() = Rows(sniffer.lstMsgV)
                 Run(Sub() sniffer.lstMsgV.Items(Array.IndexOf(listed, Request)).Selected = True)
                 ' A decoded line cannot be sent: picking one keeps the frame chosen before.
                 Run(Sub() sniffer.lstMsgV.Items(0).Selected = True)

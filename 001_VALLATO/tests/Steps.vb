@@ -1,10 +1,12 @@
 Imports System.IO
 Imports System.Reflection
+Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' What a user does around the jobs, shared by the tests: the LAN link to the bus stand-in, the
-''' service login, a catalogue row opened and the device in programming mode read, the program's
-''' file dialogs and message boxes answered, a click on a control that has no PerformClick.
+''' service login, a catalogue row opened and the device in programming mode read, a device put in
+''' programming mode by its UID, the program's file dialogs and message boxes answered, a click on a
+''' control that has no PerformClick; and what the tests read back: lists, the program's database.
 ''' </summary>
 Public Module Steps
 
@@ -72,11 +74,34 @@ Public Module Steps
         Click(modules.btnRead)
     End Sub
 
+    ''' <summary>Funzioni Avanzate from the menu.</summary>
+    Public Function OpenAdvancedFunctions() As VALLATO.frmAdvancedFunctions
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() main.AveToolStripMenuItem.PerformClick())
+        Return Eval(Function() main.advancedFunctions)
+    End Function
+
+    ''' <summary>Presses Play and waits until the function ends (the buttons come back).</summary>
+    Public Sub Play(ByVal adv As VALLATO.frmAdvancedFunctions)
+        Click(adv.btnPlayAdv)
+        Assert.True(WaitUntil(Function() adv.btnPlayAdv.Visible, 20000))
+    End Sub
+
+    ''' <summary>"Programmazione da UID": puts the device of that UID and sub device in programming mode.</summary>
+    Public Sub GoProgram(ByVal adv As VALLATO.frmAdvancedFunctions, ByVal uid As Integer, ByVal subDevice As Integer)
+        Run(Sub()
+                adv.lvwFunctionType.SelectedIndex = 1
+                adv.numCmd1.Value = uid
+                adv.numCmd2.Value = subDevice
+            End Sub)
+        Play(adv)
+    End Sub
+
     ''' <summary>
     ''' Arguments for the bus stand-in: its device file with each line changed by the function.
     ''' </summary>
     Public Function DevicesChanged(ByVal name As String, ByVal change As Func(Of String, String)) As String
-        Dim standIn As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "devices.txt"))
+        Dim standIn As String = Path.Combine(Gateway.Folder, "devices.txt")
         Dim file As String = Path.Combine(TestFiles, "devices-" & name & ".txt")
         IO.File.WriteAllLines(file, IO.File.ReadAllLines(standIn).Select(change))
         Return "--devices """ & file & """"
@@ -140,6 +165,28 @@ Public Module Steps
         Dim message As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
         box.Invoke(Sub() box.Controls.OfType(Of Button)().First().PerformClick())
         Return message
+    End Function
+
+    ''' <summary>The first column of a list view, row by row.</summary>
+    Public Function Rows(ByVal list As ListView) As String()
+        Return Eval(Function() list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+    End Function
+
+    ''' <summary>One value read from the program's database; the values are bound to @p0, @p1, ...</summary>
+    Public Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Using db As New SqliteConnection("Data Source=" & Path.Combine(TheProgram.Folder, "AVEBus.mdb"))
+            db.Open()
+            Dim cmd As New SqliteCommand(sql, db)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>The lines of a list box.</summary>
+    Public Function Lines(ByVal list As ListBox) As String()
+        Return Eval(Function() list.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
     End Function
 
     ''' <summary>The text of the program's message box (frmMainMDI.MsgBox1) while it is shown, else Nothing.</summary>

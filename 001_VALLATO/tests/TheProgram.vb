@@ -124,8 +124,11 @@ Public Class Gateway
     ''' <summary>What the stand-ins of a run print, also in a file beside the program's console log.</summary>
     Private Shared ReadOnly log As New StreamWriter(Path.Combine(TheProgram.Folder, "gateway.log")) With {.AutoFlush = True}
 
+    ''' <summary>The stand-in's build folder, with its device file.</summary>
+    Public Shared ReadOnly Folder As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48"))
+
     Public Sub New(Optional ByVal args As String = "")
-        Dim exe As String = Path.GetFullPath(Path.Combine(TheProgram.Folder, "..", "..", "..", "..", "..", "stubs", "AveBusGateway", "bin", "Debug", "net48", "AveBusGateway.exe"))
+        Dim exe As String = Path.Combine(Folder, "AveBusGateway.exe")
         Dim psi As New ProcessStartInfo("mono", """" & exe & """ " & args)
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
