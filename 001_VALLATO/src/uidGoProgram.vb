@@ -55,10 +55,9 @@ Public Class UidGoProgram
     End Sub
 
     Private Sub _threadGoProgram()
-        ' Waiting before the frame leaves, as uidModify does: an answer read at once is not missed.
+        startGoProgram(myUid)
         MessageWaitingFlag = True
         uidGoProgramOperationResult = uidGoProgramResult.ATTESA_RISPOSTA
-        startGoProgram(myUid)
         While 1 = 1
             'infinite loop until respons or time out
             Thread.Sleep(100)
