@@ -183,18 +183,39 @@ Public Class IotAndUidTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' UID assignment from a plant file: the program asks for the device's program button, which is
+    ''' pressed, writes the file's UID 1C01 into that device and takes its result; the UID discovery
+    ''' then finds the device under that UID, and its list is saved.
+    ''' </summary>
     <Fact>
-    Public Sub EasyConfigDiscoversTheDevicesByUidAndSavesTheList()
+    Public Sub EasyConfigAssignsAUidThenDiscoversTheDevicesByUidAndSavesTheList()
         Using gw As New Gateway()
             ServiceLogin()
             ConnectLan()
             Dim ps As VALLATO.frmProgSemplificata = OpenEasyConfig()
             Try
+                Post(Sub() ps.btnLoadPrgFile.PerformClick())
+                AnswerFileDialog(TempFile("plant-uid.json", Text.Encoding.UTF8.GetBytes(
+                    "[{""aveBusDeviceName"": ""Luci"", ""aveBusProgramMessage"": ""68140001309904240202042501260201010001EED9"", ""aveBusDeviceUid"": ""1C01""}]")))
+                Assert.True(WaitUntil(Function() ps.btnGoFilter.Visible))
+                Click(ps.btnGoFilter)
+                Click(ps.btnGoProgramPage)
+                Click(ps.btnPrgUidStart)
+                Assert.True(WaitUntil(Function() ps.MessageWaiting))
+                gw.Press("Attuatore")
+                Assert.True(WaitUntil(Function() ps.btnRight.Visible AndAlso ps.btnRight.Text = "OK", 30000))
+                Assert.Contains(Rows(ps.lvwPrgSemplifDetails), Function(r) r.Contains("(CT=0X20)") And r.Contains(" 0x1C01"))
+                Click(ps.btnRight)
+                Assert.True(WaitUntil(Function() ps.pnlReportProgSemplif.Visible And ps.btnEndPrgSemplif.Enabled))
+                Click(ps.btnEndPrgSemplif)
+                Assert.True(WaitUntil(Function() ps.btnLoadPrgFile.Enabled))
+
                 Click(ps.btnDeviceDiscoveryStart)
                 Assert.True(WaitUntil(Function() ps.btnSaveLogDeviceDiscovery.Visible, 20000))
                 Dim found As String() = Rows(ps.lvwDeviceDiscovery)
                 Assert.Equal(7, found.Length)
-                Assert.Contains(found, Function(r) r.Contains(" DEVICE N 0001 UID VALUE: 0x1A01 UABC VALUE: 0424 MESSAGE: 68 0D 01 21 03 42 1A 01 04 24 "))
+                Assert.Contains(found, Function(r) r.Contains(" DEVICE N 0001 UID VALUE: 0x1C01 UABC VALUE: 0424 MESSAGE: 68 0D 01 21 03 42 1C 01 04 24 "))
                 Assert.Contains(found, Function(r) r.Contains(" UID VALUE: 0x1A0B UABC VALUE: 0033 "))
 
                 Dim listFile As String = TempFile("discovery.txt", Nothing)

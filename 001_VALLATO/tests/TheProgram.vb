@@ -162,6 +162,12 @@ Public Class Gateway
         End Get
     End Property
 
+    ''' <summary>Presses the program button of a device of the stand-in (a line on its standard input).</summary>
+    Public Sub Press(ByVal device As String)
+        proc.StandardInput.WriteLine("press " & device)
+        proc.StandardInput.Flush()
+    End Sub
+
     ''' <summary>Closing its standard input stops the stand-in.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         proc.StandardInput.Close()

@@ -40,6 +40,23 @@ Public Class Bus
         Return answers
     End Function
 
+    ''' <summary>
+    ''' The program button of a device pressed: it alone is in programming mode and sends, to every
+    ''' device (address FF, type F), what it sends to a read: its UID information and its parameters.
+    ''' </summary>
+    Public Function Press(ByVal name As String) As List(Of Byte())
+        Dim frames As New List(Of Byte())
+        Dim dev As BusDevice = OnBus().FirstOrDefault(Function(d) d.name = name)
+        If dev Is Nothing Then Return frames
+        For Each other As BusDevice In OnBus()
+            other.inProgMode = other Is dev
+        Next
+        Dim everyone As Byte() = {&H68, 0, 0, &HFF, &HF}
+        If dev.hasUid Then frames.Add(UidInformationOf(dev, everyone))
+        frames.Add(ParametersOf(dev, everyone))
+        Return frames
+    End Function
+
 #Region "Frames"
     Public Shared Function Checksum(ByVal data As IList(Of Byte), ByVal count As Integer) As Integer
         Dim sum As Integer = 0
@@ -140,11 +157,14 @@ Public Class Bus
                 answers.Add(Finish(ack))
                 Console.WriteLine("    {0} programmed: {1}", dev, BusDevice.HexText(dev.body))
             Case &H41
-                ' UID write, no answer.
+                ' UID write: the addressed device in programming mode (its program button pressed)
+                ' takes the new UID in 6-7 and answers the result (0x20): its UID, its UABC, 0 in
+                ' byte 11 for done.
                 Dim dev As BusDevice = Addressed(frame)
-                If dev Is Nothing OrElse Not dev.hasUid Then Return
+                If dev Is Nothing OrElse Not dev.hasUid OrElse Not dev.inProgMode Then Return
                 dev.uid = Word(frame, 6)
                 Console.WriteLine("    {0} new UID", dev)
+                answers.Add(Reply(dev, frame, &H68, {&H20, CByte(dev.uid >> 8), CByte(dev.uid And 255), CByte(dev.uabc >> 8), CByte(dev.uabc And 255), 0, 0, 0}))
             Case &H40
                 ' UID search: byte 8 is the command, bit 0 info, bit 1 blink (0 = blink off). The short
                 ' search "40 58" (the UID discovery of EasyConfig) asks every device for its info.

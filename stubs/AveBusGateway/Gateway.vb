@@ -176,6 +176,16 @@ Public Class Gateway
         Next
     End Sub
 
+    ''' <summary>A device's program button pressed: what it sends goes on the bus.</summary>
+    Public Sub Press(ByVal name As String)
+        SyncLock gate
+            Console.WriteLine("program button of {0} pressed", name)
+            For Each frame As Byte() In bus.Press(name)
+                ToListeners(frame)
+            Next
+        End SyncLock
+    End Sub
+
     Private Sub ToListeners(ByVal frame As Byte())
         Dim text As String = Packet("abm", "1" & GS & BusDevice.HexText(frame))
         For Each connection As Connection In connections.Where(Function(c) c.monitoring)

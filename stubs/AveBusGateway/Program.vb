@@ -9,7 +9,8 @@
 ' The devices (Bus.vb, BusDevice.vb) are the ones of the device file; each keeps its state while the
 ' stand-in runs. Every packet taken and sent is printed on one line.
 '   mono AveBusGateway.exe [--devices FILE] [--plant FILE]
-' (default devices.txt and plant.json beside the program). It stops on Ctrl-C, SIGTERM, or when its
+' (default devices.txt and plant.json beside the program). A line "press NAME" on its standard input
+' presses the program button of the device of that name. It stops on Ctrl-C, SIGTERM, or when its
 ' standard input closes.
 Imports System.Collections.Generic
 Imports System.IO
@@ -76,7 +77,10 @@ Module Program
                                                stopped.Set()
                                            End Sub
         StartThread(Sub()
-                        While Console.In.Read() >= 0
+                        Dim line As String = Console.In.ReadLine()
+                        While line IsNot Nothing
+                            If line.StartsWith("press ") Then gateway.Press(line.Substring(6).Trim())
+                            line = Console.In.ReadLine()
                         End While
                         stopped.Set()
                     End Sub)
