@@ -26,21 +26,21 @@ Partial Public Class frmGestioneCard
         If frmMainMDI.serial.chkSerialeALB.Checked Then
             ' Read and write are allowed only while the programmer's serial option is ticked. This
             ' branch leaves re-enabling the buttons to enablePageItems.
-            Me.enablePageItems()
+            gestioneCard.enablePageItems()
 
-            Me.lblCardProgrammingStatus.ForeColor = Color.Lime
-            Me.lblCardProgrammingStatus.Text = frmMainMDI.getLanguageText(892, 255)
+            gestioneCard.lblCardProgrammingStatus.ForeColor = Color.Lime
+            gestioneCard.lblCardProgrammingStatus.Text = frmMainMDI.getLanguageText(892, 255)
 
         Else
             ' With no programmer, both buttons are disabled and given grey images so the user can
             ' see why they cannot be pressed.
-            Me.lblCardProgrammingStatus.ForeColor = Color.DarkGray
-            Me.lblCardProgrammingStatus.Text = frmMainMDI.getLanguageText(893, 255)
+            gestioneCard.lblCardProgrammingStatus.ForeColor = Color.DarkGray
+            gestioneCard.lblCardProgrammingStatus.Text = frmMainMDI.getLanguageText(893, 255)
             Me.imgCardPresenceStatus.Image = My.Resources.CARD_trasp_disabled
-            Me.btnReadCard.Enabled = False
-            Me.btnWriteCard.Enabled = False
-            Me.btnReadCard.BackgroundImage = My.Resources.CheckInGrey
-            Me.btnWriteCard.BackgroundImage = My.Resources.CheckOutGray
+            gestioneCard.btnReadCard.Enabled = False
+            gestioneCard.btnWriteCard.Enabled = False
+            gestioneCard.btnReadCard.BackgroundImage = My.Resources.CheckInGrey
+            gestioneCard.btnWriteCard.BackgroundImage = My.Resources.CheckOutGray
 
         End If
 
@@ -48,21 +48,21 @@ Partial Public Class frmGestioneCard
         ' Types 6 to 8 use the master layout at Y 340.
         Select Case crdType
             Case Is = 1
-                Me.lblCardType.ForeColor = Color.Orchid
-                Me.lblType.ForeColor = Color.Orchid
+                gestioneCard.lblCardType.ForeColor = Color.Orchid
+                gestioneCard.lblType.ForeColor = Color.Orchid
 
 
-                Me.grpGuestRoomData.Visible = True
-                Me.grpPersonale.Visible = False
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = True
-                Me.chkForceNumber.Enabled = True
-                Me.GrpGuestCommonArea.Visible = True
-                Me.grpDateRestrictions.Enabled = True
-                Me.chkUseDate.Enabled = True
-                Me.grpGuestRoomData.Visible = True
-                Me.grpGuest.Visible = True
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpPersonale.Visible = False
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = True
+                gestioneCard.chkForceNumber.Enabled = True
+                gestioneCard.GrpGuestCommonArea.Visible = True
+                gestioneCard.grpDateRestrictions.Enabled = True
+                gestioneCard.chkUseDate.Enabled = True
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpGuest.Visible = True
+                gestioneCard.txtPlant.ReadOnly = False
                 ' Target position for grpPayAreaCom. It is applied once after the Select, so each
                 ' case only stores it here.
                 pos.X = 22
@@ -76,20 +76,20 @@ Partial Public Class frmGestioneCard
                 txtGuestNr.Text = "0000"
 
             Case Is = 2
-                Me.lblCardType.ForeColor = Color.Lime
-                Me.lblType.ForeColor = Color.Lime
+                gestioneCard.lblCardType.ForeColor = Color.Lime
+                gestioneCard.lblType.ForeColor = Color.Lime
 
 
-                Me.grpGuestRoomData.Visible = False
-                Me.grpPersonale.Visible = True
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.grpPersonale.Visible = True
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = True
 
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = True
-                Me.chkUseDate.Enabled = True
-                Me.grpGuestRoomData.Visible = False
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = True
+                gestioneCard.chkUseDate.Enabled = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.txtPlant.ReadOnly = False
                 pos.X = 22
                 pos.Y = 350
                 ' Type 2, like type 4, sets no room, floor or guest defaults, so those fields keep
@@ -97,20 +97,20 @@ Partial Public Class frmGestioneCard
                 lblType.Text = "02"
 
             Case Is = 3
-                Me.lblCardType.ForeColor = Color.Lime
-                Me.lblType.ForeColor = Color.Lime
+                gestioneCard.lblCardType.ForeColor = Color.Lime
+                gestioneCard.lblType.ForeColor = Color.Lime
 
 
-                Me.grpGuestRoomData.Visible = False
-                Me.grpPersonale.Visible = True
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.grpPersonale.Visible = True
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = True
 
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = True
-                Me.chkUseDate.Enabled = True
-                Me.grpGuestRoomData.Visible = False
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = True
+                gestioneCard.chkUseDate.Enabled = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.txtPlant.ReadOnly = False
                 pos.X = 22
                 pos.Y = 350
                 lblType.Text = "03"
@@ -121,39 +121,39 @@ Partial Public Class frmGestioneCard
                 txtGuestNr.Text = "0000"
 
             Case Is = 4
-                Me.lblCardType.ForeColor = Color.Lime
-                Me.lblType.ForeColor = Color.Lime
+                gestioneCard.lblCardType.ForeColor = Color.Lime
+                gestioneCard.lblType.ForeColor = Color.Lime
 
-                Me.grpGuestRoomData.Visible = False
-                Me.grpPersonale.Visible = True
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.grpPersonale.Visible = True
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = True
 
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = True
-                Me.chkUseDate.Enabled = True
-                Me.grpGuestRoomData.Visible = False
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = True
+                gestioneCard.chkUseDate.Enabled = True
+                gestioneCard.grpGuestRoomData.Visible = False
+                gestioneCard.txtPlant.ReadOnly = False
                 pos.X = 22
                 pos.Y = 350
                 lblType.Text = "04"
 
             Case Is = 5
-                Me.lblCardType.ForeColor = Color.Orchid
-                Me.lblType.ForeColor = Color.Orchid
+                gestioneCard.lblCardType.ForeColor = Color.Orchid
+                gestioneCard.lblType.ForeColor = Color.Orchid
 
-                Me.grpGuestRoomData.Visible = True
-                Me.grpPersonale.Visible = False
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = True
-                Me.chkForceNumber.Enabled = True
-                Me.GrpGuestCommonArea.Visible = True
-                Me.grpDateRestrictions.Enabled = True
-                Me.chkUseDate.Enabled = True
-                Me.grpGuestRoomData.Visible = True
-                Me.grpGuestRoomData.Visible = True
-                Me.grpGuest.Visible = True
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpPersonale.Visible = False
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = True
+                gestioneCard.chkForceNumber.Enabled = True
+                gestioneCard.GrpGuestCommonArea.Visible = True
+                gestioneCard.grpDateRestrictions.Enabled = True
+                gestioneCard.chkUseDate.Enabled = True
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpGuest.Visible = True
+                gestioneCard.txtPlant.ReadOnly = False
                 pos.X = 22
                 pos.Y = 340
                 lblType.Text = "05"
@@ -163,38 +163,38 @@ Partial Public Class frmGestioneCard
                 txtGuestNr.Text = "0000"
 
             Case Is = 6
-                Me.lblCardType.ForeColor = Color.DarkOrange
-                Me.lblType.ForeColor = Color.DarkOrange
+                gestioneCard.lblCardType.ForeColor = Color.DarkOrange
+                gestioneCard.lblType.ForeColor = Color.DarkOrange
 
-                Me.grpGuestRoomData.Visible = True
-                Me.grpPersonale.Visible = False
-                Me.grpMasterCard.Visible = True
-                Me.grpMasterCard.Enabled = True
-                Me.grpPayAreaCom.Visible = False
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = False
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpPersonale.Visible = False
+                gestioneCard.grpMasterCard.Visible = True
+                gestioneCard.grpMasterCard.Enabled = True
+                gestioneCard.grpPayAreaCom.Visible = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = False
 
-                Me.grpMasterCard.Visible = True
-                Me.pnlMaster.Enabled = True
-                Me.pnlMaster.Visible = True
+                gestioneCard.grpMasterCard.Visible = True
+                gestioneCard.pnlMaster.Enabled = True
+                gestioneCard.pnlMaster.Visible = True
                 ' This is overwritten just below. The plant field ends up editable only for ALB or
                 ' AVE logged users.
-                Me.txtPlant.ReadOnly = False
+                gestioneCard.txtPlant.ReadOnly = False
 
                 'Gestione Master Card ALB e AVE
                 If (frmMainMDI.LoggedAlblUser) Or (frmMainMDI.LoggedAveUser) Then
-                    Me.txtPlant.ReadOnly = False
+                    gestioneCard.txtPlant.ReadOnly = False
                 Else
-                    Me.txtPlant.ReadOnly = True
+                    gestioneCard.txtPlant.ReadOnly = True
 
                 End If
 
                 lblType.Text = "06"
                 pnlMaster.Visible = True
-                Me.grpGuest.Visible = True
+                gestioneCard.grpGuest.Visible = True
                 ' Force-number is switched off for master types 6 and 7. Type 8 does not touch it,
                 ' so it keeps its previous state.
-                Me.chkForceNumber.Enabled = False
+                gestioneCard.chkForceNumber.Enabled = False
                 txtRoomNumber.Text = "01"
                 txtSubPlantNumber.Text = "01"
                 txtFloorNumber.Text = "01"
@@ -203,30 +203,30 @@ Partial Public Class frmGestioneCard
                 txtGuestNr.Text = "0000"
 
             Case Is = 7
-                Me.lblCardType.ForeColor = Color.DarkOrange
-                Me.lblType.ForeColor = Color.DarkOrange
+                gestioneCard.lblCardType.ForeColor = Color.DarkOrange
+                gestioneCard.lblType.ForeColor = Color.DarkOrange
 
-                Me.grpPersonale.Visible = False
-                Me.grpMasterCard.Visible = True
-                Me.grpMasterCard.Enabled = True
-                Me.grpPayAreaCom.Visible = False
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = False
-                Me.chkUseDate.Enabled = False
+                gestioneCard.grpPersonale.Visible = False
+                gestioneCard.grpMasterCard.Visible = True
+                gestioneCard.grpMasterCard.Enabled = True
+                gestioneCard.grpPayAreaCom.Visible = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = False
+                gestioneCard.chkUseDate.Enabled = False
 
-                Me.grpMasterCard.Visible = True
-                Me.pnlMaster.Enabled = True
-                Me.grpMasterCard.Enabled = True
-                Me.grpMasterCard.Visible = True
-                Me.pnlMaster.Visible = True
-                Me.grpGuestRoomData.Visible = True
-                Me.chkForceNumber.Enabled = False
-                Me.grpGuest.Visible = True
+                gestioneCard.grpMasterCard.Visible = True
+                gestioneCard.pnlMaster.Enabled = True
+                gestioneCard.grpMasterCard.Enabled = True
+                gestioneCard.grpMasterCard.Visible = True
+                gestioneCard.pnlMaster.Visible = True
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.chkForceNumber.Enabled = False
+                gestioneCard.grpGuest.Visible = True
                 'Gestione Master Card ALB e AVE
                 If (frmMainMDI.LoggedAlblUser) Or (frmMainMDI.LoggedAveUser) Then
-                    Me.txtPlant.ReadOnly = False
+                    gestioneCard.txtPlant.ReadOnly = False
                 Else
-                    Me.txtPlant.ReadOnly = True
+                    gestioneCard.txtPlant.ReadOnly = True
 
                 End If
 
@@ -242,27 +242,27 @@ Partial Public Class frmGestioneCard
                 txtGuestNr.Text = "0000"
 
             Case Is = 8
-                Me.lblCardType.ForeColor = Color.DarkOrange
-                Me.lblType.ForeColor = Color.DarkOrange
+                gestioneCard.lblCardType.ForeColor = Color.DarkOrange
+                gestioneCard.lblType.ForeColor = Color.DarkOrange
 
-                Me.grpGuestRoomData.Visible = True
-                Me.grpPersonale.Visible = False
-                Me.grpMasterCard.Visible = False
-                Me.grpPayAreaCom.Visible = False
-                Me.GrpGuestCommonArea.Visible = False
-                Me.grpDateRestrictions.Enabled = False
-                Me.chkUseDate.Enabled = False
-                Me.grpMasterCard.Visible = False
-                Me.pnlMaster.Enabled = False
-                Me.grpMasterCard.Visible = False
-                Me.pnlMaster.Visible = False
-                Me.grpGuestRoomData.Visible = False
+                gestioneCard.grpGuestRoomData.Visible = True
+                gestioneCard.grpPersonale.Visible = False
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.grpPayAreaCom.Visible = False
+                gestioneCard.GrpGuestCommonArea.Visible = False
+                gestioneCard.grpDateRestrictions.Enabled = False
+                gestioneCard.chkUseDate.Enabled = False
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.pnlMaster.Enabled = False
+                gestioneCard.grpMasterCard.Visible = False
+                gestioneCard.pnlMaster.Visible = False
+                gestioneCard.grpGuestRoomData.Visible = False
 
                 'Gestione Master Card ALB e AVE
                 If (frmMainMDI.LoggedAlblUser) Or (frmMainMDI.LoggedAveUser) Then
-                    Me.txtPlant.ReadOnly = False
+                    gestioneCard.txtPlant.ReadOnly = False
                 Else
-                    Me.txtPlant.ReadOnly = True
+                    gestioneCard.txtPlant.ReadOnly = True
 
                 End If
 
@@ -275,10 +275,10 @@ Partial Public Class frmGestioneCard
 
         ' Picture and caption are taken from the two lists by the same code, so both lists must be
         ' kept in the same order.
-        Me.pBoxCardType.Image = Me.imgCardColl.Item(crdType)
+        gestioneCard.pBoxCardType.Image = gestioneCard.imgCardColl.Item(crdType)
 
-        Me.lblCardType.Text = Me.txtCardColl.Item(crdType)
-        Me.grpPayAreaCom.Location = pos
+        gestioneCard.lblCardType.Text = gestioneCard.txtCardColl.Item(crdType)
+        gestioneCard.grpPayAreaCom.Location = pos
 
         ' The type chooser closes only after the new layout has been fully applied.
         pnlTypeChange.Hide()
@@ -292,4 +292,13 @@ Partial Public Class frmGestioneCard
     Private Sub pExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label70.Click, pExit.Click
         pnlTypeChange.Hide()
     End Sub
+
+    ''' <summary>
+    ''' The form itself, through which cardFrameStatus names its controls.
+    ''' </summary>
+    Private ReadOnly Property gestioneCard() As frmGestioneCard
+        Get
+            Return Me
+        End Get
+    End Property
 End Class
