@@ -1,9 +1,9 @@
 ''' <summary>
-''' Membri del pannello dettagli chiamati dagli altri form: i caricatori che leggono i parametri dal
-''' frame di risposta 0x91 (stringa esadecimale senza spazi, due cifre per byte) e li mettono nei
-''' controlli, i getter dei flag dei termostati e gli aggiornamenti dei valori per canale. Ogni
-''' caricatore è l'inverso esatto di quanto frmMainMDI.programChParams (frmMainMDI.7.vb) scrive per
-''' lo stesso dispositivo, così una lettura seguita da una programmazione rimanda quanto letto.
+''' Members of the details panel that the other forms call: the loaders that take the parameters
+''' from the 0x91 answer frame (a hex string without spaces, two digits a byte) and put them in the
+''' controls, the getters of the thermostats' flags and the updates of the values per channel. Each
+''' loader is the exact inverse of what frmMainMDI.programChParams (frmMainMDI.7.vb) writes for the
+''' same device, so a read followed by a programming sends back what was read.
 ''' </summary>
 Partial Public Class frmDetails
     Inherits System.Windows.Forms.Form
@@ -17,7 +17,7 @@ Partial Public Class frmDetails
         Return Integer.Parse(Mid(hexString, index * 2 + 1, 2), Globalization.NumberStyles.AllowHexSpecifier)
     End Function
 
-    ' Un byte letto dal dispositivo può stare fuori dal campo del controllo: si porta al limite più vicino.
+    ' A byte read from the device may lie outside the control's range: it is brought to the nearest limit.
     Private Sub setNumValue(ByVal num As NumericUpDown, ByVal value As Decimal)
         num.Value = Math.Max(num.Minimum, Math.Min(num.Maximum, value))
     End Sub
@@ -30,7 +30,7 @@ Partial Public Class frmDetails
         If index < cmb.Items.Count Then cmb.SelectedIndex = index
     End Sub
 
-    ' Immagine index della lista, Nothing se la lista non la contiene.
+    ' Image index of the list, Nothing when the list does not hold it.
     Private Function imageOf(ByVal list As ImageList, ByVal index As Integer) As Image
         If index >= 0 And index < list.Images.Count Then Return list.Images(index)
         Return Nothing
@@ -77,7 +77,7 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Termostati IoT (UABC 58 e 61): layout of the 44xABTM03B, the hysteresis goes to
+    ''' IoT thermostats (UABC 58 and 61): layout of the 44xABTM03B, the hysteresis goes to
     ''' numIsteresiForThermoIot, which programChParams reads for these codes.
     ''' </summary>
     Public Sub loadThermoIOTparams(ByVal paramString As String)
@@ -114,21 +114,21 @@ Partial Public Class frmDetails
         setNumValue(numOnOffIsteresi44XABTHSO, hexByte(paramString, 12))
     End Sub
 
-    ' Flag1 del 44xABTM03B: bit 0 stagione, bit 1-2 tastiera, bit 3 finestra, bit 4 on/off,
-    ' bit 5 riduzione notturna, bit 6 locale/remoto, bit 7 vecchio/nuovo.
+    ' Flag1 of the 44xABTM03B: bit 0 season, bits 1-2 keyboard, bit 3 window, bit 4 on/off,
+    ' bit 5 night reduction, bit 6 local/remote, bit 7 old/new.
     Public Function get44xABTM03Bflag1() As Integer
         Return (iStagione And 1) Or ((iTastiera And 3) << 1) Or ((iFinestra And 1) << 3) Or ((iOnOff And 1) << 4) Or _
                ((iUsaRidNot And 1) << 5) Or ((iLocaleRemoto And 1) << 6) Or ((iVecchioNuovo And 1) << 7)
     End Function
 
-    ' Flag2 del 44xABTM03B: bit 0 split IR estate, bit 1 split IR inverno, bit 2 finestra da
-    ' remoto, bit 3 on/off inverno, bit 4 on/off estate, bit 5-6 abilitazione sonde.
+    ' Flag2 of the 44xABTM03B: bit 0 IR split in summer, bit 1 IR split in winter, bit 2 window
+    ' from remote, bit 3 on/off in winter, bit 4 on/off in summer, bits 5-6 probes enabled.
     Public Function get44xABTM03Bflag2() As Integer
         Return (iIRSplitEst And 1) Or ((iIRSplitInv And 1) << 1) Or ((iFinestraDaRemoto And 1) << 2) Or _
                ((iAbilOnOffInverno And 1) << 3) Or ((iAbilOnOffEstate And 1) << 4) Or ((Math.Max(cmbAbilSonde.SelectedIndex, 0) And 3) << 5)
     End Function
 
-    ' Il 44xABTM03C usa gli stessi selettori e gli stessi bit del 44xABTM03B.
+    ' The 44xABTM03C uses the same selectors and the same bits as the 44xABTM03B.
     Public Function get44xABTM03Cflag1() As Integer
         Return get44xABTM03Bflag1()
     End Function
@@ -137,20 +137,20 @@ Partial Public Class frmDetails
         Return get44xABTM03Bflag2()
     End Function
 
-    ' Flag1 del 44xABTMSO: bit 0 stagione, bit 1-2 tastiera, bit 3 finestra da cablato, bit 4
-    ' finestra da remoto, bit 5 locale/remoto, bit 6 split IR estate, bit 7 split IR inverno.
+    ' Flag1 of the 44xABTMSO: bit 0 season, bits 1-2 keyboard, bit 3 window from wired input,
+    ' bit 4 window from remote, bit 5 local/remote, bit 6 IR split in summer, bit 7 in winter.
     Public Function get44xABTMSOflag1() As Integer
         Return (iStagione44xABTMSO And 1) Or ((iTastiera44xABTMSO And 3) << 1) Or ((iFinestraDaCablato44xABTMSO And 1) << 3) Or _
                ((iFinestraDaRemoto44xABTMSO And 1) << 4) Or ((iLocaleRemoto44xABTMSO And 1) << 5) Or _
                ((iIRSplitEst44xABTMSO And 1) << 6) Or ((iIRSplitInv44xABTMSO And 1) << 7)
     End Function
 
-    ' Flag2 del 44xABTMSO: bit 0 on/off estate, bit 1 on/off inverno, bit 2-3 abilitazione sonde.
+    ' Flag2 of the 44xABTMSO: bit 0 on/off in summer, bit 1 on/off in winter, bits 2-3 probes enabled.
     Public Function get44xABTMSOflag2() As Integer
         Return (iAbilOnOffEstate44xABTMSO And 1) Or ((iAbilOnOffInverno44xABTMSO And 1) << 1) Or ((Math.Max(cmbAbilSonde44xABTMSO.SelectedIndex, 0) And 3) << 2)
     End Function
 
-    ' Flag2 del 44xABTMSO_V2: quello del 44xABTMSO con l'umidostato al bit 4.
+    ' Flag2 of the 44xABTMSO_V2: that of the 44xABTMSO with the humidistat in bit 4.
     Public Function get44xABTMHSOflag2() As Integer
         Return get44xABTMSOflag2() Or ((iAbilUmidostatoABTMSO And 1) << 4)
     End Function
@@ -216,7 +216,7 @@ Partial Public Class frmDetails
 
 #Region "Aggiornamento parametri da risposta"
     ''' <summary>
-    ''' Lettori 44xAB LE/LI (UABC 42-44): byte 14 holds the LED touch (bit 4) and the two relay
+    ''' 44xAB LE/LI readers (UABC 42-44): byte 14 holds the LED touch (bit 4) and the two relay
     ''' types (bits 3 and 2), byte 15 the relay times (relay 2 high nibble, relay 1 low nibble).
     ''' The other bytes go to the channel combos (defineTabValues).
     ''' </summary>
@@ -229,7 +229,7 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Dimmer IoT (UABC 60): byte 17 holds key down (bits 4-6), key up (bits 1-3) and the control
+    ''' IoT dimmer (UABC 60): byte 17 holds key down (bits 4-6), key up (bits 1-3) and the control
     ''' position (bit 0), bytes 18-20 the key up routine, the key down routine and the LED
     ''' brightness. The 44xABR1S (UABC 63) reaches here too: its bytes are all shown by
     ''' defineTabValues, so only the dimmer code is decoded.
@@ -281,7 +281,7 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Tapparelle ABR8 (UABC 41) e 442053STW (UABC 48): nine bytes after the channel pairs (open,
+    ''' ABR8 shutters (UABC 41) and 442053STW (UABC 48): nine bytes after the channel pairs (open,
     ''' close, start delay, preset 1 and 2, step on, step off, steps in accompanied mode, return
     ''' time); the 442053STW adds the LED byte (brightness bits 0-1, LED on bit 2).
     ''' </summary>
@@ -420,9 +420,9 @@ Partial Public Class frmDetails
 #End Region
 
 #Region "Economizzatori 53ECOR16AW / 53ABR1S / 53ABM3S / 53ABC3S, termici 44074W e 44xABR1S"
-    ' Potenze: passi dello slider per il coefficiente in W, mostrate in kW.
+    ' Powers: the slider's steps times the coefficient in W, shown in kW.
     Public Sub tbSwitchOffPower_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSwitchOffPower.ValueChanged
-        ' 44074W: passi da 15 W (255 passi coprono i 16 A a 230 V)
+        ' 44074W: steps of 15 W (255 steps cover 16 A at 230 V)
         lblSwitchOffPowerVal.Text = (tbSwitchOffPower.Value * 15 / 1000).ToString()
     End Sub
 
@@ -431,12 +431,12 @@ Partial Public Class frmDetails
     End Sub
 
     Public Sub tbSwitchOffPower230v_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSwitchOffPower230v.ValueChanged
-        ' 44xABR1S a 230 V: passi da 15 W, come ABR1SSwitchOffPowerCoef (frmModules.8.vb)
+        ' 44xABR1S at 230 V: steps of 15 W, as ABR1SSwitchOffPowerCoef (frmModules.8.vb)
         lblSwitchOffPower230v.Text = (tbSwitchOffPower230v.Value * 15 / 1000).ToString()
     End Sub
 
     Public Sub tbSwitchOffPower115v_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSwitchOffPower115v.ValueChanged
-        ' 44xABR1S a 115 V: passi da 8 W
+        ' 44xABR1S at 115 V: steps of 8 W
         lblSwitchOffPower115v.Text = (tbSwitchOffPower115v.Value * 8 / 1000).ToString()
     End Sub
 
@@ -510,7 +510,7 @@ Partial Public Class frmDetails
         lbl53ECOR16AWSwitchOffPower.Text = (tb53ECOR16AWSwitchOffPower.Value * coef / 1000).ToString()
     End Sub
 
-    ' 53ABC3S: soglia di autodistacco del carico singolo con ABM3SSwitchOffPowerCoef (frmModules.8.vb).
+    ' 53ABC3S: the single load's switch-off threshold with ABM3SSwitchOffPowerCoef (frmModules.8.vb).
     Public Sub tb53ABC3SWSwitchOffPowerCall()
         lblEcoSwitchOffPowerVal.Text = (tbEcoSwitchOffPower.Value * ABM3SSwitchOffPowerCoef / 1000).ToString()
     End Sub

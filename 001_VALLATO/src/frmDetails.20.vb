@@ -1,14 +1,14 @@
 ''' <summary>
-''' Gestori degli eventi dei controlli del pannello dettagli: slider, selettori a immagine, combo,
-''' caselle UID, pulsanti del 442TCW e soglie del 53ABAN02. I valori letti dal programma di
-''' programmazione (frmMainMDI.7.vb) sono i Value degli slider e i campi del form; qui si mostra
-''' il valore nell'unità del pannello e si aggiornano i campi che il programma legge.
+''' Event handlers of the details panel's controls: sliders, picture selectors, combos, UID boxes,
+''' the 442TCW keys and the 53ABAN02 thresholds. What the programming (frmMainMDI.7.vb) reads are
+''' the sliders' Value and the form's fields; here the value is shown in the panel's unit and the
+''' fields the programming reads are updated.
 ''' </summary>
 Partial Public Class frmDetails
     Inherits System.Windows.Forms.Form
 
 #Region "Slider tapparelle (ABR8 TAP, 0029/0030, 442053STW)"
-    ' Stesse scale della pagina tapparelle del 442TCW (frm442TCW.vb).
+    ' The same scales as the 442TCW shutter page (frm442TCW.vb).
     Private Sub tbOpenTime_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbOpenTime.ValueChanged
         lblOpenTimeVal.Text = tbOpenTime.Value.ToString()
     End Sub
@@ -18,7 +18,7 @@ Partial Public Class frmDetails
     End Sub
 
     Private Sub tbStartDelay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbStartDelay.ValueChanged
-        ' Passi da 100 ms.
+        ' Steps of 100 ms.
         lblStartDelayVal.Text = (tbStartDelay.Value * 100).ToString()
     End Sub
 
@@ -31,7 +31,7 @@ Partial Public Class frmDetails
     End Sub
 
     Private Sub tbShutterStepOnTime_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbShutterStepOnTime.ValueChanged
-        ' Passi da 10 ms.
+        ' Steps of 10 ms.
         lblShutterStepOnTimeVal.Text = (tbShutterStepOnTime.Value * 10).ToString()
     End Sub
 
@@ -58,17 +58,17 @@ Partial Public Class frmDetails
     End Sub
 
     Private Sub tbRamp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRamp.ValueChanged
-        ' Passi da 0.6 s (1 -> 0.6 s, 15 -> 9 s).
+        ' Steps of 0.6 s (1 -> 0.6 s, 15 -> 9 s).
         lblRampV.Text = (tbRamp.Value * 0.6).ToString()
     End Sub
 
     Private Sub tbStairslight_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbStairslight.ValueChanged
-        ' Passi da 5 s.
+        ' Steps of 5 s.
         lblStairslightV.Text = (tbStairslight.Value * 5).ToString()
     End Sub
 
     Private Sub tbStairsCleaning_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbStairsCleaning.ValueChanged
-        ' Passi da 5 min.
+        ' Steps of 5 min.
         lblStairsCleaningV.Text = (tbStairsCleaning.Value * 5).ToString()
     End Sub
 
@@ -78,9 +78,9 @@ Partial Public Class frmDetails
 #End Region
 
 #Region "Slider economizzatore 53ABC3S (monofase)"
-    ' Stesse scale della lettura (frmMainMDI.5.vb, AVECode 64).
+    ' The same scales as the read (frmMainMDI.5.vb, AVECode 64).
     Private Sub tbEcoAvebusNetPower_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEcoAvebusNetPower.ValueChanged
-        ' Passi da 250 W, mostrati in kW.
+        ' Steps of 250 W, shown in kW.
         lblEcoAvebusNetPowerVal.Text = (tbEcoAvebusNetPower.Value * 250 / 1000).ToString()
     End Sub
 
@@ -89,20 +89,20 @@ Partial Public Class frmDetails
     End Sub
 
     Private Sub TrackBar3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar3.ValueChanged
-        ' Isteresi di ricollegamento in %.
+        ' Reconnection hysteresis in %.
         Label17.Text = TrackBar3.Value.ToString()
     End Sub
 
     Private Sub tbEcoAvebusautoLock_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEcoAvebusautoLock.ValueChanged
-        ' Passi da 10 W.
+        ' Steps of 10 W.
         lblEcoAvebusautoLockVal.Text = (tbEcoAvebusautoLock.Value * 10).ToString()
     End Sub
 
     ''' <summary>
-    ''' Gli slider del carico singolo valgono per il canale della scheda selezionata (CH2 o CH3):
-    ''' il valore va nel campo di quel canale, che il programma invia (frmMainMDI.7.vb,
-    ''' UABC_53ABC3S_MONO, "0040"). Sul canale 1 il gruppo è nascosto e non si memorizza nulla;
-    ''' mentre refresh53ABC3Srefresh riempie gli slider (bIsChanging) i campi restano come sono.
+    ''' The single-load sliders belong to the channel of the selected tab (CH2 or CH3): the value
+    ''' goes into that channel's field, which the programming sends (frmMainMDI.7.vb,
+    ''' UABC_53ABC3S_MONO, "0040"). On channel 1 the group is hidden and nothing is kept; while
+    ''' refresh53ABC3Srefresh fills the sliders (bIsChanging) the fields stay as they are.
     ''' </summary>
     Private Sub tbEcoSwitchOffPower_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEcoSwitchOffPower.ValueChanged
         If Not bIsChanging And lblUABC.Text = "0040" Then
@@ -140,21 +140,21 @@ Partial Public Class frmDetails
         lblEcoReloadTimeVal.Text = tbEcoReloadTime.Value.ToString()
     End Sub
 
-    ' Un clic sulla didascalia porta il fuoco sul suo slider.
+    ' A click on the caption moves the focus to its slider.
     Private Sub lblEcoTolleranceTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEcoTolleranceTime.Click
         tbEcoTolleranceTime.Focus()
     End Sub
 
-    ' La tensione cambia il coefficiente della soglia di autodistacco (frmModules.8.vb).
+    ' The voltage changes the coefficient of the switch-off threshold (frmModules.8.vb).
     Private Sub cmbEcoVoltage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbEcoVoltage.SelectedIndexChanged
         globalForm.modules.ABC3SSwitchOffPowerCoefCalc()
     End Sub
 #End Region
 
 #Region "Slider economizzatore trifase 53ABC3S"
-    ' Stesse scale della lettura (frmMainMDI.5.vb, AVECode 65).
+    ' The same scales as the read (frmMainMDI.5.vb, AVECode 65).
     Private Sub tbTriPlantPower_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTriPlantPower.ValueChanged
-        ' Come la soglia di potenza impianto monofase: passi da 250 W, mostrati in kW.
+        ' As the single-phase plant power threshold: steps of 250 W, shown in kW.
         lblTriPlantPowerVal.Text = (tbTriPlantPower.Value * 250 / 1000).ToString()
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class frmDetails
         tbTriAutoLockMonoVal.Text = (tbTriAutoLockMono.Value * 10).ToString()
     End Sub
 
-    ' Soglie di protezione per fase: un quarto del valore, in kW.
+    ' Protection thresholds per phase: a quarter of the value, in kW.
     Private Sub tbTriPlantPowerProtL1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTriPlantPowerProtL1.ValueChanged
         tbTriPlantPowerProtL1Val.Text = (tbTriPlantPowerProtL1.Value / 4).ToString()
     End Sub
@@ -198,20 +198,20 @@ Partial Public Class frmDetails
 
 #Region "Slider 53ECO11W"
     Private Sub tbIotEcoSelfConsumption_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbIotEcoSelfConsumption.ValueChanged
-        ' Passi da 100 W, mostrati in kW.
+        ' Steps of 100 W, shown in kW.
         lblSelfConsumptionVal.Text = (tbIotEcoSelfConsumption.Value / 10).ToString()
     End Sub
 
     Private Sub tbIotEcoBoilerTempSetPoint_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbIotEcoBoilerTempSetPoint.ValueChanged
-        ' Qui i nomi delle due etichette sono scambiati: il valore è in lblIotEcoBoilerTempSetPoint.
+        ' Here the names of the two labels are swapped: the value is in lblIotEcoBoilerTempSetPoint.
         lblIotEcoBoilerTempSetPoint.Text = tbIotEcoBoilerTempSetPoint.Value.ToString()
     End Sub
 #End Region
 
 #Region "UID"
     ''' <summary>
-    ''' Le caselle UID accettano solo cifre esadecimali (le minuscole diventano maiuscole); i tasti
-    ''' di controllo, come il backspace, passano.
+    ''' The UID boxes take hex digits only (lower case becomes upper case); control keys, such as
+    ''' backspace, pass.
     ''' </summary>
     Private Sub txbUid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbUid.KeyPress, txbNewUidForVirgin.KeyPress
         e.KeyChar = UCase(e.KeyChar)
@@ -219,9 +219,9 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Un UID diverso da quello del dispositivo (actualDeviceUid) resta da programmare: il testo
-    ''' diventa arancione e compare btnProgUID. Con actualDeviceUid = "----" (nessun dispositivo
-    ''' letto) l'UID scritto è quello del dispositivo da mettere in programmazione.
+    ''' A UID other than the device's (actualDeviceUid) is still to be programmed: the text turns
+    ''' orange and btnProgUID appears. With actualDeviceUid = "----" (no device read) the UID
+    ''' typed is that of the device to put in programming mode.
     ''' </summary>
     Private Sub txbUid_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txbUid.KeyUp
         restoreEmptyUid(txbUid)
@@ -238,8 +238,8 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Il nuovo UID per un dispositivo vergine è inviato dalla programmazione (goProgram) quando
-    ''' la casella non contiene "----".
+    ''' The new UID for a virgin device is sent by the programming (goProgram) when the box does
+    ''' not hold "----".
     ''' </summary>
     Private Sub txbNewUidForVirgin_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txbNewUidForVirgin.KeyUp
         restoreEmptyUid(txbNewUidForVirgin)
@@ -254,11 +254,11 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Programma l'UID scritto in txbUid. Se il pannello mostra un dispositivo letto dal bus
-    ''' (loadMode 1) con un UID, lo cambia con una modifica UID (vecchio UID, nuovo UID, UABC) come
-    ''' le funzioni avanzate e attende l'esito;
-    ''' altrimenti mette in programmazione il dispositivo con quell'UID (e sub indice), e l'esito
-    ''' arriva a returnUidGoProgramStatus.
+    ''' Programs the UID typed in txbUid. When the panel shows a device read from the bus
+    ''' (loadMode 1) with a UID, it changes it with a UID modify (old UID, new UID, UABC) as the
+    ''' advanced functions do and waits for the result;
+    ''' otherwise it puts the device of that UID (and sub index) in programming mode, and the
+    ''' result comes to returnUidGoProgramStatus.
     ''' </summary>
     Private Sub btnProgUID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProgUID.Click
         Dim newUid As Integer
@@ -269,10 +269,10 @@ Partial Public Class frmDetails
 
         Dim oldUid As Integer
         If globalForm.modules.loadMode = 1 AndAlso uidTextValid(globalForm.actualDeviceUid, oldUid) Then
-            ' Le risposte di modifica UID arrivano a uidModifyOp (frmMainMDI.5.vb).
+            ' The UID modify answers come to uidModifyOp (frmMainMDI.5.vb).
             If globalForm.uidModifyOp Is Nothing Then globalForm.uidModifyOp = New UidModify
             btnProgUID.Enabled = False
-            ' 1 = OK_UID_MODIFICATO; 0 = nessuna risposta.
+            ' 1 = OK_UID_MODIFICATO; 0 = no answer.
             Dim result As Integer = globalForm.uidModifyOp.callUidModifyDoLoop(oldUid, newUid, Integer.Parse(lblUABC.Text, Globalization.NumberStyles.AllowHexSpecifier))
             btnProgUID.Enabled = True
             If result = 1 Then
@@ -286,8 +286,8 @@ Partial Public Class frmDetails
             End If
         Else
             If uidGoprogramFunct Is Nothing Then uidGoprogramFunct = New UidGoProgram
-            ' La risposta 145 arriva a uidGoprogramFunct solo con programReqFlag acceso
-            ' (frmMainMDI.5.vb). Il sub indice è mostrato da 1 e inviato da 0.
+            ' The answer 145 comes to uidGoprogramFunct only with programReqFlag set
+            ' (frmMainMDI.5.vb). The sub index is shown from 1 and sent from 0.
             programReqFlag = True
             uidDetailsAppo = newUid.ToString("X4")
             Dim subIdx As Integer = 0
@@ -297,7 +297,7 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Vero per 1-4 cifre esadecimali; uid riceve il valore.
+    ''' True for 1-4 hex digits; uid receives the value.
     ''' </summary>
     Private Function uidTextValid(ByVal uidText As String, ByRef uid As Integer) As Boolean
         Return uidText.Length > 0 AndAlso uidText.Length <= 4 AndAlso
@@ -305,8 +305,8 @@ Partial Public Class frmDetails
     End Function
 
     ''' <summary>
-    ''' Una casella svuotata torna a "----", il testo che la programmazione legge come "nessun
-    ''' UID"; resta selezionato, così il primo tasto lo sostituisce.
+    ''' An emptied box goes back to "----", the text the programming reads as "no UID"; it stays
+    ''' selected, so the first key replaces it.
     ''' </summary>
     Private Sub restoreEmptyUid(ByVal uidBox As TextBox)
         If uidBox.Text.Length = 0 Then
@@ -316,7 +316,7 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Il campo UID si vede solo per i dispositivi che hanno un UID (uidDeviceUabcCodes).
+    ''' The UID field shows only for the devices that have a UID (uidDeviceUabcCodes).
     ''' </summary>
     Private Sub lblUABC_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblUABC.TextChanged
         Dim uidDevice As Boolean = globalForm IsNot Nothing AndAlso globalForm.uidDeviceUabcCodes.Contains(lblUABC.Text)
@@ -327,8 +327,8 @@ Partial Public Class frmDetails
 
 #Region "Foto del dispositivo"
     ''' <summary>
-    ''' Per gli ABT4R2 letti dal campo la foto riapre la finestra delle immagini di istruzione
-    ''' (DeviceImageTable), se è stata nascosta.
+    ''' For the ABT4R2 read from the field the photo opens the window of the instruction pictures
+    ''' (DeviceImageTable) again, when it was hidden.
     ''' </summary>
     Private Sub pboxImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pboxImage.Click
         Dim imageTable As frmABT4R2 = globalForm.DeviceImageTable
@@ -341,8 +341,8 @@ Partial Public Class frmDetails
 
 #Region "Combo e check"
     ''' <summary>
-    ''' Il termostato 1 del lettore abilita i suoi campi e il termostato 2. L'indirizzo del
-    ''' termostato 2 segue quello del termostato 1 (cmbThermo1Add_SelectedIndexChanged).
+    ''' The reader's thermostat 1 enables its fields and thermostat 2. The address of thermostat 2
+    ''' follows that of thermostat 1 (cmbThermo1Add_SelectedIndexChanged).
     ''' </summary>
     Private Sub chkAbilReaderThermo1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAbilReaderThermo1.CheckedChanged
         cmbThermo1Add.Enabled = chkAbilReaderThermo1.Checked
@@ -358,8 +358,8 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Il termostato 2 ha l'indirizzo successivo a quello del termostato 1: la sua lista arriva a
-    ''' 239, una più di quella del termostato 1, e resta disabilitata.
+    ''' Thermostat 2 has the address after that of thermostat 1: its list goes up to 239, one more
+    ''' than that of thermostat 1, and stays disabled.
     ''' </summary>
     Private Sub cmbThermo1Add_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbThermo1Add.SelectedIndexChanged
         If cmbThermo1Add.SelectedIndex >= 0 And cmbThermo2Add.Items.Count > cmbThermo1Add.SelectedIndex + 1 Then
@@ -368,8 +368,8 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Le tensioni analogiche servono solo per le velocità gestite: la velocità N è attiva da
-    ''' indice N in su.
+    ''' The analog voltages serve only the speeds in use: speed N is enabled from index N
+    ''' upwards.
     ''' </summary>
     Private Sub cmbSpeed_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSpeed.SelectedIndexChanged
         cmbSpeed1.Enabled = cmbSpeed.SelectedIndex >= 1
@@ -379,7 +379,7 @@ Partial Public Class frmDetails
 #End Region
 
 #Region "44xABTMHSO: pagina termostato / umidostato"
-    ' Le due icone scelgono quale pagina di parametri mostrare nello stesso posto.
+    ' The two icons choose which parameter page shows in the same place.
     Private Sub pbABTMHSOThermo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbABTMHSOThermo.Click
         Panel4.Visible = True
         pnlABTMHSOparameters.Visible = False
@@ -393,21 +393,21 @@ Partial Public Class frmDetails
 
 #Region "Selettori a immagine dei termostati"
     ''' <summary>
-    ''' Porta il selettore allo stato successivo (0 .. stati - 1) e ne mostra l'immagine, che
-    ''' nell'ImageList ha l'indice uguale allo stato. Le funzioni get44xABT...flag leggono il
-    ''' selettore per il frame di programmazione.
+    ''' Moves the selector to its next state (0 .. states - 1) and shows its picture, whose index
+    ''' in the ImageList is the state. The get44xABT...flag functions read the selector for the
+    ''' programming frame.
     ''' </summary>
     Private Sub nextSelector(ByRef selector As Integer, ByVal states As Integer, ByVal pb As PictureBox, ByVal images As ImageList)
         selector = (selector + 1) Mod states
         pb.BackgroundImage = imageOf(images, selector)
     End Sub
 
-    ' 44xABTM03B/C e termostati IOT: stagione riscaldamento / raffrescamento.
+    ' 44xABTM03B/C and IoT thermostats: heating / cooling season.
     Private Sub pbStagione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbStagione.Click
         nextSelector(iStagione, 2, pbStagione, imgStagione)
     End Sub
 
-    ' Tastiera libera, bloccata o parziale.
+    ' Keyboard free, locked or partly locked.
     Private Sub pbTastiera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbTastiera.Click
         nextSelector(iTastiera, 3, pbTastiera, imgTastiera)
     End Sub
@@ -484,8 +484,8 @@ Partial Public Class frmDetails
 
 #Region "LED del 442ABTC6 / 44ABT6S"
     ''' <summary>
-    ''' Un clic su una colonna la abilita o la disabilita; bColEn e iNumLED vanno nel frame di
-    ''' programmazione (frmMainMDI.7.vb).
+    ''' A click on a column enables or disables it; bColEn and iNumLED go into the programming
+    ''' frame (frmMainMDI.7.vb).
     ''' </summary>
     Private Sub pnlLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlLeft.Click, pnlCenter.Click, pnlRight.Click
         Dim col As Integer = Array.IndexOf(New Panel() {pnlLeft, pnlCenter, pnlRight}, sender) + 1
@@ -495,8 +495,8 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Un clic su un LED spento accende la colonna con quel LED: la posizione centrale vuol dire
-    ''' un LED, quelle in alto e in basso due. Un clic su un LED acceso spegne la colonna.
+    ''' A click on an unlit LED lights the column with that LED: the middle position means one
+    ''' LED, the top and bottom ones two. A click on a lit LED turns the column off.
     ''' </summary>
     Private Sub pBoxL1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pBoxL1.Click, pBoxL2.Click, pBoxL3.Click, _
         pBoxL4.Click, pBoxL5.Click, pBoxL6.Click, pBoxL7.Click, pBoxL8.Click, pBoxL9.Click
@@ -513,7 +513,7 @@ Partial Public Class frmDetails
         showLED()
     End Sub
 
-    ' Prima di una lettura o dei valori di default le colonne partono spente, con due LED.
+    ' Before a read or the default values the columns start off, with two LEDs.
     Private Sub checkLEDArrays()
         If bColEn Is Nothing Or iNumLED Is Nothing Then
             ReDim bColEn(3)
@@ -524,7 +524,7 @@ Partial Public Class frmDetails
 
 #Region "Suggerimenti"
     ''' <summary>
-    ''' Sulle soglie del 53ABAN02 il suggerimento mostra il nome della soglia e il suo valore.
+    ''' On the 53ABAN02 thresholds the tooltip shows the threshold's name and its value.
     ''' </summary>
     Private Sub tbtL0_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbtL0.MouseEnter, tbtL.MouseEnter, tbtM.MouseEnter, _
         tbtH.MouseEnter, tbtH0.MouseEnter, tbHyst.MouseEnter
@@ -536,24 +536,24 @@ Partial Public Class frmDetails
 #End Region
 
 #Region "53ABAN02"
-    ' Le modifiche vanno in params/bChk del canale mostrato (store53ABAN02params), che il
-    ' programma invia; mentre show53ABAN02params riempie i controlli (bIsChanging) non si salva.
+    ' Changes go into params/bChk of the channel shown (store53ABAN02params), which the
+    ' programming sends; while show53ABAN02params fills the controls (bIsChanging) nothing is kept.
     Private Sub tbtL0_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbtL0.ValueChanged, tbtL.ValueChanged, _
         tbtM.ValueChanged, tbtH.ValueChanged, tbtH0.ValueChanged
         Dim idx As Integer = Array.IndexOf(thresholds53ABAN02(), sender)
         Dim values() As Label = {lblvalL0, lblvalL, lblvalM, lblvalH, lblvalH0}
-        ' Soglia in % del fondo scala.
+        ' Threshold in % of full scale.
         values(idx).Text = CType(sender, TrackBar).Value.ToString()
         store53ABAN02params()
     End Sub
 
     Private Sub tbHyst_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbHyst.ValueChanged
-        ' Passi da 0.5 %, il primo vale 0.5 %.
+        ' Steps of 0.5 %, the first one is 0.5 %.
         lblvalHyst.Text = ((tbHyst.Value + 1) * 0.5).ToString()
         store53ABAN02params()
     End Sub
 
-    ' Una soglia esclusa (bChk False) non si regola e non è inviata.
+    ' A threshold left out (bChk False) is not set and not sent.
     Private Sub chkL0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkL0.CheckedChanged, chkL.CheckedChanged, _
         chkM.CheckedChanged, chkH.CheckedChanged, chKH0.CheckedChanged
         Dim chk As CheckBox = CType(sender, CheckBox)
@@ -561,7 +561,7 @@ Partial Public Class frmDetails
         store53ABAN02params()
     End Sub
 
-    ' I comandi offerti per L, M e H sono quelli del dispositivo scelto.
+    ' The commands offered for L, M and H are those of the chosen device.
     Private Sub cmbDevice_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDevice.SelectedIndexChanged
         filterCommands53ABAN02()
         store53ABAN02params()
@@ -572,7 +572,7 @@ Partial Public Class frmDetails
         store53ABAN02params()
     End Sub
 
-    ' Con il modo OFF la soglia non invia comandi: il suo comando si disabilita.
+    ' With mode OFF the threshold sends no command: its command is disabled.
     Private Sub cmbModeL_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbModeL.SelectedIndexChanged, _
         cmbModeM.SelectedIndexChanged, cmbModeH.SelectedIndexChanged
         Dim mode As ComboBox = CType(sender, ComboBox)
@@ -584,8 +584,8 @@ Partial Public Class frmDetails
 
 #Region "442TCW"
     ''' <summary>
-    ''' Un clic su un tasto lo seleziona per la configurazione: compaiono i comandi della sua
-    ''' posizione (alto, centro, basso) con quello che ha ora.
+    ''' A click on a key selects it for configuration: the commands of its position (top,
+    ''' centre, bottom) appear with the one it has now.
     ''' </summary>
     Private Sub pBoxL1_442TCW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pBoxL1_442TCW.Click, pBoxL2_442TCW.Click, _
         pBoxL3_442TCW.Click, pBoxL4_442TCW.Click, pBoxL5_442TCW.Click, pBoxL6_442TCW.Click, pBoxL7_442TCW.Click, pBoxL8_442TCW.Click, pBoxL9_442TCW.Click
@@ -602,7 +602,7 @@ Partial Public Class frmDetails
         show442TCWKeys()
     End Sub
 
-    ' Un clic sul fondo di una colonna toglie la selezione.
+    ' A click on the background of a column clears the selection.
     Private Sub pnl442TCWDisplayLeftRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnl442TCWDisplayLeftRow.Click, _
         pnl442TCWDisplayCenterRow.Click, pnl442TCWDisplayRightRow.Click
         If pictureBoxBtn442TCArray Is Nothing Then Exit Sub
@@ -613,8 +613,8 @@ Partial Public Class frmDetails
     End Sub
 
     ''' <summary>
-    ''' Il comando scelto va al tasto selezionato (btnType442TCW, inviato da check442TCWColumns);
-    ''' touchBtnConfigChangeMem ricorda che la configurazione dei tasti è cambiata.
+    ''' The chosen command goes to the selected key (btnType442TCW, sent by check442TCWColumns);
+    ''' touchBtnConfigChangeMem remembers that the key configuration changed.
     ''' </summary>
     Private Sub cmbBtn442TCWType_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbBtn442TCWType.SelectionChangeCommitted
         Dim key As Integer = CInt(btn442TCActuallySelected)
@@ -630,7 +630,7 @@ Partial Public Class frmDetails
         touchBtnConfigChangeMem = True
     End Sub
 
-    ' I valori offerti dipendono dal comando: relè, scenari o indirizzi; nessuno senza comando.
+    ' The values offered depend on the command: relays, scenes or addresses; none without a command.
     Private Sub fillValues442TCW()
         Select Case cmbBtn442TCWType.SelectedIndex
             Case 1
@@ -650,9 +650,9 @@ Partial Public Class frmDetails
 
 #Region "Dimmer IoT"
     ''' <summary>
-    ''' Il secondo campo di ogni tasto è un indirizzo AveBus o una routine, secondo il comando:
-    ''' il comando 5 (routine) mostra la lista delle routine, gli altri quella degli indirizzi in
-    ''' esadecimale (stesse righe e stessi valori, loadCombo); il comando 0 non ne usa.
+    ''' The second field of each key is an AveBus address or a routine, by the command: command 5
+    ''' (routine) shows the list of routines, the others that of the addresses in hex (the same
+    ''' rows and values, loadCombo); command 0 uses neither.
     ''' </summary>
     Private Sub cmbDimmerIotKeyUp_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbDimmerIotKeyUp.SelectedIndexChanged
         showDimmerIotTarget(cmbDimmerIotKeyUp, cmbDimmerIotKeyUpRoutine, tbDimmerIotKeyUpRoutine, tbDimmerIotKeyUpRoutineHex)

@@ -1,6 +1,7 @@
 ''' <summary>
-''' Membri del pannello dettagli chiamati dagli altri form (seconda parte): 53ABAN02, valori di
-''' default, combo e tooltip dipendenti dalla lingua, 442TCW e risultati delle operazioni UID.
+''' Members of the details panel that the other forms call (second part): 53ABAN02, default
+''' values, combos and tooltips that depend on the language, 442TCW and the results of the UID
+''' operations.
 ''' </summary>
 Partial Public Class frmDetails
     Inherits System.Windows.Forms.Form
@@ -11,7 +12,7 @@ Partial Public Class frmDetails
     ''' </summary>
     Public btnType442TCW(8) As Integer
 
-    ' Canale del 53ABAN02 mostrato ora nei controlli (0 = CH1, 1 = CH2)
+    ' The 53ABAN02 channel the controls show now (0 = CH1, 1 = CH2)
     Private chan53ABAN02 As Integer
 
 #Region "53ABAN02"
@@ -153,7 +154,7 @@ Partial Public Class frmDetails
         lblvalHyst.Text = ((tbHyst.Value + 1) * 0.5).ToString()
     End Sub
 
-    ' I comandi offerti per L, M e H sono quelli del dispositivo scelto in cmbDevice.
+    ' The commands offered for L, M and H are those of the device chosen in cmbDevice.
     Private Sub filterCommands53ABAN02()
         If cmbDevice.SelectedValue Is Nothing Then Exit Sub
         cmdABAN02bindingL.Filter = "Device = " & cmbDevice.SelectedValue.ToString()
@@ -226,8 +227,8 @@ Partial Public Class frmDetails
     ''' </summary>
     Public Sub loadCombo()
         Dim i As Integer
-        ' Le liste cambiano sotto i controlli del 53ABAN02: i suoi parametri restano quelli di
-        ' params e tornano nei controlli alla fine.
+        ' The lists change under the 53ABAN02 controls: its parameters stay those of params and
+        ' go back into the controls at the end.
         bIsChanging = True
         Try
             cmdABAN02adapter.Fill(AveBusDataSet.cmdABAN02)
@@ -286,7 +287,7 @@ Partial Public Class frmDetails
         End If
     End Sub
 
-    ' Ogni selettore riporta nel tooltip la didascalia che ha accanto; i tasti del 442TCW l'invito a sceglierne uno.
+    ' Each selector shows in its tooltip the caption beside it; the 442TCW keys the prompt to choose one.
     Public Sub loadTooltips()
         dettagliToolTip.SetToolTip(pbStagione, lblStagione.Text)
         dettagliToolTip.SetToolTip(pbTastiera, lblTastiera.Text)
@@ -397,7 +398,7 @@ Partial Public Class frmDetails
         Next
     End Sub
 
-    ' Parametri tapparella del 442TCW ai valori di fabbrica (quelli del designer di frm442TCW).
+    ' The 442TCW shutter parameters at their factory values (those of frm442TCW's designer).
     Public Sub initShutterParam442TCW()
         With globalForm.iotTouchShutter
             If .cmb1PresetPos442TCW.DataSource Is Nothing Then .iotTouchFormInit()
