@@ -40,7 +40,7 @@ Partial Public Class frmMessages
     ''' <summary>
     ''' One counter for each sender address 0-255. Each element is a 64-bit Long.
     ''' </summary>
-    Public MsgCount(255) As Long                          'Dichiaro un array (di dimensione variabile) che conterra' il conteggio dei messaggi
+    Public MsgCount(255) As Long                          'Dichiaro un array che conterra' il conteggio dei messaggi
     ''' <summary>
     ''' As a form-level field it is shared by every method that loops with it and keeps its last
     ''' value between calls. Two loops using it at once, such as one nested in another or one run
