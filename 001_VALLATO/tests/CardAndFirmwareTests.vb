@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' J23 hotel cards and J24 card wizard (the LibScralb stand-in's reader), J31 firmware container
-''' (frmAveTools) and J32 firmware upgrade over the bus (frmFwUpgrade, the bus stand-in).
+''' Hotel cards and the card wizard (the LibScralb stand-in's reader), the firmware container
+''' (frmAveTools) and the firmware upgrade over the bus (frmFwUpgrade, the bus stand-in).
 ''' </summary>
 Public Class CardAndFirmwareTests
 
@@ -23,7 +23,7 @@ Public Class CardAndFirmwareTests
         Assert.True(WaitUntil(Function() page.lblCardProgrammingStatus.Text = StatusText(892)))
     End Sub
 
-#Region "J23 hotel cards"
+#Region "Hotel cards"
 
     <Fact>
     Public Sub AGuestCardIsReadEditedWrittenAndReadBackChanged()
@@ -134,7 +134,7 @@ Public Class CardAndFirmwareTests
 
 #End Region
 
-#Region "J24 card wizard"
+#Region "Card wizard"
 
     <Fact>
     Public Sub TheWizardReadsTheCardAndWritesItBackOnlyAfterTheServiceLogin()
@@ -192,7 +192,7 @@ Public Class CardAndFirmwareTests
 
 #End Region
 
-#Region "J31 firmware container"
+#Region "Firmware container"
 
     <Fact>
     Public Sub TwoPartitionFilesMakeAnAvefwFileAndAMissingOneIsNamed()
@@ -236,7 +236,7 @@ Public Class CardAndFirmwareTests
 
 #End Region
 
-#Region "J32 firmware upgrade over the bus"
+#Region "Firmware upgrade over the bus"
 
     ' The card reader 44xAB-LE (no UID) in programming mode, and a 53AB-LIGHT2.
     Private Shared ReadOnly UpgradeDevices As String =

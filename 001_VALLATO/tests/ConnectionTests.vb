@@ -2,14 +2,14 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J2-J6, J28-J30: the connection panel (LAN, serial port, WebSocket), the service login, the
+''' The connection panel (LAN, serial port, WebSocket), the service login, the
 ''' language, the About box, the online help, the catalogue search and the window positions.
 ''' </summary>
 Public Class ConnectionTests
 
     Private ReadOnly main As VALLATO.frmMainMDI = TheProgram.Main()
 
-    ''' <summary>J2</summary>
+    ''' <summary>The LAN tab links to the bus stand-in, checks the link and lets it go.</summary>
     <Fact>
     Public Sub ConnectsOverLanChecksTheLinkAndDisconnects()
         Dim serial As VALLATO.frmSerial = main.serial
@@ -35,7 +35,7 @@ Public Class ConnectionTests
         End Using
     End Sub
 
-    ''' <summary>J2: an address out of range or starting with 0, a port under 1024, a port where nothing listens.</summary>
+    ''' <summary>The LAN tab refuses an address out of range or starting with 0, a port under 1024, a port where nothing listens.</summary>
     <Theory>
     <InlineData("127.0.0.256", "7001")>
     <InlineData("0.0.0.1", "7001")>
@@ -57,7 +57,7 @@ Public Class ConnectionTests
         Run(Sub() serial.txtIPport.Text = "7001")
     End Sub
 
-    ''' <summary>J3: the port list comes from WMI; with nothing on the port the open fails and the panel lets it go.</summary>
+    ''' <summary>The COM tab: the port list comes from WMI; with nothing on the port the open fails and the panel lets it go.</summary>
     <Fact>
     Public Sub TheSerialPortListedButNotAttachedFailsToOpenAndIsReleased()
         Dim serial As VALLATO.frmSerial = main.serial
@@ -98,7 +98,7 @@ Public Class ConnectionTests
             End Sub)
     End Sub
 
-    ''' <summary>J4: an address out of range is refused as on the LAN tab.</summary>
+    ''' <summary>The IoT tab links over WebSocket; an address out of range is refused as on the LAN tab.</summary>
     <Fact>
     Public Sub ConnectsOverWebSocketFromTheIotTabAfterTheServiceLogin()
         Dim serial As VALLATO.frmSerial = main.serial
@@ -130,7 +130,7 @@ Public Class ConnectionTests
         End Using
     End Sub
 
-    ''' <summary>J5: a wrong password unlocks nothing, "AveAlb" card writing, "AveTools" every service feature.</summary>
+    ''' <summary>A wrong password unlocks nothing, "AveAlb" card writing, "AveTools" every service feature.</summary>
     <Fact>
     Public Sub TheServiceLoginUnlocksWhatEachPasswordAllows()
         ' Back to the state the start leaves (designers and frmMainMDI_Load): other tests log in too.
@@ -165,7 +165,7 @@ Public Class ConnectionTests
             End Sub)
     End Sub
 
-    ''' <summary>J6: the choice is stored in InitConf row 1, the texts change, and a restart reads it back.</summary>
+    ''' <summary>The language menu: the choice is stored in InitConf row 1, the texts change, and a restart reads it back.</summary>
     <Fact>
     Public Sub TheLanguageChoiceChangesTheTextsAndSurvivesARestart()
         Run(Sub() main.EngMnu.PerformClick())
@@ -193,7 +193,7 @@ Public Class ConnectionTests
         Return CStr(Scalar("SELECT Parametro FROM InitConf WHERE ID = 1"))
     End Function
 
-    ''' <summary>J28</summary>
+    ''' <summary>The About box shows the versions of the program, the database and the libraries, and the number of devices.</summary>
     <Fact>
     Public Sub TheAboutBoxShowsTheVersionsAndTheNumberOfDevices()
         Run(Sub() main.InformazioniMnu.PerformClick())
@@ -210,7 +210,7 @@ Public Class ConnectionTests
         Assert.False(Eval(Function() about.Visible))
     End Sub
 
-    ''' <summary>J29: the help file the menu opens exists for every language.</summary>
+    ''' <summary>The help file the menu opens exists for every language.</summary>
     <Fact>
     Public Sub TheOnlineHelpFileOfEachLanguageIsShipped()
         For language As Integer = 1 To 5
@@ -220,7 +220,7 @@ Public Class ConnectionTests
         Next
     End Sub
 
-    ''' <summary>J30: the search selects the first device whose code holds the text, in any case.</summary>
+    ''' <summary>The menu strip's search selects the first device whose code holds the text, in any case.</summary>
     <Fact>
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
         Dim modules As VALLATO.frmModules = main.modules
@@ -245,7 +245,7 @@ Public Class ConnectionTests
         Assert.Equal(0, Eval(Function() modules.dgwPanels.CurrentRow.Index))
     End Sub
 
-    ''' <summary>J30: Riposiziona puts every window back where the start placed it.</summary>
+    ''' <summary>Riposiziona puts every window back where the start placed it.</summary>
     <Fact>
     Public Sub RepositionPutsTheWindowsBackAtTheirStartPositions()
         Dim windows As Form() = Eval(Function() New Form() {main.serial, main.modules, main.details, main.messages, main.discover, main.password})

@@ -1,10 +1,10 @@
 Imports System.IO
 
 ''' <summary>
-''' J25 device and plant logs, J26 stored bus frames, J27 reports: the Database and Rapporti menus
+''' The device and plant logs, the stored bus frames, the reports: the Database and Rapporti menus
 ''' and the windows they open, through the program's TableAdapters and its inline SQL. The log
-''' items and Rapporti are hidden by the designer and nothing shows them, so their menu items are
-''' clicked as they are.
+''' items and Rapporti are hidden by the designer until the service login shows them; their menu
+''' items are clicked whether shown or not.
 ''' </summary>
 Public Class DatabaseTests
 
@@ -130,7 +130,7 @@ Public Class DatabaseTests
         Click(main.logmanage.btnClose)
     End Sub
 
-    ' J26: the frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
+    ' The frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
     <Fact>
     Public Sub StoredFramesAreShownPutBackInTheSnifferAndDeleted()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -172,7 +172,7 @@ Public Class DatabaseTests
         End Using
     End Sub
 
-    ' J27: Rapporti, each report in the report window with its data.
+    ' Rapporti, each report in the report window with its data.
     <Fact>
     Public Sub TheReportsShowTheProgrammedDevicesTheStoredFramesAndThePlantSummary()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()

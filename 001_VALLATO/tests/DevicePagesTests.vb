@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J34: the device pages that frmModules opens for the device just read. Each test reads a device
+''' The device pages that frmModules opens for the device just read. Each test reads a device
 ''' of the bus stand-in the way a user does (go-program by its UID from the advanced functions, or
 ''' "Cerca Modulo" for the device in programming mode, which shows it in the programming panel and
 ''' the details panel), opens its page with the catalogue's button and reads, changes and programs it.

@@ -1,10 +1,10 @@
 ''' <summary>
-''' J17 44xAB-IR receiver, J18 53AB-LIGHT DALI gateway, J19 53AB-DIM groups and J35 ABT4R2
+''' The 44xAB-IR receiver, the 53AB-LIGHT DALI gateway, the 53AB-DIM groups and the ABT4R2
 ''' instruction pictures, run from the program's menus and buttons against the bus stand-in.
 ''' </summary>
 Public Class DeviceToolsTests
 
-#Region "J17 44xAB-IR receiver"
+#Region "44xAB-IR receiver"
     Private Shared Function OpenRemote() As VALLATO.frmRemote
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub() main.Art44xABIRMnu.PerformClick())
@@ -92,7 +92,7 @@ Public Class DeviceToolsTests
     End Sub
 #End Region
 
-#Region "J18 53AB-LIGHT DALI gateway"
+#Region "53AB-LIGHT DALI gateway"
     ''' <summary>Opens the page from the menu and types the gateway's address C1.</summary>
     Private Shared Function OpenLights() As VALLATO.frmABLIGHT
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -297,7 +297,7 @@ Public Class DeviceToolsTests
     End Sub
 #End Region
 
-#Region "J19 53AB-DIM groups"
+#Region "53AB-DIM groups"
     Private Shared Function OpenDimmerGroups(ByVal high As Integer, ByVal low As Integer) As VALLATO.frmNewDimmer
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub() main.GestioneGruppi53ABDIMToolStripMenuItem.PerformClick())
@@ -360,7 +360,7 @@ Public Class DeviceToolsTests
     End Sub
 #End Region
 
-#Region "J35 ABT4R2 instruction pictures"
+#Region "ABT4R2 instruction pictures"
     <Fact>
     Public Sub TheAbt4r2InstructionPicturesShowWhenSuchADeviceAnswersARead()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J10 plant discovery (Funzioni Avanzate > Recupera configurazione impianto, frmDiscover) on the
+''' Plant discovery (Funzioni Avanzate > Recupera configurazione impianto, frmDiscover) on the
 ''' bus stand-in: a scan of the ticked families, the UID scan, stop, the list saved as .acp. A full
 ''' scan takes minutes, so the scans here tick one family.
 ''' </summary>

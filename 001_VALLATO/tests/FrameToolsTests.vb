@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' J12-J16, the device tools of Funzioni Avanzate: frame composer, frame sequencer, actuator test,
+''' The device tools of Funzioni Avanzate: frame composer, frame sequencer, actuator test,
 ''' 53AB-ECO economizer and 53ABAN02 analog interface, run from their menu items against the bus
 ''' stand-in (default devices.txt: actuator 21, 53AB-ECO 61, 53ABAN02 channels 71 and 72).
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J20 EasyConfig integration, J21 advanced functions, J22 IoT devices manager and J33 IoT-like
+''' The EasyConfig integration, the advanced functions, the IoT devices manager and the IoT-like
 ''' firmware upgrade, run from the program's menus and buttons against the bus stand-in.
 ''' </summary>
 Public Class IotAndUidTests
@@ -32,7 +32,7 @@ Public Class IotAndUidTests
         Return file
     End Function
 
-#Region "J21 Advanced functions"
+#Region "Advanced functions"
     <Fact>
     Public Sub AdvancedFunctionsSearchGoProgramModifyAndResetDevicesByUid()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -105,7 +105,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J20 EasyConfig integration"
+#Region "EasyConfig integration"
     Private Shared Function OpenEasyConfig() As VALLATO.frmProgSemplificata
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub() main.ProgrammazioneSemplificataToolStripMenuItem.PerformClick())
@@ -151,7 +151,7 @@ Public Class IotAndUidTests
     End Sub
 
     ''' <summary>
-    ''' J20 from a file, offline: the supervisor is not offered, each frame is checked and only the
+    ''' EasyConfig from a file, offline: the supervisor is not offered, each frame is checked and only the
     ''' valid ones can be programmed; an empty or a non-JSON file is refused.
     ''' </summary>
     <Fact>
@@ -210,7 +210,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J22 IoT devices manager"
+#Region "IoT devices manager"
     Private Shared Function OpenIotManager() As VALLATO.frmIotDevManager
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         ServiceLogin()
@@ -341,7 +341,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J33 IoT-like firmware upgrade"
+#Region "IoT-like firmware upgrade"
     ''' <summary>The IoT thermostat (UID 1A02) programmed by UID, so that the catalogue holds it.</summary>
     Private Shared Sub ReadTheIotThermostat()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()

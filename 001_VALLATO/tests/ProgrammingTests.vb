@@ -1,12 +1,12 @@
 Imports System.IO
 
 ''' <summary>
-''' J7 read the device in programming mode ("Cerca Modulo"), J8 program it ("Programma") and by UID,
-''' J9 offline programming; the details panel of issue 6 in the read-edit-program path.
+''' Reading the device in programming mode ("Cerca Modulo"), programming it ("Programma") and by
+''' UID, offline programming; the details panel in the read-edit-program path.
 ''' </summary>
 Public Class ProgrammingTests
 
-    ' J7, J8: the stand-in's 442ABT4R2-2R (address 21, UID 1A01, firmware 0x17) is in programming mode;
+    ' The stand-in's 442ABT4R2-2R (address 21, UID 1A01, firmware 0x17) is in programming mode;
     ' the read starts from another catalogue row. Channels read: address, function, parameters 1 and 2.
     <Fact>
     Public Sub ReadShowsTheDeviceAndProgramSendsTheEditedValuesThatTheNextReadShows()
@@ -43,7 +43,7 @@ Public Class ProgrammingTests
                              CInt(m.AddHCh2.Value), CInt(m.AddLCh2.Value), m.cmbFunzioneCh2.SelectedValue, m.cmbParam1Ch2.SelectedValue, m.cmbParam2Ch2.SelectedValue)
     End Function
 
-    ' Issue 6: a device of each family read into its details panel, one value changed there (a
+    ' A device of each family read into its details panel, one value changed there (a
     ' picture toggle, a trackbar, a number, a key's combo), programmed, read again. The 442TCW is put
     ' in programming mode by its UID from the details panel's UID box.
     <Theory>
@@ -111,7 +111,7 @@ Public Class ProgrammingTests
         End Using
     End Sub
 
-    ' Issue 6: the UID box takes hex digits only, and a UID no device has is sent to the bus, gets no
+    ' The details panel's UID box takes hex digits only, and a UID no device has is sent to the bus, gets no
     ' answer and is shown in red.
     <Fact>
     Public Sub AUidEntryWithNoDeviceGetsNoAnswerAndTurnsRed()
@@ -139,7 +139,7 @@ Public Class ProgrammingTests
         End Using
     End Sub
 
-    ' J9: a list of two programming strings built from the programming panel, saved as a .prg file,
+    ' A list of two programming strings built from the programming panel, saved as a .prg file,
     ' cleared and imported back (a file that is not such a list imports nothing), then one string sent
     ' to its device: the device's 0xA9 answer marks the row programmed.
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J11 the bus sniffer (Funzioni Avanzate > Frame circolanti su bus, frmMessages): the frames of a
+''' The bus sniffer (Funzioni Avanzate > Frame circolanti su bus, frmMessages): the frames of a
 ''' read from the bus stand-in, decoded; its filters and legend; the list saved as text; one frame
 ''' sent again, and sent continuously until stopped.
 ''' </summary>

@@ -1,4 +1,4 @@
-''' <summary>J1: the program starts with its three panels and the texts of the database's language.</summary>
+''' <summary>The program starts with its three panels and the texts of the database's language.</summary>
 Public Class StartTests
 
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' What a user does around the jobs, shared by the tests: the LAN link to the bus stand-in, the
+''' What a user does with the program, shared by the tests: the LAN link to the bus stand-in, the
 ''' service login, a catalogue row opened and the device in programming mode read, a device put in
 ''' programming mode by its UID, the program's file dialogs and message boxes answered, a click on a
 ''' control that has no PerformClick; and what the tests read back: lists, the program's database.

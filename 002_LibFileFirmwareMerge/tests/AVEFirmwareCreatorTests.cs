@@ -5,7 +5,7 @@ using System.Text;
 using LibFileFirmwareMerge;
 using Xunit;
 
-// J37: mergeFiles joins two partition files behind an AVEFW header.
+// mergeFiles joins two partition files behind an AVEFW header.
 public class AVEFirmwareCreatorTests : IDisposable
 {
     readonly string folder = Path.Combine(Path.GetTempPath(), "AVEFirmwareCreatorTests_" + Guid.NewGuid().ToString("N"));

@@ -4,7 +4,7 @@ using System.Text;
 using GarnoBex;
 using Xunit;
 
-// J36: the DominaPlus frames the IoT device manager sends and the replies it handles.
+// The DominaPlus frames the IoT device manager sends and the replies it handles.
 public class BRIBELIADominaPlusTests
 {
   const char STX = '\x02', ETX = '\x03', EOT = '\x04', GS = '\x1D';
