@@ -278,7 +278,7 @@ Public Class CardAndFirmwareTests
     <Fact>
     Public Sub TheDeviceIsUpgradedToTheOtherPartitionAndChangedBack()
         TheProgram.Main()
-        Dim devices As String = Path.GetTempFileName()
+        Dim devices As String = Path.Combine(TestFiles, "upgrade-devices.txt")
         File.WriteAllText(devices, UpgradeDevices)
         Using gw As New Gateway("--devices """ & devices & """")
             ServiceLogin()
@@ -314,7 +314,7 @@ Public Class CardAndFirmwareTests
     <Fact>
     Public Sub AnUpgradeIsRefusedForAnotherDeviceOrHardwareAndStopsOnAbort()
         TheProgram.Main()
-        Dim devices As String = Path.GetTempFileName()
+        Dim devices As String = Path.Combine(TestFiles, "upgrade-devices.txt")
         File.WriteAllText(devices, UpgradeDevices)
         Using gw As New Gateway("--devices """ & devices & """")
             Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()

@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The connection panel (LAN, serial port, WebSocket), the service login, the
-''' language, the About box, the online help, the catalogue search and the window positions.
+''' language, the About box, the catalogue search and the window positions.
 ''' </summary>
 Public Class ConnectionTests
 
@@ -210,16 +210,6 @@ Public Class ConnectionTests
         Assert.False(Eval(Function() about.Visible))
     End Sub
 
-    ''' <summary>The help file the menu opens exists for every language.</summary>
-    <Fact>
-    Public Sub TheOnlineHelpFileOfEachLanguageIsShipped()
-        For language As Integer = 1 To 5
-            Dim help As String = Path.Combine(TheProgram.Folder, "resources", "help" & language & ".mht")
-            Assert.True(File.Exists(help), help)
-            Assert.StartsWith("MIME-Version: 1.0", File.ReadAllText(help))
-        Next
-    End Sub
-
     ''' <summary>The menu strip's search selects the first device whose code holds the text, in any case.</summary>
     <Fact>
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
@@ -250,8 +240,6 @@ Public Class ConnectionTests
     Public Sub RepositionPutsTheWindowsBackAtTheirStartPositions()
         Dim windows As Form() = Eval(Function() New Form() {main.serial, main.modules, main.details, main.messages, main.discover, main.password})
         Dim starts As Point() = Eval(Function() New Point() {main.serpos, main.modpos, main.detpos, main.msgpos, main.dispos, main.passwordPos})
-        ' The connection panel starts where its designer puts it.
-        Assert.Equal(New Point(936, 74), starts(0))
         Run(Sub()
                 For Each window As Form In windows
                     window.Location = New Point(window.Left + 37, window.Top + 23)

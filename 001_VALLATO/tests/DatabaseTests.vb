@@ -38,10 +38,6 @@ Public Class DatabaseTests
                 Border(plantWidths)}
     End Function
 
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & extension)
-    End Function
-
     ''' <summary>
     ''' Database > Importa LOG: the device log, then the plant log whose IDLog are the IDs the device
     ''' log rows got. Returns those IDs.
@@ -62,8 +58,8 @@ Public Class DatabaseTests
     <Fact>
     Public Sub TheLogsImportedFromFilesAreExportedAsTheyWereAndDeletedAll()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim logIn As String = TempFile(".log"), plantIn As String = TempFile(".pln")
-        Dim logOut As String = TempFile(".log"), plantOut As String = TempFile(".pln")
+        Dim logIn As String = TempFile("imported.log"), plantIn As String = TempFile("imported.pln")
+        Dim logOut As String = TempFile("exported.log"), plantOut As String = TempFile("exported.pln")
 
         Dim ids As Integer() = ImportLogs(logIn, plantIn)
         Assert.Equal("Righe importate: 3 nel log dell'impianto", ShownMessage())
@@ -90,7 +86,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub AFileWithoutTheLogHeaderIsRefusedAndTheLogIsLeftEmpty()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim wrong As String = TempFile(".log")
+        Dim wrong As String = TempFile("wrong.log")
         File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
 
         Post(Sub() main.ImportaLOGMnu.PerformClick())
@@ -105,7 +101,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub TheLogManagerListsTheProgrammedDevicesAndDeletesTheOneSelectedWhenConfirmed()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim ids As Integer() = ImportLogs(TempFile(".log"), TempFile(".pln"))
+        Dim ids As Integer() = ImportLogs(TempFile("imported.log"), TempFile("imported.pln"))
 
         Run(Sub() main.GestisciLOGmnu.PerformClick())
         Dim grid As DataGridView = main.logmanage.dgwLog
@@ -177,7 +173,7 @@ Public Class DatabaseTests
     Public Sub TheReportsShowTheProgrammedDevicesTheStoredFramesAndThePlantSummary()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim report As VALLATO.frmReport = main.myReport
-        ImportLogs(TempFile(".log"), TempFile(".pln"))
+        ImportLogs(TempFile("imported.log"), TempFile("imported.pln"))
 
         Run(Sub() main.DispositiviProgrammatiMnu.PerformClick())
         Assert.Equal("DISPOSITIVI PROGRAMMATI", Eval(Function() report.Text))

@@ -20,18 +20,6 @@ Public Class IotAndUidTests
         Return Eval(Function() iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", columns.Select(Function(c) CStr(r.Cells(c).FormattedValue)))).ToArray())
     End Function
 
-    Private Shared Function TempFile(ByVal name As String, ByVal content As Byte()) As String
-        Dim folder As String = Path.Combine(TestFiles, "IotAndUidTests")
-        Directory.CreateDirectory(folder)
-        Dim file As String = Path.Combine(folder, name)
-        If content Is Nothing Then
-            IO.File.Delete(file)
-        Else
-            IO.File.WriteAllBytes(file, content)
-        End If
-        Return file
-    End Function
-
 #Region "Advanced functions"
     <Fact>
     Public Sub AdvancedFunctionsSearchGoProgramModifyAndResetDevicesByUid()

@@ -5,8 +5,9 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' What a user does with the program, shared by the tests: the LAN link to the bus stand-in, the
 ''' service login, a catalogue row opened and the device in programming mode read, a device put in
-''' programming mode by its UID, the program's file dialogs and message boxes answered, a click on a
-''' control that has no PerformClick; and what the tests read back: lists, the program's database.
+''' programming mode by its UID, a card on the reader stand-in and the reader's port, the files the
+''' program is given, its file dialogs and message boxes answered, a click on a control that has no
+''' PerformClick; and what the tests read back: lists, the program's database.
 ''' </summary>
 Public Module Steps
 
@@ -212,6 +213,56 @@ Public Module Steps
     ''' <summary>Clicks a control that has no PerformClick (a picture, a label) the way the mouse does.</summary>
     Public Sub UserClick(ByVal control As Control)
         Run(Sub() Raise(control, "OnClick", EventArgs.Empty))
+    End Sub
+
+    ''' <summary>A file of the run's test files, with the content given, or absent when there is none.</summary>
+    Public Function TempFile(ByVal name As String, Optional ByVal content As Byte() = Nothing) As String
+        Dim file As String = Path.Combine(TestFiles, name)
+        If content Is Nothing Then
+            IO.File.Delete(file)
+        Else
+            IO.File.WriteAllBytes(file, content)
+        End If
+        Return file
+    End Function
+
+    ''' <summary>The card on the LibScralb stand-in's reader (it reads LIBSCRALB_CARD_FILE at every access).</summary>
+    Public ReadOnly CardFile As String = Path.Combine(TestFiles, "VALLATO.Tests.card.txt")
+
+    ''' <summary>A card of 32 words, given as index/value pairs; the other words are 0.</summary>
+    Public Function Card(ParamArray indexAndValue() As UInteger) As UInteger()
+        Dim words(31) As UInteger
+        For i As Integer = 0 To indexAndValue.Length - 1 Step 2
+            words(CInt(indexAndValue(i))) = indexAndValue(i + 1)
+        Next
+        Return words
+    End Function
+
+    Public Sub PutCard(ByVal words As UInteger())
+        File.WriteAllLines(CardFile, Array.ConvertAll(words, Function(word) word.ToString("X8")))
+    End Sub
+
+    Public Function CardOnReader() As UInteger()
+        Return Array.ConvertAll(File.ReadAllLines(CardFile), Function(line) Convert.ToUInt32(line, 16))
+    End Function
+
+    ''' <summary>Chooses the reader's USB port on the ALB tab and ticks it; waits for the port to open.</summary>
+    Public Sub ConnectCardReader()
+        Environment.SetEnvironmentVariable("LIBSCRALB_CARD_FILE", CardFile)
+        Dim serial As VALLATO.frmSerial = TheProgram.Main().serial
+        Run(Sub()
+                For i As Integer = 1 To serial.cmbPortALB.Items.Count - 1
+                    If serial.cmbPortALB.Items(i).ToString().StartsWith("COM5") Then serial.cmbPortALB.SelectedIndex = i
+                Next
+                serial.chkSerialeALB.Checked = True
+            End Sub)
+        Assert.True(WaitUntil(Function() Not serial.cmbPortALB.Enabled), "the card reader's port did not open")
+    End Sub
+
+    Public Sub DisconnectCardReader()
+        Dim serial As VALLATO.frmSerial = TheProgram.Main().serial
+        Run(Sub() serial.chkSerialeALB.Checked = False)
+        WaitUntil(Function() serial.cmbPortALB.Enabled)
     End Sub
 
 End Module
