@@ -1,10 +1,10 @@
 Imports System.IO
 
 ''' <summary>
-''' J25 device and plant logs, J26 stored bus frames, J27 reports: the Database and Rapporti menus
+''' The device and plant logs, the stored bus frames, the reports: the Database and Rapporti menus
 ''' and the windows they open, through the program's TableAdapters and its inline SQL. The log
-''' items and Rapporti are hidden by the designer and nothing shows them, so their menu items are
-''' clicked as they are.
+''' items and Rapporti are hidden by the designer until the service login shows them; their menu
+''' items are clicked whether shown or not.
 ''' </summary>
 Public Class DatabaseTests
 
@@ -38,10 +38,6 @@ Public Class DatabaseTests
                 Border(plantWidths)}
     End Function
 
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return Path.Combine(TestFiles, "vallato-" & Guid.NewGuid().ToString("N") & extension)
-    End Function
-
     ''' <summary>
     ''' Database > Importa LOG: the device log, then the plant log whose IDLog are the IDs the device
     ''' log rows got. Returns those IDs.
@@ -62,8 +58,8 @@ Public Class DatabaseTests
     <Fact>
     Public Sub TheLogsImportedFromFilesAreExportedAsTheyWereAndDeletedAll()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim logIn As String = TempFile(".log"), plantIn As String = TempFile(".pln")
-        Dim logOut As String = TempFile(".log"), plantOut As String = TempFile(".pln")
+        Dim logIn As String = TempFile("imported.log"), plantIn As String = TempFile("imported.pln")
+        Dim logOut As String = TempFile("exported.log"), plantOut As String = TempFile("exported.pln")
 
         Dim ids As Integer() = ImportLogs(logIn, plantIn)
         Assert.Equal("Righe importate: 3 nel log dell'impianto", ShownMessage())
@@ -90,7 +86,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub AFileWithoutTheLogHeaderIsRefusedAndTheLogIsLeftEmpty()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim wrong As String = TempFile(".log")
+        Dim wrong As String = TempFile("wrong.log")
         File.WriteAllLines(wrong, {"+----+", "| not a log |", "+----+"})
 
         Post(Sub() main.ImportaLOGMnu.PerformClick())
@@ -105,7 +101,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub TheLogManagerListsTheProgrammedDevicesAndDeletesTheOneSelectedWhenConfirmed()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
-        Dim ids As Integer() = ImportLogs(TempFile(".log"), TempFile(".pln"))
+        Dim ids As Integer() = ImportLogs(TempFile("imported.log"), TempFile("imported.pln"))
 
         Run(Sub() main.GestisciLOGmnu.PerformClick())
         Dim grid As DataGridView = main.logmanage.dgwLog
@@ -130,7 +126,7 @@ Public Class DatabaseTests
         Click(main.logmanage.btnClose)
     End Sub
 
-    ' J26: the frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
+    ' The frames of a read stored while the status label says so, shown, put back in the sniffer, deleted.
     <Fact>
     Public Sub StoredFramesAreShownPutBackInTheSnifferAndDeleted()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -172,12 +168,12 @@ Public Class DatabaseTests
         End Using
     End Sub
 
-    ' J27: Rapporti, each report in the report window with its data.
+    ' Rapporti, each report in the report window with its data.
     <Fact>
     Public Sub TheReportsShowTheProgrammedDevicesTheStoredFramesAndThePlantSummary()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim report As VALLATO.frmReport = main.myReport
-        ImportLogs(TempFile(".log"), TempFile(".pln"))
+        ImportLogs(TempFile("imported.log"), TempFile("imported.pln"))
 
         Run(Sub() main.DispositiviProgrammatiMnu.PerformClick())
         Assert.Equal("DISPOSITIVI PROGRAMMATI", Eval(Function() report.Text))

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J20 EasyConfig integration, J21 advanced functions, J22 IoT devices manager and J33 IoT-like
+''' The EasyConfig integration, the advanced functions, the IoT devices manager and the IoT-like
 ''' firmware upgrade, run from the program's menus and buttons against the bus stand-in.
 ''' </summary>
 Public Class IotAndUidTests
@@ -20,19 +20,7 @@ Public Class IotAndUidTests
         Return Eval(Function() iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(" ", columns.Select(Function(c) CStr(r.Cells(c).FormattedValue)))).ToArray())
     End Function
 
-    Private Shared Function TempFile(ByVal name As String, ByVal content As Byte()) As String
-        Dim folder As String = Path.Combine(TestFiles, "IotAndUidTests")
-        Directory.CreateDirectory(folder)
-        Dim file As String = Path.Combine(folder, name)
-        If content Is Nothing Then
-            IO.File.Delete(file)
-        Else
-            IO.File.WriteAllBytes(file, content)
-        End If
-        Return file
-    End Function
-
-#Region "J21 Advanced functions"
+#Region "Advanced functions"
     <Fact>
     Public Sub AdvancedFunctionsSearchGoProgramModifyAndResetDevicesByUid()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
@@ -105,7 +93,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J20 EasyConfig integration"
+#Region "EasyConfig integration"
     Private Shared Function OpenEasyConfig() As VALLATO.frmProgSemplificata
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub() main.ProgrammazioneSemplificataToolStripMenuItem.PerformClick())
@@ -151,7 +139,7 @@ Public Class IotAndUidTests
     End Sub
 
     ''' <summary>
-    ''' J20 from a file, offline: the supervisor is not offered, each frame is checked and only the
+    ''' EasyConfig from a file, offline: the supervisor is not offered, each frame is checked and only the
     ''' valid ones can be programmed; an empty or a non-JSON file is refused.
     ''' </summary>
     <Fact>
@@ -231,7 +219,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J22 IoT devices manager"
+#Region "IoT devices manager"
     Private Shared Function OpenIotManager() As VALLATO.frmIotDevManager
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         ServiceLogin()
@@ -362,7 +350,7 @@ Public Class IotAndUidTests
     End Sub
 #End Region
 
-#Region "J33 IoT-like firmware upgrade"
+#Region "IoT-like firmware upgrade"
     ''' <summary>The IoT thermostat (UID 1A02) programmed by UID, so that the catalogue holds it.</summary>
     Private Shared Sub ReadTheIotThermostat()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
