@@ -147,14 +147,12 @@ Public Class frmDALIscenes
                 percentage = "100"
             Else
                 ' Device level to percentage. Example: 170 gives 10^((169*3)/253 - 1) =
-                ' 10^1.00395, about 10.09. The slicing below keeps two integer digits and two
-                ' decimals, so "10.09" stays "10.09".
+                ' 10^1.00395, about 10.09. Two decimals after a '.', as the update buttons read
+                ' them back, so 4.6135 shows "4.61"; ".00" is dropped.
                 val = 10 ^ (((val - 1) * 3) / 253 - 1)
-                percentage = Strings.Left(val.ToString, 5)
+                percentage = val.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
                 If Strings.Right(percentage, 2) = "00" Then
-                    percentage = Strings.Left(percentage, 2)
-                Else
-                    percentage = Strings.Left(percentage, 2) + "." + Strings.Right(percentage, 2)
+                    percentage = Split(percentage, ".")(0)
                 End If
 
             End If

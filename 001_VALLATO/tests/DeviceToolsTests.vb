@@ -214,7 +214,7 @@ Public Class DeviceToolsTests
 
                 Run(Sub()
                         scenes.chkScene02.Checked = True
-                        scenes.txtScene02.Text = "50"
+                        scenes.txtScene02.Text = "5"
                         scenes.chkEn02.Checked = True
                         scenes.chkScene05.Checked = True
                         scenes.txtScene05.Text = "0"
@@ -224,13 +224,21 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled))
-                Assert.Contains("DALI lamp 1 scene 1: 229", gw.Output)
+                Assert.Contains("DALI lamp 1 scene 1: 144", gw.Output)
                 Assert.Contains("DALI lamp 1 scene 4: 0", gw.Output)
                 Assert.DoesNotContain("scene 2:", gw.Output)
 
                 Run(Sub() scenes.txtScene02.Text = "")
                 Click(scenes.btnReload)
-                Assert.Equal({"50.53", "0", "255"}, Eval(Function() {scenes.txtScene02.Text, scenes.txtScene05.Text, scenes.txtScene03.Text}))
+                Assert.Equal({"4.96", "0", "255"}, Eval(Function() {scenes.txtScene02.Text, scenes.txtScene05.Text, scenes.txtScene03.Text}))
+
+                ' The levels shown are written back as they are by "all scenes".
+                Post(Sub() scenes.btnUpdate.PerformClick())
+                Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
+                Run(Sub() scenes.btnSingleAdd.PerformClick())
+                Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled, 30000))
+                Assert.Equal(2, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("DALI lamp 1 scene 1: 144")))
+                Assert.Contains("DALI lamp 1 scene 15: 255", gw.Output)
             Finally
                 CloseLights(lights)
             End Try
