@@ -268,7 +268,7 @@ Partial Class frmProgSemplificata
         Me.pnlDeviceDiscovery.Controls.Add(Me.btnEndDeviceDiscovery)
         Me.pnlDeviceDiscovery.Controls.Add(Me.lblDeviceDiscovery)
         Me.pnlDeviceDiscovery.Controls.Add(Me.btnSaveLogDeviceDiscovery)
-        Me.pnlDeviceDiscovery.Location = New System.Drawing.Point(0, 456)
+        Me.pnlDeviceDiscovery.Location = New System.Drawing.Point(0, 0)
         Me.pnlDeviceDiscovery.Name = "pnlDeviceDiscovery"
         Me.pnlDeviceDiscovery.Size = New System.Drawing.Size(728, 381)
         Me.pnlDeviceDiscovery.TabIndex = 47

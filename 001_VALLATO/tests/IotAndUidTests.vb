@@ -192,6 +192,8 @@ Public Class IotAndUidTests
             Try
                 Click(ps.btnDeviceDiscoveryStart)
                 Assert.True(WaitUntil(Function() ps.btnSaveLogDeviceDiscovery.Visible, 20000))
+                ' The list's Save button stands inside the page that shows it.
+                Assert.True(Eval(Function() ps.pnlPrgSemplif.RectangleToScreen(ps.pnlPrgSemplif.ClientRectangle).Contains(ps.btnSaveLogDeviceDiscovery.RectangleToScreen(ps.btnSaveLogDeviceDiscovery.ClientRectangle))))
                 Dim found As String() = Rows(ps.lvwDeviceDiscovery)
                 Assert.Equal(7, found.Length)
                 Assert.Contains(found, Function(r) r.Contains(" DEVICE N 0001 UID VALUE: 0x1A01 UABC VALUE: 0424 MESSAGE: 68 0D 01 21 03 42 1A 01 04 24 "))
