@@ -12,7 +12,7 @@ Public Class frmReport
     Public Sub reloadDevices()
         Try
             qReportLogTableAdapter.Fill(AveBusDataSet.qReportLog)
-            RefreshReport()
+            RefreshReport("qReportLog", "dataProg DescrDispositivo Messaggio", " Programmed Devices in DB")
         Catch ex As Exception
 
         End Try
@@ -22,7 +22,7 @@ Public Class frmReport
     Public Sub reloadPlant()
         Try
             LogImpiantoTableAdapter.Fill(AveBusDataSet.LogImpianto)
-            RefreshReport()
+            RefreshReport("LogImpianto", "dataProg Dispositivo DescrizioneUso", " Plant Channels in DB")
         Catch ex As Exception
 
         End Try
@@ -53,17 +53,22 @@ Public Class frmReport
 
     End Sub
 
-    Private Sub RefreshReport()
+    ''' <summary>
+    ''' Lists the rows of one table of the data set, three columns a row, and counts them: by
+    ''' default the stored frames.
+    ''' </summary>
+    Private Sub RefreshReport(Optional ByVal table As String = "Sniffer", Optional ByVal columns As String = "DataOra Header Stringa", Optional ByVal what As String = " AVEBus Frames in DB")
         Dim i As Integer
         Dim s As String
+        Dim c() As String = Split(columns)
         txtMessages.Text = ""
-        For i = 0 To AveBusDataSet.Sniffer.Count - 1
-            s = AveBusDataSet.Sniffer(i).DataOra & " : " & AveBusDataSet.Sniffer(i).Header & "  - " & AveBusDataSet.Sniffer(i).Stringa
-            ' Each frame is prepended, so the text lists rows in reverse of table order. With an
+        For i = 0 To AveBusDataSet.Tables(table).Rows.Count - 1
+            s = AveBusDataSet.Tables(table).Rows(i)(c(0)) & " : " & AveBusDataSet.Tables(table).Rows(i)(c(1)) & "  - " & AveBusDataSet.Tables(table).Rows(i)(c(2))
+            ' Each row is prepended, so the text lists rows in reverse of table order. With an
             ' empty table the box stays blank and the count reads 0.
             txtMessages.Text = s + vbCrLf + txtMessages.Text
         Next
-        lblMessagesInDB.Text = AveBusDataSet.Sniffer.Count & " AVEBus Frames in DB"
+        lblMessagesInDB.Text = AveBusDataSet.Tables(table).Rows.Count & what
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

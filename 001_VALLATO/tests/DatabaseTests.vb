@@ -181,7 +181,8 @@ Public Class DatabaseTests
 
         Run(Sub() main.DispositiviProgrammatiMnu.PerformClick())
         Assert.Equal("DISPOSITIVI PROGRAMMATI", Eval(Function() report.Text))
-        Assert.Equal(2, Eval(Function() report.qReportLogBindingSource.Count))
+        Assert.Equal("2 Programmed Devices in DB", Eval(Function() report.lblMessagesInDB.Text))
+        Assert.Contains("68 0D 31 01 06 99 00 21 01 02 01 31 01 00", Eval(Function() report.txtMessages.Text))
         ' One report at a time: the menu is back when the window is closed.
         Assert.False(Eval(Function() main.RiassuntivoImpiantoMnu.Enabled))
         Click(report.btnClose)
@@ -189,7 +190,8 @@ Public Class DatabaseTests
 
         Run(Sub() main.RiassuntivoImpiantoMnu.PerformClick())
         Assert.Equal("RIASSUNTIVO IMPIANTO", Eval(Function() report.Text))
-        Assert.Equal(3, Eval(Function() report.LogImpiantoBindingSource.Count))
+        Assert.Equal("3 Plant Channels in DB", Eval(Function() report.lblMessagesInDB.Text))
+        Assert.Contains("442ABT4R2  - Luci cucina", Eval(Function() report.txtMessages.Text))
         Click(report.btnClose)
 
         Run(Sub() main.MessaggiIntercettatiMnu.PerformClick())
