@@ -157,7 +157,7 @@ Public Class frmFwUpgrade
 
         Me.Location = frmMainMDI.fwUpgradetPos
 
-        Me.Height = 351
+        Me.Height = 450
         Me.Width = 810
 
     End Sub

@@ -209,6 +209,27 @@ Partial Public Class frmMainMDI
         fwUpgradetPos = fwUpgrade.Location
         fwUpgradeIotLikePos = fwUpgradeIotLike.Location
         abtpos = about.Location
+
+        ' Mono lays the search box out 0 px wide; a minimum on its text box keeps the designer's width.
+        tbxSearchDevice.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+        ' The windows that use SystemColors.ActiveCaptionText, in the colours they were drawn in.
+        For Each page As Form In {password, DeviceImageTable, iotNet, routine, Ab001rplLoads, Ab001rplDebug, iotEconomizer, iotTouchShutter, fwUpgrade,
+                                  thermoIotOptionsPage, aveTools, fwUpgradeIotLike, readerOptionsPage, avebusStatisticsPage, dataAccessConfPage, gestioneCard}
+            colorsAsOnWindows(page)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Gives a window and its controls the colours Windows, where they were drawn, shows: a
+    ''' background SystemColors.ActiveCaptionText is black there, and a text in Color.Transparent
+    ''' white (its alpha is not drawn). Mono draws the first white and the second not at all.
+    ''' </summary>
+    Private Sub colorsAsOnWindows(ByVal parent As Control)
+        If parent.BackColor = SystemColors.ActiveCaptionText Then parent.BackColor = Color.Black
+        If parent.ForeColor = Color.Transparent Then parent.ForeColor = Color.White
+        For Each child As Control In parent.Controls
+            colorsAsOnWindows(child)
+        Next
     End Sub
 
 End Class

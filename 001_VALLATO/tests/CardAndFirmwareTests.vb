@@ -290,6 +290,8 @@ Public Class CardAndFirmwareTests
                 Click(page.btnFwUpgrade)
                 Assert.True(WaitUntil(Function() page.btnFwUploadUpgradeAbort.Text = "Close", 40000))
                 Assert.Equal("Change partition OK (Step3). Rebooting on P2", Eval(Function() page.lblFwUpgradeStatus.Text))
+                ' The status line and the Close button stand inside the window.
+                Assert.True(Eval(Function() page.ClientRectangle.Contains(page.lblFwUpgradeStatus.Bounds) And page.ClientRectangle.Contains(page.btnFwUploadUpgradeAbort.Bounds)))
                 Assert.Contains("image of 59 bytes in partition 2", gw.Output)
                 Assert.Contains("runs partition 2, firmware 13", gw.Output)
                 Click(page.btnFwUploadUpgradeAbort)

@@ -224,6 +224,8 @@ Public Class ConnectionTests
     <Fact>
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
         Dim modules As VALLATO.frmModules = main.modules
+        ' The box is laid out as wide as the designer drew it, so it can be typed into.
+        Assert.Equal(100, Eval(Function() main.tbxSearchDevice.Width))
         Run(Sub()
                 main.tbxSearchDevice.Text = "44xab-le"
                 main.tsrCercaDispositivi.PerformClick()

@@ -106,6 +106,8 @@ Public Class DevicePagesTests
                 Click(main.modules.btnAvebusStatisticsPageEntry)
                 Assert.True(WaitUntil(Function() page.LabelPar1.Text <> "-"))
                 Assert.True(Eval(Function() CInt(page.LabelPar1.Text) >= 1 And CInt(page.LabelPar2.Text) >= 1))
+                ' The counters are drawn white on the page's black, as the page was designed.
+                Assert.Equal({Color.White, Color.Black}, Eval(Function() {page.LabelPar1.ForeColor, page.BackColor}))
 
                 Run(Sub() page.ResetCounters.Checked = True)
                 Click(page.btnAvebusStatisticsDataReq)
