@@ -212,10 +212,13 @@ Partial Public Class frmMainMDI
 
         ' Mono lays the search box out 0 px wide; a minimum on its text box keeps the designer's width.
         tbxSearchDevice.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
-        ' The windows that use SystemColors.ActiveCaptionText, in the colours they were drawn in.
+        ' The windows and menu items that use SystemColors.ActiveCaptionText, in the colours they were drawn in.
         For Each page As Form In {password, DeviceImageTable, iotNet, routine, Ab001rplLoads, Ab001rplDebug, iotEconomizer, iotTouchShutter, fwUpgrade,
                                   thermoIotOptionsPage, aveTools, fwUpgradeIotLike, readerOptionsPage, avebusStatisticsPage, dataAccessConfPage, gestioneCard}
             colorsAsOnWindows(page)
+        Next
+        For Each item As ToolStripItem In {MessaggiIntercettati, GestioneAlberghieraToolStripMenuItem, CardWizardToolStripMenuItem, ProgrammazioneSemplificataToolStripMenuItem, AveToolStripMenuItem, ConsoleToolStripMenuItem}
+            item.BackColor = Color.Black
         Next
     End Sub
 
