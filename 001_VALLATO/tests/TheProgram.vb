@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
@@ -140,16 +139,11 @@ Public Class Gateway
                                                 SyncLock log : log.WriteLine(DateTime.UtcNow.ToString("HH:mm:ss.fff ") & e.Data) : End SyncLock
                                             End Sub
         proc.BeginOutputReadLine()
+        ' Its own line, once it listens: a port still held by the stand-in of an earlier test would answer a probe.
         Dim started As Date = Now
-        Do
-            Try
-                Using c As New TcpClient("127.0.0.1", 7001)
-                End Using
-                Exit Do
-            Catch ex As SocketException
-                If (Now - started).TotalSeconds > 20 Then Throw New TimeoutException("the bus stand-in did not start")
-                Thread.Sleep(200)
-            End Try
+        Do Until Output.Contains("listening on 127.0.0.1")
+            If proc.HasExited OrElse (Now - started).TotalSeconds > 20 Then Throw New TimeoutException("the bus stand-in did not start")
+            Thread.Sleep(200)
         Loop
     End Sub
 
@@ -166,5 +160,6 @@ Public Class Gateway
     Public Sub Dispose() Implements IDisposable.Dispose
         proc.StandardInput.Close()
         If Not proc.WaitForExit(5000) Then proc.Kill()
+        proc.WaitForExit()
     End Sub
 End Class
