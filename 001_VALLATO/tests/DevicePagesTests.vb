@@ -128,7 +128,7 @@ Public Class DevicePagesTests
                 ReadDevice(&H1A0B, "0033")
                 Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
                 Assert.True(WaitUntil(Function() page.Visible And gw.Output.Contains("-> abm|1|781801B10850440000")))
-                Threading.Thread.Sleep(1000)
+                Assert.True(WaitUntil(Function() page.lblEconomizerProgResult.Text = "" And page.btn53ECO11WCommand.Enabled), "the loads were not read")
 
                 Run(Sub()
                         page.cmb53ECO11WAdr1.SelectedValue = &H21
@@ -254,8 +254,7 @@ Public Class DevicePagesTests
                 ReadDevice(&H1A0B, "0033")
                 Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
                 Assert.True(WaitUntil(Function() gw.Output.Contains("-> abm|1|781801B10850440000")))
-                ' The program takes the answer at its next look at the link (every 500 ms).
-                Threading.Thread.Sleep(1000)
+                Assert.True(WaitUntil(Function() loads.lblEconomizerProgResult.Text = "" And loads.btn53ECO11WCommand.Enabled), "the loads were not read")
                 Run(Sub()
                         loads.cmb53ECO11WAdr1.SelectedValue = &H21
                         loads.cmb53ECO11WAdr3.SelectedValue = &H21

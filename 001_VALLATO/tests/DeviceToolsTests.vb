@@ -115,12 +115,15 @@ Public Class DeviceToolsTests
         DisconnectLan()
     End Sub
 
-    ''' <summary>Waits until the status read-out has filled the group list (16 groups, two lines each).</summary>
+    ''' <summary>
+    ''' Waits until the status read-out has filled the group list (16 groups, two lines each) and the
+    ''' program's thread has left the timer tick that read it: the buttons come back inside that tick,
+    ''' which lets the window's messages through, and a user's next click comes after it, when the tick
+    ''' can read the next answer.
+    ''' </summary>
     Private Shared Sub WaitForStatus(ByVal lights As VALLATO.frmABLIGHT)
-        Assert.True(WaitUntil(Function() lights.lstGroups.Items.Count = 32 And lights.lstConf.Items.Count = 64 And lights.btnStatus.Enabled, 20000), "no DALI status")
-        ' The buttons come back inside the program's timer tick, which goes on a moment: a user's next
-        ' click comes after it, when the tick can read the next answer.
-        Threading.Thread.Sleep(500)
+        Assert.True(WaitUntil(Function() lights.lstGroups.Items.Count = 32 And lights.lstConf.Items.Count = 64 And lights.btnStatus.Enabled _
+                                  And Not New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "tmrRefresh_Tick"), 20000), "no DALI status")
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Threading
 
 ''' <summary>
 ''' J12-J16, the device tools of Funzioni Avanzate: frame composer, frame sequencer, actuator test,
@@ -43,14 +42,16 @@ Public Class FrameToolsTests
             Click(c.btnPlayCont)
             Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & EcoTemperatures) >= 4), "not sent continuously")
             Click(c.btnPlayCont)
+            Assert.False(Eval(Function() c.bSequenceStart))
+            CheckLink(gw)
             Dim count As Integer = TimesTaken(gw, "ABM|" & EcoTemperatures)
-            Thread.Sleep(1500)
-            Assert.Equal(count, TimesTaken(gw, "ABM|" & EcoTemperatures))
 
             Run(Sub()
                     c.Close()
                     main.messages.Close()
                 End Sub)
+            CheckLink(gw)
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & EcoTemperatures))
             DisconnectLan()
         End Using
     End Sub
@@ -91,7 +92,7 @@ Public Class FrameToolsTests
             Assert.Equal(main.getLanguageText(113), ShownMessage())
             Run(Sub() main.newMessageBoxClose())
             Assert.False(Eval(Function() c.bSequenceStart))
-            Thread.Sleep(700)
+            CheckLink(gw)
             Assert.DoesNotContain("<- ABM|", gw.Output)
 
             Run(Sub()
@@ -125,17 +126,20 @@ Public Class FrameToolsTests
             Dim output As String = gw.Output
             Assert.True(output.IndexOf(LightOn) < output.IndexOf(EcoTemperatures) And output.IndexOf(EcoTemperatures) < output.IndexOf(LightOff))
             Assert.Contains("channel 1: OFF", output)
-            Thread.Sleep(700)
+            Assert.True(WaitUntil(Function() Not s.tmrSequencer.Enabled), "the sequence did not end")
+            CheckLink(gw)
             Assert.Equal(1, TimesTaken(gw, "ABM|" & LightOn))
 
             Click(s.btnPlayCont)
             Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) >= 3), "the sequence did not start again")
             Click(s.btnPlayCont)
+            Assert.False(Eval(Function() s.tmrSequencer.Enabled))
+            CheckLink(gw)
             Dim count As Integer = TimesTaken(gw, "ABM|" & LightOn)
-            Thread.Sleep(1000)
-            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn))
 
             Run(Sub() s.btnExit.PerformClick())
+            CheckLink(gw)
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn))
             DisconnectLan()
         End Using
     End Sub
@@ -209,12 +213,13 @@ Public Class FrameToolsTests
             Assert.Contains("[addr 21 family 3 UABC 0424 UID 1A01] channel 1: OFF", gw.Output)
 
             Click(t.btnTest)
+            Assert.True(Eval(Function() t.cmbDevice.Enabled And Not t.tmrTest.Enabled))
+            CheckLink(gw)
             Dim count As Integer = TimesTaken(gw, "ABM|" & LightOn) + TimesTaken(gw, "ABM|" & LightOff)
-            Thread.Sleep(2000)
-            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn) + TimesTaken(gw, "ABM|" & LightOff))
-            Assert.True(Eval(Function() t.cmbDevice.Enabled))
 
             Run(Sub() t.Close())
+            CheckLink(gw)
+            Assert.Equal(count, TimesTaken(gw, "ABM|" & LightOn) + TimesTaken(gw, "ABM|" & LightOff))
             DisconnectLan()
         End Using
     End Sub

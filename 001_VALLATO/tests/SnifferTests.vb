@@ -109,9 +109,10 @@ Public Class SnifferTests
                 Click(sniffer.btnPlayCont)
                 Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|6807FF00F089FCEC") >= 5))
                 Click(sniffer.btnPlayCont)
-                Threading.Thread.Sleep(1000)
+                Assert.False(Eval(Function() sniffer.bSequenceStart))
+                CheckLink(gw)
                 Dim sent As Integer = TimesTaken(gw, "ABM|6807FF00F089FCEC")
-                Threading.Thread.Sleep(1500)
+                CheckLink(gw)
                 Assert.Equal(sent, TimesTaken(gw, "ABM|6807FF00F089FCEC"))
             Finally
                 DisconnectLan()

@@ -118,6 +118,16 @@ Public Module Steps
     End Function
 
     ''' <summary>
+    ''' Presses the link check of the LAN tab and waits until the stand-in has taken it: whatever the
+    ''' program sent before is then in the stand-in's output.
+    ''' </summary>
+    Public Sub CheckLink(ByVal gw As Gateway)
+        Dim before As Integer = TimesTaken(gw, "PONG")
+        Click(TheProgram.Main().serial.btnCheckLAN)
+        Assert.True(WaitUntil(Function() TimesTaken(gw, "PONG") > before), "the link check did not reach the stand-in")
+    End Sub
+
+    ''' <summary>
     ''' Answers the open or save dialog the program shows (Mono's dialog form): types the file name,
     ''' or keeps the one the program gave when it is Nothing, and presses Save/Open.
     ''' </summary>
