@@ -258,6 +258,10 @@ Public Class CardAndFirmwareTests
     Private Function OpenUpgradePage() As VALLATO.frmFwUpgrade
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         ConnectLan()
+        ' Its row opened and closed first, as between two devices: the close sets back the UID that the
+        ' answers of a UID scan leave in the details panel for the next device read (this one has none).
+        OpenCatalogueRow("002A")
+        Run(Sub() main.modules.btnCloseFrame.PerformClick())
         ReadTheDeviceInProgrammingMode()
         Assert.True(WaitUntil(Function() main.details.lblUABC.Text = "002A" And main.modules.btnFwUpgradePageEntry.Visible))
         Click(main.modules.btnFwUpgradePageEntry)
