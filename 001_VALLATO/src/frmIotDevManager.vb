@@ -1201,6 +1201,8 @@ Public Class frmIotDevManager
         While (timeOutExpired = False)
             Try
                 Dim remoteEndPoint = New IPEndPoint(IPAddress.Any, 0)
+                ' Mono starts the receive's timeout again at each garbage collection, so the 2 s are waited here.
+                If Not s.Client.Poll(2000000, SelectMode.SelectRead) Then Throw New SocketException(SocketError.TimedOut)
                 byteData = s.Receive(remoteEndPoint)
                 Dim replyMessage = enc.GetString(byteData)
                 Console.WriteLine("Received: " & replyMessage & " from " & remoteEndPoint.Address.ToString())
