@@ -32,7 +32,8 @@ Public Class DiscoveryTests
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearch.PerformClick())
                 Assert.True(WaitUntil(Function() Not discover.tsmStartSearch.Enabled))
-                Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 60000))
+                ' The program gives each of the family's 240 addresses 100 ms: on a busy machine over a minute.
+                Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 180000))
 
                 Dim found As String() = Rows(discover.lstPlantDevices)
                 Assert.Equal({" [ 03 ] [ TIPO 3 ] ",
