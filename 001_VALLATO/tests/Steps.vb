@@ -10,10 +10,15 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Module Steps
 
-    ''' <summary>Types 127.0.0.1 on the LAN tab, ticks it and waits for the link and the read button.</summary>
+    ''' <summary>
+    ''' Types 127.0.0.1 on the LAN tab, ticks it and waits for the link and the read button. A link
+    ''' left open (by an earlier test, to a stand-in since stopped) is closed first, so that the link
+    ''' goes to the stand-in that runs now.
+    ''' </summary>
     Public Sub ConnectLan()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub()
+                main.serial.chkRete.Checked = False
                 main.serial.tbCommunication.SelectedIndex = 1
                 main.serial.txtIPAddress.Text = "127.0.0.1"
                 main.serial.chkRete.Checked = True
