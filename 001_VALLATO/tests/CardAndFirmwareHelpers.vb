@@ -39,6 +39,18 @@ Public Module CardAndFirmwareHelpers
         Assert.True(WaitUntil(Function() Not serial.cmbPortALB.Enabled), "the card reader's port did not open")
     End Sub
 
+    ''' <summary>
+    ''' Presses the card page's read button and waits until the read has ended: the page is filled
+    ''' when the card's words come, and the reader's notice that the read went well (a line on the
+    ''' program's console) follows on its own thread; coming after a write, it would put back the
+    ''' status of a read.
+    ''' </summary>
+    Public Sub ReadCard(ByVal page As VALLATO.frmGestioneCard)
+        Dim before As Integer = TimesOnConsole("OK NELLA PROGRAMMAZIONE DELLE CARD")
+        Click(page.btnReadCard)
+        Assert.True(WaitUntil(Function() TimesOnConsole("OK NELLA PROGRAMMAZIONE DELLE CARD") > before), "the card was not read")
+    End Sub
+
     Public Sub DisconnectCardReader()
         Dim serial As VALLATO.frmSerial = TheProgram.Main().serial
         Run(Sub() serial.chkSerialeALB.Checked = False)

@@ -33,7 +33,7 @@ Public Class CardAndFirmwareTests
         ConnectCardReader()
         Try
             Run(Sub() main.GestioneCartaToolStripMenuItem.PerformClick())
-            Click(page.btnReadCard)
+            ReadCard(page)
             Assert.True(WaitUntil(Function() page.lblCardProgrammingStatus.Text = StatusText(895)))
             Assert.Equal({"Guest", "1234", "12345678", "02", "03", "005", "0007", "10"},
                          Eval(Function() {page.lblCardType.Text, page.txtPlant.Text, page.lblSerialNumber.Text, page.txtSubPlantNumber.Text,
@@ -52,7 +52,7 @@ Public Class CardAndFirmwareTests
             Dim words As UInteger() = CardOnReader()
             Assert.Equal({&H12345678UI, &H12091234UI, &H1020012UI, &H13UI, 25UI}, {words(0), words(3), words(4), words(18), words(24) And &HFFUI})
 
-            Click(page.btnReadCard)
+            ReadCard(page)
             Assert.True(WaitUntil(Function() page.txtGuestNr.Text = "0012"))
             Assert.Equal({"010", "25"}, Eval(Function() {page.txtRoomNumber.Text, page.txtAreaComCR1.Text}))
             Assert.True(Eval(Function() page.chkAreeComGuest5.Checked))
@@ -84,7 +84,7 @@ Public Class CardAndFirmwareTests
                 New Object() {&H8UI, "Eraser", False, False, False}}
             For Each layout As Object() In layouts
                 SwapCard(page, Card(0, &HCAFEUI, 3, &H5678UI, 4, CUInt(layout(0)) << 24))
-                Click(page.btnReadCard)
+                ReadCard(page)
                 Assert.True(WaitUntil(Function() page.lblCardType.Text = CStr(layout(1))), CStr(layout(1)))
                 Assert.Equal({layout(2), layout(3), layout(4)}, Eval(Function() New Object() {page.grpGuestRoomData.Visible, page.grpPersonale.Visible, page.grpMasterCard.Visible}))
             Next
@@ -92,10 +92,10 @@ Public Class CardAndFirmwareTests
             ' A chambermaid card after a guest card with credits: sub-plants 1-2, floors 1, 3
             ' and 9, common areas 1 and 6, service rooms 17-18.
             SwapCard(page, GuestCard)
-            Click(page.btnReadCard)
+            ReadCard(page)
             Assert.True(WaitUntil(Function() page.txtAreaComCR1.Text = "10"))
             SwapCard(page, Card(0, &HBEEFUI, 3, &H5678UI, 4, &H2030000UI, 13, &H105UI, 18, &H30021UI))
-            Click(page.btnReadCard)
+            ReadCard(page)
             Assert.True(WaitUntil(Function() page.lblCardType.Text = "Chambermaid"))
             Assert.Equal({True, True, False, True, True, True, True}, Eval(Function() {page.chkSubPlant01.Checked, page.chkSubPlant02.Checked, page.chkSubPlant03.Checked,
                                                                                      page.chkZone03.Checked, page.chkZone09.Checked, page.chkAreeComService06.Checked, page.chkServiceRoom02.Checked}))
@@ -112,7 +112,7 @@ Public Class CardAndFirmwareTests
 
             ' A master card: 12 common areas, 4 pay areas; the user leaves the common areas empty.
             SwapCard(page, Card(0, &HCAFEUI, 3, &H1029ABCUI, 4, &H6010001UI, 5, &H3000011UI))
-            Click(page.btnReadCard)
+            ReadCard(page)
             Assert.True(WaitUntil(Function() page.lblCardType.Text = "Master"))
             Assert.Equal({"9ABC", "12", "04", "03"}, Eval(Function() {page.txtPlant.Text, page.txtAreaCom.Text, page.txtPayAccess.Text, page.txtRoomNumber.Text}))
             Run(Sub()

@@ -105,6 +105,13 @@ Public Module TheProgram
         Loop
     End Function
 
+    ''' <summary>How many lines of what the program wrote on its console so far hold the text.</summary>
+    Public Function TimesOnConsole(ByVal text As String) As Integer
+        Using reader As New StreamReader(New FileStream(Path.Combine(Folder, "program-console.log"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd().Split(ControlChars.Lf).Count(Function(l) l.Contains(text))
+        End Using
+    End Function
+
     ''' <summary>Clicks a button the way a user does.</summary>
     Public Sub Click(ByVal button As Button)
         Run(Sub() button.PerformClick())
