@@ -144,7 +144,7 @@ Public Class DeviceToolsTests
                         lights.cmsGroups.Show(lights.lstConf, New Point(10, 10))
                     End Sub)
                 Run(Sub() lights.tsmGrp05.PerformClick())
-                Assert.Contains("DALI lamp 2 groups 0012", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 2 groups 0012")))
                 Assert.Equal(" > [02]", Lines(lights.lstGroups)(9))
 
                 ' Lamp 9 takes address 5; the page reads the line again.
@@ -227,8 +227,8 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled))
-                Assert.Contains("DALI lamp 1 scene 1: 229", gw.Output)
-                Assert.Contains("DALI lamp 1 scene 4: 0", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 1: 229")))
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 4: 0")))
                 Assert.DoesNotContain("scene 2:", gw.Output)
 
                 Run(Sub() scenes.txtScene02.Text = "")
@@ -253,7 +253,7 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() rgbw.btnUpdateDimConf.Enabled))
                 UserClick(rgbw.txtRgbw05)
                 Click(rgbw.btnUpdateDimConf)
-                Assert.Contains("DALI RGBW lamps 00000000000000F0", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI RGBW lamps 00000000000000F0")))
                 Run(Sub() rgbw.DALIdimmerSetDefaultValues())
                 Click(rgbw.btnReloadDimConf)
                 Assert.True(WaitUntil(Function() rgbw.txtRgbw08.BackColor = Color.Blue))
@@ -327,7 +327,7 @@ Public Class DeviceToolsTests
                         dimmer.CheckBox10.Checked = True
                     End Sub)
                 Click(dimmer.btnWrite)
-                Assert.Contains("groups 0205", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("groups 0205")))
 
                 OpenDimmerGroups(8, 1)
                 Assert.Equal("", CheckedGroups(dimmer))

@@ -40,7 +40,9 @@ Public Class DiscoveryTests
                               " +-- [ ADD: C1 ] [ 53AB-LIGHT2 ] [ FW AVE 2.32 - FW DALI 1 ] [ RAW: 180A01C10302010220F814 ]",
                               " ...... Dispositivi trovati: 1 TIPO 3 ...... ",
                               " [ Ricerca interrotta ] "}, found)
-                ' Family 3 is probed address by address, the scan framed by the gateway's halt and run.
+                ' Family 3 is probed address by address, the scan framed by the gateway's halt and run
+                ' (the run, sent as the scan ends, is in the stand-in's output once a link check after it is).
+                CheckLink(gw)
                 Assert.Equal(239, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.Contains("<- ABM|18")))
                 Assert.Equal(1, TimesTaken(gw, "ABR|HLT"))
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
@@ -70,6 +72,7 @@ Public Class DiscoveryTests
                 Run(Sub() discover.tsmStopSearch.PerformClick())
                 Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 10000))
                 Assert.Equal({" [ 03 ] [ TIPO 3 ] ", " [ Ricerca interrotta ] "}, Rows(discover.lstPlantDevices))
+                CheckLink(gw)
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
             Finally
