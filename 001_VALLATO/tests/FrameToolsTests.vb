@@ -123,11 +123,11 @@ Public Class FrameToolsTests
 
             Click(s.btnPlay)
             Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) = 1), "the sequence was not sent")
+            Assert.True(WaitUntil(Function() Not s.tmrSequencer.Enabled), "the sequence did not end")
+            CheckLink(gw)
             Dim output As String = gw.Output
             Assert.True(output.IndexOf(LightOn) < output.IndexOf(EcoTemperatures) And output.IndexOf(EcoTemperatures) < output.IndexOf(LightOff))
             Assert.Contains("channel 1: OFF", output)
-            Assert.True(WaitUntil(Function() Not s.tmrSequencer.Enabled), "the sequence did not end")
-            CheckLink(gw)
             Assert.Equal(1, TimesTaken(gw, "ABM|" & LightOn))
 
             Click(s.btnPlayCont)
@@ -208,6 +208,7 @@ Public Class FrameToolsTests
                     t.btnTest.PerformClick()
                 End Sub)
             Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|" & LightOff) = 1), "no OFF command")
+            CheckLink(gw)
             Assert.True(gw.Output.IndexOf(LightOn) < gw.Output.IndexOf(LightOff))
             Assert.Contains("[addr 21 family 3 UABC 0424 UID 1A01] channel 1: ON", gw.Output)
             Assert.Contains("[addr 21 family 3 UABC 0424 UID 1A01] channel 1: OFF", gw.Output)
