@@ -290,7 +290,7 @@ Public Class IotAndUidTests
                 Assert.True(WaitUntil(Function() iot.lblFwStatus.Text = "Programming done successfully", 30000))
                 Assert.Contains("DimmerN [IoT A0B1C2D3E403 UABC 003C] image of 2000 bytes, firmware 11", gw.Output)
                 Assert.True(WaitUntil(Function() iot.btnIotDevProgExit.Visible))
-                Assert.Contains("IOT|DR|A0B1C2D3E403", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("IOT|DR|A0B1C2D3E403")))
 
                 ' Leaving the panel reads the list again: the new firmware version.
                 Click(iot.btnIotDevProgExit)
