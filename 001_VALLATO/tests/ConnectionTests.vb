@@ -168,6 +168,7 @@ Public Class ConnectionTests
     ''' <summary>J6: the choice is stored in InitConf row 1, the texts change, and a restart reads it back.</summary>
     <Fact>
     Public Sub TheLanguageChoiceChangesTheTextsAndSurvivesARestart()
+        CloseProgrammingPanel()
         Run(Sub() main.EngMnu.PerformClick())
         Assert.Equal("2", StoredLanguage())
         Assert.Equal("Reposition", Eval(Function() main.RiposizionaMnu.Text))
@@ -224,6 +225,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
         Dim modules As VALLATO.frmModules = main.modules
+        CloseProgrammingPanel()
         Run(Sub()
                 main.tbxSearchDevice.Text = "44xab-le"
                 main.tsrCercaDispositivi.PerformClick()

@@ -36,6 +36,16 @@ Public Module Steps
         WaitUntil(Function() main.connectType = 0)
     End Sub
 
+    ''' <summary>
+    ''' Closes the programming panel when it is open (a device read leaves it so) and waits for what
+    ''' it locks, the language menu and the device search, to come back: the program's timer does it.
+    ''' </summary>
+    Public Sub CloseProgrammingPanel()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick())
+        Assert.True(WaitUntil(Function() main.tsrCercaDispositivi.Enabled And main.EngMnu.Enabled), "the programming panel locks the menus")
+    End Sub
+
     ''' <summary>The service login ("AveTools"), once.</summary>
     Public Sub ServiceLogin()
         If Not Eval(Function() TheProgram.Main().LoggedAveUser) Then LogIn("AveTools")
