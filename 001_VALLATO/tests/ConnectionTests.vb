@@ -168,6 +168,7 @@ Public Class ConnectionTests
     ''' <summary>The language menu: the choice is stored in InitConf row 1, the texts change, and a restart reads it back.</summary>
     <Fact>
     Public Sub TheLanguageChoiceChangesTheTextsAndSurvivesARestart()
+        CloseProgrammingPanel()
         Run(Sub() main.EngMnu.PerformClick())
         Assert.Equal("2", StoredLanguage())
         Assert.Equal("Reposition", Eval(Function() main.RiposizionaMnu.Text))
@@ -214,6 +215,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub TheSearchSelectsTheFirstMatchingDeviceInTheCatalogue()
         Dim modules As VALLATO.frmModules = main.modules
+        CloseProgrammingPanel()
         ' The box is laid out as wide as the designer drew it, so it can be typed into.
         Assert.Equal(100, Eval(Function() main.tbxSearchDevice.Width))
         Run(Sub()

@@ -115,12 +115,15 @@ Public Class DeviceToolsTests
         DisconnectLan()
     End Sub
 
-    ''' <summary>Waits until the status read-out has filled the group list (16 groups, two lines each).</summary>
+    ''' <summary>
+    ''' Waits until the status read-out has filled the group list (16 groups, two lines each) and the
+    ''' program's thread has left the timer tick that read it: the buttons come back inside that tick,
+    ''' which lets the window's messages through, and a user's next click comes after it, when the tick
+    ''' can read the next answer.
+    ''' </summary>
     Private Shared Sub WaitForStatus(ByVal lights As VALLATO.frmABLIGHT)
-        Assert.True(WaitUntil(Function() lights.lstGroups.Items.Count = 32 And lights.lstConf.Items.Count = 64 And lights.btnStatus.Enabled, 20000), "no DALI status")
-        ' The buttons come back inside the program's timer tick, which goes on a moment: a user's next
-        ' click comes after it, when the tick can read the next answer.
-        Threading.Thread.Sleep(500)
+        Assert.True(WaitUntil(Function() lights.lstGroups.Items.Count = 32 And lights.lstConf.Items.Count = 64 And lights.btnStatus.Enabled _
+                                  And Not New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "tmrRefresh_Tick"), 20000), "no DALI status")
     End Sub
 
     <Fact>
@@ -141,7 +144,7 @@ Public Class DeviceToolsTests
                         lights.cmsGroups.Show(lights.lstConf, New Point(10, 10))
                     End Sub)
                 Run(Sub() lights.tsmGrp05.PerformClick())
-                Assert.Contains("DALI lamp 2 groups 0012", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 2 groups 0012")))
                 Assert.Equal(" > [02]", Lines(lights.lstGroups)(9))
 
                 ' Lamp 9 takes address 5; the page reads the line again.
@@ -224,8 +227,8 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled))
-                Assert.Contains("DALI lamp 1 scene 1: 144", gw.Output)
-                Assert.Contains("DALI lamp 1 scene 4: 0", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 1: 144")))
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 4: 0")))
                 Assert.DoesNotContain("scene 2:", gw.Output)
 
                 Run(Sub() scenes.txtScene02.Text = "")
@@ -237,8 +240,8 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled, 30000))
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 15: 255")))
                 Assert.Equal(2, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("DALI lamp 1 scene 1: 144")))
-                Assert.Contains("DALI lamp 1 scene 15: 255", gw.Output)
             Finally
                 CloseLights(lights)
             End Try
@@ -258,7 +261,7 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() rgbw.btnUpdateDimConf.Enabled))
                 UserClick(rgbw.txtRgbw05)
                 Click(rgbw.btnUpdateDimConf)
-                Assert.Contains("DALI RGBW lamps 00000000000000F0", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI RGBW lamps 00000000000000F0")))
                 Run(Sub() rgbw.DALIdimmerSetDefaultValues())
                 Click(rgbw.btnReloadDimConf)
                 Assert.True(WaitUntil(Function() rgbw.txtRgbw08.BackColor = Color.Blue))
@@ -332,7 +335,7 @@ Public Class DeviceToolsTests
                         dimmer.CheckBox10.Checked = True
                     End Sub)
                 Click(dimmer.btnWrite)
-                Assert.Contains("groups 0205", gw.Output)
+                Assert.True(WaitUntil(Function() gw.Output.Contains("groups 0205")))
 
                 OpenDimmerGroups(8, 1)
                 Assert.Equal("", CheckedGroups(dimmer))

@@ -32,14 +32,17 @@ Public Class DiscoveryTests
                 Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
                 Post(Sub() discover.tsmStartSearch.PerformClick())
                 Assert.True(WaitUntil(Function() Not discover.tsmStartSearch.Enabled))
-                Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 60000))
+                ' The program gives each of the family's 240 addresses 100 ms: on a busy machine over a minute.
+                Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 180000))
 
                 Dim found As String() = Rows(discover.lstPlantDevices)
                 Assert.Equal({" [ 03 ] [ TIPO 3 ] ",
                               " +-- [ ADD: C1 ] [ 53AB-LIGHT2 ] [ FW AVE 2.32 - FW DALI 1 ] [ RAW: 180A01C10302010220F814 ]",
                               " ...... Dispositivi trovati: 1 TIPO 3 ...... ",
                               " [ Ricerca interrotta ] "}, found)
-                ' Family 3 is probed address by address, the scan framed by the gateway's halt and run.
+                ' Family 3 is probed address by address, the scan framed by the gateway's halt and run
+                ' (the run, sent as the scan ends, is in the stand-in's output once a link check after it is).
+                CheckLink(gw)
                 Assert.Equal(239, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.Contains("<- ABM|18")))
                 Assert.Equal(1, TimesTaken(gw, "ABR|HLT"))
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
@@ -69,6 +72,7 @@ Public Class DiscoveryTests
                 Run(Sub() discover.tsmStopSearch.PerformClick())
                 Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 10000))
                 Assert.Equal({" [ 03 ] [ TIPO 3 ] ", " [ Ricerca interrotta ] "}, Rows(discover.lstPlantDevices))
+                CheckLink(gw)
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
             Finally

@@ -11,10 +11,15 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Public Module Steps
 
-    ''' <summary>Types 127.0.0.1 on the LAN tab, ticks it and waits for the link and the read button.</summary>
+    ''' <summary>
+    ''' Types 127.0.0.1 on the LAN tab, ticks it and waits for the link and the read button. A link
+    ''' left open (by an earlier test, to a stand-in since stopped) is closed first, so that the link
+    ''' goes to the stand-in that runs now.
+    ''' </summary>
     Public Sub ConnectLan()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Run(Sub()
+                main.serial.chkRete.Checked = False
                 main.serial.tbCommunication.SelectedIndex = 1
                 main.serial.txtIPAddress.Text = "127.0.0.1"
                 main.serial.chkRete.Checked = True
@@ -30,6 +35,16 @@ Public Module Steps
                 main.serial.chkRete.Checked = False
             End Sub)
         WaitUntil(Function() main.connectType = 0)
+    End Sub
+
+    ''' <summary>
+    ''' Closes the programming panel when it is open (a device read leaves it so) and waits for what
+    ''' it locks, the language menu and the device search, to come back: the program's timer does it.
+    ''' </summary>
+    Public Sub CloseProgrammingPanel()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Run(Sub() If main.modules.grpProgrammazione.Visible Then main.modules.btnCloseFrame.PerformClick())
+        Assert.True(WaitUntil(Function() main.tsrCercaDispositivi.Enabled And main.EngMnu.Enabled), "the programming panel locks the menus")
     End Sub
 
     ''' <summary>The service login ("AveTools"), once.</summary>
@@ -117,6 +132,16 @@ Public Module Steps
     Public Function TimesTaken(ByVal gw As Gateway, ByVal packet As String) As Integer
         Return gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("<- " & packet))
     End Function
+
+    ''' <summary>
+    ''' Presses the link check of the LAN tab and waits until the stand-in has taken it: whatever the
+    ''' program sent before is then in the stand-in's output.
+    ''' </summary>
+    Public Sub CheckLink(ByVal gw As Gateway)
+        Dim before As Integer = TimesTaken(gw, "PONG")
+        Click(TheProgram.Main().serial.btnCheckLAN)
+        Assert.True(WaitUntil(Function() TimesTaken(gw, "PONG") > before), "the link check did not reach the stand-in")
+    End Sub
 
     ''' <summary>
     ''' Answers the open or save dialog the program shows (Mono's dialog form): types the file name,
@@ -257,6 +282,18 @@ Public Module Steps
                 serial.chkSerialeALB.Checked = True
             End Sub)
         Assert.True(WaitUntil(Function() Not serial.cmbPortALB.Enabled), "the card reader's port did not open")
+    End Sub
+
+    ''' <summary>
+    ''' Presses the card page's read button and waits until the read has ended: the page is filled
+    ''' when the card's words come, and the reader's notice that the read went well (a line on the
+    ''' program's console) follows on its own thread; coming after a write, it would put back the
+    ''' status of a read.
+    ''' </summary>
+    Public Sub ReadCard(ByVal page As VALLATO.frmGestioneCard)
+        Dim before As Integer = TimesOnConsole("OK NELLA PROGRAMMAZIONE DELLE CARD")
+        Click(page.btnReadCard)
+        Assert.True(WaitUntil(Function() TimesOnConsole("OK NELLA PROGRAMMAZIONE DELLE CARD") > before), "the card was not read")
     End Sub
 
     Public Sub DisconnectCardReader()

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
@@ -106,6 +105,13 @@ Public Module TheProgram
         Loop
     End Function
 
+    ''' <summary>How many lines of what the program wrote on its console so far hold the text.</summary>
+    Public Function TimesOnConsole(ByVal text As String) As Integer
+        Using reader As New StreamReader(New FileStream(Path.Combine(Folder, "program-console.log"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd().Split(ControlChars.Lf).Count(Function(l) l.Contains(text))
+        End Using
+    End Function
+
     ''' <summary>Clicks a button the way a user does.</summary>
     Public Sub Click(ByVal button As Button)
         Run(Sub() button.PerformClick())
@@ -140,16 +146,11 @@ Public Class Gateway
                                                 SyncLock log : log.WriteLine(DateTime.UtcNow.ToString("HH:mm:ss.fff ") & e.Data) : End SyncLock
                                             End Sub
         proc.BeginOutputReadLine()
+        ' Its own line, once it listens: a port still held by the stand-in of an earlier test would answer a probe.
         Dim started As Date = Now
-        Do
-            Try
-                Using c As New TcpClient("127.0.0.1", 7001)
-                End Using
-                Exit Do
-            Catch ex As SocketException
-                If (Now - started).TotalSeconds > 20 Then Throw New TimeoutException("the bus stand-in did not start")
-                Thread.Sleep(200)
-            End Try
+        Do Until Output.Contains("listening on 127.0.0.1")
+            If proc.HasExited OrElse (Now - started).TotalSeconds > 20 Then Throw New TimeoutException("the bus stand-in did not start")
+            Thread.Sleep(200)
         Loop
     End Sub
 
@@ -172,5 +173,6 @@ Public Class Gateway
     Public Sub Dispose() Implements IDisposable.Dispose
         proc.StandardInput.Close()
         If Not proc.WaitForExit(5000) Then proc.Kill()
+        proc.WaitForExit()
     End Sub
 End Class
