@@ -28,6 +28,7 @@ Module Program
     Private ReadOnly stopped As New ManualResetEvent(False)
 
     Function Main(ByVal args As String()) As Integer
+        Console.SetOut(New StandardOutput())
         Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
         Dim devicesFile As String = Path.Combine(folder, "devices.txt")
         plantFile = Path.Combine(folder, "plant.json")
@@ -88,6 +89,35 @@ Module Program
         If http.IsListening Then http.Stop()
         Return 0
     End Function
+
+    ''' <summary>
+    ''' The standard output, where every packet is printed. Once its reader has gone (the pipe is
+    ''' closed) a line that can't be written is dropped: the stand-in runs on until its input closes.
+    ''' </summary>
+    Private Class StandardOutput
+        Inherits TextWriter
+        Private ReadOnly out As TextWriter = Console.Out
+
+        Public Overrides ReadOnly Property Encoding As Encoding
+            Get
+                Return out.Encoding
+            End Get
+        End Property
+
+        Public Overrides Sub Write(ByVal value As Char)
+            Try
+                out.Write(value)
+            Catch ex As IOException
+            End Try
+        End Sub
+
+        Public Overrides Sub WriteLine(ByVal value As String)
+            Try
+                out.WriteLine(value)
+            Catch ex As IOException
+            End Try
+        End Sub
+    End Class
 
     Private Sub StartThread(ByVal work As ThreadStart)
         Dim thread As New Thread(work)
