@@ -399,9 +399,13 @@ Partial Public Class frmMainMDI
             Return (bOk)
         ElseIf connectType = 2 Then
             ' Utilizzo di USR per invio dati su TCP-IP
-            serial.pboxBSAtx.BackgroundImage = My.Resources.LedGialloOn.ToBitmap
-            serial.lblBSAtx.Text = getLanguageText(379, 255)
-            serial.ledTX = 15
+            ' The lamp is lit on the window's thread, also when a worker thread sends.
+            Dim txLamp As MethodInvoker = Sub()
+                                              serial.pboxBSAtx.BackgroundImage = My.Resources.LedGialloOn.ToBitmap
+                                              serial.lblBSAtx.Text = getLanguageText(379, 255)
+                                              serial.ledTX = 15
+                                          End Sub
+            If InvokeRequired Then BeginInvoke(txLamp) Else txLamp()
 
             ' Elaborazione dati da trasmettere
             ' Formatto data e ora per scriverli su console se debug attivo
