@@ -264,6 +264,11 @@ Partial Public Class frmABLIGHT
     End Sub
 
     Private Sub changeBtnStatus(status As Boolean)
+        ' A worker thread's timeout hands the change to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Boolean)(AddressOf changeBtnStatus), status)
+            Exit Sub
+        End If
         Me.btnStatus.Enabled = status
         Me.btnInit.Enabled = status
         Me.btnClear.Enabled = status

@@ -599,7 +599,7 @@ Partial Public Class frmABLIGHT
     ''' </summary>
     Private Sub _threadDALIdataChangeDeviceAddressProcedure()
         Do While True
-            Me.Cursor = Cursors.WaitCursor
+            SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.WaitCursor)
 
             Thread.Sleep(100)
 
@@ -609,12 +609,14 @@ Partial Public Class frmABLIGHT
                 Console.WriteLine("FrmDALIdimmer: TimeOut DALI DEVICE ADDRESS CHANGE")
                 Me.DALIdimmerAdrChangeResponseFlagWaiting = False
 
-                Me.Cursor = Cursors.Default
+                SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.Default)
                 ABLIGHT2_timeoutCounterAdrChange = 0
 
                 'write in the myform parameters for display.
-                globalForm.lights.lblAnswer.BackColor = Color.Red
-                globalForm.lights.lblAnswer.Text = globalForm.getLanguageText(952, 255) '"Time Out"
+                BeginInvoke(Sub()
+                                globalForm.lights.lblAnswer.BackColor = Color.Red
+                                globalForm.lights.lblAnswer.Text = globalForm.getLanguageText(952, 255) '"Time Out"
+                            End Sub)
 
                 Call changeBtnStatus(True)
                 Exit Sub
@@ -622,7 +624,7 @@ Partial Public Class frmABLIGHT
 
             If DALIdimmerAdrChangeResponseFlagWaiting = False Then
                 'write in the myform parameters for display.
-                Me.Cursor = Cursors.Default
+                SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.Default)
                 ABLIGHT2_timeoutCounterAdrChange = 0
 
                 Call changeBtnStatus(True)

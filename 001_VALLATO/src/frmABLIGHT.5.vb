@@ -375,14 +375,12 @@ Partial Public Class frmABLIGHT
                 ' maxSecondTimer at 0 this branch never runs, so there is no division by zero.
                 percDiProgrammazione = (100 * secondsPassed / maxSecondTimer)
                 SupportFunctionsClass.IndirectRefreshProgressBar(ProgressBar1, percDiProgrammazione, True) 'This is just for visualization.
-                lblPrgsSatusPerc.Text = percDiProgrammazione & "%"
-                SupportFunctionsClass.IndirectRefreshLabel(lblPrgsSatusPerc, lblPrgsSatusPerc.Text, Color.Gold, True)
+                SupportFunctionsClass.IndirectRefreshLabel(lblPrgsSatusPerc, percDiProgrammazione & "%", Color.Gold, True)
                 Threading.Thread.Sleep(1000)
             Else
                 If ProgressBar1.Value <> 100 Then
                     SupportFunctionsClass.IndirectRefreshProgressBar(ProgressBar1, 100, True) 'This is just for visualization.
-                    SupportFunctionsClass.IndirectRefreshLabel(lblPrgsSatusPerc, lblPrgsSatusPerc.Text, Color.Gold, True)
-                    lblPrgsSatusPerc.Text = "100 %"
+                    SupportFunctionsClass.IndirectRefreshLabel(lblPrgsSatusPerc, "100 %", Color.Gold, True)
                 End If
                 ' Running out of time raises externalStop here, so a scan also ends without any
                 ' stop request.
@@ -393,7 +391,8 @@ Partial Public Class frmABLIGHT
 
                 If globalForm.lights.externalStop Then
                     Threading.Thread.Sleep(1000)
-                    globalForm.lights.daliSearchFinishRoutine()
+                    ' The finish sets controls and clicks Status: it runs on the window's thread.
+                    globalForm.lights.BeginInvoke(New MethodInvoker(AddressOf globalForm.lights.daliSearchFinishRoutine))
                     Exit While
                 End If
             End If

@@ -251,7 +251,7 @@ Public Class frmDALIdimmerConfiguration
 
     Private Sub _threadDALIdimmerDataResponseWaiting()
         While True
-            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+            IndirectChangeCursor(Me, System.Windows.Forms.Cursors.WaitCursor)
 
             Threading.Thread.Sleep(100)
             timeoutCounter += 1
@@ -261,13 +261,13 @@ Public Class frmDALIdimmerConfiguration
             If timeoutCounter > timerOverflow Then
                 Console.WriteLine("FrmDALIdimmer: TimeOut DALI DEVICE DATA RESPONSE")
                 DALIdimmerDataResponseFlagWaiting = False
-                Me.Cursor = System.Windows.Forms.Cursors.Default
+                IndirectChangeCursor(Me, System.Windows.Forms.Cursors.Default)
                 DALIdimmerProgDrawResult(DALIdimmerResult.REQ_TIMEOUT)
                 timeoutCounter = 0
                 Exit While
             End If
             If DALIdimmerDataResponseFlagWaiting = False Then
-                Me.Cursor = System.Windows.Forms.Cursors.Default
+                IndirectChangeCursor(Me, System.Windows.Forms.Cursors.Default)
                 timeoutCounter = 0
                 Exit While
             End If
@@ -275,20 +275,20 @@ Public Class frmDALIdimmerConfiguration
     End Sub
     Private Sub _threadDALIdimmerDataACKWaiting()
         While True
-            Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+            IndirectChangeCursor(Me, System.Windows.Forms.Cursors.WaitCursor)
 
             Threading.Thread.Sleep(100)
             timeoutCounter += 1
             If timeoutCounter > timerOverflow Then
                 Console.WriteLine("FrmDALIdimmer: TimeOut DALI DEVICE ACK RESPONSE")
                 DALIdimmerDataACKFlagWaiting = False
-                Me.Cursor = System.Windows.Forms.Cursors.Default
+                IndirectChangeCursor(Me, System.Windows.Forms.Cursors.Default)
                 DALIdimmerProgDrawResult(DALIdimmerResult.REQ_TIMEOUT)
                 timeoutCounter = 0
                 Exit While
             End If
             If DALIdimmerDataACKFlagWaiting = False Then
-                Me.Cursor = System.Windows.Forms.Cursors.Default
+                IndirectChangeCursor(Me, System.Windows.Forms.Cursors.Default)
                 timeoutCounter = 0
                 Exit While
             End If
@@ -392,6 +392,11 @@ Public Class frmDALIdimmerConfiguration
     End Sub
 
     Private Sub DALIdimmerProgDrawResult(ByVal result As Integer)
+        ' The waiting thread's timeout hands the result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf DALIdimmerProgDrawResult), result)
+            Exit Sub
+        End If
         'scrive i risultati delle optn nel riquadro del risultato
         Select Case result
 

@@ -240,7 +240,7 @@ Public Class frmDALIdimmerRGBW
             If (timeoutCounter > timerOverflow) Then 'TimeOut TUrn ON response period
                 Console.WriteLine("FrmDALIdimmer: TimeOut DALI DEVICE TYPE RESPONSE")
                 DALIdimmerTypeResponseFlagWaiting = False
-                ' This call runs on the waiting thread, not on the UI thread.
+                ' Called from the waiting thread, which hands the result to the UI thread.
                 DALIdimmerProgDrawResult(DALIdimmerResult.REQ_TIMEOUT)
                 timeoutCounter = 0
                 Exit While
@@ -325,6 +325,11 @@ Public Class frmDALIdimmerRGBW
     ''' message.
     ''' </summary>
     Private Sub DALIdimmerProgDrawResult(ByVal result As Integer)
+        ' The waiting thread's timeout hands the result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf DALIdimmerProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             Case DALIdimmerResult.PRG_OK
                 SupportFunctionsClass.IndirectRefreshLabel(lblDALIdimmerMessage, frmMainMDI.getLanguageText(697, 255), Color.Lime, True)

@@ -259,9 +259,13 @@ Public Class frmDALIfadeRate
 
     ''' <summary>
     ''' Re-enables the panel only for PRG_OK and DATA_RECEIVED; WAIT and REQ_TIMEOUT leave it
-    ''' disabled. On a timeout this runs on the waiting thread, not the UI thread.
+    ''' disabled. On a timeout the waiting thread hands it to the UI thread.
     ''' </summary>
     private sub DALIfadeRateProgDrawResult (result As Integer)
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf DALIfadeRateProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             
             Case DALIfadeRateResult.PRG_OK
