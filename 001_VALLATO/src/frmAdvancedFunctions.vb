@@ -498,6 +498,11 @@ Public Class frmAdvancedFunctions
     ''' buttons at the end.
     ''' </summary>
     Public Sub returnUidModifyResult(ByVal result As Integer)
+        ' The UID change thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf returnUidModifyResult), result)
+            Exit Sub
+        End If
 
         '  UID_MODIFY_SUCCESS = 0
 
@@ -540,6 +545,11 @@ Public Class frmAdvancedFunctions
 
 
     Public Sub returnUidGoProgramStatus(ByVal result As Integer)
+        ' The go-program thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf returnUidGoProgramStatus), result)
+            Exit Sub
+        End If
 
         ' UID_MODIFY_SUCCESS = 0
         'UID_MODIFY_EXECUTION = 1

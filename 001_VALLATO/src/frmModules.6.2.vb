@@ -353,6 +353,11 @@ Partial Public Class frmModules
 
     ' Return UID GOProgram result with BroadCast
     Public Sub returnUidGoProgramStatusForMultidevice(ByVal result As Integer)
+        ' The go-program thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf returnUidGoProgramStatusForMultidevice), result)
+            Exit Sub
+        End If
         ' Results other than Ok and UIDOutOfRange leave the panel as it is.
         If result = goProgramErrorEnum.Ok Then
             lblPrgSuccesful.ForeColor = Color.Beige
