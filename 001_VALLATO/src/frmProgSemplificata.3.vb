@@ -223,8 +223,10 @@ Partial Public Class frmProgSemplificata
         Loop
         listDeviceDiscoveryIndex = listDeviceDiscoveryIndex + 1
         IndirectRefreshListView(lvwDeviceDiscovery, listDeviceDiscoveryIndex, Trim(Now.ToString) & " SCANNING  FINISH", Color.DarkOrange)
-        btnEndDeviceDiscovery.Visible = True
-        btnSaveLogDeviceDiscovery.Visible = True
+        globalForm.Invoke(Sub()
+                              btnEndDeviceDiscovery.Visible = True
+                              btnSaveLogDeviceDiscovery.Visible = True
+                          End Sub)
         MessageReceivedCheckErrValue = 0
         timeoutCounter = 0
         MessageWaiting = False

@@ -307,7 +307,7 @@ Partial Public Class frmProgSemplificata
             returnFrame(1) = 11
             ' uabc is file bytes 6-7 as four uppercase hex digits, e.g. 0x01, 0x9B gives "019B".
             ' Listed codes keep the file's device-type byte, and all others send 0xFF.
-            If (My.Forms.frmMainMDI.iotDeviceUabcCodes.Contains(uabc)) Then
+            If (globalForm.iotDeviceUabcCodes.Contains(uabc)) Then
                 returnFrame(2) = fileProgramFrame(2)    ''' 198B e le logiche sono da trattare separatamente come traci per cui forzo come segue, gi frame da inviare vanno cambiati
             Else
                 returnFrame(2) = 255
