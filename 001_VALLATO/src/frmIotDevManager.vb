@@ -386,7 +386,7 @@ Public Class frmIotDevManager
     Private Sub getIotListTimeOut(source As Object, e As ElapsedEventArgs)
         iotListRequest = False
         getIotListTimer.Enabled = False
-        Me.Cursor = Cursors.Default
+        SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.Default)
     End Sub
 
     Private Sub btnIotChooseFwFile_Click(sender As Object, e As EventArgs) Handles btnIotChooseFwFile.Click
@@ -564,7 +564,7 @@ Public Class frmIotDevManager
                     otaFrame = New Byte() {0}
 
                     retrierSuccess(i) = False
-                    lblFwStatus.Text = ""
+                    SupportFunctionsClass.IndirectRefreshLabel(lblFwStatus, "", Color.White, True)
                     otaStartOkReceived = False
                     otaChunkOkReceived = False
                     otaStopOKReceived = False
@@ -597,7 +597,7 @@ Public Class frmIotDevManager
                             Exit While
                         End If
                     End While
-                    Me.Cursor = Cursors.Default
+                    SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.Default)
                     If (fwUpgradeAbortRequest) Then
                         fwUpgradeAbortRequest = False
                         resetIotDevPageApparence()
@@ -616,8 +616,10 @@ Public Class frmIotDevManager
                         Dim otaFrameByte As Byte() = New Byte() {0}
                         Dim chunckSentCounter As Integer = 0
                         Dim chunkRecCounter As Integer = 0
-                        prgIotFwUpgrade.Minimum = 0
-                        prgIotFwUpgrade.Maximum = fwRemainingSize
+                        Invoke(Sub()
+                                   prgIotFwUpgrade.Minimum = 0
+                                   prgIotFwUpgrade.Maximum = fwRemainingSize
+                               End Sub)
                         SupportFunctionsClass.IndirectRefreshLabel(lblFwStatus, "Transfer in progress...", Color.White, True)
                         Dim chunkRemainingSize As Integer = fwRemainingSize
                         While (chunkRemainingSize > 0)
@@ -689,7 +691,7 @@ Public Class frmIotDevManager
                         If (otaChunkOkReceived) Then
                             otaChunkOkReceived = False
                             resetIotDevPageApparence()
-                            appostring = frmMainMDI.getLanguageText(591, 255) 'button exit
+                            appostring = globalForm.getLanguageText(591, 255) 'button exit
                             SupportFunctionsClass.IndirectRefreshButton(btnFwUpgradeAbort, appostring, Color.DarkOrange, False)
 
                             ' BitConverter gives "AB-CD-..." and removing the dashes leaves the 64
@@ -705,7 +707,7 @@ Public Class frmIotDevManager
                             ElseIf (globalForm.connectType = 3) Then
                                 globalForm.serial.webSocketSendData(otaFrameByte)
                             End If
-                            prgIotFwUpgrade.Value = prgIotFwUpgrade.Maximum
+                            Invoke(Sub() prgIotFwUpgrade.Value = prgIotFwUpgrade.Maximum)
                             retrier = 0
 
                             SupportFunctionsClass.IndirectRefreshLabel(lblFwStatus, "Waiting OTA STOP OK", Color.White, True)
@@ -820,11 +822,11 @@ Public Class frmIotDevManager
                 Next
                 SupportFunctionsClass.IndirectRefreshButton(btnIotDevProgExit, "", Color.AliceBlue, True)
                 SupportFunctionsClass.IndirectRefreshButton(btnIotChooseFwFile, "File Select", Color.White, True)
-                appostring = frmMainMDI.getLanguageText(591, 255)
+                appostring = globalForm.getLanguageText(591, 255)
                 SupportFunctionsClass.IndirectRefreshButton(btnFwUpgradeAbort, appostring, Color.DarkOrange, False)
             End If
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SupportFunctionsClass.IndirectChangeCursor(Me, Cursors.Default)
             myThreadIotFwUpgradeRestoreButtonOnExit()
         End Try
     End Sub
@@ -1125,6 +1127,11 @@ Public Class frmIotDevManager
     ''' flag itself before each device.
     ''' </summary>
     Public Sub resetIotDevPageApparence()
+        ' The upgrade thread has this done on the window's thread before it goes on.
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf resetIotDevPageApparence))
+            Exit Sub
+        End If
         otaChunkOkReceived = False
         otaStartOkReceived = False
         lblsendCounter.Visible = False
@@ -1229,9 +1236,10 @@ Public Class frmIotDevManager
         ' This runs on the search thread, so the cursor is restored through BeginInvoke.
         IndirectSetNomalCursor()
         If (returnMessage = "") Then
-            returnMessage = frmMainMDI.getLanguageText(607, 255)
+            returnMessage = globalForm.getLanguageText(607, 255)
         End If
-        MessageBox.Show(returnMessage, "HomeBus IoT Discovery", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' The message is shown on the window's thread; the search thread waits for its OK.
+        globalForm.Invoke(Sub() MessageBox.Show(returnMessage, "HomeBus IoT Discovery", MessageBoxButtons.OK, MessageBoxIcon.Information))
 
         s.Close()
         Console.WriteLine("Exiting rn search thread")

@@ -840,7 +840,12 @@ Public Class frmSerial
     End Sub
 
     Sub onWSOnClose()
-        ' Unticking runs the off branch of chkReteIOT_CheckedChanged.
+        ' Unticking runs the off branch of chkReteIOT_CheckedChanged, on the window's thread when the
+        ' socket's own thread reports the close.
+        If InvokeRequired Then
+            BeginInvoke(New MethodInvoker(AddressOf onWSOnClose))
+            Exit Sub
+        End If
         chkReteIOT.Checked = False
     End Sub
 
