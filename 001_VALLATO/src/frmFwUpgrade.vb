@@ -491,7 +491,7 @@ Public Class frmFwUpgrade
                 ' timeout.
                 If (MyGlobalVariables.globalForm.BRALANOR232_ClearCollision(False) = False) Then
                     'Warn the user that RS232 Collision see ActivityLog for more info 
-                    MyGlobalVariables.globalForm.newMsgBox(Color.Orange, frmMainMDI.getLanguageText(25, 255), frmMainMDI.getLanguageText(138, 255) & " " & frmMainMDI.getLanguageText(139, 255), My.Resources.iAlert, False, False)
+                    MyGlobalVariables.globalForm.newMsgBox(Color.Orange, MyGlobalVariables.globalForm.getLanguageText(25, 255), MyGlobalVariables.globalForm.getLanguageText(138, 255) & " " & MyGlobalVariables.globalForm.getLanguageText(139, 255), My.Resources.iAlert, False, False)
                 End If
             End If
             timeoutCounter = timeoutCounter + 1
@@ -791,7 +791,7 @@ Public Class frmFwUpgrade
         IndirectRefreshButton(btnGetPartionIndex, "Get partition Index", Color.Gold, True)
         IndirectRefreshCheckBox(ckbCRCErrorGen, 0, False)
         IndirectRefreshButton(btnQuestionMark, "?", Color.DarkOrange, False)
-        labelUpgradeProtocol.Visible = False
+        IndirectRefreshLabel(labelUpgradeProtocol, labelUpgradeProtocol.Text, labelUpgradeProtocol.ForeColor, False)
         partitionIndexResponseCounter = 0
         startOKCounter = 0
         upgradestatus = 0      'STATUS: FINISHED
@@ -1420,10 +1420,12 @@ Public Class frmFwUpgrade
         ' than 1 or 2.
         activePartionIndex = -1
         'remove from process while waiting the buttons
-        btnFwUplgradeDevProgExit.Visible = False
-        btnIChooseFwUpgradeFile.Visible = False
-        btnChangePartion.Visible = False
-        btnGetPartionIndex.Visible = False
+        Invoke(Sub()
+                   btnFwUplgradeDevProgExit.Visible = False
+                   btnIChooseFwUpgradeFile.Visible = False
+                   btnChangePartion.Visible = False
+                   btnGetPartionIndex.Visible = False
+               End Sub)
 
         ' first request is sent using the latest version i.e. a request version 2_3 using UID with HW revision
         ' see modifications Ave369, AVT606, AVT607
@@ -1840,8 +1842,10 @@ Public Class frmFwUpgrade
                 chunkDest = 0
                 chunkCounterSent = 0
                 chunkCounterReceived = 0
-                prgFwUpgrade.Minimum = 0
-                prgFwUpgrade.Maximum = chunkLenght
+                Invoke(Sub()
+                           prgFwUpgrade.Minimum = 0
+                           prgFwUpgrade.Maximum = chunkLenght
+                       End Sub)
                 IndirectRefreshLabel(lblFwUpgradeStatus, "Transfer in progress...", Color.White, True)
                 nBytesNotYetSent = chunkLenght
                 System.Threading.Thread.Sleep(100)
@@ -2129,7 +2133,7 @@ Public Class frmFwUpgrade
 
     Private Sub enableButtons()
 
-        Me.Cursor = Cursors.Default
+        IndirectChangeCursor(Me, Cursors.Default)
 
         IndirectRefreshButton(btnFwUplgradeDevProgExit, "", Color.AliceBlue, True)
         IndirectRefreshButton(btnIChooseFwUpgradeFile, "File Select", Color.White, True)
