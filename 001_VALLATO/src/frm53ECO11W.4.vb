@@ -254,6 +254,11 @@ Partial Public Class frm53ECO11W
     ''' the device replied or timed out.
     ''' </summary>
     Private Sub economizerEnablePageElements()
+        ' The waiting threads enable the page on the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New MethodInvoker(AddressOf economizerEnablePageElements))
+            Exit Sub
+        End If
         Dim i As Integer
 
         For i = 0 To myIotEconomizerAdrComboboxCollection.Count - 1 Step 1

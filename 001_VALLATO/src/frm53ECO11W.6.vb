@@ -456,6 +456,11 @@ Partial Public Class frm53ECO11W
     ''' other cases go through IndirectRefreshLabel, and WAIT changes nothing.
     ''' </summary>
     Private Sub iotEconomizerProgDrawResult(ByVal result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf iotEconomizerProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
 
             Case economizerResult.PRG_OK

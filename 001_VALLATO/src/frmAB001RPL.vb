@@ -948,6 +948,11 @@ Public Class frmAB001RPL
     ''' SupportFunctionsClass.IndirectRefreshLabel instead.
     ''' </summary>
     Private Sub ABP001RPLProgDrawResult(ByVal result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf ABP001RPLProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             Case ABP001RPLResult.PRG_OK
                 lblABP001RPProgResult.ForeColor = Color.LimeGreen
@@ -1183,6 +1188,10 @@ Public Class frmAB001RPL
         btnAB001RPLSecondPage.Enabled = False
     End Sub
     Private Sub ABP001RPLEnabledPageElements()
+        If InvokeRequired Then
+            BeginInvoke(New MethodInvoker(AddressOf ABP001RPLEnabledPageElements))
+            Exit Sub
+        End If
         lblABP001RPProgResult.Visible = True
 
         btnABP001RPCommand.Enabled = True

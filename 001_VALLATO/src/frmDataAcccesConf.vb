@@ -661,6 +661,11 @@ Public Class frmDataAcccesConf
     ''' Every result, WAIT included, re-enables the page controls.
     ''' </summary>
     Private Sub accesParamDataPageProgDrawResult(ByVal result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf accesParamDataPageProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             Case accesParamDataPageProgResult.WAIT
             Case accesParamDataPageProgResult.REQ_OK

@@ -114,6 +114,11 @@ Partial Public Class frmReaderOptionsPage
     ''' label as it is. Every code ends at enablePageElements.
     ''' </summary>
     Private Sub readerOptionsPageProgDrawResult(ByVal result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf readerOptionsPageProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             ' On success the label is set directly and the page is hidden, not disposed. Its
             ' controls keep their values for the next time it is shown.

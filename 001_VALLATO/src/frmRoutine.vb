@@ -803,6 +803,11 @@ Public Class frmRoutine
     ''' <returns>Nothing</returns>
     ''' 
     Private Sub routineProgDrawResult(result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf routineProgDrawResult), result)
+            Exit Sub
+        End If
         Select Case result
             Case routineResult.PRG_OK
                 lblRoutineProgResult.ForeColor = Color.LimeGreen

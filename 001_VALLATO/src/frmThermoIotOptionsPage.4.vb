@@ -409,6 +409,11 @@ Partial Public Class frmThermoIotOptionsPage
     ' PURPOSE:      Update routine page on PROG result
     ' ------------------------------------------------------------------------
     Private Sub thermoIotOptionsPageProgDrawResult(result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf thermoIotOptionsPageProgDrawResult), result)
+            Exit Sub
+        End If
 
         ' The case numbers are the values of thermoIotOptionsPageResult. Cases 1 and 4 are called
         ' from the wait threads and go through IndirectRefreshLabel. Case 0 writes the label
