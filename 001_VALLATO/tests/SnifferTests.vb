@@ -17,7 +17,7 @@ Public Class SnifferTests
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim sniffer As VALLATO.frmMessages = main.messages
         Run(Sub() main.FrameCircolantiMnu.PerformClick())
-        Raise(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0))
+        Run(Sub() Raise(sniffer.lstMsgV, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 10, 10, 0)))
         Click(sniffer.btnPulisci)
         Return sniffer
     End Function
@@ -72,9 +72,9 @@ Public Class SnifferTests
                 Assert.Equal({Answer, UidAnswer}, Rows(sniffer.lstMsgV).Where(Function(r) Not r.StartsWith("Da ")))
 
                 ' The legend of the frame types picks bad frames only: nothing of a good read is listed.
-                Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty)
+                Run(Sub() Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty))
                 Assert.True(Eval(Function() sniffer.grpLegendaMsg.Visible))
-                Raise(sniffer.lblMsg15, "OnClick", EventArgs.Empty)
+                UserClick(sniffer.lblMsg15)
                 Assert.Equal("F", Eval(Function() sniffer.fltTyp.Text))
                 Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
                 Click(sniffer.btnPulisci)
