@@ -49,7 +49,13 @@ Public Module TheProgram
                 ' When the run ends, the runtime aborts the program's UI thread, which Mono's message loop
                 ' takes for an error of the program and answers with Application.Exit: that closes the
                 ' forms while the program is torn down and can hang the end of the run. The abort is let through.
-                AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() AddHandler Application.ThreadException, Sub(sender, e) System.Console.WriteLine(e.Exception.GetType().FullName)
+                ' Before that the program's windows are disposed on its UI thread: left to the finalizers at
+                ' the unload, Mono's forms and tool strip text boxes destroy their windows from the finalizer thread.
+                AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                     AddHandler Application.ThreadException, Sub(sender, e) System.Console.WriteLine(e.Exception.GetType().FullName)
+                                                                     Dim program As VALLATO.frmMainMDI = VALLATO.MyGlobalVariables.globalForm
+                                                                     If program IsNot Nothing AndAlso program.IsHandleCreated Then program.BeginInvoke(New MethodInvoker(Sub() Array.ForEach(Application.OpenForms.Cast(Of Form)().Reverse().ToArray(), Sub(f) f.Dispose()))).AsyncWaitHandle.WaitOne(10000)
+                                                                 End Sub
                 Dim entry As MethodInfo = GetType(VALLATO.frmMainMDI).Assembly.EntryPoint
                 uiThread = New Thread(Sub()
                                           Try
