@@ -294,6 +294,11 @@ Public Class frmAvebusStatisticsPage
 
     Private Sub avebusStatisticsPageProgDrawResult _
                 (result As Integer)
+        ' A waiting thread hands its result to the window's thread.
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of Integer)(AddressOf avebusStatisticsPageProgDrawResult), result)
+            Exit Sub
+        End If
 
         Select Case result
 
