@@ -488,8 +488,11 @@ Partial Public Class frmMainMDI
                 End If
 
             Catch
-                serial.pBoxRete.BackgroundImage = My.Resources.SmallLedGialloOff.ToBitmap
-                serial.chkRete.Checked = False
+                ' A worker thread that finds the link broken has it shown and unticked on the window's thread.
+                serial.Invoke(Sub()
+                                  serial.pBoxRete.BackgroundImage = My.Resources.SmallLedGialloOff.ToBitmap
+                                  serial.chkRete.Checked = False
+                              End Sub)
                 Console.WriteLine(" CHECK CONNESSIONE = FALSE Eccezione in trasmissione riga 4181 frmain ")
                 Return False
             End Try
