@@ -174,10 +174,10 @@ Public Class UIDSearcher
                 End If
                 ' The buttons come back on the window's thread, after the lines printed above.
                 uidSearchStr.callerADV.BeginInvoke(Sub()
-                                                       uidSearchStr.callerADV.btnCloseAdv.Visible = True
-                                                       uidSearchStr.callerADV.btnPlayAdv.Visible = True
-                                                       uidSearchStr.callerADV.btnClearAdv.Visible = True
-                                                       uidSearchStr.callerADV.tbxAdvancedFunctWait.Visible = False
+                uidSearchStr.callerADV.btnCloseAdv.Visible = True
+                uidSearchStr.callerADV.btnPlayAdv.Visible = True
+                uidSearchStr.callerADV.btnClearAdv.Visible = True
+                uidSearchStr.callerADV.tbxAdvancedFunctWait.Visible = False
                                                    End Sub)
             Else
                 ' When no advanced form is given, callerDetails is the one that receives the

@@ -614,8 +614,8 @@ Partial Public Class frmABLIGHT
 
                 'write in the myform parameters for display.
                 BeginInvoke(Sub()
-                                globalForm.lights.lblAnswer.BackColor = Color.Red
-                                globalForm.lights.lblAnswer.Text = globalForm.getLanguageText(952, 255) '"Time Out"
+                globalForm.lights.lblAnswer.BackColor = Color.Red
+                globalForm.lights.lblAnswer.Text = globalForm.getLanguageText(952, 255) '"Time Out"
                             End Sub)
 
                 Call changeBtnStatus(True)

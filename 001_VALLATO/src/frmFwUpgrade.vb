@@ -1421,10 +1421,10 @@ Public Class frmFwUpgrade
         activePartionIndex = -1
         'remove from process while waiting the buttons
         Invoke(Sub()
-                   btnFwUplgradeDevProgExit.Visible = False
-                   btnIChooseFwUpgradeFile.Visible = False
-                   btnChangePartion.Visible = False
-                   btnGetPartionIndex.Visible = False
+        btnFwUplgradeDevProgExit.Visible = False
+        btnIChooseFwUpgradeFile.Visible = False
+        btnChangePartion.Visible = False
+        btnGetPartionIndex.Visible = False
                End Sub)
 
         ' first request is sent using the latest version i.e. a request version 2_3 using UID with HW revision
@@ -1843,8 +1843,8 @@ Public Class frmFwUpgrade
                 chunkCounterSent = 0
                 chunkCounterReceived = 0
                 Invoke(Sub()
-                           prgFwUpgrade.Minimum = 0
-                           prgFwUpgrade.Maximum = chunkLenght
+                prgFwUpgrade.Minimum = 0
+                prgFwUpgrade.Maximum = chunkLenght
                        End Sub)
                 IndirectRefreshLabel(lblFwUpgradeStatus, "Transfer in progress...", Color.White, True)
                 nBytesNotYetSent = chunkLenght

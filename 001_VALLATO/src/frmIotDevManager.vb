@@ -617,8 +617,8 @@ Public Class frmIotDevManager
                         Dim chunckSentCounter As Integer = 0
                         Dim chunkRecCounter As Integer = 0
                         Invoke(Sub()
-                                   prgIotFwUpgrade.Minimum = 0
-                                   prgIotFwUpgrade.Maximum = fwRemainingSize
+                        prgIotFwUpgrade.Minimum = 0
+                        prgIotFwUpgrade.Maximum = fwRemainingSize
                                End Sub)
                         SupportFunctionsClass.IndirectRefreshLabel(lblFwStatus, "Transfer in progress...", Color.White, True)
                         Dim chunkRemainingSize As Integer = fwRemainingSize

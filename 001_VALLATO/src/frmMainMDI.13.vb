@@ -401,9 +401,9 @@ Partial Public Class frmMainMDI
             ' Utilizzo di USR per invio dati su TCP-IP
             ' The lamp is lit on the window's thread, also when a worker thread sends.
             Dim txLamp As MethodInvoker = Sub()
-                                              serial.pboxBSAtx.BackgroundImage = My.Resources.LedGialloOn.ToBitmap
-                                              serial.lblBSAtx.Text = getLanguageText(379, 255)
-                                              serial.ledTX = 15
+            serial.pboxBSAtx.BackgroundImage = My.Resources.LedGialloOn.ToBitmap
+            serial.lblBSAtx.Text = getLanguageText(379, 255)
+            serial.ledTX = 15
                                           End Sub
             If InvokeRequired Then BeginInvoke(txLamp) Else txLamp()
 
@@ -490,8 +490,8 @@ Partial Public Class frmMainMDI
             Catch
                 ' A worker thread that finds the link broken has it shown and unticked on the window's thread.
                 serial.Invoke(Sub()
-                                  serial.pBoxRete.BackgroundImage = My.Resources.SmallLedGialloOff.ToBitmap
-                                  serial.chkRete.Checked = False
+                serial.pBoxRete.BackgroundImage = My.Resources.SmallLedGialloOff.ToBitmap
+                serial.chkRete.Checked = False
                               End Sub)
                 Console.WriteLine(" CHECK CONNESSIONE = FALSE Eccezione in trasmissione riga 4181 frmain ")
                 Return False

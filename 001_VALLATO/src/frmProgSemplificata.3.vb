@@ -224,8 +224,8 @@ Partial Public Class frmProgSemplificata
         listDeviceDiscoveryIndex = listDeviceDiscoveryIndex + 1
         IndirectRefreshListView(lvwDeviceDiscovery, listDeviceDiscoveryIndex, Trim(Now.ToString) & " SCANNING  FINISH", Color.DarkOrange)
         globalForm.Invoke(Sub()
-                              btnEndDeviceDiscovery.Visible = True
-                              btnSaveLogDeviceDiscovery.Visible = True
+        btnEndDeviceDiscovery.Visible = True
+        btnSaveLogDeviceDiscovery.Visible = True
                           End Sub)
         MessageReceivedCheckErrValue = 0
         timeoutCounter = 0

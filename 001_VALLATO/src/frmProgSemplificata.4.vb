@@ -43,11 +43,11 @@ Partial Public Class frmProgSemplificata
 
         ' This runs on a worker thread: what it sets on the window is handed to the window's thread.
         globalForm.Invoke(Sub()
-                              btnRight.Enabled = True
-                              btnLeft.Enabled = True
-                              btnLoadPrgFile.Enabled = False
-                              btnLoadFromSupervisor.Enabled = False
-                              lvwPrgSemplifDetails.Items.Clear()
+        btnRight.Enabled = True
+        btnLeft.Enabled = True
+        btnLoadPrgFile.Enabled = False
+        btnLoadFromSupervisor.Enabled = False
+        lvwPrgSemplifDetails.Items.Clear()
                           End Sub)
 
         For indexP = 0 To programList.Count - 1
@@ -60,85 +60,85 @@ Partial Public Class frmProgSemplificata
             ' sets them again.
             If (ackTimeout = False And uidConfRefused = False And storedDataFromGoProgramReceivedIncorrect = False) Then
                 globalForm.Invoke(Sub()
-                                      txtPrgGuidataTop.ForeColor = Color.Beige
-                                      txtPrgGuidataTop.ForeColor = Color.Beige
-                                      btnRight.ForeColor = Color.Beige
-                                      btnRight.Visible = False
-                                      btnLeft.Visible = False
-                                      If (globalForm.iLanguage = 1) Then
-                                          txtPrgGuidataTop.Text = "Analisi del messaggio"
-                                      Else
-                                          txtPrgGuidataTop.Text = "Message checking"
-                                      End If
+                txtPrgGuidataTop.ForeColor = Color.Beige
+                txtPrgGuidataTop.ForeColor = Color.Beige
+                btnRight.ForeColor = Color.Beige
+                btnRight.Visible = False
+                btnLeft.Visible = False
+                If (globalForm.iLanguage = 1) Then
+                    txtPrgGuidataTop.Text = "Analisi del messaggio"
+                Else
+                    txtPrgGuidataTop.Text = "Message checking"
+                End If
 
 
-                                      txtPrgGuidataTop.Visible = True
-                                      btnSaveLog.Visible = False
-                                      If (globalForm.iLanguage = 1) Then
-                                          txtPrgStatus.Text = CStr(indexP + 1) & " di " & CStr(programList.Count) & " in esecuzione"
-                                      Else
-                                          txtPrgStatus.Text = CStr(indexP + 1) & " of " & CStr(programList.Count) & " in esecution"
-                                      End If
+                txtPrgGuidataTop.Visible = True
+                btnSaveLog.Visible = False
+                If (globalForm.iLanguage = 1) Then
+                    txtPrgStatus.Text = CStr(indexP + 1) & " di " & CStr(programList.Count) & " in esecuzione"
+                Else
+                    txtPrgStatus.Text = CStr(indexP + 1) & " of " & CStr(programList.Count) & " in esecution"
+                End If
 
-                                      listDetailsIndex += 1
+                listDetailsIndex += 1
 
-                                      If (globalForm.iLanguage = 1) Then
-                                          IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, "PROGRAMMAZIONE DISPOSITIVO N. " & CStr(actualMessageStruct.indexInFile) & ": " & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige)
-                                      Else
-                                          IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, "PROGRAMMING DEVICE N. " & CStr(actualMessageStruct.indexInFile) & ": " & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige)
-                                      End If
+                If (globalForm.iLanguage = 1) Then
+                    IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, "PROGRAMMAZIONE DISPOSITIVO N. " & CStr(actualMessageStruct.indexInFile) & ": " & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige)
+                Else
+                    IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, "PROGRAMMING DEVICE N. " & CStr(actualMessageStruct.indexInFile) & ": " & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige)
+                End If
 
-                                      listDetailsIndex += 1
-                                      ' errorPhrase gives the text for the entry's error code. It is logged in red when
-                                      ' the code is above zero and in lime otherwise.
-                                      messaggioKo = errorPhrase(actualMessageStruct.errorCode)
+                listDetailsIndex += 1
+                ' errorPhrase gives the text for the entry's error code. It is logged in red when
+                ' the code is above zero and in lime otherwise.
+                messaggioKo = errorPhrase(actualMessageStruct.errorCode)
 
-                                      If actualMessageStruct.errorCode > 0 Then
-                                          IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, Trim(Now.ToString) & ": " & messaggioKo, Color.Red)
-                                      Else
-                                          IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, Trim(Now.ToString) & ": " & messaggioKo, Color.Lime)
-                                      End If
-                                      aveBusProgramMessageToSendByteBuf = actualMessageStruct.fileProgramFrame
+                If actualMessageStruct.errorCode > 0 Then
+                    IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, Trim(Now.ToString) & ": " & messaggioKo, Color.Red)
+                Else
+                    IndirectRefreshListView(lvwPrgSemplifDetails, listDetailsIndex, Trim(Now.ToString) & ": " & messaggioKo, Color.Lime)
+                End If
+                aveBusProgramMessageToSendByteBuf = actualMessageStruct.fileProgramFrame
 
-                                      IndirectRefreshPicture(pboxImagePrgGuidata, True, actualMessageStruct.deviceImageName)
+                IndirectRefreshPicture(pboxImagePrgGuidata, True, actualMessageStruct.deviceImageName)
 
-                                      If (globalForm.iLanguage = 1) Then
-                                          If (uidConfActive = True) Then
-                                              lblProgSemplifTitleProg.Text = "Configurazione UID univoci da EasyConfig"
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleProg, "Assegnazione UID a dispositivo" & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige, True)
+                If (globalForm.iLanguage = 1) Then
+                    If (uidConfActive = True) Then
+                        lblProgSemplifTitleProg.Text = "Configurazione UID univoci da EasyConfig"
+                        IndirectRefreshLabel(lblProgSemplifSubTitleProg, "Assegnazione UID a dispositivo" & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige, True)
 
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Tipo: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
-                                          Else
-                                              If (singleProgFlag = False) Then
-                                                  lblProgSemplifTitleProg.Text = "Programmazione semplificata da EasyConfig"
-                                              Else
-                                                  lblProgSemplifTitleProg.Text = "Programmazione singolo dispositivo"
-                                              End If
-
-
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleProg, virgoletta & actualMessageStruct.deviceDescription & virgoletta & " in programmazione ", Color.Beige, True)
-
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Tipo: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
-                                          End If
-                                      Else
-                                          If (uidConfActive = True) Then
-                                              lblProgSemplifTitleProg.Text = "Univocal UID configuration from EasyConfig"
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleProg, "Device UID assigment" & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige, True)
-
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Type: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
-                                          Else
-                                              If (singleProgFlag = False) Then
-                                                  lblProgSemplifTitleProg.Text = "Devices programming from EasyConfig"
-                                              Else
-                                                  lblProgSemplifTitleProg.Text = "Single device programming"
-                                              End If
+                        IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Tipo: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
+                    Else
+                        If (singleProgFlag = False) Then
+                            lblProgSemplifTitleProg.Text = "Programmazione semplificata da EasyConfig"
+                        Else
+                            lblProgSemplifTitleProg.Text = "Programmazione singolo dispositivo"
+                        End If
 
 
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleProg, virgoletta & actualMessageStruct.deviceDescription & virgoletta & " in programming ", Color.Beige, True)
+                        IndirectRefreshLabel(lblProgSemplifSubTitleProg, virgoletta & actualMessageStruct.deviceDescription & virgoletta & " in programmazione ", Color.Beige, True)
 
-                                              IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Type: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
-                                          End If
-                                      End If
+                        IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Tipo: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
+                    End If
+                Else
+                    If (uidConfActive = True) Then
+                        lblProgSemplifTitleProg.Text = "Univocal UID configuration from EasyConfig"
+                        IndirectRefreshLabel(lblProgSemplifSubTitleProg, "Device UID assigment" & virgoletta & actualMessageStruct.deviceDescription & virgoletta, Color.Beige, True)
+
+                        IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Type: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
+                    Else
+                        If (singleProgFlag = False) Then
+                            lblProgSemplifTitleProg.Text = "Devices programming from EasyConfig"
+                        Else
+                            lblProgSemplifTitleProg.Text = "Single device programming"
+                        End If
+
+
+                        IndirectRefreshLabel(lblProgSemplifSubTitleProg, virgoletta & actualMessageStruct.deviceDescription & virgoletta & " in programming ", Color.Beige, True)
+
+                        IndirectRefreshLabel(lblProgSemplifSubTitleTypeProg, "(Type: " & actualMessageStruct.deviceTypeName & ")", Color.DarkOrange, True)
+                    End If
+                End If
                                   End Sub)
 
             End If
@@ -820,11 +820,11 @@ Partial Public Class frmProgSemplificata
                 progressPerc = CInt((100 * (indexP + 1)) / programList.Count)
 
                 globalForm.Invoke(Sub()
-                                      If (globalForm.iLanguage = 1) Then
-                                          Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completato)"
-                                      Else
-                                          Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completed)"
-                                      End If
+                If (globalForm.iLanguage = 1) Then
+                    Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completato)"
+                Else
+                    Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completed)"
+                End If
                                   End Sub)
 
                 IndirectRefreshProgressBar(Me.prgProgSemplif, progressPerc)
@@ -840,146 +840,146 @@ Partial Public Class frmProgSemplificata
         End If
 
         globalForm.Invoke(Sub()
-                              btnSaveLog.Visible = True
+        btnSaveLog.Visible = True
 
-                              'INIZIO A RIEMPIRE IL REPORT
-                              'stringhe di suddivisione sezione
-                              indexR += 1
-                              If (globalForm.iLanguage = 1) Then
-                                  lvwPrgSemplifReport.Items.Insert(indexR, "RAPPORTO PROGRAMMAZIONE IMPIANTO " & virgoletta & plantName.ToUpper.ToString & virgoletta & " DEL " & Trim(Now.ToString).ToUpper())
-                              Else
-                                  lvwPrgSemplifReport.Items.Insert(indexR, "PLANT PROGRAMMING REPORT " & virgoletta & plantName.ToUpper.ToString & virgoletta & " DATE " & Trim(Now.ToString).ToUpper())
-                              End If
+        'INIZIO A RIEMPIRE IL REPORT
+        'stringhe di suddivisione sezione
+        indexR += 1
+        If (globalForm.iLanguage = 1) Then
+            lvwPrgSemplifReport.Items.Insert(indexR, "RAPPORTO PROGRAMMAZIONE IMPIANTO " & virgoletta & plantName.ToUpper.ToString & virgoletta & " DEL " & Trim(Now.ToString).ToUpper())
+        Else
+            lvwPrgSemplifReport.Items.Insert(indexR, "PLANT PROGRAMMING REPORT " & virgoletta & plantName.ToUpper.ToString & virgoletta & " DATE " & Trim(Now.ToString).ToUpper())
+        End If
 
-                              lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DodgerBlue
+        lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DodgerBlue
 
-                              'stringa di delimitazione
-                              indexR += 1
-                              lvwPrgSemplifReport.Items.Insert(indexR, " ")
+        'stringa di delimitazione
+        indexR += 1
+        lvwPrgSemplifReport.Items.Insert(indexR, " ")
 
-                              'stringa quantità dispositivi totali programmati
-                              indexR += 1
+        'stringa quantità dispositivi totali programmati
+        indexR += 1
 
-                              If (globalForm.iLanguage = 1) Then
-                                  ' Programmed devices are the list count minus errors minus skipped. With 10 entries, 1
-                                  ' error and 2 skipped, this shows 7 of 10.
-                                  lvwPrgSemplifReport.Items.Insert(indexR, "TOTALE DISPOSITIVI PROGRAMMATI: " & CStr(programList.Count - errorList.Count - nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
-                              Else
-                                  lvwPrgSemplifReport.Items.Insert(indexR, "TOTAL PROGRAMMED DEVICES: " & CStr(programList.Count - errorList.Count - nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
-                              End If
-                              lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Lime
+        If (globalForm.iLanguage = 1) Then
+            ' Programmed devices are the list count minus errors minus skipped. With 10 entries, 1
+            ' error and 2 skipped, this shows 7 of 10.
+            lvwPrgSemplifReport.Items.Insert(indexR, "TOTALE DISPOSITIVI PROGRAMMATI: " & CStr(programList.Count - errorList.Count - nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
+        Else
+            lvwPrgSemplifReport.Items.Insert(indexR, "TOTAL PROGRAMMED DEVICES: " & CStr(programList.Count - errorList.Count - nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
+        End If
+        lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Lime
 
-                              'stringa di delimitazione
-                              indexR += 1
-                              lvwPrgSemplifReport.Items.Insert(indexR, " ")
+        'stringa di delimitazione
+        indexR += 1
+        lvwPrgSemplifReport.Items.Insert(indexR, " ")
 
-                              'stringa di tutti i problemi di programmazione e rispettive quantità
-                              If (errorList.Count + nDeviceProgrammedFullOk > 0) Then
-                                  If (globalForm.iLanguage = 1) Then
-                                      indexR += 1
-                                      lvwPrgSemplifReport.Items.Insert(indexR, "TOTALE DISPOSITIVI NON PROGRAMMATI: " & CStr(errorList.Count + nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
-                                      lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
+        'stringa di tutti i problemi di programmazione e rispettive quantità
+        If (errorList.Count + nDeviceProgrammedFullOk > 0) Then
+            If (globalForm.iLanguage = 1) Then
+                indexR += 1
+                lvwPrgSemplifReport.Items.Insert(indexR, "TOTALE DISPOSITIVI NON PROGRAMMATI: " & CStr(errorList.Count + nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
+                lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
 
-                                      If (nDeviceProgrammedFullOk > 0) Then
-                                          indexR += 1
-                                          ' The reason text follows the autoRetry setting at the end of the run, not how
-                                          ' each device was skipped.
-                                          If (autoRetry = False) Then
-                                              lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI PER SCELTA UTENTE: " & CStr(nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
-                                          Else
-                                              lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI PER SUPERAMENTO NUMERO TENTATIVI MASSIMO: " & CStr(nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
-                                          End If
+                If (nDeviceProgrammedFullOk > 0) Then
+                    indexR += 1
+                    ' The reason text follows the autoRetry setting at the end of the run, not how
+                    ' each device was skipped.
+                    If (autoRetry = False) Then
+                        lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI PER SCELTA UTENTE: " & CStr(nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
+                    Else
+                        lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI PER SUPERAMENTO NUMERO TENTATIVI MASSIMO: " & CStr(nDeviceProgrammedFullOk) & " DI " & CStr(programList.Count))
+                    End If
 
-                                          lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DarkOrange
-                                      End If
+                    lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DarkOrange
+                End If
 
-                                      If (errorList.Count > 0) Then
-                                          indexR += 1
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI CAUSA ERRORI: " & CStr(errorList.Count) & " DI " & CStr(programList.Count))
-                                          lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Red
-                                      End If
+                If (errorList.Count > 0) Then
+                    indexR += 1
+                    lvwPrgSemplifReport.Items.Insert(indexR, "DISPOSITIVI NON PROGRAMMATI CAUSA ERRORI: " & CStr(errorList.Count) & " DI " & CStr(programList.Count))
+                    lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Red
+                End If
 
-                                  Else
-                                      indexR += 1
-                                      lvwPrgSemplifReport.Items.Insert(indexR, "TOTAL NOT PROGRAMMED DEVICES: " & CStr(errorList.Count + nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
-                                      lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
+            Else
+                indexR += 1
+                lvwPrgSemplifReport.Items.Insert(indexR, "TOTAL NOT PROGRAMMED DEVICES: " & CStr(errorList.Count + nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
+                lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
 
 
-                                      If (nDeviceProgrammedFullOk > 0) Then
-                                          indexR += 1
-                                          If (autoRetry = False) Then
-                                              lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE USER CHOICE: " & CStr(nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
-                                          Else
-                                              lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE MAXIMUM NUMBER OF ATTEMPTS REACHED: " & CStr(nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
-                                          End If
+                If (nDeviceProgrammedFullOk > 0) Then
+                    indexR += 1
+                    If (autoRetry = False) Then
+                        lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE USER CHOICE: " & CStr(nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
+                    Else
+                        lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE MAXIMUM NUMBER OF ATTEMPTS REACHED: " & CStr(nDeviceProgrammedFullOk) & " OF " & CStr(programList.Count))
+                    End If
 
-                                          lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DarkOrange
-                                      End If
+                    lvwPrgSemplifReport.Items(indexR).ForeColor = Color.DarkOrange
+                End If
 
-                                      If (errorList.Count > 0) Then
-                                          indexR += 1
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE ERROR:  " & CStr(errorList.Count) & " OF " & CStr(programList.Count))
-                                          lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Red
-                                      End If
-                                  End If
+                If (errorList.Count > 0) Then
+                    indexR += 1
+                    lvwPrgSemplifReport.Items.Insert(indexR, "DEVICES NOT PROGRAMMED CAUSE ERROR:  " & CStr(errorList.Count) & " OF " & CStr(programList.Count))
+                    lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Red
+                End If
+            End If
 
-                              End If
+        End If
 
-                              'stringa di delimitazione
-                              indexR += 1
-                              lvwPrgSemplifReport.Items.Insert(indexR, " ")
+        'stringa di delimitazione
+        indexR += 1
+        lvwPrgSemplifReport.Items.Insert(indexR, " ")
 
-                              'sezione dedicata agli errori
-                              If errorList.Count > 0 Then
-                                  'stringa che avvisa di ciò che segue (lista errori() )
-                                  indexR += 1
-                                  If (globalForm.iLanguage = 1) Then
-                                      lvwPrgSemplifReport.Items.Insert(indexR, "LISTA ERRORI:")
-                                  Else
-                                      lvwPrgSemplifReport.Items.Insert(indexR, "ERRORS LIST:")
-                                  End If
+        'sezione dedicata agli errori
+        If errorList.Count > 0 Then
+            'stringa che avvisa di ciò che segue (lista errori() )
+            indexR += 1
+            If (globalForm.iLanguage = 1) Then
+                lvwPrgSemplifReport.Items.Insert(indexR, "LISTA ERRORI:")
+            Else
+                lvwPrgSemplifReport.Items.Insert(indexR, "ERRORS LIST:")
+            End If
 
-                                  lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
+            lvwPrgSemplifReport.Items(indexR).ForeColor = Color.Beige
 
-                                  'riempimento lista errori()
-                                  For indexE = 0 To errorList.Count - 1
-                                      indexR += 1
-                                      If (globalForm.iLanguage = 1) Then
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "Dispositivo non programmato (tipo " & errorList.Item(indexE).deviceTypeName & ") : " & virgoletta & errorList.Item(indexE).deviceDescription & virgoletta)
+            'riempimento lista errori()
+            For indexE = 0 To errorList.Count - 1
+                indexR += 1
+                If (globalForm.iLanguage = 1) Then
+                    lvwPrgSemplifReport.Items.Insert(indexR, "Dispositivo non programmato (tipo " & errorList.Item(indexE).deviceTypeName & ") : " & virgoletta & errorList.Item(indexE).deviceDescription & virgoletta)
 
-                                      Else
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "Device not programmed (type " & errorList.Item(indexE).deviceTypeName & ") : " & virgoletta & errorList.Item(indexE).deviceDescription & virgoletta)
+                Else
+                    lvwPrgSemplifReport.Items.Insert(indexR, "Device not programmed (type " & errorList.Item(indexE).deviceTypeName & ") : " & virgoletta & errorList.Item(indexE).deviceDescription & virgoletta)
 
-                                      End If
-                                      indexR += 1
-                                      If (globalForm.iLanguage = 1) Then
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "Frame di programmazione N. " & errorList.Item(indexE).indexInFile & ":" & errorList.Item(indexE).errorDescription)
-                                      Else
-                                          lvwPrgSemplifReport.Items.Insert(indexR, "Programming frame N. " & errorList.Item(indexE).indexInFile & ":" & errorList.Item(indexE).errorDescription)
-                                      End If
+                End If
+                indexR += 1
+                If (globalForm.iLanguage = 1) Then
+                    lvwPrgSemplifReport.Items.Insert(indexR, "Frame di programmazione N. " & errorList.Item(indexE).indexInFile & ":" & errorList.Item(indexE).errorDescription)
+                Else
+                    lvwPrgSemplifReport.Items.Insert(indexR, "Programming frame N. " & errorList.Item(indexE).indexInFile & ":" & errorList.Item(indexE).errorDescription)
+                End If
 
-                                      indexR += 1
-                                      lvwPrgSemplifReport.Items.Insert(indexR, " ")
-                                  Next
+                indexR += 1
+                lvwPrgSemplifReport.Items.Insert(indexR, " ")
+            Next
 
-                              End If
+        End If
 
-                              ' The detail lines are copied into the report from ListViewItem.ToString, which returns
-                              ' "ListViewItem: {text}". The prefix and braces are stripped, and so are any braces inside
-                              ' the text itself.
-                              For indexDetPrg = 0 To lvwPrgSemplifDetails.Items.Count - 1
-                                  indexR = indexR + 1
+        ' The detail lines are copied into the report from ListViewItem.ToString, which returns
+        ' "ListViewItem: {text}". The prefix and braces are stripped, and so are any braces inside
+        ' the text itself.
+        For indexDetPrg = 0 To lvwPrgSemplifDetails.Items.Count - 1
+            indexR = indexR + 1
 
-                                  provPrgDet = lvwPrgSemplifDetails.Items(indexDetPrg).ToString
-                                  detColor = lvwPrgSemplifDetails.Items(indexDetPrg).ForeColor
+            provPrgDet = lvwPrgSemplifDetails.Items(indexDetPrg).ToString
+            detColor = lvwPrgSemplifDetails.Items(indexDetPrg).ForeColor
 
-                                  provPrgDet = provPrgDet.Replace("{", "")
-                                  provPrgDet = provPrgDet.Replace("}", "")
-                                  provPrgDet = provPrgDet.Replace("ListViewItem: ", "")
+            provPrgDet = provPrgDet.Replace("{", "")
+            provPrgDet = provPrgDet.Replace("}", "")
+            provPrgDet = provPrgDet.Replace("ListViewItem: ", "")
 
-                                  lvwPrgSemplifReport.Items.Insert(indexR, provPrgDet)
-                                  lvwPrgSemplifReport.Items(indexR).ForeColor = detColor
-                              Next
+            lvwPrgSemplifReport.Items.Insert(indexR, provPrgDet)
+            lvwPrgSemplifReport.Items(indexR).ForeColor = detColor
+        Next
                           End Sub)
 
         If (globalForm.iLanguage = 1) Then
@@ -995,12 +995,12 @@ Partial Public Class frmProgSemplificata
         btnRightPressed = False
 
         globalForm.Invoke(Sub()
-                              btnRight.Enabled = False
-                              btnLeft.Enabled = False
-                              IndirectRefreshPanel(pnlReportProgSemplif, True)
+        btnRight.Enabled = False
+        btnLeft.Enabled = False
+        IndirectRefreshPanel(pnlReportProgSemplif, True)
 
-                              btnSaveLog.Enabled = True
-                              btnEndPrgSemplif.Enabled = True
+        btnSaveLog.Enabled = True
+        btnEndPrgSemplif.Enabled = True
                           End Sub)
         ' The end button is polled every 5 ms. A cleared form reference ends the thread here as
         ' well.
@@ -1016,91 +1016,91 @@ Partial Public Class frmProgSemplificata
         btnEndPrgSemplifPressed = False
 
         globalForm.Invoke(Sub()
-                              btnSaveLog.Enabled = False
-                              btnEndPrgSemplif.Enabled = False
-                              lvwtDevSelect.Visible = False
-                              uidConfActive = False
-                              deviceUidDiscoveryActive = False
-                              pnlReportProgSemplif.Visible = False
-                              btnPrgUidStart.Visible = False
-                              btnPrgStart.Visible = False
-                              pnlReportProgSemplif.Visible = False
-                              ' The skip and retry flags are cleared here because the next run reads them at its first
-                              ' entry, both in the header check and in the skip count.
-                              jumpFrame = False
-                              jumpFrameFromPhase1_4 = False
-                              jumpFrameFromPhase3 = False
-                              jumpFrameFromPhase2_5 = False
-                              nDeviceProgrammedFullOk = 0
-                              ackTimeout = False
-                              storedDataFromGoProgramReceivedIncorrect = False
-                              uidConfActive = False
-                              uidConfRefused = False
+        btnSaveLog.Enabled = False
+        btnEndPrgSemplif.Enabled = False
+        lvwtDevSelect.Visible = False
+        uidConfActive = False
+        deviceUidDiscoveryActive = False
+        pnlReportProgSemplif.Visible = False
+        btnPrgUidStart.Visible = False
+        btnPrgStart.Visible = False
+        pnlReportProgSemplif.Visible = False
+        ' The skip and retry flags are cleared here because the next run reads them at its first
+        ' entry, both in the header check and in the skip count.
+        jumpFrame = False
+        jumpFrameFromPhase1_4 = False
+        jumpFrameFromPhase3 = False
+        jumpFrameFromPhase2_5 = False
+        nDeviceProgrammedFullOk = 0
+        ackTimeout = False
+        storedDataFromGoProgramReceivedIncorrect = False
+        uidConfActive = False
+        uidConfRefused = False
 
-                              lvwPrgSemplifDetails.Items.Clear()
-                              lvwPrgSemplifReport.Items.Clear()
+        lvwPrgSemplifDetails.Items.Clear()
+        lvwPrgSemplifReport.Items.Clear()
 
-                              progressPerc = 0
+        progressPerc = 0
 
-                              If (globalForm.iLanguage = 1) Then
-                                  Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completato)"
-                              Else
-                                  Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completed)"
-                              End If
+        If (globalForm.iLanguage = 1) Then
+            Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completato)"
+        Else
+            Me.lblPrgsSatusPerc.Text = "(" & CStr(progressPerc) & "% completed)"
+        End If
 
-                              IndirectRefreshProgressBar(Me.prgProgSemplif, progressPerc)
+        IndirectRefreshProgressBar(Me.prgProgSemplif, progressPerc)
 
-                              ' If no follow-up run is pending, the list view is restored, and in single-device mode the
-                              ' title is reset and the form closed. Otherwise the list is refilled, unless
-                              ' flagSingleUidProgrForVerginDevices is set. A new thread then runs this same method, and
-                              ' the current thread ends when the method returns.
-                              If (progrCompletatAttiva = False) Then
+        ' If no follow-up run is pending, the list view is restored, and in single-device mode the
+        ' title is reset and the form closed. Otherwise the list is refilled, unless
+        ' flagSingleUidProgrForVerginDevices is set. A new thread then runs this same method, and
+        ' the current thread ends when the method returns.
+        If (progrCompletatAttiva = False) Then
 
-                                  lvwtMsgCheck.Items.Clear()
-                                  errorList.Clear()
-                                  pnlPrgSemplif.Visible = False
-                                  'visibilità bottoni e checkbox
-                                  btnLoadFromSupervisor.Enabled = True
-                                  btnLoadPrgFile.Enabled = True
-                                  btnGoFilter.Enabled = True
-                                  btnSelAll.Enabled = True
-                                  btnDeselAll.Enabled = True
-                                  btnGoProgramPage.Enabled = True
-                                  lvwtMsgCheck.Visible = True
-                                  frmMainMDI.flagSingleUidProgrForVerginDevices = False
+            lvwtMsgCheck.Items.Clear()
+            errorList.Clear()
+            pnlPrgSemplif.Visible = False
+            'visibilità bottoni e checkbox
+            btnLoadFromSupervisor.Enabled = True
+            btnLoadPrgFile.Enabled = True
+            btnGoFilter.Enabled = True
+            btnSelAll.Enabled = True
+            btnDeselAll.Enabled = True
+            btnGoProgramPage.Enabled = True
+            lvwtMsgCheck.Visible = True
+            frmMainMDI.flagSingleUidProgrForVerginDevices = False
 
-                                  If singleProgFlag = True Then
-                                      singleProgFlag = False
-                                      If (globalForm.iLanguage = 1) Then
-                                          Me.Text = "Programmazione semplificata da EasyConfig"
-                                      Else
-                                          Me.Text = "Semplify programming by EasyConfig"
-                                      End If
+            If singleProgFlag = True Then
+                singleProgFlag = False
+                If (globalForm.iLanguage = 1) Then
+                    Me.Text = "Programmazione semplificata da EasyConfig"
+                Else
+                    Me.Text = "Semplify programming by EasyConfig"
+                End If
 
-                                      Me.Close()
-                                  End If
+                Me.Close()
+            End If
 
-                              Else
-                                  If globalForm.iLanguage = 1 Then
-                                      btnEndPrgSemplif.Text = "Fine"
-                                  Else
-                                      btnEndPrgSemplif.Text = "End"
-                                  End If
+        Else
+            If globalForm.iLanguage = 1 Then
+                btnEndPrgSemplif.Text = "Fine"
+            Else
+                btnEndPrgSemplif.Text = "End"
+            End If
 
-                                  uidConfActive = False
-                                  progrCompletatAttiva = False
-                                  btnLeft.Enabled = True
-                                  btnRight.Enabled = True
-                                  pnlPrgSemplif.Visible = True
-                                  pnlProgramPalette.Visible = False
+            uidConfActive = False
+            progrCompletatAttiva = False
+            btnLeft.Enabled = True
+            btnRight.Enabled = True
+            pnlPrgSemplif.Visible = True
+            pnlProgramPalette.Visible = False
 
-                                  If globalForm.flagSingleUidProgrForVerginDevices = False Then
-                                      ReFillParametersProgramList()
-                                  End If
+            If globalForm.flagSingleUidProgrForVerginDevices = False Then
+                ReFillParametersProgramList()
+            End If
 
-                                  Dim _theThreadProgrammazioneSemplificata As New System.Threading.Thread(AddressOf _threadProgrammazioneSemplificata)
-                                  _theThreadProgrammazioneSemplificata.Start()
-                              End If
+            Dim _theThreadProgrammazioneSemplificata As New System.Threading.Thread(AddressOf _threadProgrammazioneSemplificata)
+            _theThreadProgrammazioneSemplificata.Start()
+        End If
                           End Sub)
 
     End Sub
