@@ -61,14 +61,15 @@ Public Class frmReport
         Dim i As Integer
         Dim s As String
         Dim c() As String = Split(columns)
+        Dim rows As System.Data.DataRowCollection = AveBusDataSet.Tables(table).Rows
         txtMessages.Text = ""
-        For i = 0 To AveBusDataSet.Tables(table).Rows.Count - 1
-            s = AveBusDataSet.Tables(table).Rows(i)(c(0)) & " : " & AveBusDataSet.Tables(table).Rows(i)(c(1)) & "  - " & AveBusDataSet.Tables(table).Rows(i)(c(2))
+        For i = 0 To rows.Count - 1
+            s = rows(i)(c(0)) & " : " & rows(i)(c(1)) & "  - " & rows(i)(c(2))
             ' Each row is prepended, so the text lists rows in reverse of table order. With an
             ' empty table the box stays blank and the count reads 0.
             txtMessages.Text = s + vbCrLf + txtMessages.Text
         Next
-        lblMessagesInDB.Text = AveBusDataSet.Tables(table).Rows.Count & what
+        lblMessagesInDB.Text = rows.Count & what
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
