@@ -51,13 +51,17 @@ Public Class DevicePagesTests
                 Click(main.modules.btnThermoIotPageOptionsPageEntry)
                 Assert.True(WaitUntil(Function() page.Visible And page.lblRaederOptionsPageProgResult.Text = ""))
                 Assert.Equal(0, Eval(Function() CInt(page.cmbCardPresenceRel1.SelectedValue)))
+                ' The remote-command lists name the address of the reader's parameter 2 (read 0: the reader's own alarms).
+                Assert.Equal("ALM OFF (0x91)", Eval(Function() page.cmbCardPresenceRemCom1.GetItemText(page.cmbCardPresenceRemCom1.Items(1))))
 
                 Run(Sub() page.cmbCardPresenceRel1.SelectedValue = 2)
                 Click(page.btnReaderOptionsPageCommand)
                 Assert.True(WaitUntil(Function() Not page.Visible), "no acknowledge of the options")
 
+                Run(Sub() main.modules.cmbParam2Ch1.SelectedValue = 7)
                 Click(main.modules.btnThermoIotPageOptionsPageEntry)
                 Assert.True(WaitUntil(Function() page.lblRaederOptionsPageProgResult.Text = "" AndAlso CInt(page.cmbCardPresenceRel1.SelectedValue) = 2))
+                Assert.Equal("ON (0x07)", Eval(Function() page.cmbCardPresenceRemCom1.GetItemText(page.cmbCardPresenceRemCom1.Items(2))))
             Finally
                 CloseAndDisconnect()
             End Try
