@@ -13,6 +13,8 @@ Public Class FrmPassword
             My.Forms.frmMainMDI.CancellaLOGMnu.Visible = True
             My.Forms.frmMainMDI.ImportaMessaggiMnu.Visible = True
             My.Forms.frmMainMDI.RapportiMnu.Visible = True
+            ' Mono measures a menu item it has just shown without its picture, until the strip is laid out again.
+            My.Forms.frmMainMDI.Mnu.PerformLayout()
             My.Forms.frmMainMDI.iotEconomizer.PanelAntizio.Visible = True
             My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
             My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True

@@ -212,6 +212,14 @@ Partial Public Class frmMainMDI
 
         ' Mono lays the search box out 0 px wide; a minimum on its text box keeps the designer's width.
         tbxSearchDevice.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+        ' Mono lays each menu item out 13 px wider than its text, picture and padding (9 px around the text, 4 more),
+        ' Windows only by its text's margins, so after the service login the search box had no room left on the
+        ' strip; under Mono the items' own padding gives those pixels back.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each item As ToolStripMenuItem In Mnu.Items.OfType(Of ToolStripMenuItem)()
+                item.Padding = New Padding(0)
+            Next
+        End If
         ' The windows and menu items that use SystemColors.ActiveCaptionText, in the colours they were drawn in.
         For Each page As Form In {password, DeviceImageTable, iotNet, routine, Ab001rplLoads, Ab001rplDebug, iotEconomizer, iotTouchShutter, fwUpgrade,
                                   thermoIotOptionsPage, aveTools, fwUpgradeIotLike, readerOptionsPage, avebusStatisticsPage, dataAccessConfPage, gestioneCard}

@@ -218,6 +218,14 @@ Public Class ConnectionTests
         CloseProgrammingPanel()
         ' The box is laid out as wide as the designer drew it, so it can be typed into.
         Assert.Equal(100, Eval(Function() main.tbxSearchDevice.Width))
+        ' After the service login, with the LAN box ticked, the box and every item stand whole on the strip.
+        ServiceLogin()
+        Using gw As New Gateway()
+            ConnectLan()
+            Assert.Empty(Eval(Function() main.Mnu.Items.Cast(Of ToolStripItem)().Where(Function(item) item.Placement <> ToolStripItemPlacement.Main OrElse
+                item.Width < item.GetPreferredSize(Size.Empty).Width OrElse item.Bounds.Right > main.Mnu.DisplayRectangle.Right).Select(Function(item) item.Name).ToArray()))
+            DisconnectLan()
+        End Using
         Run(Sub()
                 main.tbxSearchDevice.Text = "44xab-le"
                 main.tsrCercaDispositivi.PerformClick()
