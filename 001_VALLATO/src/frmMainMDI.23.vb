@@ -18,6 +18,7 @@ Partial Public Class frmMainMDI
         Me.LinguaMenuTableAdapter.Fill(Me.AveBusDataSet.LinguaMenu)
         Me.SnifferTableAdapter.Fill(Me.AveBusDataSet.Sniffer)
         Me.LogImpiantoTableAdapter.Fill(Me.AveBusDataSet.LogImpianto)
+        bLoadedDB = True
 
         loadConfParams()
         loadDbLanguage()

@@ -180,9 +180,9 @@ Partial Public Class frmProgSemplificata
         globalForm.details.lblSubIdx.Visible = False
         globalForm.details.Visible = True
         globalForm.modules.Visible = True
-        ' Size here is this form's own Size, so the modules form takes this form's width and a
-        ' fixed height of 345.
-        globalForm.modules.Size = New Size(Size.Width, 345)
+        ' Size here is this form's own Size, so the modules form takes this form's width, but no less
+        ' than its MinimumSize (Mono's Size does not hold to it), and a fixed height of 345.
+        globalForm.modules.Size = New Size(Math.Max(Size.Width, globalForm.modules.MinimumSize.Width), 345)
         globalForm.modules.Refresh()
         globalForm.modules.grpEsitoPrg.Visible = False
         globalForm.modules.grpProgrammazione.Visible = False

@@ -135,6 +135,8 @@ Public Class IotAndUidTests
                 Run(Sub() ps.Close())
                 DisconnectLan()
             End Try
+            ' Closed, EasyConfig leaves the catalogue its own size, so its buttons stay on it.
+            Assert.Equal(New Size(930, 345), Eval(Function() TheProgram.Main().modules.Size))
         End Using
     End Sub
 

@@ -68,6 +68,8 @@ Public Class SnifferTests
                         Next
                         sniffer.fltSendAdd.Text = "21"
                     End Sub)
+                ' The title shows that filter alone: the sender address 21.
+                Assert.Matches("^[^-]+\): 21$", Eval(Function() sniffer.Text))
                 ReadTheDeviceInProgrammingMode()
                 Assert.Equal({Answer, UidAnswer}, Rows(sniffer.lstMsgV).Where(Function(r) Not r.StartsWith("Da ")))
 
