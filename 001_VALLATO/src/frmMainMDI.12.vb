@@ -633,6 +633,7 @@ Partial Public Class frmMainMDI
             ' The window is created once and reused. Its location is recorded only at creation.
             If progSemplificata Is Nothing Then
                 progSemplificata = New frmProgSemplificata
+                colorsAsOnWindows(progSemplificata)
                 progSemplificata.MdiParent = Me
                 progSemplificataPos = progSemplificata.Location
             End If

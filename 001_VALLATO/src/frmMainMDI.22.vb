@@ -308,6 +308,7 @@ Partial Public Class frmMainMDI
         ' Created once on first use; its starting location is stored at that point.
         If progSemplificata Is Nothing Then
             progSemplificata = New frmProgSemplificata()
+            colorsAsOnWindows(progSemplificata)
             progSemplificata.MdiParent = Me
             progSemplificataPos = progSemplificata.Location
         End If

@@ -226,10 +226,16 @@ Partial Public Class frmMainMDI
     ''' Gives a window and its controls the colours Windows, where they were drawn, shows: a
     ''' background SystemColors.ActiveCaptionText is black there, and a text in Color.Transparent
     ''' white (its alpha is not drawn). Mono draws the first white and the second not at all.
+    ''' A button in the visual style's colours keeps its grey face there; Mono would give it its
+    ''' parent's black, so it gets SystemColors.Control and keeps the visual style (a BackColor set clears it).
     ''' </summary>
     Private Sub colorsAsOnWindows(ByVal parent As Control)
         If parent.BackColor = SystemColors.ActiveCaptionText Then parent.BackColor = Color.Black
         If parent.ForeColor = Color.Transparent Then parent.ForeColor = Color.White
+        If TypeOf parent Is Button AndAlso DirectCast(parent, Button).UseVisualStyleBackColor Then
+            parent.BackColor = SystemColors.Control
+            DirectCast(parent, Button).UseVisualStyleBackColor = True
+        End If
         For Each child As Control In parent.Controls
             colorsAsOnWindows(child)
         Next

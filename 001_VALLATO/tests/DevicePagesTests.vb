@@ -17,6 +17,8 @@ Public Class DevicePagesTests
                 ReadDevice(&H1A02, "003D")
                 Click(main.modules.btnThermoIotPageOptionsPageEntry)
                 Assert.True(WaitUntil(Function() page.cmbThermoIotOptionsPageUTC.Text = "UTC-9" And page.lblThermoIotOptionsPageProgResult.Text = ""))
+                ' "Set", "<" and ">" keep the grey face of their visual style, not the page's black.
+                Assert.All({page.btnThermoIotOptionsPageSetDateTime, page.btnThermoFirstPage, page.btnThermoSecondPage}, Sub(b) Assert.Equal(SystemColors.Control, Eval(Function() b.BackColor)))
 
                 Run(Sub()
                         page.cmbThermoIotOptionsPageUTC.SelectedValue = 13

@@ -124,6 +124,7 @@ Public Class IotAndUidTests
                 ' The report page, then its log saved as a text file.
                 Click(ps.btnRight)
                 Assert.True(WaitUntil(Function() ps.pnlReportProgSemplif.Visible And ps.btnSaveLog.Enabled))
+                Assert.Equal(Color.Black, Eval(Function() ps.lblProgSemplifSubTitleReport.BackColor))
                 Dim logFile As String = TempFile("programming-log.txt", Nothing)
                 Post(Sub() ps.btnSaveLog.PerformClick())
                 AnswerFileDialog(logFile)
