@@ -79,7 +79,7 @@ Public Class UIDSearcher
             ' architettura modificata - new comm protocol
             globalForm.BRALANOR232_Write(buffer, 0, buffer.Length,, True)
         Catch
-
+            MyGlobalVariables.uidSearchResult = uidSearchOperationResult.KO
         Finally
         End Try
     End Sub
@@ -136,8 +136,9 @@ Public Class UIDSearcher
                                       uidSearchStr.DestinationType,
                                       uidSearchStr.SenderType,
                                       uidSearchStr.uid)
-            ' For INFO_REQ and INFO_REQ_AND_BLINK_ON this loop does not end on a reply. It always
-            ' waits the full window, so every device that answers is printed as its reply arrives.
+            ' For INFO_REQ and INFO_REQ_AND_BLINK_ON this loop does not end on a reply. It waits
+            ' the full window unless the frame could not be sent, so every device that answers is
+            ' printed as its reply arrives.
             While 1 = 1
                 'infinite loop until respons or time out
                 MessageWaitingFlag = True
@@ -145,7 +146,7 @@ Public Class UIDSearcher
                 timeoutCounter += 1
                 ' Any other command, such as BLINK_ON or BLINK_OFF, leaves after the first 100 ms
                 ' sleep without waiting for an answer.
-                If Not (uidSearchStr.operationCommand = deviceSearchCommand.INFO_REQ Or uidSearchStr.operationCommand = deviceSearchCommand.INFO_REQ_AND_BLINK_ON) Then
+                If Not (uidSearchStr.operationCommand = deviceSearchCommand.INFO_REQ Or uidSearchStr.operationCommand = deviceSearchCommand.INFO_REQ_AND_BLINK_ON) OrElse MyGlobalVariables.uidSearchResult = uidSearchOperationResult.KO Then
                     timeoutCounter = 0
                     Exit While
                 ElseIf timeoutCounter > timerOverflow Then
@@ -168,7 +169,11 @@ Public Class UIDSearcher
                     ' printIdx counts one per printed device plus the four trailer lines above, so
                     ' subtracting 4 gives the device count. For example, 3 devices make printIdx
                     ' 7, which prints 3. printIdx is reset only when callerADV is set.
-                    uidSearchStr.callerADV.printInfoMessage("TOTAL DEVICES FOUND " + (printIdx - 4).ToString, Color.DarkOrange)
+                    If MyGlobalVariables.uidSearchResult = uidSearchOperationResult.KO Then
+                        uidSearchStr.callerADV.printInfoMessage("SEARCH FRAME NOT SENT", Color.Red)
+                    Else
+                        uidSearchStr.callerADV.printInfoMessage("TOTAL DEVICES FOUND " + (printIdx - 4).ToString, Color.DarkOrange)
+                    End If
 
                     globalForm.searchActiveFromAdvancedFunctions = False
                 End If
