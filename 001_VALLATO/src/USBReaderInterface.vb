@@ -115,10 +115,10 @@ Public Class USBReaderInterface
         ' With no card present, no wait thread is started and neither the OK nor the KO callback
         ' fires; the result is only logged.
         If serialManager.isCardPresent() Then
-            serialManager.readEntireCard()
-            ' The flag must be True before the wait thread starts, or the first poll would report
-            ' OK at once.
+            ' The flag must be True before the request is sent and the wait thread starts, or the
+            ' first poll would report OK at once.
             readAllcardMemoryFlagRequest = True
+            serialManager.readEntireCard()
 
             waitThread = New Thread(New ThreadStart(AddressOf _waitreadAllcardMemoryResponse))
             waitThread.Start()
@@ -158,7 +158,7 @@ Public Class USBReaderInterface
                 readAllcardMemoryFlagRequest = False
                 Dim backupColorCode As ConsoleColor = Console.ForegroundColor
                 Console.ForegroundColor = ConsoleColor.Red
-                Console.WriteLine("\n\n\nERRORE NELLA PROGRAMMAZIONE DELLE CARD")
+                Console.WriteLine(vbCrLf & vbCrLf & vbCrLf & "ERRORE NELLA PROGRAMMAZIONE DELLE CARD")
                 Console.ForegroundColor = backupColorCode
                 If onDataReadKoEventHandler IsNot Nothing Then
                     onDataReadKoEventHandler.Invoke()
@@ -170,7 +170,7 @@ Public Class USBReaderInterface
                 timeoutCounter = 0
                 Dim backupColorCode As ConsoleColor = Console.ForegroundColor
                 Console.ForegroundColor = ConsoleColor.DarkGreen
-                Console.WriteLine("\n\n\nOK NELLA PROGRAMMAZIONE DELLE CARD")
+                Console.WriteLine(vbCrLf & vbCrLf & vbCrLf & "OK NELLA PROGRAMMAZIONE DELLE CARD")
                 Console.ForegroundColor = backupColorCode
                 If onDataReadOkEventHandler IsNot Nothing Then
                     onDataReadOkEventHandler.Invoke()
@@ -216,11 +216,10 @@ Public Class USBReaderInterface
                 Console.WriteLine("[" & DateTime.Now & "]         VALID FROM : " & cardData.cardValidityFrom)
                 Console.WriteLine("[" & DateTime.Now & "]         VALID TO   : " & cardData.cardValidityTo)
 
+                ' Clearing the flag is what ends the wait loop with OK. It happens whether or not a
+                ' data-ready callback is registered.
+                readAllcardMemoryFlagRequest = False
                 If (onDataReadyEventHandler IsNot Nothing) Then
-                    ' Clearing the flag is what ends the wait loop with OK. It happens only when a
-                    ' data-ready callback is registered; without one, every read ends in KO by
-                    ' timeout.
-                    readAllcardMemoryFlagRequest = False
                     onDataReadyEventHandler.Invoke(cardData)
                 End If
 
