@@ -1190,12 +1190,12 @@ Partial Class frm53ECO11W
         cmb53ECO11WType5AutoconsumoTri.DataSource = tb5TypaTri
         cmb53ECO11WType6AutoconsumoTri.DataSource = tb6TypaTri
 
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType1AutoconsumoTri)
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType2AutoconsumoTri)
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType3AutoconsumoTri)
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType4AutoconsumoTri)
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType5AutoconsumoTri)
-        myIotEconomizzerTypeAutoconsumoComboboxCollection.Add(cmb53ECO11WType6AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType1AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType2AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType3AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType4AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType5AutoconsumoTri)
+        myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Add(cmb53ECO11WType6AutoconsumoTri)
         ' Inizializzazione Tipo di Tempo Display Out minuti 
         cmb53ECO11WMinTime1Autoconsumo.DataSource = tb1TypTime
         ' The minimum-time drop-downs are bound here, so SelectedValue gives the code from 0 to

@@ -241,6 +241,9 @@ Partial Public Class frm53ECO11W
         For i = 0 To myIotEconomizzerTypeAutoconsumoComboboxCollection.Count - 1 Step 1
             myIotEconomizzerTypeAutoconsumoComboboxCollection(i).enabled = False
         Next
+        For i = 0 To myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Count - 1 Step 1
+            myIotEconomizzerTypeAutoconsumoTriComboboxCollection(i).enabled = False
+        Next
         For i = 0 To myIotEconomizzerMinTimeAutoconsumoComboboxCollection.Count - 1 Step 1
             myIotEconomizzerMinTimeAutoconsumoComboboxCollection(i).enabled = False
         Next
@@ -272,6 +275,9 @@ Partial Public Class frm53ECO11W
         Next
         For i = 0 To myIotEconomizzerTypeAutoconsumoComboboxCollection.Count - 1 Step 1
             myIotEconomizzerTypeAutoconsumoComboboxCollection(i).enabled = True
+        Next
+        For i = 0 To myIotEconomizzerTypeAutoconsumoTriComboboxCollection.Count - 1 Step 1
+            myIotEconomizzerTypeAutoconsumoTriComboboxCollection(i).enabled = True
         Next
 
         For i = 0 To myIotEconomizzerTypeComboboxCollection.Count - 1 Step 1
