@@ -31,7 +31,7 @@ Public Class frmABAN02
             lblpercentIn1.Enabled = fun < 11 Or fun = 21 Or fun = 22 Or (fun >= 12 And fun <= 14)
             lblUser1.Enabled = chkCH1.Checked
         ElseIf frame = 2 Then
-            lblrawIn2.Enabled = fun < 11 Or fun = 21
+            lblrawIn2.Enabled = fun < 11 Or fun = 21 Or fun = 22
             lblaInput2.Enabled = fun < 11 Or fun = 21 Or fun = 22
             lblvInput2.Enabled = fun < 5
             lbliInput2.Enabled = fun = 5 Or fun = 6
@@ -541,17 +541,17 @@ Public Class frmABAN02
         ABAN02min(1) = 0
         ABAN02max(1) = 0
         ABAN02um(1) = ""
+        Dim rc As Integer = 0                        ' file number
         Try
-            Dim rc As Integer                        ' file number
             Dim section As String                        ' text of line
             Dim i As Integer
-            rc = FreeFile()
             ' Return codes are 1 for no file, 2 when the header line differs, and 3 otherwise,
-            ' including after an exception. The Finally only changes progr, not a value that has
-            ' already been returned.
+            ' including after an exception. The Finally closes the file and changes progr, not a
+            ' value that has already been returned.
             If Dir$(My.Application.Info.DirectoryPath & "\53ABAN02.txt") = "" Then
                 Return 1
             End If
+            rc = FreeFile()
             FileOpen(rc, My.Application.Info.DirectoryPath & "\53ABAN02.txt", OpenMode.Input)
             section = LineInput(rc)                        ' read one string from the file
             If section <> "[53ABAN02]" Then
@@ -566,9 +566,9 @@ Public Class frmABAN02
                 ABAN02um(i) = LineInput(rc)
                 i += 1
             Loop
-            FileClose(rc)
         Catch ex As Exception
         Finally
+            If rc <> 0 Then FileClose(rc)
             progr = 3
         End Try
         Return progr
