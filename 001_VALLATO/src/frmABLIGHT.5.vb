@@ -99,6 +99,7 @@ Partial Public Class frmABLIGHT
         End If
         If Not bOldABLIGHT Then lblAnswer.Visible = True
 
+        bDelay = False
         tmrWait.Interval = 2000 'timer di delay
         tmrWait.Enabled = True
         While Not bDelay
@@ -451,6 +452,7 @@ Partial Public Class frmABLIGHT
 
         globalForm.BRALANOR232_Write(tSenderMsg, 0, (Len(stringToSend) + 1) / 3, False, True)
         mySenderThread = New Thread(AddressOf _threadWaitScanFinishForStopRequest)
+        mySenderThread.IsBackground = True
         mySenderThread.Start()
         WaitScanFinishForStopRequestTime = 0
     End Sub
@@ -459,6 +461,7 @@ Partial Public Class frmABLIGHT
         While True
             Thread.Sleep(100)
             WaitScanFinishForStopRequestTime += 1
+            If (externalStop) Then Exit While
             ' 500 ticks of 100 ms is about 50 seconds after the stop request. externalStop is
             ' forced only if the scan had started counting, and the thread exits only once
             ' externalStop is true.
@@ -504,7 +507,7 @@ Partial Public Class frmABLIGHT
         btnGroup.Enabled = statusBtnGrpCopy
         btnAddChange.Enabled = statusBtnAddChangeCopy
         btnScenes.Enabled = statusBtnScenesCopy
-        btnDimmerConf.Enabled = True
+        btnDimmerConf.Enabled = Not bOldABLIGHT
         btnDimmerRGBWConf.Enabled = True
         btnGroupFadeRateConf.Enabled = True
         btnStatus.Enabled = True
