@@ -8,7 +8,7 @@ Public Class frmAdvancedFunctions
     Dim newInfoFrameReceived As Boolean
     ''' <summary>
     ''' These hold the UID and one-based sub index of the last remote programming started from
-    ''' btnPlay, for returnUidGoProgramStatus.
+    ''' btnPlay or a double-click on a log row, for returnUidGoProgramStatus.
     ''' </summary>
     Dim uidUsedInGoProgramMem As Integer
     Dim subIdxUsedInGoProgramMem As String = ""
@@ -534,6 +534,7 @@ Public Class frmAdvancedFunctions
 
         ElseIf result = 4 Then
             lstMsgIndex += 1
+            SupportFunctionsClass.IndirectRefreshListView(lstAdvMsg, lstMsgIndex, Trim(Now.ToString) + " RESET FAILED", Color.Red)
 
         End If
 
@@ -611,25 +612,30 @@ Public Class frmAdvancedFunctions
             ' in hexadecimal.
             singleInfoLineParseResult = tempString.Split(New Char() {"|"c})
 
-            ' These defaults remain when parsing fails: UID 0 if its field cannot be read, and sub
-            ' index 1, which is sent as 0.
+            ' This default remains when the sub index field cannot be read: sub index 1, which is
+            ' sent as 0.
             deviceToGoToProgramUid = 0
             deviceToGoToProgramSubIdx = 1
+            Dim uidParsed As Boolean = False
 
             ' A row with fewer than six fields, text that is not hex, or a value above FFFF ends
-            ' in the Catch. The call below still goes out with whatever UID was parsed.
+            ' in the Catch. The call below goes out only when the UID was parsed.
             Try
 
                 ' TOKEN UID
                 deviceToGoToProgramUid = Convert.ToUInt16(singleInfoLineParseResult(2).Trim, 16)
+                uidParsed = True
 
                 ' TOKEN SUB IDX
                 deviceToGoToProgramSubIdx = Convert.ToUInt16(singleInfoLineParseResult(5).Trim, 16)
 
             Catch ex As Exception
                 deviceToGoToProgramSubIdx = 1
+                If Not uidParsed Then Exit Sub
             End Try
 
+            uidUsedInGoProgramMem = deviceToGoToProgramUid
+            subIdxUsedInGoProgramMem = deviceToGoToProgramSubIdx
             ' The sub index is made zero-based here, as in btnPlay: a row reading "000A" sends 9.
             uidGoprogramFunct.callGoProgram(deviceToGoToProgramUid, Me, Nothing, Nothing, deviceToGoToProgramSubIdx - 1)
 
