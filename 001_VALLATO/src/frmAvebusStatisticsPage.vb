@@ -106,6 +106,8 @@ Public Class frmAvebusStatisticsPage
         Dim avebusStatisticPageDataResponseWaitingThreadHandle As New System.Threading.Thread _
                (AddressOf _threadAvebusStatisticPageDataResponseWaiting)
 
+        avebusStatisticsPageWaitingThread = avebusStatisticPageDataResponseWaitingThreadHandle
+        timeoutCounter = 0
         avebusStatisticPageDataResponseWaitingThreadHandle.Start()
 
     End Sub
@@ -153,9 +155,13 @@ Public Class frmAvebusStatisticsPage
     ''' </summary>
     Private timerOverflow As Integer = 40
     Private timeoutCounter As Integer
+    Private avebusStatisticsPageWaitingThread As Thread
     Private Sub _threadAvebusStatisticPageDataResponseWaiting()
         Do While True
             Thread.Sleep(100)
+            If Thread.CurrentThread IsNot avebusStatisticsPageWaitingThread Then
+                Exit Sub
+            End If
             timeoutCounter += 1
             If timeoutCounter > timerOverflow Then
                 Console.WriteLine("frmAveBusStatisticsPage: TimeOut AVEBUS STATISTICS PAGE DATA RESPONSE")
