@@ -18,6 +18,7 @@ Public Class frmDALIdimmerRGBW
     ''' </summary>
     Private timerOverflow As Integer = 40
     Private timeoutCounter As Integer
+    Private currentWaitingThread As Thread
 
     ''' <summary>
     ''' These values are passed to DALIdimmerProgDrawResult as Integer to pick the message and its
@@ -136,6 +137,8 @@ Public Class frmDALIdimmerRGBW
         DALIdimmerProgDrawResult(DALIdimmerResult.WAIT)
         'Start timeout waiting Thread
         Dim waitingThread As New Threading.Thread(AddressOf _threadDALIdimmerTypeResponseWaiting)
+        currentWaitingThread = waitingThread
+        timeoutCounter = 0
         waitingThread.Start()
 
     End Sub
@@ -226,8 +229,8 @@ Public Class frmDALIdimmerRGBW
 
     ''' <summary>
     ''' Polls every 100 ms. After the 41st tick, when the counter exceeds timerOverflow = 40 (about
-    ''' 4.1 s), it reports REQ_TIMEOUT. timeoutCounter is reset on both exits so the next request
-    ''' starts from zero.
+    ''' 4.1 s), it reports REQ_TIMEOUT. The count starts from zero at each request, and a thread
+    ''' replaced by a newer request ends without counting or reporting.
     ''' </summary>
     Private Sub _threadDALIdimmerTypeResponseWaiting()
 
@@ -235,6 +238,9 @@ Public Class frmDALIdimmerRGBW
 
             ' wait for the answer
             Thread.Sleep(100)
+            If Thread.CurrentThread IsNot currentWaitingThread Then
+                Exit While
+            End If
             timeoutCounter += 1
 
             If (timeoutCounter > timerOverflow) Then 'TimeOut TUrn ON response period
@@ -321,7 +327,7 @@ Public Class frmDALIdimmerRGBW
     End Sub
 
     ''' <summary>
-    ''' Only PRG_OK and DATA_RECEIVED re-enable the controls; WAIT and REQ_TIMEOUT only change the
+    ''' PRG_OK, DATA_RECEIVED and REQ_TIMEOUT re-enable the controls; WAIT only changes the
     ''' message.
     ''' </summary>
     Private Sub DALIdimmerProgDrawResult(ByVal result As Integer)
@@ -336,6 +342,7 @@ Public Class frmDALIdimmerRGBW
                 enablePageElements()
             Case DALIdimmerResult.REQ_TIMEOUT
                 SupportFunctionsClass.IndirectRefreshLabel(lblDALIdimmerMessage, "Connection Time out with device with AveBus address 0x" + frmMainMDI.lights.addH.Text + frmMainMDI.lights.addL.Text, Color.Red, True)
+                Me.BeginInvoke(New MethodInvoker(AddressOf enablePageElements))
             Case DALIdimmerResult.WAIT
                 SupportFunctionsClass.IndirectRefreshLabel(lblDALIdimmerMessage, frmMainMDI.getLanguageText(695, 255) + frmMainMDI.lights.addH.Text + frmMainMDI.lights.addL.Text, Color.Yellow, True)
             Case DALIdimmerResult.DATA_RECEIVED
@@ -367,7 +374,7 @@ Public Class frmDALIdimmerRGBW
     Private Sub DALIdimmerSendMessage(ByVal buffer As Byte())
 
         ' The buttons and address boxes stay disabled until DALIdimmerProgDrawResult reports
-        ' PRG_OK or DATA_RECEIVED.
+        ' PRG_OK, DATA_RECEIVED or REQ_TIMEOUT.
         disablePageElements()
         Dim buffToSend(buffer.Length - 1) As Byte
         For i As Integer = 0 To buffer.Length - 1
