@@ -426,6 +426,8 @@ Public Class frmDataAcccesConf
             If timeoutCounter > timerOverflow Then
                 Console.WriteLine("frmDataAccesConf: TimeOut DATA ACCESS CONFIGURATION")
                 accesParamDataResponseWaitingFlag = False
+                accesParamDataWriteCheckWaitingFlag = False
+                accesClientDataWriteCheckWaitingFlag = False
                 Call accesParamDataPageProgDrawResult(accesParamDataPageProgResult.REQ_TIMEOUT)
                 timeoutCounter = 0
                 Exit Do
@@ -729,12 +731,14 @@ Public Class frmDataAcccesConf
         e.KeyChar = UCase(e.KeyChar)
 
         If Asc(e.KeyChar) < 48 And Asc(e.KeyChar) <> 8 Then e.KeyChar = ""
+        If Asc(e.KeyChar) > 57 Then e.KeyChar = ""
     End Sub
     Private Sub txbRoomNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbRoomNumber.KeyPress
         Dim tmpChar As Char = e.KeyChar
         e.KeyChar = UCase(e.KeyChar)
 
         If Asc(e.KeyChar) < 48 And Asc(e.KeyChar) <> 8 Then e.KeyChar = ""
+        If Asc(e.KeyChar) > 57 Then e.KeyChar = ""
     End Sub
     Private Sub txbRoomNumber_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txbRoomNumber.KeyUp
         If sender.text = "" Then
