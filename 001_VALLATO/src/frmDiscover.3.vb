@@ -37,8 +37,8 @@ Partial Public Class frmDiscover
             fgColor = System.Drawing.Color.Black
         End If
 
-        Me.lstPlantDevices.Items(rowIdx).BackColor = fgColor
-        Me.lstPlantDevices.Items(rowIdx).ForeColor = bgColr
+        Me.lstPlantDevices.Items(rowIdx).BackColor = bgColr
+        Me.lstPlantDevices.Items(rowIdx).ForeColor = fgColor
 
     End Sub
 
