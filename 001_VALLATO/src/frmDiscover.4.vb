@@ -105,10 +105,10 @@ Partial Public Class frmDiscover
                     '/*            ^-------+---------------------^ (RMID)
                     '/*               ^----+--------------------^ (PMID)
                     '/*
-                    nMode = Byte.Parse(Mid(msg, 14, 1)) And 12
-                    ' nMode keeps bits 2 and 3 of char 14, which is parsed as a decimal digit, so
-                    ' a hex letter A-F there throws FormatException. The digits map as 0-3 to 0,
-                    ' 4-7 to 4 (DALI) and 8-9 to 8 (DMX-II). A 0 lists nothing.
+                    nMode = Byte.Parse(Mid(msg, 14, 1), Globalization.NumberStyles.AllowHexSpecifier) And 12
+                    ' nMode keeps bits 2 and 3 of char 14, which is parsed as a hex digit. The
+                    ' digits map as 0-3 to 0, 4-7 to 4 (DALI), 8-B to 8 (DMX-II) and C-F to 12.
+                    ' A 0 or 12 lists nothing.
                     If nMode = 4 Then
                         stDevice = " +-- [ ADD: " + stName + " ] [ DALI Bus   REV. -- ]"
                         stDevice += " [ RAW: " + msg + " ]"
