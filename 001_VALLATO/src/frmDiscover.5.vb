@@ -318,7 +318,7 @@ Partial Public Class frmDiscover
                     searchStopFlag = False
                     Return
                 End If
-                Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(365, 255)) & " - " & frmMainMDI.getLanguageText(419, 255) & ": F" & Hex(FM_DEV)
+                Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(366, 255)) & " - " & frmMainMDI.getLanguageText(419, 255) & ": F" & Hex(FM_DEV)
                 msgData = "1807F" & Hex(FM_DEV) & "01500F"
                 xc = 0
                 For i = 1 To Len(msgData) Step 2
@@ -400,7 +400,7 @@ Partial Public Class frmDiscover
                     searchStopFlag = False
                     Return
                 End If
-                Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(365, 255)) & " - " & frmMainMDI.getLanguageText(419, 255) & ": F" & Hex(FM_DEV)
+                Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(367, 255)) & " - " & frmMainMDI.getLanguageText(419, 255) & ": F" & Hex(FM_DEV)
                 msgData = "1807F" & Hex(FM_DEV) & "01600F"
                 xc = 0
                 For i = 1 To Len(msgData) Step 2
