@@ -41,7 +41,7 @@ Partial Public Class frmDiscover
 
         Dim dv As New DataView(qPannelli)
         dv.RowFilter = "CodAVEBusDec = " & UabcDec
-        TipoAve = CStr(dv(0)("CodiceAVE"))
+        If dv.Count > 0 Then TipoAve = CStr(dv(0)("CodiceAVE")) Else TipoAve = "--"
         ' Only messages from this panel are listed.
         If ue <> Integer.Parse(dev, NumberStyles.AllowHexSpecifier) Then Exit Sub
         _Messaggio = "+-- [ ADD: " & mac & " ] [ UABC: " & Uabc.PadRight(4) & " ] [ TYPE: " & TipoAve.PadRight(18) & " ][ UID: " & uid & " ] [ REV. " & CInt("&H" & Revisione) & " ] "
