@@ -137,6 +137,7 @@ Partial Public Class frmDiscover
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
 
             'Close file
@@ -188,6 +189,7 @@ Partial Public Class frmDiscover
         Else
             'Remove selected device from lstPlantDevices
             lstPlantDevices.Items.RemoveAt(rowIdx)
+            If rowIdx >= lstPlantDevices.Items.Count Then rowIdx = lstPlantDevices.Items.Count - 1
         End If
     End Sub
 
@@ -438,6 +440,7 @@ Partial Public Class frmDiscover
             lstPlantDevices.Items.Insert(rowIdx, tx)
             lstPlantDevices.Items(rowIdx).ForeColor = fr
             lstPlantDevices.Items(rowIdx).BackColor = bk
+            rowIdx = rowIdx - 1
 
         End If
     End Sub
@@ -464,6 +467,7 @@ Partial Public Class frmDiscover
             lstPlantDevices.Items.Insert(rowIdx + 1, tx)
             lstPlantDevices.Items(rowIdx + 1).ForeColor = fr
             lstPlantDevices.Items(rowIdx + 1).BackColor = bk
+            rowIdx = rowIdx + 1
 
         End If
     End Sub
