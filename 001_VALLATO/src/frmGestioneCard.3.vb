@@ -4,8 +4,8 @@ Partial Public Class frmGestioneCard
     Sub fillPage(ByVal cardData As LibScralb.ScralbCardData)
         Try
             ' Card data that arrives while the page is hidden is dropped, not stored for later.
-            ' Any exception below ends the fill with nothing reported, leaving the controls as far
-            ' as they had been set.
+            ' Any exception below ends the fill with the error status shown, leaving the controls
+            ' as far as they had been set.
             If MyGlobalVariables.globalForm.gestioneCard.Visible = True Then
                 Dim myDate As String
                 Dim svDate As String
@@ -367,6 +367,7 @@ Partial Public Class frmGestioneCard
                 MyGlobalVariables.globalForm.gestioneCard.lblCardProgrammingStatus.Text = frmMainMDI.getLanguageText(895, 255) '"Card Redy to be written"
             End If
         Catch
+            showErrorFromScralb()
         End Try
     End Sub
 
