@@ -79,9 +79,10 @@ Public Class frmGestioneLog
             myconn.Close()
         Catch ex As Exception
             myconn.Close()
+            MessageBox.Show(owner, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-        ' False covers both a swallowed error and a statement that touched no rows, so callers
+        ' False covers both a reported error and a statement that touched no rows, so callers
         ' cannot tell them apart.
         Return (ret <> 0)
 
