@@ -72,7 +72,7 @@ Partial Public Class frmMainMDI
             nrParams = nrParams - 1
             msg(1) = CByte(12 + 2 * nrChan + nrParams * nrChan + 1)
             msg(10) = CByte(nrChan * nrParams + 1)
-            msg(27) = CByte(Strings.Right("00" & Hex(modules.cmbParam3Ch1.SelectedValue), 2))
+            msg(27) = Convert.ToByte(Strings.Right("00" & Hex(modules.cmbParam3Ch1.SelectedValue), 2), 16)
         ElseIf uabc = UABC_53ABRTM_PV Or uabc = UABC_53ABRTM_PV_V2 Then
             msg(1) = 31
             msg(10) = 11
