@@ -67,7 +67,7 @@ Partial Public Class frmMainMDI
                 msgPrg(10) = AvePrgMsg.NrChan * AvePrgMsg.NrByteParam + 1
                 ' Set before the parameter loop, so the loop overwrites it if the parameter bytes
                 ' reach index 27.
-                msgPrg(27) = CByte(Strings.Right("00" + Hex(modules.cmbParam3Ch1.SelectedValue), 2))
+                msgPrg(27) = Convert.ToByte(Strings.Right("00" + Hex(modules.cmbParam3Ch1.SelectedValue), 2), 16)
 
             ElseIf AvePrgMsg.AVECode = 32 Or AvePrgMsg.AVECode = 1056 Then
                 msgPrg(1) = 31
@@ -231,6 +231,7 @@ Partial Public Class frmMainMDI
             ' Returns before anything is written to the bus and before the result controls are
             ' updated.
             If strFromChars = "0" And (AvePrgMsg.AVECode = &H35 Or AvePrgMsg.AVECode = &H36) Then
+                programmingOpenFromField = False
                 Return False
             End If
 
@@ -463,7 +464,7 @@ Partial Public Class frmMainMDI
                 dimMsg = dimMsg - 1
                 msgPrg(1) = 12 + 2 * nrCh + dimMsg * nrCh + 1
                 msgPrg(10) = nrCh * dimMsg + 1
-                msgPrg(27) = CByte(Strings.Right("00" + Hex(modules.cmbParam3Ch1.SelectedValue), 2))
+                msgPrg(27) = Convert.ToByte(Strings.Right("00" + Hex(modules.cmbParam3Ch1.SelectedValue), 2), 16)
 
             ElseIf DevName = UABC_53ABRTM_PV Or DevName = UABC_53ABRTM_PV_V2 Then
 
@@ -662,8 +663,8 @@ Partial Public Class frmMainMDI
         ' In simplified mode progreso is never assigned, so that path always returns False even
         ' when the window accepts the message.
         goProgram = progreso
-        ' This reset runs on every path except the two early Return False exits, which leave
-        ' programmingOpenFromField as it was.
+        ' This reset is skipped by the two early Return False exits; the field-mode exit resets
+        ' programmingOpenFromField itself.
         programmingOpenFromField = False
 
     End Function
