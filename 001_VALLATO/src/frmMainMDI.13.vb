@@ -85,6 +85,7 @@ Partial Public Class frmMainMDI
             newMsgBox(Color.DarkGreen, getLanguageText(107, 255), getLanguageText(164, 255) & " " & nRows & " " & getLanguageText(165, 255) & " " & getLanguageText(183, 255), My.Resources.iDatabase, False, False)
             LogImpiantoTableAdapter.Fill(Me.AveBusDataSet.LogImpianto)
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             newMsgBox(Color.Brown, getLanguageText(25, 255), getLanguageText(63, 255) & " " & getLanguageText(24, 255) & " " & ex.Message.ToString(), My.Resources.iCancel, False, False)
         End Try
     End Sub
@@ -197,10 +198,9 @@ Partial Public Class frmMainMDI
     Public Function BRALANOR232_OpenPort(ByVal port As String) As String
         BRALANOR232_OpenPort = ""
 
-        ' After a latched crash this returns an empty string without opening, the same value as a
-        ' successful open.
+        ' After a latched crash the flag is cleared here, so a new open restarts serial handling.
         If bSerialCrash Then
-            Exit Function
+            bSerialCrash = False
         End If
 
         Try
@@ -770,8 +770,8 @@ Partial Public Class frmMainMDI
             End Select
         Catch ex As UnauthorizedAccessException
             bMsgStart = False
-            ' Any exception latches bSerialCrash; from then on this handler and BRALANOR232_OpenPort
-            ' return at once.
+            ' Any exception latches bSerialCrash; from then on this handler returns at once, until
+            ' BRALANOR232_OpenPort or destroyCOMsettings clears it.
             bSerialCrash = True
             busMode = 1
         Catch ex As Exception
