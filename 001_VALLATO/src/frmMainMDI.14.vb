@@ -38,6 +38,8 @@ Partial Public Class frmMainMDI
         Dim nLen As Integer
         Dim dataDay As Date
 
+        ' The programming log is switched off here, as in addDescription (frmMainMDI.20.vb):
+        ' nothing is decoded or written, and the result is False.
         If False And err <> UABC_442ABTC_LE And _
            err <> UABC_44XAB_LE And _
            err <> UABC_44XAB_LI And _
@@ -76,9 +78,13 @@ Partial Public Class frmMainMDI
                 TmpHI = TmpHI - 7
             End If
             TmpMOD = TmpHI * 2
-            ' The second character is taken as Asc minus &H30 without the letter adjustment,
-            ' so its raw value is what gets tested against &H8.
-            If (Asc(Mid(msg, 2, 1)) - &H30) And &H8 Then
+            ' The second character gets the same letter adjustment before bit &H8 is
+            ' tested.
+            TmpHI = Asc(Mid(msg, 2, 1)) - &H30
+            If TmpHI > 9 Then
+                TmpHI = TmpHI - 7
+            End If
+            If TmpHI And &H8 Then
                 TmpMOD = TmpMOD + 1
             End If
 
@@ -499,7 +505,7 @@ Partial Public Class frmMainMDI
                         param3 = Mid(mid_IDP, 3, 16)
                         param4 = Mid(mid_IDP, 19, 12)
                         param5 = Mid(mid_IDP, 31, 1)
-                        param6 = Mid(mid_IDP, UABC_53ABRTM_PV, 1)
+                        param6 = Mid(mid_IDP, 32, 1)
                         param7 = Microsoft.VisualBasic.Right(mid_IDP, 2)
                         sqlcommand = sqlcommand & ",?,?,?,?,?,?)"
                         OleDbCommand.Parameters.AddWithValue("@Param1", programParam)
@@ -539,6 +545,9 @@ Partial Public Class frmMainMDI
 
                     Else
                         newMsgBox(Color.Orange, getLanguageText(25, 255), getLanguageText(166, 255), My.Resources.iAlert, False, False)
+                        tmpOledbCn.Close()
+                        tmpOledbCn2.Close()
+                        Return False
                     End If
 
                 ElseIf err = UABC_442ABTC6 Or err = UABC_44_ABT6S Or err = UABC_442ABTC6V1 Or err = UABC_44_ABT6SV1 Then
@@ -586,6 +595,9 @@ Partial Public Class frmMainMDI
                         Next i
                     Else
                         newMsgBox(Color.Orange, getLanguageText(25, 255), getLanguageText(166, 255), My.Resources.iAlert, False, False)
+                        tmpOledbCn.Close()
+                        tmpOledbCn2.Close()
+                        Return False
                     End If
 
                 ElseIf err = UABC_53ABRTM_PV Or err = UABC_53ABRTM_PV_V2 Then
@@ -644,6 +656,9 @@ Partial Public Class frmMainMDI
                         ProgLog(1).sParametro1 = OleDbCommand2.ExecuteScalar
                     Else
                         newMsgBox(Color.Orange, getLanguageText(25, 255), getLanguageText(166, 255), My.Resources.iAlert, False, False)
+                        tmpOledbCn.Close()
+                        tmpOledbCn2.Close()
+                        Return False
                     End If
 
                 ElseIf err = UABC_ABAN02 Then
@@ -682,6 +697,9 @@ Partial Public Class frmMainMDI
                         Next
                     Else
                         newMsgBox(Color.Orange, getLanguageText(25, 255), getLanguageText(166, 255), My.Resources.iAlert, False, False)
+                        tmpOledbCn.Close()
+                        tmpOledbCn2.Close()
+                        Return False
                     End If
 
                 ElseIf nParam = 3 Then
@@ -712,6 +730,9 @@ Partial Public Class frmMainMDI
 
                 Else
                     newMsgBox(Color.Orange, getLanguageText(25, 255), getLanguageText(166, 255), My.Resources.iAlert, False, False)
+                    tmpOledbCn.Close()
+                    tmpOledbCn2.Close()
+                    Return False
                 End If
 
                 ' Debug.Print writes only in Debug builds.
