@@ -258,6 +258,7 @@ Partial Public Class frmMainMDI
         details.lblIotEcoTAPosition.Text = getLanguageText(686, 255)
         ' The same two texts, 687 and 688, fill cmbEcoTaPosition below, in the same order.
         ' Position 0 is the default in both lists.
+        details.cmbIotEcoTAPosition.Items.Clear()
         details.cmbIotEcoTAPosition.Items.Insert(0, getLanguageText(687, 255))
         details.cmbIotEcoTAPosition.Items.Insert(1, getLanguageText(688, 255))
         details.cmbIotEcoTAPosition.SelectedIndex = 0
@@ -288,16 +289,19 @@ Partial Public Class frmMainMDI
         lights.btnGroupFadeRateConf.Text = getLanguageText(702, 255)
 
         ' tab lights misuratore
+        details.cmbEcoVoltage.Items.Clear()
         details.cmbEcoVoltage.Items.Insert(0, "230 V")
         details.cmbEcoVoltage.Items.Insert(1, "115 V")
         details.cmbEcoVoltage.SelectedIndex = 0
 
         ' 50 Hz at position 0 and 60 Hz at position 1. The default is 50 Hz.
+        details.cmbEcoFreq.Items.Clear()
         details.cmbEcoFreq.Items.Insert(0, "50 Hz")
         details.cmbEcoFreq.Items.Insert(1, "60 Hz")
         details.cmbEcoFreq.SelectedIndex = 0
 
         ' 13 steps from 0 s to 4 min. The default, index 1, is "10 s".
+        details.cmbEcoOverload.Items.Clear()
         details.cmbEcoOverload.Items.Insert(0, "0 s")
         details.cmbEcoOverload.Items.Insert(1, "10 s")
         details.cmbEcoOverload.Items.Insert(2, "20 s")
@@ -316,38 +320,45 @@ Partial Public Class frmMainMDI
 
         ' Addresses start at 1, so list position p shows address p + 1 (239 items, up to 0xEF).
         ' SelectedIndex 1 therefore shows "0x2". Hex gives no zero padding, so 10 shows as "0xA".
+        details.cmbAddressRemoteMisurator.Items.Clear()
         For index As Integer = 1 To 239
             details.cmbAddressRemoteMisurator.Items.Insert(index - 1, "0x" & Hex(index))
         Next
         details.cmbAddressRemoteMisurator.SelectedIndex = 1
 
+        details.cmbEcoTaPosition.Items.Clear()
         details.cmbEcoTaPosition.Items.Insert(0, getLanguageText(687, 255))
         details.cmbEcoTaPosition.Items.Insert(1, getLanguageText(688, 255))
         details.cmbEcoTaPosition.SelectedIndex = 0
 
         ' This list starts at 0, so the position equals the address. There are 240 items, from 0x0
         ' to 0xEF.
+        details.cmbTriAddrL1.Items.Clear()
         For index As Integer = 0 To 239
             details.cmbTriAddrL1.Items.Insert(index, "0x" & Hex(index))
         Next
         details.cmbTriAddrL1.SelectedIndex = 0
 
+        details.cmbTriAddrL2.Items.Clear()
         For index As Integer = 0 To 239
             details.cmbTriAddrL2.Items.Insert(index, "0x" & Hex(index))
         Next
         details.cmbTriAddrL2.SelectedIndex = 0
 
+        details.cmbTriAddrL3.Items.Clear()
         For index As Integer = 0 To 239
             details.cmbTriAddrL3.Items.Insert(index, "0x" & Hex(index))
         Next
         details.cmbTriAddrL3.SelectedIndex = 0
 
+        details.cmbTriAddTrifase.Items.Clear()
         For index As Integer = 0 To 239
             details.cmbTriAddTrifase.Items.Insert(index, "0x" & Hex(index))
         Next
         details.cmbTriAddTrifase.SelectedIndex = 0
 
         ' ENABLE DISABLE
+        details.cmbAlgorith.Items.Clear()
         details.cmbAlgorith.Items.Insert(0, "DISABLE")
         details.cmbAlgorith.Items.Insert(1, "ENABLE")
         details.cmbAlgorith.SelectedIndex = 0
@@ -384,6 +395,11 @@ Partial Public Class frmMainMDI
         details.cmbSpeed1.SelectedIndex = 0
         details.cmbSpeed2.SelectedIndex = 0
         details.cmbSpeed3.SelectedIndex = 0
+
+        ' The DALI lists hold no translated text, and the dimmer page rebuilds them from each
+        ' read, so they are filled on the first call only: a language change keeps them and their
+        ' selection.
+        If DALIDimmerConf.cmbDaliDevParamsCurveTypeVal.Items.Count > 0 Then Exit Sub
 
         ' Comandi DALI non standard
         DALIDimmerConf.cmbDaliDevParamsCurveTypeVal.Items.Insert(0, "EXP")
