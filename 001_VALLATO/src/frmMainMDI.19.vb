@@ -118,7 +118,7 @@ Partial Public Class frmMainMDI
                                 Select Case (message.dataBytes(7) - 78)
                                     Case 0
                                         getMessageTypeDescription &= " - CARD READER MATRIX REQUEST - HIN"
-                                    Case 17
+                                    Case 1
                                         getMessageTypeDescription &= " - CARD READER MATRIX RESPONSE - HIO"
                                     Case 2
                                         getMessageTypeDescription &= " - CARD READER MATRIX PROGRAM - HIP"
@@ -516,6 +516,8 @@ Partial Public Class frmMainMDI
                 ' stored.
                 newMsgBox(Color.Brown, getLanguageText(25), getLanguageText(168) & " " & getLanguageText(24) & " " & ex.Message,
                               My.Resources.iCancel, False, False)
+            Finally
+                If oleConnection IsNot Nothing Then oleConnection.Close()
             End Try
         End If
 
@@ -569,7 +571,6 @@ Partial Public Class frmMainMDI
             oOleCmd.CommandText = "DELETE * FROM Sniffer"
             lIst = oOleCmd.ExecuteNonQuery
             oleConnection.Close()
-            oleConnection.Open()
             newMsgBox(Color.DarkGreen, getLanguageText(107),
                    getLanguageText(164) & " " & lIst & " " & getLanguageText(175), My.Resources.Info, False, False)
 
