@@ -582,7 +582,7 @@ Partial Public Class frmMainMDI
         analog.lblfInput1.Text = ""
         analog.lblfInput2.Text = ""
         analog.lbltInput1.Text = ""
-        analog.lbltInput1.Text = ""
+        analog.lbltInput2.Text = ""
 
         analog.lblrawIn1.Text = ""
         analog.lblrawIn2.Text = ""
