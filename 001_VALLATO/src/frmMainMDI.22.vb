@@ -132,7 +132,7 @@ Partial Public Class frmMainMDI
                         timeStampToMs = currentDateTime.Subtract(dayZeroTime).TotalMilliseconds()
 
                         If nBdaLeggere > 0 Then
-                            Dim numBytesRead As Integer = ns.Read(myBuff, 0, nBdaLeggere)
+                            Dim numBytesRead As Integer = ns.Read(myBuff, 0, Math.Min(nBdaLeggere, myBuff.Length))
                             Dim chars As Char()
                             Dim encoder As ASCIIEncoding = New ASCIIEncoding()
                             ' The whole buffer is converted; only the first numBytesRead
@@ -163,8 +163,8 @@ Partial Public Class frmMainMDI
 
                 Do
                     iStart2 = InStr(sPackGlobale, ChrW(2), CompareMethod.Binary)
-                    iStartTemp = InStr(sPackGlobale, ChrW(&H1D), CompareMethod.Binary)
-                    iStart1 = InStr(sPackGlobale, ChrW(4), CompareMethod.Binary)
+                    iStartTemp = InStr(iStart2 + 1, sPackGlobale, ChrW(&H1D), CompareMethod.Binary)
+                    iStart1 = InStr(iStart2 + 1, sPackGlobale, ChrW(4), CompareMethod.Binary)
                     ' A frame is complete only when an EOT follows the STX. Otherwise the partial
                     ' text stays in sPackGlobale for a later tick.
                     If iStart2 > 0 And iStart1 > iStart2 Then
@@ -178,7 +178,7 @@ Partial Public Class frmMainMDI
                             folder = ""
                         End If
 
-                        messaggioTemp = Mid(sPackGlobale, iStart2, iStart1)
+                        messaggioTemp = Mid(sPackGlobale, iStart2, iStart1 - iStart2 + 1)
 
                         ' The buffer is cut past EOT before parsing, so a frame that throws below
                         ' is dropped, not retried, and any text before STX is discarded too.
@@ -189,7 +189,7 @@ Partial Public Class frmMainMDI
 
                                 'Numero di messaggi dopo il separatore
                                 nBit = 0
-                                i = iStartTemp
+                                i = iStartTemp - iStart2 + 1
                                 ' Reads the decimal packet count, one ASCII digit at a time, up to
                                 ' the next 0x1D separator. For example, "12" gives 1 * 10 + 2 =
                                 ' 12.
