@@ -1031,7 +1031,7 @@ Partial Public Class frmMainMDI
                         End If
                     End If
                 Catch ex As Exception
-                    details.pboxImage.Image = My.Resources.NoPhotoAvail
+                    DeviceImageTable.pboxImageABT4R2.Image = My.Resources.NoPhotoAvail
                 End Try
 
                 If AveMsg.dataBytes(5) = 145 Then
@@ -1853,6 +1853,8 @@ Partial Public Class frmMainMDI
                         details.grpABTC6_ABT6S.Visible = False
                         details.grpShutter.Visible = False
                         details.grp53Eco11W.Visible = True
+                        details.grp44XABTSO.Visible = False
+                        details.grp44XABR1S.Visible = False
                         details.grp44074w.Visible = False
                         details.grp442TCW.Visible = False
                         details.grp53ECOR16AW.Visible = False
