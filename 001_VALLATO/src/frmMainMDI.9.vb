@@ -449,7 +449,7 @@ Partial Public Class frmMainMDI
                     cmbPar4.SelectedValue = IntChParam(Lim - 1, 3)
                     cmbPar5.SelectedValue = IntChParam(Lim - 1, 4)
                     readerdataFromField = False
-                ElseIf AVECode <> &H800F And AVECode <> &H8013 Or (AVECode = &H800F Or AVECode = &H8013) And NrChan >= Lim Or AVECode <> &H840F And AVECode <> &H8413 Or (AVECode = &H840F Or AVECode = &H8413) And NrChan >= Lim Then
+                ElseIf (AVECode <> &H800F And AVECode <> &H8013 Or (AVECode = &H800F Or AVECode = &H8013) And NrChan >= Lim) And (AVECode <> &H840F And AVECode <> &H8413 Or (AVECode = &H840F Or AVECode = &H8413) And NrChan >= Lim) Then
                     If details.lblUABC.Text = "0040" Then
                         ' For the second channel, which list is loaded depends on the function
                         ' chosen on channel 1.
