@@ -255,9 +255,9 @@ Partial Public Class frmMessages
             sPort = 2
         End If
         i = FreeFile()
-        FileOpen(i, dlgSaveRpt.FileName, OpenMode.Output)
         line1 = "----------------------------------------------------------------------"
         Try
+            FileOpen(i, dlgSaveRpt.FileName, OpenMode.Output)
             PrintLine(i, line1)
             linea = frmMainMDI.getLanguageText(109) + " - " + _
                     frmMainMDI.getLanguageText(110) + ": " + _
