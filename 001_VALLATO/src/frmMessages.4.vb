@@ -572,6 +572,7 @@ Partial Public Class frmMessages
 
     Private Sub lblType7_MouseHover(sender As System.Object, e As System.EventArgs) Handles lblType7.MouseHover
         lblType7.BackColor = Color.DodgerBlue
+        lblType7.ForeColor = Color.Beige
 
         Label13.BackColor = Color.DodgerBlue
         Label13.ForeColor = Color.Beige
