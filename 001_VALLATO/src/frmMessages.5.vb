@@ -247,12 +247,12 @@ Partial Public Class frmMessages
     ''' Closes the message legend from its own button.
     ''' </summary>
     Private Sub btnCloseLegMsg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCloseLegMsg.Click
-        ' Both properties are toggled rather than set to a fixed value. The result depends on
-        ' their state at click time: if the panel is already hidden, this shows it again.
+        ' Visibility is toggled rather than set to a fixed value. The result depends on
+        ' its state at click time: if the panel is already hidden, this shows it again.
         grpLegendaMsg.Visible = Not grpLegendaMsg.Visible
-        ' fltTyp.Enabled is flipped here but is not touched by fltTyp_DoubleClick. Repeated open
-        ' and close cycles therefore alternate the enabled state of the type filter.
-        fltTyp.Enabled = Not fltTyp.Enabled
+        ' fltTyp.Enabled is set here and is not touched by fltTyp_DoubleClick, so the type filter
+        ' stays enabled after every close and can reopen the legend.
+        fltTyp.Enabled = True
     End Sub
 
     ''' <summary>
