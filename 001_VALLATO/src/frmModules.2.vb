@@ -161,8 +161,9 @@ Partial Public Class frmModules
         Dim iAuxType As Integer
         Dim cell As String
 
-        ' This test reads lblUABC before it is overwritten further down, so the captions follow
-        ' the device shown before this selection change, not the newly selected row.
+        ' When a row is selected, lblUABC is set from it first, so the captions follow the newly
+        ' selected device.
+        If Not IsNothing(dgwPanels.CurrentRow) Then frmMainMDI.details.lblUABC.Text = dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString
         If frmMainMDI.details.lblUABC.Text = "8015" Or
                                 frmMainMDI.details.lblUABC.Text = "0413" Or
                                 frmMainMDI.details.lblUABC.Text = "0813" Or
@@ -192,7 +193,7 @@ Partial Public Class frmModules
 
         End If
 
-        ' Like the caption block above, this reads the previous device code. The image table is
+        ' Like the caption block above, this reads the selected device code. The image table is
         ' hidden unless that code is 0425, 0424, 0042 or 0043.
         If (frmMainMDI.details.lblUABC.Text <> "0425" And
             frmMainMDI.details.lblUABC.Text <> "0424" And
