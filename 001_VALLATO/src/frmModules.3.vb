@@ -155,8 +155,8 @@ Partial Public Class frmModules
                 End If
                 errorMessageString = "Impossibile applicare la famiglia selezionata per" + firstParamString + "!"
                 ' Hex prints uppercase without padding. Example: index 15 and count 4 print "0x10
-                ' a 0x14".
-                devInFeildConfigString = "Il parametro " + Chr(34) + "Primo Indirizzo Da Instradare" + Chr(34) + " blocca gli indirizzi da 0x" + Hex(cmbParam1Ch1.SelectedIndex + 1) + " a  0x" + Hex(cmbParam1Ch1.SelectedIndex + 1 + cmbParam2Ch1.SelectedValue) + "."
+                ' a 0x13".
+                devInFeildConfigString = "Il parametro " + Chr(34) + "Primo Indirizzo Da Instradare" + Chr(34) + " blocca gli indirizzi da 0x" + Hex(cmbParam1Ch1.SelectedIndex + 1) + " a  0x" + Hex(cmbParam1Ch1.SelectedIndex + 1 + cmbParam2Ch1.SelectedValue - 1) + "."
                 thirdParamString = "La famiglia per " + firstParamString + " (0x□" + secondParamString + ") si sovrappone con gli indirizzi di gruppo da 0x" + secondParamString + "0 a 0x" + secondParamString + "F " + " e non può pertanto essere scelta."
                 ' The messages are shown in upper case. Only the middle "OK" button is wired, and
                 ' it just hides the box, so nothing is programmed.
