@@ -157,10 +157,11 @@ Partial Public Class frmModules
     End Sub
 
     Public Sub dgwPanels_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgwPanels.SelectionChanged
-        ' These checks read lblUABC before it is overwritten from the new row further down, so
-        ' they act on the device code shown before this selection change, not on the newly
-        ' selected one.
-        If frmMainMDI.details.lblUABC.Text = "8015" Or frmMainMDI.details.lblUABC.Text = "0413" Or frmMainMDI.details.lblUABC.Text = "8409" Then
+        ' These checks use the device code of the newly selected row; when there is no current
+        ' row they fall back to the code already shown in lblUABC.
+        Dim sNewUABC As String = frmMainMDI.details.lblUABC.Text
+        If IsNothing(Me.dgwPanels.CurrentRow) = False Then sNewUABC = Me.dgwPanels.CurrentRow.Cells("CodAVEBusHex").FormattedValue.ToString
+        If sNewUABC = "8015" Or sNewUABC = "0413" Or sNewUABC = "8409" Then
             ' Tabs are titled with text 35 followed by the channel number, 1 to 6.
             globalForm.modules.TabPage1.Text = frmMainMDI.getLanguageText(35) & " " & "1"
             globalForm.modules.TabPage2.Text = frmMainMDI.getLanguageText(35) & " " & "2"
@@ -192,7 +193,7 @@ Partial Public Class frmModules
 
         ' Handling la visibility delle immagini nella tabella delle imgmini
 
-        If Not (frmMainMDI.details.lblUABC.Text = "0425" Or frmMainMDI.details.lblUABC.Text = "0424" Or frmMainMDI.details.lblUABC.Text = "0042" Or frmMainMDI.details.lblUABC.Text = "0043") Then
+        If Not (sNewUABC = "0425" Or sNewUABC = "0424" Or sNewUABC = "0042" Or sNewUABC = "0043") Then
             ' Reached for every code except 0425, 0424, 0042 and 0043; this handler only hides the
             ' image table and never shows it.
             frmMainMDI.DeviceImageTable.pnlImageABT4R2.Visible = False
