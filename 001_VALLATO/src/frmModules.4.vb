@@ -263,9 +263,9 @@ Partial Public Class frmModules
 
             ' A single hex key press replaces the whole value with 0–15, and Handled stops the
             ' typed character from being inserted as text. The NumericUpDown rejects a value
-            ' outside Minimum..Maximum with ArgumentOutOfRangeException, so the current range must
-            ' include the digit.
-            currentControl.Value = Integer.Parse(e.KeyChar, Globalization.NumberStyles.AllowHexSpecifier)
+            ' outside Minimum..Maximum with ArgumentOutOfRangeException, so the digit is clamped to
+            ' the current range.
+            currentControl.Value = Math.Max(currentControl.Minimum, Math.Min(currentControl.Maximum, CDec(Integer.Parse(e.KeyChar, Globalization.NumberStyles.AllowHexSpecifier))))
             e.Handled = True
         End If
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class frmModules
 
         If (e.KeyChar >= "0" And e.KeyChar <= "9") Or (UCase(e.KeyChar) >= "A" And UCase(e.KeyChar) <= "F") Then
 
-            currentControl.Value = Integer.Parse(e.KeyChar, Globalization.NumberStyles.AllowHexSpecifier)
+            currentControl.Value = Math.Max(currentControl.Minimum, Math.Min(currentControl.Maximum, CDec(Integer.Parse(e.KeyChar, Globalization.NumberStyles.AllowHexSpecifier))))
             e.Handled = True
         End If
 
@@ -298,9 +298,9 @@ Partial Public Class frmModules
         Dim currentNumericUpDown As NumericUpDown = addHColl(currentIndex)
 
         If currentControl.Checked Then
-            currentNumericUpDown.Value = 15
-            ' Increment 0 makes the spin arrows leave the value at 15. Unchecking restores the
-            ' step but leaves the value at 15.
+            currentNumericUpDown.Value = Math.Min(CDec(15), currentNumericUpDown.Maximum)
+            ' The value is 15, or Maximum if that is lower. Increment 0 makes the spin arrows leave
+            ' it there. Unchecking restores the step but leaves the value where it was pinned.
             currentNumericUpDown.Increment = 0
         Else
             currentNumericUpDown.Increment = 1
