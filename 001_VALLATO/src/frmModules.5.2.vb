@@ -180,7 +180,7 @@ Partial Public Class frmModules
 
 
                 messageString = "Impossibile applicare la famiglia selezionata per" & itemTochange & "!"
-                messageString2 = "Il parametro ""Primo Indirizzo Da Instradare"" blocca gli indirizzi da " & "0x" & Hex(cmbParam1Ch1.SelectedIndex + 1) & " a  0x" & Hex(cmbParam1Ch1.SelectedIndex + 1 + cmbParam2Ch1.SelectedValue) & "."
+                messageString2 = "Il parametro ""Primo Indirizzo Da Instradare"" blocca gli indirizzi da " & "0x" & Hex(cmbParam1Ch1.SelectedIndex + 1) & " a  0x" & Hex(cmbParam1Ch1.SelectedIndex + cmbParam2Ch1.SelectedValue) & "."
                 messageString3 = "La famiglia per " & itemTochange & " (0x□" & valueToWrite & ") si sovrappone con gli indirizzi di gruppo da 0x" & valueToWrite & "0 a 0x" & valueToWrite & "F  e non può pertanto essere scelta."
 
                 customMessageBoxInstance.configureCustomMessageBox(messageString.ToUpper, "", "", messageString2.ToUpper, messageString3.ToUpper, False, True, False, "", "OK", "", Color.DarkOrange, Color.DarkOrange, Color.DarkOrange, Color.White, Color.White, Nothing, AddressOf checkProgramDataMessageBoxButton2_Click, Nothing, New Font("Arial", 13, FontStyle.Bold), Nothing, Nothing, New Font("Arial", 9, FontStyle.Bold), New Font("Arial", 9, FontStyle.Bold))
