@@ -254,9 +254,10 @@ Partial Public Class frmModules
         Next
         domain = DirectCast(addHColl.Item(idx), NumericUpDown)
         If localChkBox2.Checked Then
-            ' When checked, the high digit is pinned to 15. An Increment of 0 makes the spin
-            ' arrows leave it there. Unchecking restores a step of 1 but leaves the value at 15.
-            domain.Value = 15
+            ' When checked, the high digit is pinned to 15, or to Maximum if that is lower. An
+            ' Increment of 0 makes the spin arrows leave it there. Unchecking restores a step of 1
+            ' but leaves the value where it was pinned.
+            domain.Value = Math.Min(CDec(15), domain.Maximum)
             domain.Increment = 0
         Else
             domain.Increment = 1
