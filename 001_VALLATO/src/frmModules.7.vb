@@ -43,7 +43,11 @@ Partial Public Class frmModules
         Threading.Thread.Sleep(300)
         ' Controls may only be touched on the UI thread, so the refresh is queued there with
         ' BeginInvoke rather than called directly.
-        Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels2))
+        Try
+            Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels2))
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Public Sub refreshLabels2()
@@ -76,7 +80,11 @@ Partial Public Class frmModules
 
     Private Sub _threadUpdateGUI3()
         Threading.Thread.Sleep(300)
-        Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels3))
+        Try
+            Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels3))
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
 
     Public Sub refreshLabels3()
