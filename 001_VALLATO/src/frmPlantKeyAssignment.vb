@@ -85,6 +85,8 @@ Public Class frmPlantKeyAssignment
 
     Private keyToPermute() As Byte
 
+    Private plantKeyAssignmentThread As Thread
+
 
 #Disable Warning BC42105, BC42106, BC42107
     Dim testBuffer() As Byte =
@@ -148,8 +150,11 @@ Public Class frmPlantKeyAssignment
         plantKeyAssignmentActualState = plantKeyAssignmentTypeMessage.IDLE
         lblPlantKeyAssignmentAbortgResult.Text = ""
 
-        Dim plantKeyAssignmentThread As New Thread(AddressOf _threadPlantKeyAssignmentProcess)
-        plantKeyAssignmentThread.Start()
+        If plantKeyAssignmentThread Is Nothing Then
+            plantKeyAssignmentThread = New Thread(AddressOf _threadPlantKeyAssignmentProcess)
+            plantKeyAssignmentThread.IsBackground = True
+            plantKeyAssignmentThread.Start()
+        End If
     End Sub
 
     ''' <summary> Background loop that counts the time spent in each key exchange state and raises the timeout. </summary>
@@ -349,7 +354,7 @@ Public Class frmPlantKeyAssignment
                     Case plantKeyAssignmentTypeMessage.WAIT_START_OK
                         'arrivato risposta ok da parte del dispositivo
                         plantKeyAssignmentTimerCounter = 0
-                        Me.BeginInvoke(plantKeyAssignment_SendStartKeyExchangeDelegate)
+                        Me.BeginInvoke(plantKeyAssignment_StartOkReceivedDelegate)
                         Select Case StructAveMsg.dataBytes(12)
                             Case plantKeyAssignmentCryptoType.NONE
                                 plantKeyAssignmentActualState = plantKeyAssignmentTypeMessage.IDLE
@@ -449,6 +454,14 @@ Public Class frmPlantKeyAssignment
                                     FisherYatesPermute(plantKeyAssignmentDevicePublicKeySecp256r1, plantKeyAssignmentPublicKeyLenght, plantKeyAssignmentFisher_Yates_id, False)
 
                                     plantKeyAssignmentSimmetricKeySecp256r1 = plantKeyAssignmentCalcSimmetricKey("secp256r1", plantKeyAssignmentApplicationPrivateKeySecp256r1, plantKeyAssignmentDevicePublicKeySecp256r1)
+                                End If
+
+                                If (plantKeyAssignmentPublicKeyLenght = 49 AndAlso plantKeyAssignmentSimmetricKeySecp192r1 Is Nothing) OrElse
+                                   (plantKeyAssignmentPublicKeyLenght <> 49 AndAlso plantKeyAssignmentSimmetricKeySecp256r1 Is Nothing) Then
+                                    plantKeyAssignmentActualState = plantKeyAssignmentTypeMessage.IDLE
+                                    Me.BeginInvoke(plantKeyAssignmentWrongResponseDelegateError)
+                                    plantKeyAssignmentTimerCounter = 0
+                                    Exit Sub
                                 End If
 
                                 Using rnd As RandomNumberGenerator = RandomNumberGenerator.Create()
