@@ -49,6 +49,7 @@ Public Class frmProgGuidata
     Private AppoList As New List(Of programStruct)              ' contiene il filpter dei file selezionati da programmare
     Private errorList As New List(Of errorStruct)               ' conterrà i pannelli con tipo da programmare
     Private ofd As New OpenFileDialog                           ' openFileDialog
+    Private buttonToolTip As New ToolTip()                      ' tooltip condiviso dai pulsanti del form
 
     ' This structure is used to store the errors meessage in file import procedure 
     Public Structure errorStruct
@@ -232,6 +233,7 @@ Public Class frmProgGuidata
     Private Sub btnLoadPrgFile_Click(sender As Object, e As EventArgs) Handles btnLoadPrgFile.Click
         lvwtMsgCheck.Visible = True
         lvwtDevSelect.Visible = False
+        btnPrgStart.Visible = False
         lblSelAll.Visible = False
         btnSelAll.Visible = False
         lblDeselAll.Visible = False
@@ -276,6 +278,7 @@ Public Class frmProgGuidata
                 If ofd.FileName.EndsWith(".json") Then                             ' corretc file -->horay! horay!
                     Dim sr As New StreamReader(ofd.FileName)
                     _dataRead = sr.ReadToEnd
+                    sr.Close()
                     plantName = ofd.SafeFileName.Replace(".json", "")
                     createFileList(_dataRead)
                 End If
@@ -286,8 +289,7 @@ Public Class frmProgGuidata
 
     ''' <summary>
     ''' Fetches the frame list from the supervisor at the address typed in txtIPAddress. Only
-    ''' WebException is caught, and silently, so on a failed request nothing is added to
-    ''' lvwtMsgCheck.
+    ''' WebException is caught, and its message is then shown in lvwtMsgCheck.
     ''' </summary>
     Private Sub loadPrgFileFromSupervisor()
         ' carica file da supervisore sulla rete 
@@ -303,6 +305,9 @@ Public Class frmProgGuidata
             End If
             createFileList(_dataRead)
         Catch ex As System.Net.WebException
+            lvwtMsgCheck.Items.Clear()
+            lvwtMsgCheck.Items.Insert(0, ex.Message)
+            lvwtMsgCheck.Items.Item(0).ForeColor = Color.Orange
         End Try
 
     End Sub
@@ -539,15 +544,17 @@ Public Class frmProgGuidata
         Dim TimeoutPointerNumber As Integer = 20                ' contatore della gerarchia di timeout in SSI2
         Dim errorToDisplay As errorStruct
         Dim selectedProgram As programStruct
-        lvwPrgSemplifDetails.Items.Clear()
+        RunOnUi(Sub() lvwPrgSemplifDetails.Items.Clear())
 
         ' ciclo principale di programmazione a partire dall'elenco dei programmi caricati da file
         For i As Integer = 0 To programList.Count - 1
             selectedProgram = programList(i)
+            Dim deviceIndex As Integer = i
 
             ' If ackTimeout is still set by the previous pass, the same device is being retried,
             ' so its header rows, counter text and image are not repeated.
             If ackTimeout = False Then                                             ' se non c'è stato timeout con il dispositivo precedente
+                RunOnUi(Sub()
                 txtPrgGuidataTop.ForeColor = Color.Beige                           ' colore testo
                 txtPrgGuidataTop.ForeColor = Color.Beige
                 btnLeft.ForeColor = Color.Beige
@@ -560,9 +567,9 @@ Public Class frmProgGuidata
                 txtPrgGuidataTop.Visible = True
                 btnSaveLog.Visible = False
                 If MyGlobalVariables.globalForm.iLanguage = 1 Then
-                    txtPrgStatus.Text = (i + 1).ToString & " di " & programList.Count.ToString
+                    txtPrgStatus.Text = (deviceIndex + 1).ToString & " di " & programList.Count.ToString
                 Else
-                    txtPrgStatus.Text = (i + 1).ToString & " of " & programList.Count.ToString
+                    txtPrgStatus.Text = (deviceIndex + 1).ToString & " of " & programList.Count.ToString
                 End If
                 listDetailsIndex = listDetailsIndex + 1
                 If MyGlobalVariables.globalForm.iLanguage = 1 Then
@@ -577,6 +584,7 @@ Public Class frmProgGuidata
                 If selectedProgram.errorCode > 0 Then
                     lvwPrgSemplifDetails.Items.Item(listDetailsIndex).ForeColor = Color.Red
                 End If
+                End Sub)
                 ' The send buffer must be set before the wait below, because checkReceivedMessage
                 ' reads its bytes to validate each reply.
                 aveBusProgramMessageToSendByteBuf = selectedProgram.fileProgramFrame
@@ -595,12 +603,14 @@ Public Class frmProgGuidata
             ackTimeout = False
             If selectedProgram.errorCode = 0 Then                                  ' programma SOLO dispositivo senza errore (ovvero registrato nella struttura)
                 faseDiProgrammazione = 1                                                ' fase di sequenza programmazione = 1
+                RunOnUi(Sub()
                 listDetailsIndex = listDetailsIndex + 1
                 If MyGlobalVariables.globalForm.iLanguage = 1 Then
                     lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": Richiesta pressione pulsante di programmazione su dispositivo: " + virgoletta + selectedProgram.deviceDescription + virgoletta)
                 Else
                     lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": Request to press programm button on device in programming: " + virgoletta + selectedProgram.deviceDescription + virgoletta)
                 End If
+                End Sub)
 
                 ' gestione pannello guidata
                 If MyGlobalVariables.globalForm.iLanguage = 1 Then
@@ -625,9 +635,9 @@ Public Class frmProgGuidata
                             setPnlPrgLayout("Press program button on device: " + virgoletta + selectedProgram.deviceDescription + virgoletta, "", "Skip", Color.Beige)
                         End If
                     End If
-                    ' With nothing received (0) the left button is the Skip button, so a press
-                    ' leaves the device unprogrammed.
-                    If btnLeftPressed = True And MessageReceivedCheckErrValue = 0 Then  ' sblocco manuale post salto frame di programmazione durante attesa frame programmazione
+                    ' Unless a mismatch (4) is waiting for OK, the left button is the Skip button,
+                    ' so a press leaves the device unprogrammed.
+                    If btnLeftPressed = True And MessageReceivedCheckErrValue <> 4 Then  ' sblocco manuale post salto frame di programmazione durante attesa frame programmazione
                         Exit While                                                                      ' sblocco manuale e salto
                     End If
                     If MyGlobalVariables.globalForm.progGuidata Is Nothing Then     ' uscita improvvisa
@@ -638,6 +648,7 @@ Public Class frmProgGuidata
                 ' The flag is still set only when the loop was left by a skip.
                 If btnLeftPressed Then
                     btnLeftPressed = False
+                    RunOnUi(Sub()
                     listDetailsIndex = listDetailsIndex + 1
                     If MyGlobalVariables.globalForm.iLanguage = 1 Then
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": Programmazione dispositivo interrotta da utente ")
@@ -650,6 +661,7 @@ Public Class frmProgGuidata
                         listDetailsIndex = listDetailsIndex + 1
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, "")
                     End If
+                    End Sub)
                     jumpFrame = True
                 End If
                 ' Clearing the status before phase 2 stops the stored-data acceptance (1) from
@@ -657,12 +669,14 @@ Public Class frmProgGuidata
                 MessageWaiting = False                                      ' rimozione attesa ricezione di un frame ascii ave bus dal dispositivo in programmazione
                 MessageReceivedCheckErrValue = 0                            ' rimuovo il messaggio e svuoto il buffer frame ricevuto
                 If jumpFrame = False Then                                                 ' l'utente non ha scelto di saltare il frame
+                    RunOnUi(Sub()
                     listDetailsIndex = listDetailsIndex + 1
                     If MyGlobalVariables.globalForm.iLanguage = 1 Then
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": " + "Ricevuto frame di STORED DATA (CT=0X91) contenente dati attuali da dispositivo: " & AveBusASCIIFrameToPrint(aveBusProgramMessageReceivedAscii))
                     Else
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": " + "Received STORED DATA frame (CT=0X91) containing current data from device: " & AveBusASCIIFrameToPrint(aveBusProgramMessageReceivedAscii))
                     End If
+                    End Sub)
                     ' gestione pannello guidata
                     If MyGlobalVariables.globalForm.iLanguage = 1 Then
                         IndirectRefreshLabel(txtPrgGuidataTop, "Invio a dispositivo frame di PROGRAM DATA con nuovi dati di programmazione", Color.Beige, True)
@@ -679,12 +693,14 @@ Public Class frmProgGuidata
                     ' convertAveBusByteToAveBusAscii fills the first Length * 2.
                     Dim asciiBuffer(aveBusProgramMessageToSendByteBuf.Length * 2) As Char                       ' definisce l'array di char
                     convertAveBusByteToAveBusAscii(aveBusProgramMessageToSendByteBuf, asciiBuffer)              ' convert frame Ascii to frame byte
+                    RunOnUi(Sub()
                     listDetailsIndex = listDetailsIndex + 1
                     If MyGlobalVariables.globalForm.iLanguage = 1 Then
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": " + "Invio a dispositivo frame di PROGRAM DATA (CT=0X99) con nuovi dati di programmazione: " & AveBusASCIIFrameToPrint(asciiBuffer))
                     Else
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": " + "Sending to device PROGRAM DATA frame (CT=0X99) with new programming data: " & AveBusASCIIFrameToPrint(asciiBuffer))
                     End If
+                    End Sub)
                     ' Each byte is sent complemented. The loop bound uses fileProgramFrame.Length,
                     ' which equals the send buffer length because both are the same array.
                     Dim aveBusToSendByteBufNot As Byte() = New Byte(aveBusProgramMessageToSendByteBuf.Length - 1) {}
@@ -725,6 +741,7 @@ Public Class frmProgGuidata
                         Else
                             IndirectRefreshLabel(txtPrgGuidataTop, "PROGRAM ACKNOWLEDGE frame received by device", Color.Beige, True)
                         End If
+                        RunOnUi(Sub()
                         listDetailsIndex = listDetailsIndex + 1
                         If MyGlobalVariables.globalForm.iLanguage = 1 Then
                             lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": " + "Frame di PROGRAM ACKNOWLEDGE (CT=0XA9) ricevuto da dispositivo: " & AveBusASCIIFrameToPrint(aveBusProgramMessageReceivedAscii))
@@ -734,6 +751,7 @@ Public Class frmProgGuidata
                         lvwPrgSemplifDetails.Items.Item(listDetailsIndex).ForeColor = Color.Lime
                         listDetailsIndex = listDetailsIndex + 1
                         lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, "")
+                        End Sub)
                     End If                                                              ' ack received correct
                     ' Stepping the loop variable back by one makes Next land on the same device.
                     ' After the user presses OK, that device is tried again from phase 1, with
@@ -747,6 +765,7 @@ Public Class frmProgGuidata
                         Else
                             setPnlPrgLayout("TimeOut error! Acknowledge frame not received by device", "", "OK", Color.Red)
                         End If
+                        RunOnUi(Sub()
                         listDetailsIndex = listDetailsIndex + 1
                         If MyGlobalVariables.globalForm.iLanguage = 1 Then
                             lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": Errore di timeOut " & (TimeoutPointer * TimeoutPointerNumber) / 1000 & " s ! Frame di acknowledge non ricevuto da dispositivo ")
@@ -754,6 +773,7 @@ Public Class frmProgGuidata
                             lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": TimeOut error " & (TimeoutPointer * TimeoutPointerNumber) / 1000 & " s ! Acknowledge frame not received by device ")
                         End If
                         lvwPrgSemplifDetails.Items.Item(listDetailsIndex).ForeColor = Color.Red
+                        End Sub)
 
                         While btnLeftPressed = False               ' attendi la pressio pulsante OK
                             If MyGlobalVariables.globalForm.progGuidata Is Nothing Then     ' uscita improvvisa
@@ -769,8 +789,10 @@ Public Class frmProgGuidata
                 ' errorList, and the loop waits for OK before the next device.
                 If jumpFrame = False Then
                     setPnlPrgLayout(errorPhras, "", "OK", Color.Red)          ' imposta il pannello di programmazione semplificata con i settaggi dell'errore ricevuto
+                    RunOnUi(Sub()
                     listDetailsIndex = listDetailsIndex + 1
                     lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, "")
+                    End Sub)
                     errorCounter += 1                                               ' Incremento contatare errori su la barra lista dispositivi per la quale l'errore è avvenuto
                     errorToDisplay.errorIndex = errorCounter                        ' identificativo sequenziale dell'errore
                     errorToDisplay.indexInFile = selectedProgram.indexInFile        ' puntatore alla riga di programmazione in file 
@@ -805,14 +827,17 @@ Public Class frmProgGuidata
                 ' Math.Round rounds halves to even: 3 of 7 gives 42.857, shown as 43; 1 of 8 gives
                 ' 12.5, shown as 12.
                 j = Math.Round((100 * (i + 1)) / programList.Count)         ' % di completamento
+                RunOnUi(Sub()
                 If MyGlobalVariables.globalForm.iLanguage = 1 Then
                     lblPrgsSatusPerc.Text = "(" & j & "% completato)"
                 Else
                     lblPrgsSatusPerc.Text = "(" & j & "% completed)"
                 End If
+                End Sub)
                 IndirectRefreshProgressBar(prgProgSemplif, j)
             End If
         Next
+        RunOnUi(Sub()
         listDetailsIndex = listDetailsIndex + 1
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
             lvwPrgSemplifDetails.Items.Insert(listDetailsIndex, Trim(Now.ToString) + ": Programmazione terminata")
@@ -916,6 +941,7 @@ Public Class frmProgGuidata
             lvwPrgSemplifReport.Items.Insert(programmingIndex, value)
             lvwPrgSemplifReport.Items.Item(programmingIndex).ForeColor = itemColor
         Next
+        End Sub)
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
             setPnlPrgLayout("Programmazione terminata", "", "OK", Color.Lime)
         Else
@@ -931,7 +957,7 @@ Public Class frmProgGuidata
             System.Threading.Thread.Sleep(5)
         End While
         btnLeftPressed = False
-        pnlReporProgSemplif.Visible = True
+        RunOnUi(Sub() pnlReporProgSemplif.Visible = True)
         While btnEndPrgSemplifPressed = False   ' attendi la pressione del pulsante OK
             If MyGlobalVariables.globalForm.progGuidata Is Nothing Then     ' uscita improvvisa
                 Exit Sub
@@ -941,6 +967,7 @@ Public Class frmProgGuidata
         btnEndPrgSemplifPressed = False
         ' Lists and panels are reset for a new load. programList is left as it is; the next filter
         ' step clears it.
+        RunOnUi(Sub()
         lvwtMsgCheck.Items.Clear()
         lvwPrgSemplifDetails.Items.Clear()
         lvwPrgSemplifReport.Items.Clear()
@@ -955,6 +982,7 @@ Public Class frmProgGuidata
         Else
             lblPrgsSatusPerc.Text = "(" & j & "% completed)"
         End If
+        End Sub)
         IndirectRefreshProgressBar(prgProgSemplif, j)
 
     End Sub
@@ -1028,15 +1056,14 @@ Public Class frmProgGuidata
 
             progSemplifDBpnl = MyGlobalVariables.globalForm.modules.AveBus.qPannelli
             progSemplifViewPan = New DataView(progSemplifDBpnl)
-            ' Both codes need a row in qPannelli. With no matching row, Item(0) throws before the
-            ' panel and the log are updated.
+            ' A code with no row in qPannelli gets an empty name.
             progSemplifViewPan.RowFilter = "CodAVEBusDec = " & aveBusCodeToDevicePL.ToString                 '  aggiusta il filtro
-            TipoPnlAtteso = progSemplifViewPan.Item(0).Item("CodiceAVE").ToString
+            TipoPnlAtteso = If(progSemplifViewPan.Count > 0, progSemplifViewPan.Item(0).Item("CodiceAVE").ToString, "")
 
             progSemplifDBpnl = MyGlobalVariables.globalForm.modules.AveBus.qPannelli
             progSemplifViewPan = New DataView(progSemplifDBpnl)
             progSemplifViewPan.RowFilter = "CodAVEBusDec = " & aveBusCodeFromDevice.ToString                     '  aggiusta il filtro
-            tipoPnl = progSemplifViewPan.Item(0).Item("CodiceAVE").ToString
+            tipoPnl = If(progSemplifViewPan.Count > 0, progSemplifViewPan.Item(0).Item("CodiceAVE").ToString, "")
             If MyGlobalVariables.globalForm.iLanguage = 1 Then
                 setPnlPrgLayout("Errore! Tipo dispositivo in programmazione non coerente con quello atteso ", "Atteso dispositivo tipo: " & TipoPnlAtteso & "-" & Hex(aveBusCodeToDevicePL) & ". Rilevato dispositivo tipo: " & tipoPnl & "-" & Hex(aveBusCodeFromDevice), "OK", Color.Red)
                 ' listDetailsIndex is shared with the worker loop, which appends with the same
@@ -1132,7 +1159,7 @@ Public Class frmProgGuidata
     End Function
 
     ''' <summary>
-    ''' Checks one frame from file and returns the first failing rule. 1 = fewer than 14 characters,
+    ''' Checks one frame from file and returns the first failing rule. 1 = fewer than 16 characters,
     ''' 2 = odd character count, 3 = byte count differs from the header length, 4 = frame type not
     ''' 13, 5 = byte 5 not &amp;H99, 0 = all rules pass. errorPhrase turns the number into text.
     ''' </summary>
@@ -1146,8 +1173,9 @@ Public Class frmProgGuidata
         Dim correctFrameType As Boolean
         Dim correctPrgFrameType As Boolean
 
-        ' 14 characters are 7 bytes, enough for every index this method reads (0, 1 and 5).
-        If asciiMessageLen >= 14 Then           ' messagio >=14 caratteri in ASCII bus
+        ' 16 characters are 8 bytes, enough for every index this method reads (0, 1 and 5) and
+        ' for bytes 6 and 7 read by checkFrameList.
+        If asciiMessageLen >= 16 Then           ' messagio >=16 caratteri in ASCII bus
             nonZeroLen = True
         Else
             errorNumber = 1
@@ -1444,11 +1472,20 @@ Public Class frmProgGuidata
     ''' NoPhotoAvail instead.
     ''' </summary>
     Private Sub RealRefreshImageDelegate(ByVal picture As PictureBox, ByVal visibleFlag As Boolean, ByVal pictureAdr As String)
+        picture.Visible = visibleFlag
         Try
             picture.Load(My.Application.Info.DirectoryPath & "\resources\" & pictureAdr)
         Catch ex As Exception
             picture.Image = My.Resources.NoPhotoAvail
         End Try
+    End Sub
+
+    Private Sub RunOnUi(ByVal action As Action)
+        If Me.InvokeRequired Then
+            Me.Invoke(action)
+        Else
+            action()
+        End If
     End Sub
 #End Region
 
@@ -1511,20 +1548,18 @@ Public Class frmProgGuidata
     End Sub
 
     Private Sub btnLoadPrgFile_MouseEnter(sender As Object, e As EventArgs) Handles btnLoadPrgFile.MouseEnter
-        Dim toolTip1 As New ToolTip()
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
-            toolTip1.SetToolTip(btnLoadPrgFile, "Leggi file da PC")
+            buttonToolTip.SetToolTip(btnLoadPrgFile, "Leggi file da PC")
         Else
-            toolTip1.SetToolTip(btnLoadPrgFile, "Read file from PC")
+            buttonToolTip.SetToolTip(btnLoadPrgFile, "Read file from PC")
         End If
     End Sub
 
     Private Sub btnLoadFromSupervisor_MouseEnter(sender As Object, e As EventArgs) Handles btnLoadFromSupervisor.MouseEnter
-        Dim toolTip1 As New ToolTip()
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
-            toolTip1.SetToolTip(btnLoadFromSupervisor, "Leggi file da supervisore " + MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
+            buttonToolTip.SetToolTip(btnLoadFromSupervisor, "Leggi file da supervisore " + MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
         Else
-            toolTip1.SetToolTip(btnLoadFromSupervisor, "Read file from supervisor" + MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
+            buttonToolTip.SetToolTip(btnLoadFromSupervisor, "Read file from supervisor" + MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
         End If
     End Sub
 
@@ -1537,29 +1572,26 @@ Public Class frmProgGuidata
     End Sub
 
     Private Sub btnSaveLog_MouseEnter(sender As Object, e As EventArgs) Handles btnSaveLog.MouseEnter
-        Dim toolTip1 As New ToolTip()
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
-            toolTip1.SetToolTip(btnSaveLog, "Salva log programmazione")
+            buttonToolTip.SetToolTip(btnSaveLog, "Salva log programmazione")
         Else
-            toolTip1.SetToolTip(btnSaveLog, "Save programming log")
+            buttonToolTip.SetToolTip(btnSaveLog, "Save programming log")
         End If
     End Sub
 
     Private Sub btnPrgStart_MouseEnter(sender As Object, e As EventArgs) Handles btnPrgStart.MouseEnter
-        Dim toolTip1 As New ToolTip()
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
-            toolTip1.SetToolTip(btnPrgStart, "Programmazione dispositivi ")
+            buttonToolTip.SetToolTip(btnPrgStart, "Programmazione dispositivi ")
         Else
-            toolTip1.SetToolTip(btnPrgStart, "Devices programming")
+            buttonToolTip.SetToolTip(btnPrgStart, "Devices programming")
         End If
     End Sub
 
     Private Sub btnGoFilter_MouseEnter(sender As Object, e As EventArgs) Handles btnGoFilter.MouseEnter
-        Dim toolTip1 As New ToolTip()
         If MyGlobalVariables.globalForm.iLanguage = 1 Then
-            toolTip1.SetToolTip(btnGoFilter, "Avanti")
+            buttonToolTip.SetToolTip(btnGoFilter, "Avanti")
         Else
-            toolTip1.SetToolTip(btnGoFilter, "Go")
+            buttonToolTip.SetToolTip(btnGoFilter, "Go")
         End If
     End Sub
 End Class
