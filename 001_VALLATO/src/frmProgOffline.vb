@@ -35,6 +35,7 @@ Public Class frmProgOffline
     Public sProg As String = ""
     Public sField() As String
     Dim timeoutProg As Integer
+    Dim progItem As ListViewItem
     ''' <summary>
     ''' Ticks of tmrProg (50 ms each) before a send counts as failed: 50 x 50 ms = 2.5 s.
     ''' </summary>
@@ -74,9 +75,9 @@ Public Class frmProgOffline
         End If
 
         Dim utentiId As Integer = FreeFile()
-        FileOpen(utentiId, dlgSave.FileName, OpenMode.Output)
 
         Try
+            FileOpen(utentiId, dlgSave.FileName, OpenMode.Output)
 
             Dim tmp As String
             Dim i As Integer
@@ -98,6 +99,7 @@ Public Class frmProgOffline
             PrintLine(utentiId, tmp)
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         Finally
             FileClose(utentiId)
             Application.DoEvents()
@@ -128,10 +130,10 @@ Public Class frmProgOffline
         End If
 
         utentiId = FreeFile()
-        FileOpen(utentiId, dlgOpen.FileName, OpenMode.Input)
 
 
         Try
+            FileOpen(utentiId, dlgOpen.FileName, OpenMode.Input)
             tmp = LineInput(utentiId)
             ' All three header lines must match exactly. Any mismatch throws into the empty Catch,
             ' so nothing is loaded.
@@ -273,6 +275,7 @@ Public Class frmProgOffline
 
 
         sField = Split(lstProgMsg.Items(rowIdx).Text, "|", , CompareMethod.Binary)
+        progItem = lstProgMsg.Items(rowIdx)
         ' Status shows pending until tmrProg_Tick writes [P] or [X].
         sField(1) = " [ ] "
         ' sField(9) starts with a space, so chars 6 and 7 here are chars 5 and 6 of the trimmed
@@ -292,18 +295,22 @@ Public Class frmProgOffline
             If timeoutProg >= MAX_WAIT Then
                 sField(1) = " [X] "
                 sField(9) = " " & Microsoft.VisualBasic.Left(sProg & Space(64), 64) & " "
-                ' The result goes to whatever row rowIdx names when the timeout or reply is
-                ' handled. The row is rebuilt from sField with the string padded to 64 chars plus
-                ' a space on each side.
-                lstProgMsg.Items(rowIdx).Text = "|" & sField(1) & "|" & sField(2) & "|" & sField(3) & "|" & sField(4) & "|" & sField(5) & "|" & sField(6) & "|" & sField(7) & "|" & sField(8) & "|" & sField(9) & "|"
-                lstProgMsg.Items(rowIdx).ForeColor = Color.Red
+                ' The result goes to the row that was sent, if it is still in the list. The row
+                ' is rebuilt from sField with the string padded to 64 chars plus a space on each
+                ' side.
+                If progItem IsNot Nothing AndAlso progItem.ListView IsNot Nothing Then
+                    progItem.Text = "|" & sField(1) & "|" & sField(2) & "|" & sField(3) & "|" & sField(4) & "|" & sField(5) & "|" & sField(6) & "|" & sField(7) & "|" & sField(8) & "|" & sField(9) & "|"
+                    progItem.ForeColor = Color.Red
+                End If
                 waitProg = 0
             End If
         ElseIf waitProg = 2 Then
             sField(1) = " [P] "
             sField(9) = " " & Microsoft.VisualBasic.Left(sProg & Space(64), 64) & " "
-            lstProgMsg.Items(rowIdx).Text = "|" & sField(1) & "|" & sField(2) & "|" & sField(3) & "|" & sField(4) & "|" & sField(5) & "|" & sField(6) & "|" & sField(7) & "|" & sField(8) & "|" & sField(9) & "|"
-            lstProgMsg.Items(rowIdx).ForeColor = Color.Lime
+            If progItem IsNot Nothing AndAlso progItem.ListView IsNot Nothing Then
+                progItem.Text = "|" & sField(1) & "|" & sField(2) & "|" & sField(3) & "|" & sField(4) & "|" & sField(5) & "|" & sField(6) & "|" & sField(7) & "|" & sField(8) & "|" & sField(9) & "|"
+                progItem.ForeColor = Color.Lime
+            End If
             waitProg = 0
             timeoutProg = 0
         End If
