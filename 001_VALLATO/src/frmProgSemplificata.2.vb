@@ -467,6 +467,13 @@ Partial Public Class frmProgSemplificata
             End If
             createFileList(fileContent)
         Catch ex As WebException
+            lvwtMsgCheck.Items.Clear()
+            If globalForm.iLanguage = 1 Then
+                lvwtMsgCheck.Items.Insert(0, "Caricamento da supervisore non riuscito: " + ex.Message)
+            Else
+                lvwtMsgCheck.Items.Insert(0, "Loading from supervisor failed: " + ex.Message)
+            End If
+            lvwtMsgCheck.Items(0).ForeColor = Color.Orange
         End Try
     End Sub
 
