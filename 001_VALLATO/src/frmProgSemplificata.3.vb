@@ -51,13 +51,15 @@ Partial Public Class frmProgSemplificata
 
             If frame.aveBusDeviceUid <> "NP" Then
                 ' A leading minus is marked as error 7 before parsing, since the hex number style
-                ' accepts no sign and Integer.Parse would reject it.
+                ' accepts no sign and the parse would reject it.
                 If GetChar(frame.aveBusDeviceUid, 1) = "-" Then
                     checkErrValue = 7
                 End If
                 'If UID >65534 (FFFF) => errore
                 If checkErrValue <> 7 Then
-                    ValueLong = Integer.Parse(frame.aveBusDeviceUid, NumberStyles.HexNumber)
+                    If Not Long.TryParse(frame.aveBusDeviceUid, NumberStyles.HexNumber, CultureInfo.InvariantCulture, ValueLong) OrElse ValueLong < 0 Then
+                        ValueLong = Long.MaxValue
+                    End If
                     ' Accepted UIDs run from 0 to 65534. For example "FFFE" (65534) passes, while
                     ' "FFFF" (65535) is error 7.
                     If ValueLong > 65534 Then
