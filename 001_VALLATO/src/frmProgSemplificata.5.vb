@@ -172,18 +172,17 @@ Partial Public Class frmProgSemplificata
 
             checkReceivedMessage = 4
 
-            ' Both the expected and the received ID must have a row in qPannelli, because row 0 is
-            ' read without a count check. These lookups run before the 33810 exemption below, so
-            ' exempt devices need rows too.
+            ' An expected or received ID with no row in qPannelli gets an empty name. These
+            ' lookups run before the 33810 exemption below.
             Dim dtNome As DataTable = globalForm.modules.AveBus.qPannelli
             Dim dvNome = New DataView(dtNome)
             dvNome.RowFilter = "CodAVEBusDec = " & _uidAtteso
-            Dim devTypeNameWaited As String = dvNome(0)("CodiceAVE") ''usato per creare etichetta di errore
+            Dim devTypeNameWaited As String = If(dvNome.Count > 0, CStr(dvNome(0)("CodiceAVE")), "") ''usato per creare etichetta di errore
 
             dtNome = globalForm.modules.AveBus.qPannelli
             dvNome = New DataView(dtNome)
             dvNome.RowFilter = "CodAVEBusDec = " & _uidRevsd
-            Dim devTypeNameDetected As String = dvNome(0)("CodiceAVE") ' usato per creare etichetta di errore
+            Dim devTypeNameDetected As String = If(dvNome.Count > 0, CStr(dvNome(0)("CodiceAVE")), "") ' usato per creare etichetta di errore
 
             ' Assigning the function name does not return. With received 33810 and expected 1060
             ' or 1061, execution goes on to the CRC check and the sub-device check below, and the
@@ -547,10 +546,11 @@ Partial Public Class frmProgSemplificata
         ''' <remarks></remarks>
 
         _aveBusAsciiLenght = _aveBusAsciiMessage.Length
-        ' 14 hex characters are 7 bytes, the minimum accepted. Checks run in order and the first
-        ' failure returns its code: 1 too short, 2 odd length, 3 length differs from header, 4
-        ' namespace not 13, 5 byte 5 not 0x99. 0 means all passed.
-        If (_aveBusAsciiLenght >= 14) Then
+        ' 16 hex characters are 8 bytes, the minimum accepted, as bytes 6 and 7 hold the device
+        ' code. Checks run in order and the first failure returns its code: 1 too short, 2 odd
+        ' length, 3 length differs from header, 4 namespace not 13, 5 byte 5 not 0x99. 0 means all
+        ' passed.
+        If (_aveBusAsciiLenght >= 16) Then
             lengthErrorAscii = True
         Else
             _checkMessage = 1
