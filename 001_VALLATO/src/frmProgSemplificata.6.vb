@@ -14,6 +14,8 @@ Partial Public Class frmProgSemplificata
     Private Delegate Sub RefreshButtonlDelegate(ByVal btn As Button, ByVal text As String, ByVal foreColore As System.Drawing.Color, ByVal visibleFlag As Boolean)
     Private Delegate Sub RefreshListView(ByVal LV As ListView, ByVal index As Integer, ByVal str As String, ByVal foreColor As System.Drawing.Color)
 
+    Private buttonToolTip As New ToolTip()
+
     ''' <summary>
     ''' One entry per device to program: its identity, the frame to send, and the UID in both byte
     ''' and text form.
@@ -53,6 +55,7 @@ Partial Public Class frmProgSemplificata
     End Sub
 
     Private Sub RealRefreshImageDelegate(ByVal picture As PictureBox, ByVal visibleFlag As Boolean, ByVal pictureAdr As String)
+        picture.Visible = visibleFlag
         Try
 
             ' Images are read from the resources folder beside the executable.
@@ -264,83 +267,75 @@ Partial Public Class frmProgSemplificata
     '--------------------------- TOOLTIP CREATION -------------------------------------
     '------------------------------------------------------------------------------------------
     Private Sub btnLoadFromSupervisor_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadFromSupervisor.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
             ' The tooltip shows the supervisor address as it is at the moment the mouse enters.
-            toolTip1.SetToolTip(Me.btnLoadFromSupervisor, "Leggi file da supervisore " & MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
+            buttonToolTip.SetToolTip(Me.btnLoadFromSupervisor, "Leggi file da supervisore " & MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
         Else
-            toolTip1.SetToolTip(Me.btnLoadFromSupervisor, "Read file from supervisor " & MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
+            buttonToolTip.SetToolTip(Me.btnLoadFromSupervisor, "Read file from supervisor " & MyGlobalVariables.globalForm.serial.txtIPAddress.Text)
         End If
     End Sub
     Private Sub btnLoadPrgFile_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadPrgFile.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnLoadPrgFile, "Leggi file da PC")
+            buttonToolTip.SetToolTip(Me.btnLoadPrgFile, "Leggi file da PC")
         Else
-            toolTip1.SetToolTip(Me.btnLoadPrgFile, "Read file from PC")
+            buttonToolTip.SetToolTip(Me.btnLoadPrgFile, "Read file from PC")
         End If
     End Sub
 
 
     Private Sub btnPrgStart_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrgStart.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnPrgStart, "Programmazione dispositivi ")
+            buttonToolTip.SetToolTip(Me.btnPrgStart, "Programmazione dispositivi ")
         Else
-            toolTip1.SetToolTip(Me.btnPrgStart, "Devices programming")
+            buttonToolTip.SetToolTip(Me.btnPrgStart, "Devices programming")
         End If
     End Sub
 
     Private Sub btnPrgUidStart_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrgUidStart.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnPrgUidStart, "Assegnazione UID ")
+            buttonToolTip.SetToolTip(Me.btnPrgUidStart, "Assegnazione UID ")
         Else
-            toolTip1.SetToolTip(Me.btnPrgUidStart, "UID assigment")
+            buttonToolTip.SetToolTip(Me.btnPrgUidStart, "UID assigment")
         End If
     End Sub
 
     Private Sub btnSaveLog_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLog.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnSaveLog, "Salva log programmazione")
+            buttonToolTip.SetToolTip(Me.btnSaveLog, "Salva log programmazione")
         Else
-            toolTip1.SetToolTip(Me.btnSaveLog, "Save programming log")
+            buttonToolTip.SetToolTip(Me.btnSaveLog, "Save programming log")
         End If
     End Sub
 
     Private Sub btnPrgAllStart_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrgAllStart.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnPrgAllStart, "Programmazione completa")
+            buttonToolTip.SetToolTip(Me.btnPrgAllStart, "Programmazione completa")
         Else
-            toolTip1.SetToolTip(Me.btnPrgAllStart, "Complete programming")
+            buttonToolTip.SetToolTip(Me.btnPrgAllStart, "Complete programming")
         End If
     End Sub
 
     Private Sub btnGoFilter_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoFilter.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnGoFilter, "Importa file")
+            buttonToolTip.SetToolTip(Me.btnGoFilter, "Importa file")
         Else
-            toolTip1.SetToolTip(Me.btnGoFilter, "Import File")
+            buttonToolTip.SetToolTip(Me.btnGoFilter, "Import File")
         End If
     End Sub
 
     Private Sub btnGoProgramPage_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoProgramPage.MouseEnter
-        Dim toolTip1 As New ToolTip()
 
         If (MyGlobalVariables.globalForm.iLanguage = 1) Then
-            toolTip1.SetToolTip(Me.btnGoProgramPage, "Programmazione")
+            buttonToolTip.SetToolTip(Me.btnGoProgramPage, "Programmazione")
         Else
-            toolTip1.SetToolTip(Me.btnGoProgramPage, "Programming")
+            buttonToolTip.SetToolTip(Me.btnGoProgramPage, "Programming")
         End If
     End Sub
 
