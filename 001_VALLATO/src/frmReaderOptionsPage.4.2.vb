@@ -149,7 +149,7 @@ Partial Public Class frmReaderOptionsPage
                 ' Reset waiting flag
                 readerOptionsPageDataResponseWaitingFlag = False
                 ' Draw the result at Timeout
-                readerOptionsPageProgDrawResult(readerOptionsPageResult.REQ_TIMEOUT)
+                Me.Invoke(New MethodInvoker(Sub() readerOptionsPageProgDrawResult(readerOptionsPageResult.REQ_TIMEOUT)))
                 ' Stop the timer
                 timeoutCounter = 0
                 Exit Sub
@@ -276,7 +276,7 @@ Partial Public Class frmReaderOptionsPage
                 readerOptionsPageAckWaitingFlag = False
                 ' Draw the result at Timeout
                 '-----------------------------------
-                readerOptionsPageProgDrawResult(readerOptionsPageResult.PRG_TIMEOUT)
+                Me.Invoke(New MethodInvoker(Sub() readerOptionsPageProgDrawResult(readerOptionsPageResult.PRG_TIMEOUT)))
                 ' Stop the timer
                 timeoutCounter = 0
                 Exit Sub
@@ -362,10 +362,10 @@ Partial Public Class frmReaderOptionsPage
                     Dim _rxPayload(16) As Byte
                     Dim _txPayload(16) As Byte
 
-                    ' Only bytes 11 through 21 of each frame are compared. The last six bytes of
+                    ' Only bytes 11 through 23 of each frame are compared. The last four bytes of
                     ' both 17-byte arrays stay zero and always match.
-                    Array.Copy(readerOptionsPageCommandFrame, 11, _txPayload, 0, 11)
-                    Array.Copy(StructAveMsg.dataBytes, 11, _rxPayload, 0, 11)
+                    Array.Copy(readerOptionsPageCommandFrame, 11, _txPayload, 0, 13)
+                    Array.Copy(StructAveMsg.dataBytes, 11, _rxPayload, 0, 13)
 
                     If SupportFunctionsClass.byteArrayEqualCheck(_txPayload, _rxPayload) = False Then
                         Console.WriteLine("frmReaderOptionsPage: Payload coerence error")
