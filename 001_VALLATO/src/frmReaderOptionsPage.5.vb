@@ -220,6 +220,12 @@ Partial Public Class frmReaderOptionsPage
         ckbOspitePresIn2.Checked = False
 
         ckbIgnoraOspiteRel1.Checked = False
+        ckbDelayCartaPresenteRel1.Checked = False
+        ckbDelayCampanelloRel1.Checked = False
+        ckbDelayAveOnRel1.Checked = False
+        ckbDelayAveOffRel1.Checked = False
+        ckbDelayIn1Rel1.Checked = False
+        ckbDelayIn2Rel1.Checked = False
         ckbDelayCartaPresenteRel2.Checked = False
         ckbDelayCampanelloRel2.Checked = False
         ckbDelayAveOnRel2.Checked = False
