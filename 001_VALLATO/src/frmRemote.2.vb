@@ -310,6 +310,7 @@ Partial Public Class frmRemote
                     lblStatus.ForeColor = Color.Red
                     iStatus = 1
                     lblStatus.Text = dStatus(iStatus)
+                    Exit For
                 End If
             Next
         Catch ex As Exception
