@@ -316,6 +316,7 @@ Partial Public Class frmRemote
                         lblStatus.ForeColor = Color.Red
                         iStatus = 1
                         lblStatus.Text = dStatus(iStatus)
+                        Exit Sub
                     End If
                 End If
                 pbarWait.Value += 1
