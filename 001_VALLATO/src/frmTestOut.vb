@@ -43,6 +43,9 @@ Public Class frmTestOut
 
     Private Sub btnTest_Click(sender As System.Object, e As System.EventArgs) Handles btnTest.Click
         ' The button's back colour holds the running state of the test.
+        If btnTest.BackColor = Color.Black AndAlso maxLoop = 0 Then
+            Exit Sub
+        End If
         If btnTest.BackColor = Color.Black Then
             btnTest.BackColor = Color.DarkGreen
             lblTest.Visible = True
