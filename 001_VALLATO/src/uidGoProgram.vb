@@ -55,9 +55,9 @@ Public Class UidGoProgram
     End Sub
 
     Private Sub _threadGoProgram()
-        startGoProgram(myUid)
         MessageWaitingFlag = True
         uidGoProgramOperationResult = uidGoProgramResult.ATTESA_RISPOSTA
+        startGoProgram(myUid)
         While 1 = 1
             'infinite loop until respons or time out
             Thread.Sleep(100)
