@@ -85,9 +85,9 @@ Public Class UidModify
         th.Start()
     End Sub
     Private Sub _threadUidModify()
-        startUidModify(frameUidModifyStruct)
         MessageWaitingFlag = True
         uidModifyOperationResult = uidModiftOperationResult.ATTESA_RISPOSTA
+        startUidModify(frameUidModifyStruct)
         While 1 = 1
             'infinite loop until respons or time out
             Thread.Sleep(100)
