@@ -50,6 +50,16 @@ Public Class IotAndUidTests
                 Assert.EndsWith(LanguageText(513), Rows(adv.lstAdvMsg).Single())
                 Assert.Equal("1A01", Eval(Function() main.details.txbUid.Text))
 
+                ' A double-click on the row of another device found programs that device by UID.
+                Run(Sub() adv.lvwFunctionType.SelectedIndex = 0)
+                Play(adv)
+                Run(Sub()
+                        adv.lstAdvMsg.Items.Cast(Of ListViewItem)().First(Function(r) r.Text.Contains("| 1A0A|")).Selected = True
+                        Raise(adv.lstAdvMsg, "OnDoubleClick", EventArgs.Empty)
+                    End Sub)
+                Assert.True(WaitUntil(Function() Rows(adv.lstAdvMsg).Last().EndsWith(LanguageText(513))))
+                Assert.Equal("1A0A", Eval(Function() main.details.txbUid.Text))
+
                 ' Modify the UID 1A01 of the device 0424 into 1B01.
                 Run(Sub()
                         adv.lvwFunctionType.SelectedIndex = 2
