@@ -171,9 +171,9 @@ Public Class frmDALIfadeRate
     End Function
 
     Private Sub DALIfadeRateSendMessage(buffer As Byte())
-        ' The panel holds both buttons and all combos. It stays disabled until a PRG_OK or
-        ' DATA_RECEIVED result re-enables it; a timeout alone does not. The exit button sits
-        ' outside the panel and stays usable.
+        ' The panel holds both buttons and all combos. It stays disabled until a PRG_OK,
+        ' DATA_RECEIVED or REQ_TIMEOUT result re-enables it. The exit button sits outside the
+        ' panel and stays usable.
         disablePageElements()
         Dim txCommand(buffer.Length - 1) As Byte
         For i = 0 To buffer.Length - 1
@@ -258,8 +258,8 @@ Public Class frmDALIfadeRate
     End Sub
 
     ''' <summary>
-    ''' Re-enables the panel only for PRG_OK and DATA_RECEIVED; WAIT and REQ_TIMEOUT leave it
-    ''' disabled. On a timeout the waiting thread hands it to the UI thread.
+    ''' Re-enables the panel for PRG_OK, DATA_RECEIVED and REQ_TIMEOUT; WAIT leaves it disabled.
+    ''' On a timeout the waiting thread hands it to the UI thread.
     ''' </summary>
     private sub DALIfadeRateProgDrawResult (result As Integer)
         If InvokeRequired Then
@@ -275,6 +275,7 @@ Public Class frmDALIfadeRate
             Case DALIfadeRateResult.REQ_TIMEOUT
                 ' The address shown is the raw addH and addL text, with no padding.
                 SupportFunctionsClass.IndirectRefreshLabel(lblDALIFadeRateMessage, "Connection Time out with device with AveBus address 0x" + frmMainMDI.lights.addH.Text & frmMainMDI.lights.addL.Text, Color.Red, True)
+                enablePageElements()
             Case DALIfadeRateResult.WAIT
                 SupportFunctionsClass.IndirectRefreshLabel(lblDALIFadeRateMessage, frmMainMDI.getLanguageText(695, 255) + frmMainMDI.lights.addH.Text & frmMainMDI.lights.addL.Text, System.Drawing.Color.Yellow, True)
 
