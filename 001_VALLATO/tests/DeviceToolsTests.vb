@@ -306,6 +306,26 @@ Public Class DeviceToolsTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub WithoutAGatewayAtTheAddressTheRgbwAndFadeRateReadsTimeOutAndCanBeTriedAgain()
+        Using gw As New Gateway()
+            ConnectLan()
+            Dim lights As VALLATO.frmABLIGHT = OpenLights()
+            Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+            Try
+                Run(Sub() lights.addL.Value = 9)
+                Dim rgbw As VALLATO.frmDALIdimmerRGBW = main.DALIdimmerRGBW
+                Click(lights.btnDimmerRGBWConf)
+                Assert.True(WaitUntil(Function() rgbw.lblDALIdimmerMessage.Text.StartsWith("Connection Time out") And rgbw.btnReloadDimConf.Enabled))
+                Dim fade As VALLATO.frmDALIfadeRate = main.DALIfadeRate
+                Click(lights.btnGroupFadeRateConf)
+                Assert.True(WaitUntil(Function() fade.lblDALIFadeRateMessage.Text.StartsWith("Connection Time out") And fade.pnlDALIFadeRate.Enabled))
+            Finally
+                CloseLights(lights)
+            End Try
+        End Using
+    End Sub
 #End Region
 
 #Region "53AB-DIM groups"
