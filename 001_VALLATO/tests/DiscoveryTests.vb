@@ -75,6 +75,23 @@ Public Class DiscoveryTests
                 CheckLink(gw)
                 Assert.Equal(1, TimesTaken(gw, "ABR|RUN"))
                 Assert.False(Eval(Function() discover.tsmStopSearch.Enabled))
+
+                ' Move and Remove act on the row chosen as the scan ends, the marker row, and follow it.
+                Run(Sub()
+                        discover.tsmMoveUp.PerformClick()
+                        discover.tsmMoveUp.PerformClick()
+                    End Sub)
+                Assert.Equal({" [ Ricerca interrotta ] ", " [ 03 ] [ TIPO 3 ] "}, Rows(discover.lstPlantDevices))
+                Run(Sub()
+                        discover.tsmMoveDown.PerformClick()
+                        discover.tsmMoveDown.PerformClick()
+                    End Sub)
+                Assert.Equal({" [ 03 ] [ TIPO 3 ] ", " [ Ricerca interrotta ] "}, Rows(discover.lstPlantDevices))
+                Run(Sub()
+                        discover.tsmRemove.PerformClick()
+                        discover.tsmRemove.PerformClick()
+                    End Sub)
+                Assert.Empty(Rows(discover.lstPlantDevices))
             Finally
                 DisconnectLan()
             End Try
