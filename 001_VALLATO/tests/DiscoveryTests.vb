@@ -122,4 +122,21 @@ Public Class DiscoveryTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AUidScanListsADeviceWhoseBusCodeIsNotInTheCatalogue()
+        TheProgram.Main()
+        Using gw As New Gateway(DevicesChanged("unknown-uabc", Function(line) line.Replace("uabc=0044", "uabc=0FFF")))
+            ConnectLan()
+            Try
+                Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "3")
+                Post(Sub() discover.tsmStartSearchUid.PerformClick())
+                Assert.True(WaitUntil(Function() Not discover.tsmStartSearchUid.Enabled))
+                Assert.True(WaitUntil(Function() discover.tsmStartSearchUid.Enabled, 30000))
+                Assert.Contains("+-- [ ADD: C1 ] [ UABC: 0FFF ] [ TYPE: --                 ][ UID: 1A09 ] [ REV. 2 ] ", Rows(discover.lstPlantDevices))
+            Finally
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
 End Class
