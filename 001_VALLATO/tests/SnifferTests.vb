@@ -79,6 +79,10 @@ Public Class SnifferTests
                 UserClick(sniffer.lblMsg15)
                 Assert.Equal("F", Eval(Function() sniffer.fltTyp.Text))
                 Assert.False(Eval(Function() sniffer.grpLegendaMsg.Visible))
+                ' Closed with its own button, the legend leaves the type filter enabled, to open it again.
+                Run(Sub() Raise(sniffer.fltTyp, "OnDoubleClick", EventArgs.Empty))
+                Click(sniffer.btnCloseLegMsg)
+                Assert.True(Eval(Function() sniffer.fltTyp.Enabled AndAlso Not sniffer.grpLegendaMsg.Visible))
                 Click(sniffer.btnPulisci)
                 ReadTheDeviceInProgrammingMode()
                 Assert.Empty(Rows(sniffer.lstMsgV))
