@@ -35,6 +35,39 @@ Public Class ConnectionTests
         End Using
     End Sub
 
+    ''' <summary>More than one read (5001 bytes) waits on the LAN link while the program is busy sending: the link stays and every packet is taken.</summary>
+    <Fact>
+    Public Sub MoreThanOneReadWaitingOnTheLanLinkIsTakenWhole()
+        Dim c As VALLATO.frmCommands = main.commands
+        Using gw As New Gateway()
+            ConnectLan()
+            Run(Sub()
+                    main.CompositoreFrameMnu.PerformClick()
+                    c.optCampi.Checked = True
+                    c.txtTyp.Text = "78"
+                    c.txtDest.Text = "8"
+                    c.txtDestAdd.Text = "62"
+                    c.txtSend.Text = "0"
+                    c.txtSendAdd.Text = "01"
+                    c.txtData.Text = "02 FF FF FF FF FF"
+                End Sub)
+            Dim before As Integer = Eval(Function() CInt(main.iTCPmsgCount))
+            ' No device at 62: the stand-in sends back each frame alone, 37 bytes.
+            Run(Sub()
+                    For k As Integer = 1 To 200
+                        c.btnPlay.PerformClick()
+                    Next
+                    Do Until main.serial.client.Available > 5001
+                        Threading.Thread.Sleep(20)
+                    Loop
+                End Sub)
+            Assert.True(WaitUntil(Function() CInt(main.iTCPmsgCount) - before = 200), CStr(Eval(Function() main.iTCPmsgCount)))
+            Assert.True(Eval(Function() main.serial.chkRete.Checked AndAlso main.connectType = 2))
+            Run(Sub() c.Close())
+            DisconnectLan()
+        End Using
+    End Sub
+
     ''' <summary>The LAN tab refuses an address out of range or starting with 0, a port under 1024, a port where nothing listens.</summary>
     <Theory>
     <InlineData("127.0.0.256", "7001")>
