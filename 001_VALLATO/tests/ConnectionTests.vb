@@ -221,6 +221,8 @@ Public Class ConnectionTests
         Run(Sub() main.ItaMnu.PerformClick())
         Assert.Equal("1", StoredLanguage())
         Assert.Equal("Riposiziona", Eval(Function() main.RiposizionaMnu.Text))
+        ' Each change fills the option lists anew, not twice: 13 overload steps, 16 DALI fade times.
+        Assert.Equal({13, 16}, Eval(Function() {main.details.cmbEcoOverload.Items.Count, main.DALIDimmerConf.cmbDaliDevParamsFadeTimeVal.Items.Count}))
     End Sub
 
     Private Function StoredLanguage() As String
