@@ -85,7 +85,11 @@ Partial Public Class frmModules
     Public Delegate Sub UpdateGUI3()
     Private Sub _threadUpdateGUI2()
         System.Threading.Thread.Sleep(300)
-        Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels2), Nothing)
+        Try
+            Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels2), Nothing)
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     ''' <summary>
     ''' Same rule for channel 3, but the function index is reapplied for every unit type, not only
@@ -122,7 +126,11 @@ Partial Public Class frmModules
 
     Private Sub _threadUpdateGUI3()
         System.Threading.Thread.Sleep(300)
-        Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels3), Nothing)
+        Try
+            Me.BeginInvoke(New UpdateGUI(AddressOf refreshLabels3), Nothing)
+        Catch ex As ObjectDisposedException
+        Catch ex As InvalidOperationException
+        End Try
     End Sub
     ''' <summary>
     ''' Same rule for channel 4, also reapplying the function index for every unit type.
