@@ -345,10 +345,10 @@ Partial Public Class frmReaderOptionsPage
                     ReDim readerOptionsPageReceivedPayloadCopy(16)
                     ReDim readerOptionsPageAckPayloadCopy(16)
 
-                    ' Only 11 bytes from index 11 are copied, so indexes 11-21 are compared. The
-                    ' other six entries stay zero in both 17-byte copies and always match.
-                    Array.Copy(readerOptionsPageCommandFrame, 11, readerOptionsPageAckPayloadCopy, 0, 11)
-                    Array.Copy(StructAveMsg.dataBytes, 11, readerOptionsPageReceivedPayloadCopy, 0, 11)
+                    ' Only 13 bytes from index 11 are copied, so indexes 11-23 are compared. The
+                    ' other four entries stay zero in both 17-byte copies and always match.
+                    Array.Copy(readerOptionsPageCommandFrame, 11, readerOptionsPageAckPayloadCopy, 0, 13)
+                    Array.Copy(StructAveMsg.dataBytes, 11, readerOptionsPageReceivedPayloadCopy, 0, 13)
                     If (SupportFunctionsClass.byteArrayEqualCheck(readerOptionsPageAckPayloadCopy, readerOptionsPageReceivedPayloadCopy) = False) Then
                         Console.WriteLine("frmReaderOptionsPage: Payload coerence error")
                         Return
