@@ -70,6 +70,30 @@ Public Class DevicePagesTests
         End Using
     End Sub
 
+    ' The reader holds a relay 1 delay on card presence with no relay 1 action; Reset clears it too.
+    <Fact>
+    Public Sub CardReaderOptionsResetClearsARelay1DelayTheReaderHolds()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim page As VALLATO.frmReaderOptionsPage = main.readerOptionsPage
+        Using gw As New Gateway(DevicesChanged("reader-delay", Function(line) If(line.StartsWith("name=Lettore "), line.Replace("page.HI=00", "page.HI=80"), line)))
+            Try
+                ReadDevice(&H1A07, "002A")
+                Click(main.modules.btnThermoIotPageOptionsPageEntry)
+                Assert.True(WaitUntil(Function() page.lblRaederOptionsPageProgResult.Text = "" AndAlso page.ckbDelayCartaPresenteRel1.Checked))
+
+                Click(page.btnReaderOptionsPageResetMatrix)
+                Click(page.btnReaderOptionsPageCommand)
+                Assert.True(WaitUntil(Function() Not page.Visible), "no acknowledge of the options")
+
+                Click(main.modules.btnThermoIotPageOptionsPageEntry)
+                Assert.True(WaitUntil(Function() page.lblRaederOptionsPageProgResult.Text = ""))
+                Assert.False(Eval(Function() page.ckbDelayCartaPresenteRel1.Checked))
+            Finally
+                CloseAndDisconnect()
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CardReaderAccessDataAreReadAndWritten()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
