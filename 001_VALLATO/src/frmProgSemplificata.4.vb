@@ -255,8 +255,8 @@ Partial Public Class frmProgSemplificata
 
                     If (faseDiProgrammazione = 1 Or faseDiProgrammazione = 4) Then
                         ' In phases 1 and 4, a right press that comes with value 4 clears the
-                        ' value and shows the prompt again. A right press with value 0 leaves the
-                        ' loop as a skip.
+                        ' value and shows the prompt again. A right press with any other value
+                        ' leaves the loop as a skip.
                         If (btnRightPressed = True And MessageReceivedCheckErrValue = 4) Then
                             btnRightPressed = False
                             MessageReceivedCheckErrValue = 0
@@ -267,7 +267,7 @@ Partial Public Class frmProgSemplificata
                                 setPnlPrgLayout("Press program button on device: " & virgoletta & actualMessageStruct.deviceDescription & virgoletta, "", "Skip", "", False, True, Color.Beige)
                             End If
                         End If
-                        If (btnRightPressed = True And MessageReceivedCheckErrValue = 0) Then
+                        If (btnRightPressed = True And MessageReceivedCheckErrValue <> 4) Then
                             Exit While
                         End If
                     End If
