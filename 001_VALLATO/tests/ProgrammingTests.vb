@@ -189,6 +189,15 @@ Public Class ProgrammingTests
                 Click(offline.btnAdd)
                 Assert.True(WaitUntil(Function() offline.lstProgMsg.Items(0).Text.StartsWith("| [P] |") And offline.lstProgMsg.Items(0).ForeColor = Color.Lime))
                 Assert.Contains("<- ABM|68142101309904240202042101220200010100EEF1", gw.Output)
+                ' Sent again, with another row picked before the answer: that row stays as it was.
+                Run(Sub()
+                        offline.tsmSetProg.PerformClick()
+                        offline.btnAdd.PerformClick()
+                        offline.lstProgMsg.Items(1).Selected = True
+                        Raise(offline.lstProgMsg, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                    End Sub)
+                Assert.True(WaitUntil(Function() offline.askRemoteProg = 0))
+                Assert.Contains("Termostato bagno", Eval(Function() offline.lstProgMsg.Items(1).Text))
             Finally
                 Run(Sub() offline.Close())
                 DisconnectLan()
