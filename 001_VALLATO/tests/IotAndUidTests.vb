@@ -171,6 +171,11 @@ Public Class IotAndUidTests
             Assert.Equal(2, Eval(Function() ps.lvwtMsgCheck.Items.Cast(Of ListViewItem)().Count(Function(i) i.ForeColor = Color.Red)))
             Click(ps.btnGoFilter)
             Assert.Equal({"Luci"}, Eval(Function() ps.lvwtDevSelect.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray()))
+            ' A frame too short to hold its device code is refused alone, not the whole file.
+            Post(Sub() ps.btnLoadPrgFile.PerformClick())
+            AnswerFileDialog(TempFile("short.json", Text.Encoding.UTF8.GetBytes("[{""aveBusDeviceName"": ""Sette"", ""aveBusProgramMessage"": ""68060001309904""}]")))
+            Assert.True(WaitUntil(Function() ps.btnGoFilter.Visible))
+            Assert.Equal(1, Eval(Function() ps.lvwtMsgCheck.Items.Cast(Of ListViewItem)().Count(Function(i) i.ForeColor = Color.Red)))
 
             Dim italian As Boolean = Eval(Function() TheProgram.Main().iLanguage = 1)
             Post(Sub() ps.btnLoadPrgFile.PerformClick())
