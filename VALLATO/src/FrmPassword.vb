@@ -1,6 +1,6 @@
 Public Class FrmPassword
     Private Sub btnPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPassword.Click
-        If txPassWrd.Text = "AveTools" Then
+        If txPassWrd.Text = My.Settings.AveUserPassword Then
             My.Forms.frmMainMDI.LoggedAlblUser = True
             My.Forms.frmMainMDI.LoggedAveUser = True
             My.Forms.frmMainMDI.serial.GroupBox2.Visible = True
@@ -21,7 +21,7 @@ Public Class FrmPassword
             My.Forms.frmMainMDI.fwUpgrade.lblHWRev.Visible = True
             My.Forms.frmMainMDI.fwUpgrade.chkFirmwareUpgradeUnsafeModeAbil.Visible = True
             My.Forms.frmMainMDI.fwUpgrade.cboHWRev.Visible = True
-            ' Each accepted "AveTools" entry toggles the console, so entering it a second time
+            ' Each accepted AveUserPassword entry toggles the console, so entering it a second time
             ' hides it again; bConsoleVisible must stay in step with the window.
             If Not My.Forms.frmMainMDI.bConsoleVisible Then
                 Win32.ShowWindow(My.Forms.frmMainMDI.hWndConsole, Win32.SW_SHOWNORMAL)
@@ -33,9 +33,9 @@ Public Class FrmPassword
 
         End If
 
-        ' This is a subset of the "AveTools" branch above, which also sets LoggedAlblUser and
+        ' This is a subset of the AveUserPassword branch above, which also sets LoggedAlblUser and
         ' enables card writing.
-        If txPassWrd.Text = "AveAlb" Then
+        If txPassWrd.Text = My.Settings.AlblUserPassword Then
             My.Forms.frmMainMDI.LoggedAlblUser = True
             My.Forms.frmMainMDI.cardWizard.btnWriteCard.Enabled = True
         End If

@@ -99,6 +99,24 @@ Namespace My
                 Return CType(Me("UdpSearchLocalPort"),Integer)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("AveTools")>  _
+        Public ReadOnly Property AveUserPassword() As String
+            Get
+                Return CType(Me("AveUserPassword"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("AveAlb")>  _
+        Public ReadOnly Property AlblUserPassword() As String
+            Get
+                Return CType(Me("AlblUserPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
