@@ -749,7 +749,7 @@ Public Class frmAB001RPL
     ''' There is a single worker per calibration, started only from IDLE. In each state it counts
     ''' 100 ms ticks while the ack flag is set and posts the KO page commands after timerOverflow
     ''' ticks. Once the flag is cleared, it posts that step's page commands. The worker ends on a
-    ''' timeout, or after posting the finish commands in STOP.
+    ''' timeout, after posting the finish commands in STOP, or when the wizard is returned to IDLE.
     ''' </summary>
     Private Sub _threadABP001RPL_Calibration()
         While True
@@ -855,6 +855,10 @@ Public Class frmAB001RPL
                     System.Threading.Thread.Sleep(100)
                     Exit Sub
                 End If
+            ElseIf calibrationState = ABP001RPLCalibrationStates.IDLE Then
+                'The wizard was returned to its start, a new start launches its own worker'
+                timeoutCounter = 0
+                Exit Sub
             End If
         End While
 

@@ -215,6 +215,32 @@ Public Class DevicePagesTests
     End Sub
 
     <Fact>
+    Public Sub ACalibrationTheSensorDoesNotAnswerLeavesNoThreadBehindAndStartsAgain()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim page As VALLATO.frmAB001RPL = main.Ab001rplLoads
+        Using gw As New Gateway()
+            Try
+                ' The catalogue row of the presence sensor, opened without reading a device: nothing answers.
+                ConnectLan()
+                OpenCatalogueRow("0049")
+                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
+                Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
+                Click(page.btnAB001RPLSecondPage)
+                Click(page.btnSensorCalibrationCommand)
+
+                ' Opening the page again returns the wizard to its start; its waiting thread ends, not spins.
+                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
+                Dim cpu As TimeSpan = Process.GetCurrentProcess().TotalProcessorTime
+                Dim started As Date = Now
+                Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
+                Assert.True((Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < (Now - started).TotalSeconds / 2, "a calibration thread spins")
+            Finally
+                CloseAndDisconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShutterParametersOf442TCWAreShownAndProgrammed()
         Dim main As VALLATO.frmMainMDI = TheProgram.Main()
         Dim page As VALLATO.frm442TCW = main.iotTouchShutter
