@@ -132,8 +132,13 @@ Public Class frmAB001RPL
             cmbABP001RPOffset5.Visible = True
         End If
 
-        ' Every refresh of the device info closes the wizard and returns it to IDLE.
+        ' Every refresh of the device info closes the wizard, shows the loads again and returns the
+        ' wizard to IDLE.
         pnlCalibrationAB001RPL.Visible = False
+        pnlActuatorsABP001RPL.Visible = True
+        btnABP001RPWInfoDataReq.Visible = True
+        btnABP001RPCommand.Visible = True
+        btnABP001RPPageExit.Visible = True
         calibrationState = ABP001RPLCalibrationStates.IDLE
         btnAB001RPLFirstPage.Enabled = True
         btnSensorCalibrationCommand.Enabled = True

@@ -234,6 +234,7 @@ Public Class DevicePagesTests
                 Dim started As Date = Now
                 Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
                 Assert.True((Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < (Now - started).TotalSeconds / 2, "a calibration thread spins")
+                Assert.True(Eval(Function() page.btnAB001RPLSecondPage.Visible And page.btnABP001RPPageExit.Visible), "the loads are not shown again")
             Finally
                 CloseAndDisconnect()
             End Try
