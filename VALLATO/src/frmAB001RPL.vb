@@ -1058,10 +1058,11 @@ Public Class frmAB001RPL
     End Sub
 
     ''' <summary>
-    ''' This runs on the UI thread after any calibration ack timeout, and it does not change
-    ''' calibrationState.
+    ''' This runs on the UI thread after any calibration ack timeout. The worker has ended, so the
+    ''' wizard goes back to IDLE and the next click starts the calibration again.
     ''' </summary>
     Private Sub _CalibKO_PageCommands()
+        calibrationState = ABP001RPLCalibrationStates.IDLE
         btnAB001RPLFirstPage.Enabled = True
         btnSensorCalibrationCommand.Enabled = True
         lblABP001RPProgResult.Visible = True

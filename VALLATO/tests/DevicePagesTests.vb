@@ -235,6 +235,15 @@ Public Class DevicePagesTests
                 Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
                 Assert.True((Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < (Now - started).TotalSeconds / 2, "a calibration thread spins")
                 Assert.True(Eval(Function() page.btnAB001RPLSecondPage.Visible And page.btnABP001RPPageExit.Visible), "the loads are not shown again")
+
+                ' After the start's timeout the command starts the calibration again.
+                Click(page.btnAB001RPLSecondPage)
+                Click(page.btnSensorCalibrationCommand)
+                Assert.True(WaitUntil(Function() page.btnSensorCalibrationCommand.Enabled And page.lblABP001RPProgResult.Text = "< PRG TIMEOUT >", 15000))
+                Click(page.btnSensorCalibrationCommand)
+                Assert.False(Eval(Function() page.btnSensorCalibrationCommand.Enabled Or page.lblErrorValue.Visible))
+                Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|780D0101A043535400000049F665") = 3), "the calibration did not start again")
+                Assert.True(WaitUntil(Function() page.btnSensorCalibrationCommand.Enabled, 15000), "the second start did not time out")
             Finally
                 CloseAndDisconnect()
             End Try
