@@ -799,13 +799,15 @@ Public Class frmAB001RPL
                     ' and it is zeroed below. This branch runs again every 100 ms until the user's
                     ' next click changes the state, so the check limits the copy to one time.
                     If timeoutCounter > 0 Then
-                        ' Set values in simulate window'
+                        ' Set values in simulate window, on its thread, ahead of the max commands'
                         If timeoutCounter > 0 Then
-                            rowMinCopy.Text = rowValue.Text
-                            calibMinCopy.Text = calibValue.Text
-                            ' Resetting to "0000" means the nonzero check on the next click
-                            ' refuses to proceed until a new meter reading is typed.
-                            calibValue.Text = "0000"
+                            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                 rowMinCopy.Text = rowValue.Text
+                                                                 calibMinCopy.Text = calibValue.Text
+                                                                 ' Resetting to "0000" means the nonzero check on the next click
+                                                                 ' refuses to proceed until a new meter reading is typed.
+                                                                 calibValue.Text = "0000"
+                                                             End Sub))
                         End If
                     End If
 
@@ -831,10 +833,12 @@ Public Class frmAB001RPL
                     ' This is the same one-time copy as in the MIN step, here for the max pair
                     ' shown in the result panel.
                     If timeoutCounter > 0 Then
-                        ' Set values in simulate window'
-                        rowMaxCopy.Text = rowValue.Text
-                        calibMaxCopy.Text = calibValue.Text
-                        calibValue.Text = "0000"
+                        ' Set values in simulate window, on its thread, ahead of the stop commands'
+                        Me.BeginInvoke(New MethodInvoker(Sub()
+                                                             rowMaxCopy.Text = rowValue.Text
+                                                             calibMaxCopy.Text = calibValue.Text
+                                                             calibValue.Text = "0000"
+                                                         End Sub))
                     End If
                     timeoutCounter = 0
                     Me.BeginInvoke(CalibStop_Delegate)                 'Next command'
@@ -1116,8 +1120,8 @@ Public Class frmAB001RPL
         ' Each range is the gap between the row and calib copies at one point. For example,
         ' rowMinCopy 120 and calibMinCopy 100 give 20, and rowMaxCopy 900 and calibMaxCopy 1000
         ' give 100, shown as "tra 20 e 100 LUX.". The smaller value is always put first. CInt
-        ' needs digits, and the copy boxes start as "0000" and take only values the worker thread
-        ' copies in.
+        ' needs digits, and the copy boxes start as "0000" and take only the values the worker
+        ' thread posts ahead of these commands.
         Dim minRg As Integer = Math.Abs(CInt(rowMinCopy.Text) - CInt(calibMinCopy.Text))
         Dim maxRg As Integer = Math.Abs(CInt(rowMaxCopy.Text) - CInt(calibMaxCopy.Text))
         If minRg > maxRg Then

@@ -206,6 +206,20 @@ Public Class DevicePagesTests
                 Assert.True(WaitUntil(Function() measures.lblBrightnessRowValueVal.Text = "310" And page.rowValue.Text = "310"))
                 Assert.Equal("600", Eval(Function() measures.lblBrightnessMaxValueVal.Text))
                 Assert.Equal(Eval(Function() main.getLanguageText(981, 255)), Eval(Function() measures.lblAct5StatusVal.Text))
+
+                ' The minimum's ack copies the reading and the value typed into the result boxes, on the window's thread.
+                Dim ui As System.Threading.Thread = Eval(Function() System.Threading.Thread.CurrentThread)
+                Dim offThread As Boolean = False
+                Dim watch As EventHandler = Sub() offThread = offThread Or System.Threading.Thread.CurrentThread IsNot ui
+                Run(Sub()
+                        AddHandler page.calibMinCopy.TextChanged, watch
+                        page.calibValue.Text = "300"
+                    End Sub)
+                Click(page.btnSensorCalibrationCommand)
+                Assert.True(WaitUntil(Function() page.calibMinCopy.Text = "300" And page.rowMinCopy.Text = "310" And page.btnSensorCalibrationCommand.Enabled))
+                Run(Sub() RemoveHandler page.calibMinCopy.TextChanged, watch)
+                Assert.False(offThread, "the calibration thread wrote the page's boxes")
+
                 Click(page.btnAB001RPLFirstPage)
                 Assert.True(WaitUntil(Function() gw.Output.Contains("-> abm|1|780D01D10A434F41")), "the calibration was not stopped")
             Finally
