@@ -132,8 +132,13 @@ Public Class frmAB001RPL
             cmbABP001RPOffset5.Visible = True
         End If
 
-        ' Every refresh of the device info closes the wizard and returns it to IDLE.
+        ' Every refresh of the device info closes the wizard, shows the loads again and returns the
+        ' wizard to IDLE.
         pnlCalibrationAB001RPL.Visible = False
+        pnlActuatorsABP001RPL.Visible = True
+        btnABP001RPWInfoDataReq.Visible = True
+        btnABP001RPCommand.Visible = True
+        btnABP001RPPageExit.Visible = True
         calibrationState = ABP001RPLCalibrationStates.IDLE
         btnAB001RPLFirstPage.Enabled = True
         btnSensorCalibrationCommand.Enabled = True
@@ -749,7 +754,7 @@ Public Class frmAB001RPL
     ''' There is a single worker per calibration, started only from IDLE. In each state it counts
     ''' 100 ms ticks while the ack flag is set and posts the KO page commands after timerOverflow
     ''' ticks. Once the flag is cleared, it posts that step's page commands. The worker ends on a
-    ''' timeout, or after posting the finish commands in STOP.
+    ''' timeout, after posting the finish commands in STOP, or when the wizard is returned to IDLE.
     ''' </summary>
     Private Sub _threadABP001RPL_Calibration()
         While True
@@ -794,13 +799,15 @@ Public Class frmAB001RPL
                     ' and it is zeroed below. This branch runs again every 100 ms until the user's
                     ' next click changes the state, so the check limits the copy to one time.
                     If timeoutCounter > 0 Then
-                        ' Set values in simulate window'
+                        ' Set values in simulate window, on its thread, ahead of the max commands'
                         If timeoutCounter > 0 Then
-                            rowMinCopy.Text = rowValue.Text
-                            calibMinCopy.Text = calibValue.Text
-                            ' Resetting to "0000" means the nonzero check on the next click
-                            ' refuses to proceed until a new meter reading is typed.
-                            calibValue.Text = "0000"
+                            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                 rowMinCopy.Text = rowValue.Text
+                                                                 calibMinCopy.Text = calibValue.Text
+                                                                 ' Resetting to "0000" means the nonzero check on the next click
+                                                                 ' refuses to proceed until a new meter reading is typed.
+                                                                 calibValue.Text = "0000"
+                                                             End Sub))
                         End If
                     End If
 
@@ -826,10 +833,12 @@ Public Class frmAB001RPL
                     ' This is the same one-time copy as in the MIN step, here for the max pair
                     ' shown in the result panel.
                     If timeoutCounter > 0 Then
-                        ' Set values in simulate window'
-                        rowMaxCopy.Text = rowValue.Text
-                        calibMaxCopy.Text = calibValue.Text
-                        calibValue.Text = "0000"
+                        ' Set values in simulate window, on its thread, ahead of the stop commands'
+                        Me.BeginInvoke(New MethodInvoker(Sub()
+                                                             rowMaxCopy.Text = rowValue.Text
+                                                             calibMaxCopy.Text = calibValue.Text
+                                                             calibValue.Text = "0000"
+                                                         End Sub))
                     End If
                     timeoutCounter = 0
                     Me.BeginInvoke(CalibStop_Delegate)                 'Next command'
@@ -855,6 +864,10 @@ Public Class frmAB001RPL
                     System.Threading.Thread.Sleep(100)
                     Exit Sub
                 End If
+            ElseIf calibrationState = ABP001RPLCalibrationStates.IDLE Then
+                'The wizard was returned to its start, a new start launches its own worker'
+                timeoutCounter = 0
+                Exit Sub
             End If
         End While
 
@@ -1049,10 +1062,11 @@ Public Class frmAB001RPL
     End Sub
 
     ''' <summary>
-    ''' This runs on the UI thread after any calibration ack timeout, and it does not change
-    ''' calibrationState.
+    ''' This runs on the UI thread after any calibration ack timeout. The worker has ended, so the
+    ''' wizard goes back to IDLE and the next click starts the calibration again.
     ''' </summary>
     Private Sub _CalibKO_PageCommands()
+        calibrationState = ABP001RPLCalibrationStates.IDLE
         btnAB001RPLFirstPage.Enabled = True
         btnSensorCalibrationCommand.Enabled = True
         lblABP001RPProgResult.Visible = True
@@ -1106,8 +1120,8 @@ Public Class frmAB001RPL
         ' Each range is the gap between the row and calib copies at one point. For example,
         ' rowMinCopy 120 and calibMinCopy 100 give 20, and rowMaxCopy 900 and calibMaxCopy 1000
         ' give 100, shown as "tra 20 e 100 LUX.". The smaller value is always put first. CInt
-        ' needs digits, and the copy boxes start as "0000" and take only values the worker thread
-        ' copies in.
+        ' needs digits, and the copy boxes start as "0000" and take only the values the worker
+        ' thread posts ahead of these commands.
         Dim minRg As Integer = Math.Abs(CInt(rowMinCopy.Text) - CInt(calibMinCopy.Text))
         Dim maxRg As Integer = Math.Abs(CInt(rowMaxCopy.Text) - CInt(calibMaxCopy.Text))
         If minRg > maxRg Then

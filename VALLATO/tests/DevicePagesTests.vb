@@ -206,8 +206,58 @@ Public Class DevicePagesTests
                 Assert.True(WaitUntil(Function() measures.lblBrightnessRowValueVal.Text = "310" And page.rowValue.Text = "310"))
                 Assert.Equal("600", Eval(Function() measures.lblBrightnessMaxValueVal.Text))
                 Assert.Equal(Eval(Function() main.getLanguageText(981, 255)), Eval(Function() measures.lblAct5StatusVal.Text))
+
+                ' The minimum's ack copies the reading and the value typed into the result boxes, on the window's thread.
+                Dim ui As System.Threading.Thread = Eval(Function() System.Threading.Thread.CurrentThread)
+                Dim offThread As Boolean = False
+                Dim watch As EventHandler = Sub() offThread = offThread Or System.Threading.Thread.CurrentThread IsNot ui
+                Run(Sub()
+                        AddHandler page.calibMinCopy.TextChanged, watch
+                        page.calibValue.Text = "300"
+                    End Sub)
+                Click(page.btnSensorCalibrationCommand)
+                Assert.True(WaitUntil(Function() page.calibMinCopy.Text = "300" And page.rowMinCopy.Text = "310" And page.btnSensorCalibrationCommand.Enabled))
+                Run(Sub() RemoveHandler page.calibMinCopy.TextChanged, watch)
+                Assert.False(offThread, "the calibration thread wrote the page's boxes")
+
                 Click(page.btnAB001RPLFirstPage)
                 Assert.True(WaitUntil(Function() gw.Output.Contains("-> abm|1|780D01D10A434F41")), "the calibration was not stopped")
+            Finally
+                CloseAndDisconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACalibrationTheSensorDoesNotAnswerLeavesNoThreadBehindAndStartsAgain()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim page As VALLATO.frmAB001RPL = main.Ab001rplLoads
+        Using gw As New Gateway()
+            Try
+                ' The catalogue row of the presence sensor, opened without reading a device: nothing answers.
+                ConnectLan()
+                OpenCatalogueRow("0049")
+                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
+                Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
+                Click(page.btnAB001RPLSecondPage)
+                Click(page.btnSensorCalibrationCommand)
+
+                ' Opening the page again returns the wizard to its start; its waiting thread ends, not spins.
+                Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
+                Dim cpu As TimeSpan = Process.GetCurrentProcess().TotalProcessorTime
+                Dim started As Date = Now
+                Assert.True(WaitUntil(Function() page.btnAB001RPLSecondPage.Enabled, 15000))
+                Assert.True((Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < (Now - started).TotalSeconds / 2, "a calibration thread spins")
+                Assert.True(Eval(Function() page.btnAB001RPLSecondPage.Visible And page.btnABP001RPPageExit.Visible), "the loads are not shown again")
+
+                ' After the start's timeout the command starts the calibration again.
+                Click(page.btnAB001RPLSecondPage)
+                Click(page.btnSensorCalibrationCommand)
+                Assert.True(WaitUntil(Function() page.btnSensorCalibrationCommand.Enabled And page.lblABP001RPProgResult.Text = "< PRG TIMEOUT >", 15000))
+                Click(page.btnSensorCalibrationCommand)
+                Assert.False(Eval(Function() page.btnSensorCalibrationCommand.Enabled Or page.lblErrorValue.Visible))
+                Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|780D0101A043535400000049F665") = 3), "the calibration did not start again")
+                Assert.True(WaitUntil(Function() page.btnSensorCalibrationCommand.Enabled, 15000), "the second start did not time out")
             Finally
                 CloseAndDisconnect()
             End Try
