@@ -204,9 +204,9 @@ Public Class frmDALIdimmerConfiguration
 
             configModfyFrame(10) = 0
 
-        ElseIf txtDaliTypeVaL.Text = "DT7 On/Off" And cmbDaliDevParamsPoweOnLevel.SelectedIndex = 2 Then
+        ElseIf txtDaliTypeVaL.Text = "DT4 Dimmer" And cmbDaliDevParamsPoweOnLevel.SelectedIndex = 2 Then
             configModfyFrame(10) = 255
-        ElseIf txtDaliTypeVaL.Text = "DT7 On/Off" And cmbDaliDevParamsPoweOnLevel.SelectedIndex = 1 Then
+        ElseIf txtDaliTypeVaL.Text = "DT4 Dimmer" And cmbDaliDevParamsPoweOnLevel.SelectedIndex = 1 Then
             configModfyFrame(10) = 254
         Else
             ' The power-on items are "Off" followed by levels from levelMinByCurve, so index n > 0
