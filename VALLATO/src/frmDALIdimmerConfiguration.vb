@@ -597,9 +597,9 @@ Public Class frmDALIdimmerConfiguration
             If StructAveMsg.dataBytes(10) < levelMinByCurve Then
                 cmbDaliDevParamsPoweOnLevel.SelectedIndex = 0
             Else
-                ' A DT4 power-on list holds only Off, On and No change, so 254 and 255 map
-                ' straight to indexes 1 and 2.
-                If txtDaliTypeVaL.Text = "DT4 Dimmer" And StructAveMsg.dataBytes(10) = 254 Then 'on
+                ' A DT4 power-on list holds only Off, On and No change, so 255 maps to index 2
+                ' and any other level from the curve minimum up to 254 to On, index 1.
+                If txtDaliTypeVaL.Text = "DT4 Dimmer" And StructAveMsg.dataBytes(10) <> 255 Then 'on
                     cmbDaliDevParamsPoweOnLevel.SelectedIndex = 1
                 ElseIf txtDaliTypeVaL.Text = "DT4 Dimmer" And StructAveMsg.dataBytes(10) = 255 Then
                     cmbDaliDevParamsPoweOnLevel.SelectedIndex = 2
