@@ -246,7 +246,7 @@ Public Class frmDALIscenes
 
             val = Double.Parse(tmpComp(0))
             If tmpComp.Count > 1 Then
-                val += Double.Parse(tmpComp(1) / 100)
+                val += Double.Parse("0." & tmpComp(1), Globalization.CultureInfo.InvariantCulture)
             End If
 
             ' conversione da percentuale [0..100] a [1..254]
@@ -372,7 +372,7 @@ Public Class frmDALIscenes
 
         val = Double.Parse(tmp(0))
         If tmp.Count > 1 Then
-            If tmp(1) <> "" Then val += Double.Parse(tmp(1) / 100)
+            If tmp(1) <> "" Then val += Double.Parse("0." & tmp(1), Globalization.CultureInfo.InvariantCulture)
         End If
         ' A value above 100 unchecks the scene, and chkSceneN_CheckedChanged then sets the box to
         ' 255.

@@ -235,13 +235,22 @@ Public Class DeviceToolsTests
                 Click(scenes.btnReload)
                 Assert.Equal({"4.96", "0", "255"}, Eval(Function() {scenes.txtScene02.Text, scenes.txtScene05.Text, scenes.txtScene03.Text}))
 
-                ' The levels shown are written back as they are by "all scenes".
+                ' The levels shown are written back as they are by "all scenes", and so are
+                ' 10.5 % and 20 % typed as "10.5" and "20.".
+                Run(Sub()
+                        scenes.chkScene10.Checked = True
+                        scenes.txtScene10.Text = "10.5"
+                        scenes.chkScene11.Checked = True
+                        scenes.txtScene11.Text = "20."
+                    End Sub)
                 Post(Sub() scenes.btnUpdate.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled, 30000))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 15: 255")))
                 Assert.Equal(2, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("DALI lamp 1 scene 1: 144")))
+                Assert.Contains("DALI lamp 1 scene 9: 171", gw.Output)
+                Assert.Contains("DALI lamp 1 scene 10: 195", gw.Output)
             Finally
                 CloseLights(lights)
             End Try
