@@ -414,7 +414,7 @@ Public Class frmDALIscenes
 
             val = Double.Parse(tmpComp(0))
             If tmpComp.Count > 1 Then
-                val += Double.Parse(tmpComp(1) / 100)
+                val += Double.Parse("0." & tmpComp(1), Globalization.CultureInfo.InvariantCulture)
             End If
 
             ' conversione da percentuale [0..100] a [1..254]

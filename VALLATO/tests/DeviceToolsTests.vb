@@ -222,6 +222,13 @@ Public Class DeviceToolsTests
                         scenes.chkScene05.Checked = True
                         scenes.txtScene05.Text = "0"
                         scenes.chkEn05.Checked = True
+                        ' Typed with a trailing point and with one decimal: 10 % and 10.5 %.
+                        scenes.chkScene07.Checked = True
+                        scenes.txtScene07.Text = "10."
+                        scenes.chkEn07.Checked = True
+                        scenes.chkScene08.Checked = True
+                        scenes.txtScene08.Text = "10.5"
+                        scenes.chkEn08.Checked = True
                     End Sub)
                 Post(Sub() scenes.btnUpdateSel.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
@@ -229,6 +236,7 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 1: 144")))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 4: 0")))
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 6: 170") And gw.Output.Contains("DALI lamp 1 scene 7: 171")))
                 Assert.DoesNotContain("scene 2:", gw.Output)
 
                 Run(Sub() scenes.txtScene02.Text = "")
