@@ -222,6 +222,13 @@ Public Class DeviceToolsTests
                         scenes.chkScene05.Checked = True
                         scenes.txtScene05.Text = "0"
                         scenes.chkEn05.Checked = True
+                        ' Typed with a trailing point and with one decimal: 10 % and 10.5 %.
+                        scenes.chkScene07.Checked = True
+                        scenes.txtScene07.Text = "10."
+                        scenes.chkEn07.Checked = True
+                        scenes.chkScene08.Checked = True
+                        scenes.txtScene08.Text = "10.5"
+                        scenes.chkEn08.Checked = True
                     End Sub)
                 Post(Sub() scenes.btnUpdateSel.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
@@ -229,19 +236,29 @@ Public Class DeviceToolsTests
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 1: 144")))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 4: 0")))
+                Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 6: 170") And gw.Output.Contains("DALI lamp 1 scene 7: 171")))
                 Assert.DoesNotContain("scene 2:", gw.Output)
 
                 Run(Sub() scenes.txtScene02.Text = "")
                 Click(scenes.btnReload)
                 Assert.Equal({"4.96", "0", "255"}, Eval(Function() {scenes.txtScene02.Text, scenes.txtScene05.Text, scenes.txtScene03.Text}))
 
-                ' The levels shown are written back as they are by "all scenes".
+                ' The levels shown are written back as they are by "all scenes", and so are
+                ' 10.5 % and 20 % typed as "10.5" and "20.".
+                Run(Sub()
+                        scenes.chkScene10.Checked = True
+                        scenes.txtScene10.Text = "10.5"
+                        scenes.chkScene11.Checked = True
+                        scenes.txtScene11.Text = "20."
+                    End Sub)
                 Post(Sub() scenes.btnUpdate.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
                 Run(Sub() scenes.btnSingleAdd.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.btnUpdate.Enabled, 30000))
                 Assert.True(WaitUntil(Function() gw.Output.Contains("DALI lamp 1 scene 15: 255")))
                 Assert.Equal(2, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("DALI lamp 1 scene 1: 144")))
+                Assert.Contains("DALI lamp 1 scene 9: 171", gw.Output)
+                Assert.Contains("DALI lamp 1 scene 10: 195", gw.Output)
             Finally
                 CloseLights(lights)
             End Try
