@@ -1897,9 +1897,11 @@ Public Class frmFwUpgrade
                     Do
 
                         ' Set by a code 5 partition reply. The handler shows the device-side error
-                        ' and waits for the user's OK.
+                        ' and waits for the user's OK, then the transfer ends.
                         If fwUpgradeAbortRequestFromMicro = True Then
                             timeOutExitRequestHandle()
+                            bFwUpgradeRunning = False            'MR41R0
+                            Exit Sub
                         End If
 
                         System.Threading.Thread.Sleep(100)

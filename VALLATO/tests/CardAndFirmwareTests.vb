@@ -356,6 +356,29 @@ Public Class CardAndFirmwareTests
         End Using
     End Sub
 
+    ''' <summary>A transfer the device aborts ends at the user's OK: no more chunks go out.</summary>
+    <Fact>
+    Public Sub ATransferTheDeviceAbortsEndsAtTheUsersOk()
+        TheProgram.Main()
+        Dim devices As String = Path.Combine(TestFiles, "upgrade-devices-abort.txt")
+        File.WriteAllText(devices, UpgradeDevices.Replace("prog=1", "prog=1 fwabort=5"))
+        Using gw As New Gateway("--devices """ & devices & """")
+            Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
+            Try
+                Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
+                AnswerFileDialog(FirmwareFile("002A", 1, 2000))
+                Assert.True(WaitUntil(Function() page.btnFwUpgrade.Visible))
+                Click(page.btnFwUpgrade)
+                Assert.True(WaitUntil(Function() page.lblFwUpgradeStatus.Text = "ERROR FROM MICROCONTROLLER" And page.btnFwUploadUpgradeAbort.Text = "OK", 20000))
+                Click(page.btnFwUploadUpgradeAbort)
+                Assert.True(WaitUntil(Function() Not page.bFwUpgradeRunning))
+                Assert.Equal(5, Text.RegularExpressions.Regex.Matches(gw.Output, "<- ABM\|78\w{8}46434B").Count)
+            Finally
+                CloseUpgradePage(page)
+            End Try
+        End Using
+    End Sub
+
 #End Region
 
 End Class

@@ -578,7 +578,8 @@ Public Class Bus
     ''' revision: the devices speak protocol 3, one answer for one device), FST start (FSO), FCK
     ''' chunk (FCO, or FCW without a start), FNA chunk counter (FNR), FOP stop (FOO with the CRC-32
     ''' of the image received), FCP change partition (FPR with result 0, or 6 when the partition
-    ''' does not hold that CRC), FKO abort. UABC in 8-9, UID in 10-11 in the longer forms.
+    ''' does not hold that CRC), FKO abort. UABC in 8-9, UID in 10-11 in the longer forms. A device
+    ''' may abort at a chunk (FPR with result 5): key fwabort.
     ''' </summary>
     Private Sub Firmware(ByVal frame As Byte(), ByVal answers As List(Of Byte()))
         Dim kind As String = ChrW(frame(6)) & ChrW(frame(7))
@@ -603,6 +604,11 @@ Public Class Bus
             Case "CK"
                 If Not dev.upgradeRunning Then
                     answers.Add(Reply(dev, frame, &H78, New Byte() {&H46, &H43, &H57}.Concat(ids)))
+                    Return
+                End If
+                If dev.upgradeChunks + 1 = dev.abortAtChunk Then
+                    dev.upgradeRunning = False
+                    answers.Add(PartitionAnswer(dev, frame, 5))
                     Return
                 End If
                 Dim chunk As Byte() = Part(frame, 8, 2)
