@@ -1812,8 +1812,10 @@ Public Class frmFwUpgrade
 
                         If firmwareUpgradeStepVerNumber = 0 Then
                             FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V0())
-                        Else
+                        ElseIf firmwareUpgradeStepVerNumber = 2 Then
                             FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V2())
+                        Else
+                            FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V3())
                         End If
 
                         timeElapsedInSecond = DateDiff(DateInterval.Second, initialTime, Now())

@@ -356,6 +356,28 @@ Public Class CardAndFirmwareTests
         End Using
     End Sub
 
+    ''' <summary>A device that refuses the first start of a transfer gets it again in the same layout.</summary>
+    <Fact>
+    Public Sub AStartTheDeviceRefusesIsResentInItsProtocol()
+        TheProgram.Main()
+        Dim devices As String = Path.Combine(TestFiles, "upgrade-devices-fcw.txt")
+        File.WriteAllText(devices, UpgradeDevices.Replace("prog=1", "prog=1 fcw=1"))
+        Using gw As New Gateway("--devices """ & devices & """")
+            Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
+            Try
+                Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
+                AnswerFileDialog(FirmwareFile("002A", 1, 50))
+                Assert.True(WaitUntil(Function() page.btnFwUpgrade.Visible))
+                Click(page.btnFwUpgrade)
+                Assert.True(WaitUntil(Function() Text.RegularExpressions.Regex.Matches(gw.Output, "<- ABM\|78\w{8}465354").Count >= 2, 20000))
+                ' Both starts in the layout of protocol 3 (17 bytes: length byte 10).
+                Assert.Equal(2, Text.RegularExpressions.Regex.Matches(gw.Output, "<- ABM\|7810\w{6}465354").Count)
+            Finally
+                CloseUpgradePage(page)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>A transfer the device aborts ends at the user's OK: no more chunks go out.</summary>
     <Fact>
     Public Sub ATransferTheDeviceAbortsEndsAtTheUsersOk()

@@ -579,7 +579,7 @@ Public Class Bus
     ''' chunk (FCO, or FCW without a start), FNA chunk counter (FNR), FOP stop (FOO with the CRC-32
     ''' of the image received), FCP change partition (FPR with result 0, or 6 when the partition
     ''' does not hold that CRC), FKO abort. UABC in 8-9, UID in 10-11 in the longer forms. A device
-    ''' may abort at a chunk (FPR with result 5): key fwabort.
+    ''' may refuse its first starts (FCW) or abort at a chunk (FPR with result 5): keys fcw, fwabort.
     ''' </summary>
     Private Sub Firmware(ByVal frame As Byte(), ByVal answers As List(Of Byte()))
         Dim kind As String = ChrW(frame(6)) & ChrW(frame(7))
@@ -593,6 +593,11 @@ Public Class Bus
             Case "PA"
                 If withUid Then answers.Add(PartitionAnswer(dev, frame, 4))
             Case "ST"
+                If dev.startsRefused > 0 Then
+                    dev.startsRefused -= 1
+                    answers.Add(Reply(dev, frame, &H78, New Byte() {&H46, &H43, &H57}.Concat(ids)))
+                    Return
+                End If
                 dev.upgradeRunning = True
                 dev.upgradeCrc = &HFFFFFFFFUI
                 dev.upgradeImage.Clear()

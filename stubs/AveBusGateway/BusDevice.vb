@@ -9,6 +9,7 @@
 '   uid=HHHH      UID (a device without one takes no part in the UID operations)
 '   sub=H sub-index; fw=HH firmware version; hw=H hardware revision
 '   prog=1        the device is in programming mode
+'   fcw=N         it answers its first N firmware upgrade starts with a wrong frame (FCW)
 '   fwabort=N     it aborts a firmware upgrade at its Nth chunk: a partition answer with result 5
 '   body=HEX      what follows the UABC in its parameter frame 0x91: NrChan NrFunct NrParamBytes,
 '                 one address and one function per channel, then the parameter bytes
@@ -61,6 +62,7 @@ Public Class BusDevice
     Public upgradeChunks As Integer
     Public partitionFw As Integer() = {0, 0}
     Public upgradeVersion As Integer
+    Public startsRefused As Integer
     Public abortAtChunk As Integer
     Public image As Byte() = New Byte() {}
 
@@ -98,6 +100,7 @@ Public Class BusDevice
                 Case "fw" : fw = ParseHex(value)
                 Case "hw" : hwRev = ParseHex(value)
                 Case "prog" : inProgMode = (value = "1")
+                Case "fcw" : startsRefused = ParseHex(value)
                 Case "fwabort" : abortAtChunk = ParseHex(value)
                 Case "body" : body = Bytes(value)
                 Case "d18" : probeAnswers(&H18) = Bytes(value)
