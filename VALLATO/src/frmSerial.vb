@@ -898,7 +898,8 @@ Public Class frmSerial
     End Sub
 
     Private Sub chkSerialeALB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSerialeALB.CheckedChanged
-        Dim comName As String = Microsoft.VisualBasic.Left(cmbPort.Items(cmbPortALB.SelectedIndex).ToString, 4)
+        ' Left(text, Len - 6) strips the " (USB)" suffix, so "COM12 (USB)" becomes "COM12".
+        Dim comName As String = Microsoft.VisualBasic.Left(cmbPortALB.Items(cmbPortALB.SelectedIndex).ToString, Len(cmbPortALB.Items(cmbPortALB.SelectedIndex).ToString) - 6)
         If cmbPortALB.SelectedIndex = 0 Then chkSerialeALB.Checked = False
 
         If cmbPortALB.SelectedIndex = 0 Then

@@ -131,6 +131,28 @@ Public Class ConnectionTests
             End Sub)
     End Sub
 
+    ''' <summary>The card reader on a USB port numbered from 10 up opens on that port.</summary>
+    <Fact>
+    Public Sub TheCardReaderOnAPortFromTenUpOpensOnThatPort()
+        Dim serial As VALLATO.frmSerial = main.serial
+        Environment.SetEnvironmentVariable("LIBSCRALB_PORT", "COM12")
+        Try
+            Run(Sub() serial.tbCommunication.SelectedTab = serial.tbpALB)
+            Click(serial.btnSearchALB)
+            Assert.Equal("COM12 (USB)", Eval(Function() serial.cmbPortALB.Items(1).ToString()))
+            Run(Sub()
+                    serial.cmbPortALB.SelectedIndex = 1
+                    serial.chkSerialeALB.Checked = True
+                End Sub)
+            Assert.True(WaitUntil(Function() Not serial.cmbPortALB.Enabled), "the card reader's port did not open")
+        Finally
+            DisconnectCardReader()
+            Environment.SetEnvironmentVariable("LIBSCRALB_PORT", Nothing)
+            Click(serial.btnSearchALB)
+            Run(Sub() serial.tbCommunication.SelectedTab = serial.tbpLAN)
+        End Try
+    End Sub
+
     ''' <summary>The IoT tab links over WebSocket; an address out of range is refused as on the LAN tab.</summary>
     <Fact>
     Public Sub ConnectsOverWebSocketFromTheIotTabAfterTheServiceLogin()
