@@ -816,6 +816,7 @@ Public Class frmSerial
             chkSeriale.Enabled = True
             chkRete.Enabled = True
             frmMainMDI.connectType = 0
+            If Not globalForm.progGuidata Is Nothing Then globalForm.progGuidata.btnLoadFromSupervisor.Visible = False
         End If
     End Sub
 
