@@ -1812,8 +1812,10 @@ Public Class frmFwUpgrade
 
                         If firmwareUpgradeStepVerNumber = 0 Then
                             FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V0())
-                        Else
+                        ElseIf firmwareUpgradeStepVerNumber = 2 Then
                             FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V2())
+                        Else
+                            FWUPGRADE_sendFrame(createFwUpgradeFrame_START_V3())
                         End If
 
                         timeElapsedInSecond = DateDiff(DateInterval.Second, initialTime, Now())
@@ -1897,9 +1899,11 @@ Public Class frmFwUpgrade
                     Do
 
                         ' Set by a code 5 partition reply. The handler shows the device-side error
-                        ' and waits for the user's OK.
+                        ' and waits for the user's OK, then the transfer ends.
                         If fwUpgradeAbortRequestFromMicro = True Then
                             timeOutExitRequestHandle()
+                            bFwUpgradeRunning = False            'MR41R0
+                            Exit Sub
                         End If
 
                         System.Threading.Thread.Sleep(100)
