@@ -1081,7 +1081,7 @@ Partial Public Class frmMainMDI
                 allParam = allParam & Microsoft.VisualBasic.Right("00" & Hex(details.tbIotEcoSelfConsumption.Value), 2)
                 allParam = allParam & Microsoft.VisualBasic.Right("00" & Hex(details.tbIotEcoBoilerTempSetPoint.Value), 2)
                 ' The cmbIotEcoTAPosition index is placed in bit 7 of this byte.
-                paramValue = CLng(Hex(modules.cmbParam6Ch1.SelectedValue)) Or (details.cmbIotEcoTAPosition.SelectedIndex << 7)
+                paramValue = CLng(modules.cmbParam6Ch1.SelectedValue) Or (details.cmbIotEcoTAPosition.SelectedIndex << 7)
                 allParam = allParam & Microsoft.VisualBasic.Right("00" & Hex(paramValue), 2)
 
             ' Every field guarded by bChk is written as 0 when its check is cleared, but it still

@@ -38,6 +38,27 @@ Public Class ProgrammingTests
         End Using
     End Sub
 
+    ' The 53ECO11W's sixth parameter byte: the value of its combo, with the TA position in bit 7
+    ' (12 and the second position: 8C).
+    <Fact>
+    Public Sub TheLoadManagersSixthParameterIsSentAsItsValue()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        OpenCatalogueRow("0033")
+        Try
+            Assert.EndsWith("8C", Eval(Function()
+                                           For Each combo As ListControl In {m.cmbParam1Ch1, m.cmbParam2Ch1, m.cmbParam3Ch1, m.cmbParam4Ch1, m.cmbParam5Ch1, m.cmbParam6Ch1}
+                                               combo.DataSource = New Integer() {If(combo Is m.cmbParam6Ch1, 12, 0)}
+                                               combo.ValueMember = ""
+                                           Next
+                                           main.details.cmbIotEcoTAPosition.SelectedIndex = 1
+                                           Return main.programChParams(&H33, 1, 6)
+                                       End Function))
+        Finally
+            CloseProgrammingPanel()
+        End Try
+    End Sub
+
     Private Shared Function Channels(ByVal m As VALLATO.frmModules) As String
         Return String.Format("{0:X}{1:X} {2} {3} {4} | {5:X}{6:X} {7} {8} {9}", CInt(m.AddHCh1.Value), CInt(m.AddLCh1.Value), m.cmbFunzioneCh1.SelectedValue, m.cmbParam1Ch1.SelectedValue, m.cmbParam2Ch1.SelectedValue,
                              CInt(m.AddHCh2.Value), CInt(m.AddLCh2.Value), m.cmbFunzioneCh2.SelectedValue, m.cmbParam1Ch2.SelectedValue, m.cmbParam2Ch2.SelectedValue)
