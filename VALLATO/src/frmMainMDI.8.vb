@@ -285,7 +285,7 @@ Partial Public Class frmMainMDI
             combo.SelectedIndex = 0
             combo.Enabled = True
             check2.Checked = False
-        ElseIf modules.cmbFunzioneCh1.Items.Count = 1 Then
+        ElseIf combo.Items.Count = 1 Then
             combo.SelectedIndex = 0
             combo.Enabled = True
             check2.Checked = True

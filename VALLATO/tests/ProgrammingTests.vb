@@ -38,6 +38,24 @@ Public Class ProgrammingTests
         End Using
     End Sub
 
+    ' A 53ABM3S MONO (0042) whose catalogue lists one function: channel 1 takes its functions from
+    ' another list (none here), channels 2 and 3 have that one function, selected, and "no function" ticked.
+    <Fact>
+    Public Sub AChannelOfOneFunctionHasItSelectedWhateverChannel1Lists()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        Dim functions As DataTable = Eval(Function() main.AveBusDataSet.Tables("FunzPannelli"))
+        Dim one As DataRow = Eval(Function() functions.Rows.Add(Nothing, 31, "1", "Funzione 1", "Function 1", "Function 1", False, True, "Function 1", "Function 1"))
+        Try
+            OpenCatalogueRow("0042")
+            Assert.Equal("0 0 True True | 0 True True", Eval(Function() m.cmbFunzioneCh1.Items.Count & " " & m.cmbFunzioneCh2.SelectedIndex & " " & m.cmbFunzioneCh2.Enabled & " " & m.chkNoFunzioni2.Checked &
+                                                              " | " & m.cmbFunzioneCh3.SelectedIndex & " " & m.cmbFunzioneCh3.Enabled & " " & m.chkNoFunzioni3.Checked))
+        Finally
+            CloseProgrammingPanel()
+            Run(Sub() functions.Rows.Remove(one))
+        End Try
+    End Sub
+
     ' The 53ECO11W's sixth parameter byte: the value of its combo, with the TA position in bit 7
     ' (12 and the second position: 8C).
     <Fact>
