@@ -56,6 +56,24 @@ Public Class ProgrammingTests
         End Try
     End Sub
 
+    ' An 8015 whose first function (above 10) pairs channel 2 with channel 1: channel 2 keeps channel 1's
+    ' address and its address can't be edited.
+    <Fact>
+    Public Sub APairedChannelsAddressStaysLocked()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        Dim functions As DataTable = Eval(Function() main.AveBusDataSet.Tables("FunzPannelli"))
+        Dim paired As DataRow() = Eval(Function() {functions.Rows.Add(Nothing, 51, "11", "Funzione 11", "Function 11", "Function 11", False, True, "Function 11", "Function 11"),
+                                                    functions.Rows.Add(Nothing, 81001, "11", "Funzione 11", "Function 11", "Function 11", False, True, "Function 11", "Function 11")})
+        Try
+            OpenCatalogueRow("8015")
+            Assert.Equal("11 True False", Eval(Function() m.cmbFunzioneCh1.SelectedValue & " " & m.AddHCh1.Enabled & " " & (m.AddHCh2.Enabled Or m.AddLCh2.Enabled)))
+        Finally
+            CloseProgrammingPanel()
+            Run(Sub() Array.ForEach(paired, Sub(row) functions.Rows.Remove(row)))
+        End Try
+    End Sub
+
     ' The 53ECO11W's sixth parameter byte: the value of its combo, with the TA position in bit 7
     ' (12 and the second position: 8C).
     <Fact>
