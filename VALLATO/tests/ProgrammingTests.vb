@@ -38,6 +38,63 @@ Public Class ProgrammingTests
         End Using
     End Sub
 
+    ' A 53ABM3S MONO (0042) whose catalogue lists one function: channel 1 takes its functions from
+    ' another list (none here), channels 2 and 3 have that one function, selected, and "no function" ticked.
+    <Fact>
+    Public Sub AChannelOfOneFunctionHasItSelectedWhateverChannel1Lists()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        Dim functions As DataTable = Eval(Function() main.AveBusDataSet.Tables("FunzPannelli"))
+        Dim one As DataRow = Eval(Function() functions.Rows.Add(Nothing, 31, "1", "Funzione 1", "Function 1", "Function 1", False, True, "Function 1", "Function 1"))
+        Try
+            OpenCatalogueRow("0042")
+            Assert.Equal("0 0 True True | 0 True True", Eval(Function() m.cmbFunzioneCh1.Items.Count & " " & m.cmbFunzioneCh2.SelectedIndex & " " & m.cmbFunzioneCh2.Enabled & " " & m.chkNoFunzioni2.Checked &
+                                                              " | " & m.cmbFunzioneCh3.SelectedIndex & " " & m.cmbFunzioneCh3.Enabled & " " & m.chkNoFunzioni3.Checked))
+        Finally
+            CloseProgrammingPanel()
+            Run(Sub() functions.Rows.Remove(one))
+        End Try
+    End Sub
+
+    ' An 8015 whose first function (above 10) pairs channel 2 with channel 1: channel 2 keeps channel 1's
+    ' address and its address can't be edited.
+    <Fact>
+    Public Sub APairedChannelsAddressStaysLocked()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        Dim functions As DataTable = Eval(Function() main.AveBusDataSet.Tables("FunzPannelli"))
+        Dim paired As DataRow() = Eval(Function() {functions.Rows.Add(Nothing, 51, "11", "Funzione 11", "Function 11", "Function 11", False, True, "Function 11", "Function 11"),
+                                                    functions.Rows.Add(Nothing, 81001, "11", "Funzione 11", "Function 11", "Function 11", False, True, "Function 11", "Function 11")})
+        Try
+            OpenCatalogueRow("8015")
+            Assert.Equal("11 True False", Eval(Function() m.cmbFunzioneCh1.SelectedValue & " " & m.AddHCh1.Enabled & " " & (m.AddHCh2.Enabled Or m.AddLCh2.Enabled)))
+        Finally
+            CloseProgrammingPanel()
+            Run(Sub() Array.ForEach(paired, Sub(row) functions.Rows.Remove(row)))
+        End Try
+    End Sub
+
+    ' The 53ECO11W's sixth parameter byte: the value of its combo, with the TA position in bit 7
+    ' (12 and the second position: 8C).
+    <Fact>
+    Public Sub TheLoadManagersSixthParameterIsSentAsItsValue()
+        Dim main As VALLATO.frmMainMDI = TheProgram.Main()
+        Dim m As VALLATO.frmModules = main.modules
+        OpenCatalogueRow("0033")
+        Try
+            Assert.EndsWith("8C", Eval(Function()
+                                           For Each combo As ListControl In {m.cmbParam1Ch1, m.cmbParam2Ch1, m.cmbParam3Ch1, m.cmbParam4Ch1, m.cmbParam5Ch1, m.cmbParam6Ch1}
+                                               combo.DataSource = New Integer() {If(combo Is m.cmbParam6Ch1, 12, 0)}
+                                               combo.ValueMember = ""
+                                           Next
+                                           main.details.cmbIotEcoTAPosition.SelectedIndex = 1
+                                           Return main.programChParams(&H33, 1, 6)
+                                       End Function))
+        Finally
+            CloseProgrammingPanel()
+        End Try
+    End Sub
+
     Private Shared Function Channels(ByVal m As VALLATO.frmModules) As String
         Return String.Format("{0:X}{1:X} {2} {3} {4} | {5:X}{6:X} {7} {8} {9}", CInt(m.AddHCh1.Value), CInt(m.AddLCh1.Value), m.cmbFunzioneCh1.SelectedValue, m.cmbParam1Ch1.SelectedValue, m.cmbParam2Ch1.SelectedValue,
                              CInt(m.AddHCh2.Value), CInt(m.AddLCh2.Value), m.cmbFunzioneCh2.SelectedValue, m.cmbParam1Ch2.SelectedValue, m.cmbParam2Ch2.SelectedValue)
