@@ -174,11 +174,11 @@ Partial Public Class frm53ECO11W
 
 
     ''' <summary>
-    ''' This handler is also wired to the radio buttons, so switching mode rereads the device when
-    ''' frmMainMDI.modules.loadMode is 1. It is also wired to btn53ECO11WInfoDataReq.Click, which
-    ''' btn53ECO11WInfoDataReq_Click handles as well.
+    ''' This handler is wired to the radio buttons, so switching mode rereads the device when
+    ''' frmMainMDI.modules.loadMode is 1. The request button is handled by btn53ECO11WInfoDataReq_Click
+    ''' alone, so one click sends one request.
     ''' </summary>
-    Private Sub cmb53ECO11WInfoDataReq_Click(sender As Object, e As EventArgs) Handles btn53ECO11WInfoDataReq.Click, rdbAutoconsumo.Click, rdbCarichiControllati.Click
+    Private Sub cmb53ECO11WInfoDataReq_Click(sender As Object, e As EventArgs) Handles rdbAutoconsumo.Click, rdbCarichiControllati.Click
         If (rdbCarichiControllati.Checked = True) Then
             If (frmMainMDI.modules.loadMode = 1) Then
                 iotEconomizerCommandInfoDataReq()

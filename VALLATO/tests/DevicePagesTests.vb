@@ -173,6 +173,15 @@ Public Class DevicePagesTests
 
                 Click(main.modules.btn53Eco11WLoadSettingsPageEntry)
                 Assert.True(WaitUntil(Function() page.cmb53ECO11WAdr1.Text = "21" And page.cmb53ECO11WAdr2.Text = "22"))
+
+                ' The read button asks the device once.
+                Assert.True(WaitUntil(Function() page.btn53ECO11WInfoDataReq.Enabled), "the loads were not read again")
+                Dim asked As Integer = TimesTaken(gw, "ABM|780CB101804C5200000033F791")
+                Dim askedPower As Integer = TimesTaken(gw, "ABM|780CB10180505200000033F795")
+                Click(page.btn53ECO11WInfoDataReq)
+                CheckLink(gw)
+                Assert.Equal(asked + 1, TimesTaken(gw, "ABM|780CB101804C5200000033F791"))
+                Assert.True(WaitUntil(Function() TimesTaken(gw, "ABM|780CB10180505200000033F795") > askedPower And page.btn53ECO11WInfoDataReq.Enabled), "the loads were not read by the button")
             Finally
                 CloseAndDisconnect()
             End Try
