@@ -401,7 +401,7 @@ Partial Public Class frmDiscover
                     Return
                 End If
                 Me.Text = hdr & " " & frmMainMDI.getLanguageText(418, 255) & " " & UCase(frmMainMDI.getLanguageText(367, 255)) & " - " & frmMainMDI.getLanguageText(419, 255) & ": F" & Hex(FM_DEV)
-                msgData = "1807F" & Hex(FM_DEV) & "01600F"
+                msgData = "1806F" & Hex(FM_DEV) & "0160"
                 xc = 0
                 For i = 1 To Len(msgData) Step 2
                     b1 = Asc(Mid(msgData, i, 1)) - Asc("0")

@@ -61,6 +61,26 @@ Public Class DiscoveryTests
     End Sub
 
     <Fact>
+    Public Sub AScanOfFamily6SendsBothProbeForms()
+        TheProgram.Main()
+        Using gw As New Gateway()
+            ConnectLan()
+            Try
+                Dim discover As VALLATO.frmDiscover = OpenDiscovery(False, "6")
+                Post(Sub() discover.tsmStartSearch.PerformClick())
+                Assert.True(WaitUntil(Function() Not discover.tsmStartSearch.Enabled))
+                Assert.True(WaitUntil(Function() discover.tsmStartSearch.Enabled, 120000))
+                CheckLink(gw)
+                ' Each of the 15 groups is probed once with the short frame and once with the long one.
+                Assert.Equal(15, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.Contains("<- ABM|1806F")))
+                Assert.Equal(15, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.Contains("<- ABM|1807F")))
+            Finally
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StopEndsAScanWithinTheFamilyBeingScanned()
         TheProgram.Main()
         Using gw As New Gateway()
