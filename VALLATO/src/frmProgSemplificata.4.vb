@@ -765,7 +765,7 @@ Partial Public Class frmProgSemplificata
                 End If
             Else
 
-                If jumpFrameFromPhase1_4 = False And jumpFrameFromPhase3 = False And jumpFrameFromPhase2_5 = True Then
+                If jumpFrameFromPhase1_4 = False And jumpFrameFromPhase3 = False And jumpFrameFromPhase2_5 = False Then
 
                     ' The error text is shown, and an entry with the running error number and
                     ' device data is added to errorList for the report. The thread then waits for
