@@ -579,8 +579,8 @@ Public Class frmFwUpgrade
                 receivedCRC32 = StructAveMsg.dataBytes(12)
                 ' V3 STOP OK has its CRC at bytes 12..15, big-endian: 12 34 56 78 gives
                 ' &H12345678. This branch is tested before the V0/V2 one, which matches the same
-                ' FOO code, so the protocol step alone picks the layout. With step -1 neither
-                ' branch accepts a STOP OK.
+                ' FOO code, so the protocol step alone picks the layout, as it picks the STOP
+                ' form: any step but 3 (-1 included) gets the old layout below.
                 receivedCRC32 = receivedCRC32 << 8
                 receivedCRC32 = receivedCRC32 + StructAveMsg.dataBytes(13)
                 receivedCRC32 = receivedCRC32 << 8
@@ -596,8 +596,8 @@ Public Class frmFwUpgrade
                 End If
                 waitingFwStopOkFlag = False
 
-                'FwUpgradeBufferReceivedCheckAndParse For Old Protocol V0 or V2
-            ElseIf (((firmwareUpgradeStepVerNumber = 0) Or (firmwareUpgradeStepVerNumber = 2)) And (StructAveMsg.dataBytes(5) = Asc("F") And StructAveMsg.dataBytes(6) = Asc("O") And StructAveMsg.dataBytes(7) = Asc("O") And StructAveMsg.dataBytes(12) = Int(uabcFromPageAsHexNumber / 256)) And (StructAveMsg.dataBytes(13) = Int(uabcFromPageAsHexNumber Mod 256))) Then
+                'FwUpgradeBufferReceivedCheckAndParse For Old Protocol V0 or V2 (and step -1, which sends the old STOP)
+            ElseIf ((firmwareUpgradeStepVerNumber <> 3) And (StructAveMsg.dataBytes(5) = Asc("F") And StructAveMsg.dataBytes(6) = Asc("O") And StructAveMsg.dataBytes(7) = Asc("O") And StructAveMsg.dataBytes(12) = Int(uabcFromPageAsHexNumber / 256)) And (StructAveMsg.dataBytes(13) = Int(uabcFromPageAsHexNumber Mod 256))) Then
                 ' The check on dataBytes(10) = 4 has been removed from FW level 2.2
                 '    'FW last level 0207 added 2 bytes. CHeck only first 2 bytes  PDG 06/10/2013
                 '    '

@@ -244,13 +244,13 @@ Public Class CardAndFirmwareTests
         "name=53AB-LIGHT2 addr=C1 family=3 uabc=0044 uid=1A09 fw=02 body=010102C1011003" & vbLf
 
     ''' <summary>An AVEFW file as the firmware container makes it.</summary>
-    Private Function FirmwareFile(ByVal uabc As String, ByVal hardwareRevision As Integer, ByVal partitionLength As Integer) As String
+    Private Function FirmwareFile(ByVal uabc As String, ByVal hardwareRevision As Integer, ByVal partitionLength As Integer, Optional ByVal fwType As Integer = 2) As String
         Dim folder As String = Directory.CreateDirectory(Path.Combine(TestFiles, "VALLATO.Tests.avefw")).FullName
         Dim part1 As String = Path.Combine(folder, "p1.bin"), part2 As String = Path.Combine(folder, "p2.bin")
-        Dim name As String = Path.Combine(folder, uabc & "-" & hardwareRevision & "-" & partitionLength & ".avefw")
+        Dim name As String = Path.Combine(folder, uabc & "-" & hardwareRevision & "-" & partitionLength & "-" & fwType & ".avefw")
         File.WriteAllBytes(part1, Enumerable.Range(0, partitionLength).Select(Function(i) CByte(i * 7 And 255)).ToArray())
         File.WriteAllBytes(part2, Enumerable.Range(0, partitionLength + 9).Select(Function(i) CByte(i * 13 And 255)).ToArray())
-        Assert.Equal(0, LibFileFirmwareMerge.AVEFirmwareCreator.mergeFiles(uabc, "01", "13", 2, part1, part2, name, hardwareRevision))
+        Assert.Equal(0, LibFileFirmwareMerge.AVEFirmwareCreator.mergeFiles(uabc, "01", "13", fwType, part1, part2, name, hardwareRevision))
         Return name
     End Function
 
@@ -307,6 +307,32 @@ Public Class CardAndFirmwareTests
                 Click(page.btnChangePartion)
                 Assert.True(WaitUntil(Function() page.lblFwUpgradeStatus.Text = "New Partition active: 1", 20000))
                 Assert.Contains("runs partition 1, firmware 12", gw.Output)
+            Finally
+                CloseUpgradePage(page)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A file of one image (type 1) is sent without a partition query: the device's stop answer ends
+    ''' the transfer and the device runs the image.
+    ''' </summary>
+    <Fact>
+    Public Sub AOneImageFileIsUpgradedWithoutAPartitionQuery()
+        TheProgram.Main()
+        Dim devices As String = Path.Combine(TestFiles, "upgrade-devices.txt")
+        File.WriteAllText(devices, UpgradeDevices)
+        Using gw As New Gateway("--devices """ & devices & """")
+            Dim page As VALLATO.frmFwUpgrade = OpenUpgradePage()
+            Try
+                Post(Sub() page.btnIChooseFwUpgradeFile.PerformClick())
+                AnswerFileDialog(FirmwareFile("002A", 1, 50, 1))
+                Assert.True(WaitUntil(Function() page.btnFwUpgrade.Visible))
+                Click(page.btnFwUpgrade)
+                Assert.True(WaitUntil(Function() page.btnFwUploadUpgradeAbort.Text = "Close", 40000))
+                Assert.Equal("Change partition OK (Step3). Rebooting on P2", Eval(Function() page.lblFwUpgradeStatus.Text))
+                Assert.Contains("image of 50 bytes in partition 2", gw.Output)
+                Assert.Contains("runs partition 2, firmware 13", gw.Output)
             Finally
                 CloseUpgradePage(page)
             End Try
