@@ -226,9 +226,9 @@ Public Class frmIotDevManager
     End Sub
 
     ''' <summary>
-    ''' Reads characters up to index 6, so a buffer shorter than 7 characters throws. Characters 1
-    ''' to 3 select the handler: "iot" frames go to dominaPlus, whose events are handled below, and
-    ''' "ota" frames are parsed here.
+    ''' Reads characters up to index 4, or up to index 6 when index 4 is not the separator, so a
+    ''' shorter buffer throws. Characters 1 to 3 select the handler: "iot" frames go to dominaPlus,
+    ''' whose events are handled below, and "ota" frames are parsed here.
     ''' </summary>
     Public Sub AVEbusParseDplusCommand(buffer As String)
         Dim str() As Char = buffer.ToCharArray
@@ -237,13 +237,13 @@ Public Class frmIotDevManager
         comparestr(0) = str(1)
         comparestr(1) = str(2)
         comparestr(2) = str(3)
-        If Val(str(4)) = 29 Then
+        If Asc(str(4)) = 29 Then
             comparestr(3) = str(4)
             comparestr(4) = 0
             offset = 5
         Else
             comparestr(3) = 0
-            If Val(str(6)) = 29 Then
+            If Asc(str(6)) = 29 Then
                 offset = 7
             Else
                 offset = 5
@@ -442,7 +442,6 @@ Public Class frmIotDevManager
                     ElseIf devFw = "DEMO.bin" Then
                         lblFwInfo.Visible = True
                         lblFwInfo.Text = "Attention FW for demo board!!"
-                        Return True
                     End If
                 Case "0030" 'tap
 
@@ -454,29 +453,29 @@ Public Class frmIotDevManager
                     End If
                 Case "0033" 'eco1
                     ' ECO and MLT types also need the piece before the suffix. For example,
-                    ' "FW_ECO_1.bin" rebuilds as "ECO_1.bin".
-                    mergName = newName(newName.Length - 2) & "_" & devFw
+                    ' "FW_ECO_1.bin" rebuilds as "ECO_1.bin". A name without "_" has no such piece.
+                    mergName = If(newName.Length > 1, newName(newName.Length - 2) & "_", "") & devFw
                     If mergName <> "ECO_1.bin" Then
                         lblFwInfo.Visible = True
                         lblFwInfo.Text = "FW not compatible with some devices selected"
                         Return False
                     End If
                 Case "0034" 'eco3
-                    mergName = newName(newName.Length - 2) & "_" & devFw
+                    mergName = If(newName.Length > 1, newName(newName.Length - 2) & "_", "") & devFw
                     If mergName <> "ECO_3.bin" Then
                         lblFwInfo.Visible = True
                         lblFwInfo.Text = "FW not compatible with some devices selected"
                         Return False
                     End If
                 Case "0035" 'multi3
-                    mergName = newName(newName.Length - 2) & "_" & devFw
+                    mergName = If(newName.Length > 1, newName(newName.Length - 2) & "_", "") & devFw
                     If mergName <> "MLT_3.bin" Then
                         lblFwInfo.Visible = True
                         lblFwInfo.Text = "FW not compatible with some devices selected"
                         Return False
                     End If
                 Case "0036" 'multi2
-                    mergName = newName(newName.Length - 2) & "_" & devFw
+                    mergName = If(newName.Length > 1, newName(newName.Length - 2) & "_", "") & devFw
                     If mergName <> "MLT_2.bin" Then
                         lblFwInfo.Visible = True
                         lblFwInfo.Text = "FW not compatible with some devices selected"
@@ -514,7 +513,8 @@ Public Class frmIotDevManager
                     Return False
             End Select
         Next
-        lblFwInfo.Visible = False
+        ' Only the demo warning can have been written when every device matches.
+        lblFwInfo.Visible = lblFwInfo.Text <> ""
         Return True
     End Function
 

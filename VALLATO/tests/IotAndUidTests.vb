@@ -368,6 +368,63 @@ Public Class IotAndUidTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>Selects the IoT devices of these UABCs, in this order, and opens the upgrade panel.</summary>
+    Private Shared Sub SelectIotDevices(ByVal iot As VALLATO.frmIotDevManager, ByVal ParamArray uabcs As String())
+        Run(Sub()
+                iot.dgvtIotDevList.ClearSelection()
+                For Each uabc As String In uabcs
+                    iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colUabc").Value) = uabc).Selected = True
+                Next
+            End Sub)
+        Click(iot.btnFwUpgrade)
+        Assert.True(Eval(Function() iot.pnlIotDevProg.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub IotManagerRefusesAnImageNameWithoutUnderscoreForAnEconomizer()
+        ' The node is an Eco 1 here.
+        Using gw As New Gateway(DevicesChanged("iot-eco", Function(line) line.Replace("uabc=003C", "uabc=0033")))
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                ConnectLan()
+                IotList(iot)
+                SelectIotDevices(iot, "0033")
+                ChooseImage(iot, TempFile("ECO1.bin", New Byte(99) {}))
+                Assert.True(WaitUntil(Function() iot.lblFwInfo.Text = "FW not compatible with some devices selected"))
+                Assert.False(Eval(Function() iot.btnIotFwUpgrade.Visible))
+            Finally
+                Click(iot.btnIotPgClose)
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IotManagerOffersTheDemoImageOnlyWhenEverySelectedDeviceIsASwitch()
+        ' The root node is a switch here.
+        Using gw As New Gateway(DevicesChanged("iot-switch", Function(line) line.Replace("uabc=002E", "uabc=002F")))
+            Dim iot As VALLATO.frmIotDevManager = OpenIotManager()
+            Try
+                ConnectLan()
+                IotList(iot)
+                SelectIotDevices(iot, "002F")
+                ChooseImage(iot, TempFile("FW_DEMO.bin", New Byte(99) {}))
+                Assert.Equal("Attention FW for demo board!!", Eval(Function() iot.lblFwInfo.Text))
+                Assert.True(Eval(Function() iot.lblFwInfo.Visible And iot.btnIotFwUpgrade.Visible))
+                Click(iot.btnIotDevProgExit)
+
+                ' The dimmer, which the demo image does not suit, and the switch.
+                SelectIotDevices(iot, "003C", "002F")
+                ChooseImage(iot, TempFile("FW_DEMO.bin", New Byte(99) {}))
+                Assert.Equal("FW not compatible with some devices selected", Eval(Function() iot.lblFwInfo.Text))
+                Assert.False(Eval(Function() iot.btnIotFwUpgrade.Visible))
+            Finally
+                Click(iot.btnIotPgClose)
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
 #End Region
 
 #Region "IoT-like firmware upgrade"
