@@ -10,8 +10,8 @@ Public Class frmSerial
     ''' </summary>
     Private bUsbOnly As Boolean = True
     ''' <summary>
-    ''' Set only by reloadSerialCombo. While true, a selection change refreshes the label and
-    ''' neither opens nor closes a port.
+    ''' Set by reloadSerialCombo and by searchSerialPorts while it restores the open port's entry.
+    ''' While true, a selection change refreshes the label and neither opens nor closes a port.
     ''' </summary>
     Private bOnlyUpdateText As Boolean
     Private serParity As String
@@ -208,10 +208,13 @@ Public Class frmSerial
 
             'riseleziono la vecchia posizione
             If chkSeriale.Checked Then
-                ' The previous position is restored only while the port is open. Otherwise the
+                ' The previous position is restored only while the port is open, with
+                ' bOnlyUpdateText set so the open port is not opened again. Otherwise the
                 ' list goes back to the placeholder, and that selection change keeps chkSeriale
                 ' unticked with the LED off.
+                bOnlyUpdateText = True
                 cmbPort.SelectedIndex = idxSeriale
+                bOnlyUpdateText = False
             Else
                 cmbPort.SelectedIndex = 0 'seleziono la prima nella lista
             End If
@@ -443,41 +446,47 @@ Public Class frmSerial
             Dim manualResetEvent As Object = Nothing
             Dim strStatus = ""
 
-            '
-            ' string copy to char array
-            '
-            Dim input As Char() = txtIPAddress.Text.ToCharArray()
-            '
-            ' Check first char
-            '
-            If (Asc(input(0)) < 48 Or Asc(input(0)) > 57) Then
+            Try
                 '
-                ' Network name
+                ' string copy to char array
                 '
-                Dim ipentry As Net.IPHostEntry = System.Net.Dns.GetHostEntry(txtIPAddress.Text.Trim())
-                ' A first character outside '0'-'9' is treated as a host name and resolved by DNS.
-                ' Only the first returned address is used, and an IPv6 address splits into fewer
-                ' than four parts, so it fails the check below.
-                Dim ips() As Net.IPAddress = ipentry.AddressList
-                If ips.Length > 0 Then
-                    strArray = Microsoft.VisualBasic.Split(DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString(), ".")
-                    strStatus = DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString
+                Dim input As Char() = txtIPAddress.Text.ToCharArray()
+                '
+                ' Check first char
+                '
+                If (Asc(input(0)) < 48 Or Asc(input(0)) > 57) Then
+                    '
+                    ' Network name
+                    '
+                    Dim ipentry As Net.IPHostEntry = System.Net.Dns.GetHostEntry(txtIPAddress.Text.Trim())
+                    ' A first character outside '0'-'9' is treated as a host name and resolved by DNS.
+                    ' Only the first returned address is used, and an IPv6 address splits into fewer
+                    ' than four parts, so it fails the check below.
+                    Dim ips() As Net.IPAddress = ipentry.AddressList
+                    If ips.Length > 0 Then
+                        strArray = Microsoft.VisualBasic.Split(DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString(), ".")
+                        strStatus = DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString
+                    End If
+
+                Else
+                    '
+                    ' IP address
+                    '
+                    strArray = Microsoft.VisualBasic.Split(txtIPAddress.Text, ".")
+                    strStatus = txtIPAddress.Text
                 End If
 
-            Else
-                '
-                ' IP address
-                '
-                strArray = Microsoft.VisualBasic.Split(txtIPAddress.Text, ".")
-                strStatus = txtIPAddress.Text
-            End If
-
-            For Each s As String In strArray
-                If strArray(ipcnt) = "" Then Exit For
-                If Int32.Parse(strArray(ipcnt)) > 255 Then Exit For
-                If ipcnt = 0 And Int32.Parse(strArray(ipcnt)) = 0 Then Exit For
-                ipcnt += 1
-            Next
+                For Each s As String In strArray
+                    If strArray(ipcnt) = "" Then Exit For
+                    If Int32.Parse(strArray(ipcnt)) > 255 Then Exit For
+                    If ipcnt = 0 And Int32.Parse(strArray(ipcnt)) = 0 Then Exit For
+                    ipcnt += 1
+                Next
+            Catch
+                ' An empty address, a name that does not resolve or a part that is not a number
+                ' is refused below as an address out of range.
+                ipcnt = 0
+            End Try
             ' Unticking re-enters this handler in its off branch, which resets the network LEDs
             ' and labels.
             If ipcnt <> 4 Then
@@ -488,7 +497,7 @@ Public Class frmSerial
             '
             ' Check IP Port input
             '
-            ip = Int32.Parse(txtIPport.Text)
+            Int32.TryParse(txtIPport.Text, ip)
             ' Only ports 1024 to 65535 are accepted.
             If (ip < 1024 Or ip > 65535) Then
                 chkRete.Checked = False
@@ -702,39 +711,44 @@ Public Class frmSerial
         '
         If chkReteIOT.Checked Then
             If Not globalForm.progGuidata Is Nothing Then globalForm.progGuidata.btnLoadFromSupervisor.Visible = True
-            '
-            ' string copy to char array
-            '
-            Dim input As Array = txtIPAddressIOT.Text.ToCharArray()
-            '
-            ' Check first char
-            '
-            If (Asc(input(0)) < 48 Or Asc(input(0)) > 57) Then
+            Try
                 '
-                ' Network name
+                ' string copy to char array
                 '
-                Dim ipentry As Net.IPHostEntry = System.Net.Dns.GetHostEntry(txtIPAddressIOT.Text.Trim())
-                Dim ips() As Net.IPAddress = ipentry.AddressList
-                If ips.Length > 0 Then
-                    strArray = Microsoft.VisualBasic.Split(DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString(), ".")
-                    strStatus = DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString
+                Dim input As Array = txtIPAddressIOT.Text.ToCharArray()
+                '
+                ' Check first char
+                '
+                If (Asc(input(0)) < 48 Or Asc(input(0)) > 57) Then
+                    '
+                    ' Network name
+                    '
+                    Dim ipentry As Net.IPHostEntry = System.Net.Dns.GetHostEntry(txtIPAddressIOT.Text.Trim())
+                    Dim ips() As Net.IPAddress = ipentry.AddressList
+                    If ips.Length > 0 Then
+                        strArray = Microsoft.VisualBasic.Split(DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString(), ".")
+                        strStatus = DirectCast(ips.ElementAt(0), System.Net.IPAddress).ToString
+                    End If
+
+                Else
+                    '
+                    ' IP address
+                    '
+                    strArray = Microsoft.VisualBasic.Split(txtIPAddressIOT.Text, ".")
+                    strStatus = txtIPAddressIOT.Text
                 End If
 
-            Else
-                '
-                ' IP address
-                '
-                strArray = Microsoft.VisualBasic.Split(txtIPAddressIOT.Text, ".")
-                strStatus = txtIPAddressIOT.Text
-            End If
-
-            ' The same four-part address check as the TCP tab.
-            For Each s As String In strArray
-                If strArray(ipcnt) = "" Then Exit For
-                If Int32.Parse(strArray(ipcnt), System.Globalization.NumberStyles.Number) > 255 Then Exit For
-                If ipcnt = 0 And Int32.Parse(strArray(ipcnt), System.Globalization.NumberStyles.Number) = 0 Then Exit For
-                ipcnt += 1
-            Next
+                ' The same four-part address check as the TCP tab.
+                For Each s As String In strArray
+                    If strArray(ipcnt) = "" Then Exit For
+                    If Int32.Parse(strArray(ipcnt), System.Globalization.NumberStyles.Number) > 255 Then Exit For
+                    If ipcnt = 0 And Int32.Parse(strArray(ipcnt), System.Globalization.NumberStyles.Number) = 0 Then Exit For
+                    ipcnt += 1
+                Next
+            Catch
+                ' As on the TCP tab, an address that cannot be read is refused below.
+                ipcnt = 0
+            End Try
             If ipcnt <> 4 Then
                 chkReteIOT.Checked = False
                 Exit Sub
@@ -743,7 +757,7 @@ Public Class frmSerial
             '
             ' Check IP Port input
             '
-            ip = Int32.Parse(txtIPportIOT.Text)
+            Int32.TryParse(txtIPportIOT.Text, ip)
             If (ip < 1024 Or ip > 65535) Then
                 chkReteIOT.Checked = False
                 Exit Sub

@@ -68,11 +68,14 @@ Public Class ConnectionTests
         End Using
     End Sub
 
-    ''' <summary>The LAN tab refuses an address out of range or starting with 0, a port under 1024, a port where nothing listens.</summary>
+    ''' <summary>The LAN tab refuses an address out of range, starting with 0, empty or with a part not a number, a port under 1024 or empty, a port where nothing listens.</summary>
     <Theory>
     <InlineData("127.0.0.256", "7001")>
     <InlineData("0.0.0.1", "7001")>
+    <InlineData("", "7001")>
+    <InlineData("127.0.x.1", "7001")>
     <InlineData("127.0.0.1", "1000")>
+    <InlineData("127.0.0.1", "")>
     <InlineData("127.0.0.1", "7002")>
     Public Sub ABadAddressOrPortIsRefused(ByVal address As String, ByVal port As String)
         Dim serial As VALLATO.frmSerial = main.serial
