@@ -314,10 +314,10 @@ Public Class UIDSearcher
                     'visualizzo altra info
                     Dim aveBusDt3 As DataTable = globalForm.modules.AveBus.qPannelli
                     Dim qPan As New DataView(aveBusDt3)
-                    ' The code is looked up by decimal uabc. If no row matches, qPan(0) throws, so
-                    ' no row is printed and frameUIDInfoReceived is not set.
+                    ' The code is looked up by decimal uabc. A uabc with no row in the table shows
+                    ' "--" as its code, as the device discovery list does.
                     qPan.RowFilter = "CodAVEBusDec = " + CType(uidSearchResp.uabc, String)
-                    Dim codPan3 As String = CType(qPan(0)("CodiceAVE"), String)
+                    Dim codPan3 As String = If(qPan.Count > 0, CType(qPan(0)("CodiceAVE"), String), "--")
                     Dim cur3 As Integer = codPan3.Length
                     ' Adds 13 minus the length in spaces, so short codes reach 13 characters. For
                     ' example, a length of 9 gets 4 spaces. Left then caps the column at 14.

@@ -244,7 +244,8 @@ Public Class frmDALIscenes
             chkScene = Me.Controls.Find("chkScene" + Strings.Right("00" + CStr(i + 1), 2), True)(0)
             tmpComp = Split(Me.Controls.Find("txtScene" + Strings.Right("00" + CStr(i + 1), 2), True)(0).Text, ".")
 
-            val = Double.Parse(tmpComp(0))
+            ' An empty box, still a used scene, reads as 0, as an empty decimal part does.
+            val = Double.Parse("0" & tmpComp(0))
             If tmpComp.Count > 1 Then
                 val += Double.Parse("0." & tmpComp(1), Globalization.CultureInfo.InvariantCulture)
             End If
@@ -412,7 +413,8 @@ Public Class frmDALIscenes
             chkScene = Me.Controls.Find("chkScene" + Strings.Right("00" + CStr(i + 1), 2), True)(0)
             tmpComp = Split(Me.Controls.Find("txtScene" + Strings.Right("00" + CStr(i + 1), 2), True)(0).Text, ".")
 
-            val = Double.Parse(tmpComp(0))
+            ' An empty box, still a used scene, reads as 0, as an empty decimal part does.
+            val = Double.Parse("0" & tmpComp(0))
             If tmpComp.Count > 1 Then
                 val += Double.Parse("0." & tmpComp(1), Globalization.CultureInfo.InvariantCulture)
             End If

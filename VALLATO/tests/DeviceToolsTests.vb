@@ -244,12 +244,14 @@ Public Class DeviceToolsTests
                 Assert.Equal({"4.96", "0", "255"}, Eval(Function() {scenes.txtScene02.Text, scenes.txtScene05.Text, scenes.txtScene03.Text}))
 
                 ' The levels shown are written back as they are by "all scenes", and so are
-                ' 10.5 % and 20 % typed as "10.5" and "20.".
+                ' 10.5 % and 20 % typed as "10.5" and "20.", and a used scene whose box is cleared as 0.
                 Run(Sub()
                         scenes.chkScene10.Checked = True
                         scenes.txtScene10.Text = "10.5"
                         scenes.chkScene11.Checked = True
                         scenes.txtScene11.Text = "20."
+                        scenes.chkScene12.Checked = True
+                        scenes.txtScene12.Text = ""
                     End Sub)
                 Post(Sub() scenes.btnUpdate.PerformClick())
                 Assert.True(WaitUntil(Function() scenes.pnlMsg.Visible))
@@ -259,6 +261,7 @@ Public Class DeviceToolsTests
                 Assert.Equal(2, gw.Output.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("DALI lamp 1 scene 1: 144")))
                 Assert.Contains("DALI lamp 1 scene 9: 171", gw.Output)
                 Assert.Contains("DALI lamp 1 scene 10: 195", gw.Output)
+                Assert.Contains("DALI lamp 1 scene 11: 0", gw.Output)
             Finally
                 CloseLights(lights)
             End Try

@@ -101,6 +101,24 @@ Public Class IotAndUidTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>A device whose code the catalogue has not is listed and counted, with "--" as its code.</summary>
+    <Fact>
+    Public Sub AdvancedFunctionsListADeviceOfACodeNotInTheCatalogue()
+        Using gw As New Gateway(DevicesChanged("unknown-code", Function(line) line.Replace("uabc=0035", "uabc=0FFF")))
+            ConnectLan()
+            Dim adv As VALLATO.frmAdvancedFunctions = OpenAdvancedFunctions()
+            Try
+                Play(adv)
+                Dim found As String = String.Join(vbLf, Rows(adv.lstAdvMsg))
+                Assert.Contains("| 1A0A| 0FFF |  033  |    1    |--            | A1   |", found)
+                Assert.Contains("TOTAL DEVICES FOUND 6", found)
+            Finally
+                Run(Sub() adv.btnCloseAdv.PerformClick())
+                DisconnectLan()
+            End Try
+        End Using
+    End Sub
 #End Region
 
 #Region "EasyConfig integration"
