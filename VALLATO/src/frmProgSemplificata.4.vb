@@ -315,7 +315,7 @@ Partial Public Class frmProgSemplificata
                             If (globalForm.iLanguage = 1) Then
                                 setPnlPrgLayout("Errore di timeOut ! ", "Frame di STORED DATA non ricevuto da dispositivo", "Salta", "Riprova", True, True, Color.Red)
                             Else
-                                setPnlPrgLayout("TimeOut error! ", "STORED DATA frame not received by device", "Skyp", "Retry", False, True, Color.Red)
+                                setPnlPrgLayout("TimeOut error! ", "STORED DATA frame not received by device", "Skyp", "Retry", True, True, Color.Red)
                             End If
                         End If
 
@@ -346,7 +346,7 @@ Partial Public Class frmProgSemplificata
                         If (globalForm.iLanguage = 1) Then
                             setPnlPrgLayout("Ritentare la programmazione del dispositivo?", "", "Salta", "Riprova", True, True, Color.Beige)
                         Else
-                            setPnlPrgLayout("Retry devices programming?", "", "Skyp", "Retry", False, True, Color.Beige)
+                            setPnlPrgLayout("Retry devices programming?", "", "Skyp", "Retry", True, True, Color.Beige)
                         End If
                         While (btnRightPressed = False And btnLeftPressed = False And autoRetry = False)
                             If (globalForm.progSemplificata Is Nothing) Then
@@ -692,7 +692,7 @@ Partial Public Class frmProgSemplificata
                                     If (globalForm.iLanguage = 1) Then
                                         setPnlPrgLayout("Errore di timeOut ! ", "Frame di acknowledge non ricevuto da dispositivo", "Salta", "Riprova", True, True, Color.Red)
                                     Else
-                                        setPnlPrgLayout("TimeOut error! ", "Acknowledge frame not received by device", "Skyp", "Retry", False, True, Color.Red)
+                                        setPnlPrgLayout("TimeOut error! ", "Acknowledge frame not received by device", "Skyp", "Retry", True, True, Color.Red)
                                     End If
                                 End If
 

@@ -237,6 +237,63 @@ Public Class IotAndUidTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' In English, EasyConfig programs a plant file of one device by its UID (the stand-in's
+    ''' 442ABT4R2-2R frame, sub-device 1) up to the prompt given (its two lines), after the OK of an
+    ''' error first when asked; its Retry sends GO PROGRAM again, and that pass reaches "after".
+    ''' </summary>
+    Private Shared Sub RetryInEnglish(ByVal uid As String, ByVal prompt As String, ByVal after As String, Optional ByVal errorFirst As Boolean = False)
+        CloseProgrammingPanel()
+        Run(Sub() TheProgram.Main().EngMnu.PerformClick())
+        ConnectLan()
+        Dim ps As VALLATO.frmProgSemplificata = OpenEasyConfig()
+        Try
+            Post(Sub() ps.btnLoadPrgFile.PerformClick())
+            AnswerFileDialog(TempFile("plant-" & uid & ".json", Text.Encoding.UTF8.GetBytes(
+                "[{""aveBusDeviceName"": ""Luci"", ""aveBusProgramMessage"": ""68140001309904240202042501260201010001EED9"", ""aveBusDeviceUid"": """ & uid & """}]")))
+            Assert.True(WaitUntil(Function() ps.btnGoFilter.Visible))
+            Click(ps.btnGoFilter)
+            Click(ps.btnGoProgramPage)
+            Click(ps.btnPrgStart)
+            If errorFirst Then
+                Assert.True(WaitUntil(Function() ps.btnRight.Visible AndAlso ps.btnRight.Text = "OK"))
+                Click(ps.btnRight)
+            End If
+            Assert.True(WaitUntil(Function() ps.txtPrgGuidataTop.Text & ps.txtPrgGuidataBottom.Text = prompt, 20000))
+            Assert.True(WaitUntil(Function() ps.btnLeft.Visible AndAlso ps.btnLeft.Text = "Retry"), "no Retry button")
+            Click(ps.btnLeft)
+            Assert.True(WaitUntil(Function() Rows(ps.lvwPrgSemplifDetails).Count(Function(r) r.Contains("GO PROGRAM frame (CT=0X43)")) = 2 _
+                                      AndAlso ps.txtPrgGuidataTop.Text.StartsWith(after)))
+        Finally
+            Run(Sub() ps.Close())
+            DisconnectLan()
+            Run(Sub() TheProgram.Main().ItaMnu.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EasyConfigInEnglishRetriesWhenTheStoredDataDoNotCome()
+        Using gw As New Gateway()
+            RetryInEnglish("7777", "TimeOut error! STORED DATA frame not received by device", "Request stored data")
+        End Using
+    End Sub
+
+    ''' <summary>A device answering as 8412, which the program takes for 0424, does not acknowledge the 0424 frame.</summary>
+    <Fact>
+    Public Sub EasyConfigInEnglishRetriesWhenTheAcknowledgeDoesNotCome()
+        Using gw As New Gateway(DevicesChanged("uabc-8412", Function(line) line.Replace("uabc=0424", "uabc=8412")))
+            RetryInEnglish("1A01", "TimeOut error! Acknowledge frame not received by device", "Sending to device PROGRAM DATA")
+        End Using
+    End Sub
+
+    ''' <summary>Another device under the file's UID: its error, then the question whether to retry.</summary>
+    <Fact>
+    Public Sub EasyConfigInEnglishRetriesAfterTheStoredDataOfAnotherDevice()
+        Using gw As New Gateway(DevicesChanged("uabc-0425", Function(line) line.Replace("uabc=0424", "uabc=0425")))
+            RetryInEnglish("1A01", "Retry devices programming?", "Error! Device type", True)
+        End Using
+    End Sub
 #End Region
 
 #Region "IoT devices manager"
