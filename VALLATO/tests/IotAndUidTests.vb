@@ -359,17 +359,20 @@ Public Class IotAndUidTests
         End Using
     End Sub
 
-    ''' <summary>Selects the dimmer, opens the upgrade panel and picks an image file for it.</summary>
+    ''' <summary>Picks an image file for the devices selected.</summary>
     Private Shared Sub ChooseImage(ByVal iot As VALLATO.frmIotDevManager, ByVal file As String)
         Post(Sub() iot.btnIotChooseFwFile.PerformClick())
         AnswerFileDialog(file)
         Assert.True(WaitUntil(Function() iot.txbFwFileName.Text.EndsWith(Path.GetFileName(file))))
     End Sub
 
-    Private Shared Sub SelectDimmer(ByVal iot As VALLATO.frmIotDevManager)
+    ''' <summary>Selects the IoT devices of these UABCs, in this order, and opens the upgrade panel.</summary>
+    Private Shared Sub SelectIotDevices(ByVal iot As VALLATO.frmIotDevManager, ByVal ParamArray uabcs As String())
         Run(Sub()
                 iot.dgvtIotDevList.ClearSelection()
-                iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colUabc").Value) = "003C").Selected = True
+                For Each uabc As String In uabcs
+                    iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colUabc").Value) = uabc).Selected = True
+                Next
             End Sub)
         Click(iot.btnFwUpgrade)
         Assert.True(Eval(Function() iot.pnlIotDevProg.Visible))
@@ -382,7 +385,7 @@ Public Class IotAndUidTests
             Try
                 ConnectLan()
                 IotList(iot)
-                SelectDimmer(iot)
+                SelectIotDevices(iot, "003C")
 
                 ' An image for another kind of device is refused.
                 ChooseImage(iot, TempFile("FW_TAP.bin", New Byte(99) {}))
@@ -414,7 +417,7 @@ Public Class IotAndUidTests
             Try
                 ConnectLan()
                 IotList(iot)
-                SelectDimmer(iot)
+                SelectIotDevices(iot, "003C")
                 ChooseImage(iot, TempFile("EMPTY_DIM.bin", New Byte() {}))
                 Click(iot.btnIotFwUpgrade)
                 Assert.True(WaitUntil(Function() iot.lblFwStatus.Text = "Error: OTA Start OK Time Out", 20000))
@@ -442,18 +445,6 @@ Public Class IotAndUidTests
                 Click(iot.btnIotPgClose)
             End Try
         End Using
-    End Sub
-
-    ''' <summary>Selects the IoT devices of these UABCs, in this order, and opens the upgrade panel.</summary>
-    Private Shared Sub SelectIotDevices(ByVal iot As VALLATO.frmIotDevManager, ByVal ParamArray uabcs As String())
-        Run(Sub()
-                iot.dgvtIotDevList.ClearSelection()
-                For Each uabc As String In uabcs
-                    iot.dgvtIotDevList.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colUabc").Value) = uabc).Selected = True
-                Next
-            End Sub)
-        Click(iot.btnFwUpgrade)
-        Assert.True(Eval(Function() iot.pnlIotDevProg.Visible))
     End Sub
 
     <Fact>
